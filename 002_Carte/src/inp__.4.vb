@@ -1,0 +1,68 @@
+Imports System.IO.StreamWriter
+Imports System.Text.Encoding
+Imports System.Text
+Imports System.Drawing.Printing
+Imports System.Runtime.InteropServices
+
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class inpレジ
+    Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' Win32 window class style that adds a drop shadow. It only takes effect when OR-ed into
+    ''' CreateParams.ClassStyle; declaring the constant alone changes nothing.
+    ''' </summary>
+    Private Const CS_DROPSHADOW As Integer = &H20000
+    ''' <summary>
+    ''' These are 0 until assigned, so any position worked out from them before then starts at the
+    ''' form's top-left corner.
+    ''' </summary>
+    Private InitPosX As Integer
+    Private InitPosY As Integer
+    Private LblHeight As Integer
+    ''' <summary>
+    ''' These arrays have no initializer, so they stay Nothing until code assigns them, and indexing
+    ''' them before that throws NullReferenceException. They are Public, so code outside this form
+    ''' can read or replace them.
+    ''' </summary>
+    Public 項目番号 As Label()
+    Public 項目 As Label()
+    Public 施術時間 As Label()
+    Public 種別 As Label()
+    Public 金額 As Label()
+    Public 税額 As Label()
+    Public 担当者 As Label()
+    Public アシスタント As Label()
+    Public RESERVAID As Label()
+
+    ''' <summary>
+    ''' The form declares five numbered sets of 増減項目, 増減数値 and 増減 controls. These arrays start as
+    ''' Nothing and do not refer to those controls until they are filled.
+    ''' </summary>
+    Public Keisan As Label()
+    Public Zougen_Koumoku As TextBox()
+    Public Zougen_Suuchi As TextBox()
+    Public Zougen As Button()
+
+    ''' <summary>
+    ''' This is a form-level field, so it keeps its value from one print job to the next unless it
+    ''' is reset before printing starts.
+    ''' </summary>
+    Dim m_currentPage As Integer ' 現在のページ数
+
+    ''' <summary>
+    ''' Win32 call that writes the default printer's name into pszBuffer. On entry, size holds the
+    ''' buffer's capacity in characters; on return, it holds the length needed, including the
+    ''' terminating null. If the buffer is too small, the call returns False and only size is
+    ''' meaningful, so a caller must grow the StringBuilder to that length and call again.
+    ''' CharSet.Auto binds to the Unicode entry point on current Windows.
+    ''' </summary>
+    <DllImport("winspool.drv", CharSet:=CharSet.Auto)> _
+    Private Shared Function GetDefaultPrinter(ByVal pszBuffer As System.Text.StringBuilder, ByRef size As System.Int32) As Boolean
+    End Function
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class inpカラー
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class inpパーマ
+    Inherits System.Windows.Forms.Form
+
+End Class

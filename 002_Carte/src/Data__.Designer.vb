@@ -493,7 +493,7 @@ Partial Class Data日計
         '
         'prnName
         '
-        Me.prnName.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "NIkkei_prn_Name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.prnName.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Nikkei_prn_Name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.prnName.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.prnName.FormattingEnabled = True
         Me.prnName.Location = New System.Drawing.Point(43, 5)

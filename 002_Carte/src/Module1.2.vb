@@ -104,7 +104,7 @@ Partial Module Module1
         Cursor.Current = Cursors.WaitCursor
         i = 1
         [Cstr] = "SELECT DISTINCT 番号,名前,なまえ,郵便番号,住所1,住所2,電話1,メール1,誕生日元号,誕生年,誕生月,誕生日,前回来店日 FROM T_顧客情報 WHERE 名前 = '' ORDER BY 番号"
-        SrchSQLinp顧客("", [Cstr])
+        SrchSQLinp顧客("顧客データ", [Cstr])
 
         inp顧客.Show()
         My.Application.DoEvents()
@@ -455,7 +455,7 @@ COpne:
         inp顧客.DGV.Visible = True
 
         [Cstr] = "SELECT * FROM T_Zip WHERE 番号 like N'%" & Key & "%' ORDER BY 番号"
-        SrchSQLinp顧客("", [Cstr])
+        SrchSQLinp顧客("郵便番号", [Cstr])
 
         Row_Cnt = CInt(inp顧客.DGV.Rows.Count.ToString)
         My.Application.DoEvents()
@@ -470,7 +470,7 @@ COpne:
             [Cstr] = "(SELECT * FROM T_Zip WHERE 県 like N'%" & Key & "%') UNION " _
              & "(SELECT * FROM T_Zip WHERE 市 like N'%" & Key & "%') UNION " _
              & "(SELECT * FROM T_Zip WHERE 町 like N'%" & Key & "%')"
-            SrchSQLinp顧客("", [Cstr])
+            SrchSQLinp顧客("郵便番号", [Cstr])
             Row_Cnt = CInt(inp顧客.DGV.Rows.Count.ToString)
             inp顧客.SSlbl.Text = "一覧から住所を選択してください。"
         End If

@@ -10,7 +10,7 @@ Partial Module Module1
         Dim SafeChimei As String = Replace(Chimei, "'", "''")
         strSql = "SELECT * FROM T_Zip WHERE (市 like N'%" + SafeChimei + "%') or (町 like N'%" + SafeChimei + "%') " +
             " ORDER BY 番号"
-        SrchSQLinp顧客("", strSql)
+        SrchSQLinp顧客("郵便番号", strSql)
         My.Application.DoEvents()
         Maxrows = inp顧客.DGV.Rows.Count.ToString
         If Maxrows > 1 Then

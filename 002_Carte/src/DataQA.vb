@@ -268,7 +268,7 @@ Public Class DataQA
         Dim cn As New SqlConnection
         Dim cm As New SqlCommand
 
-        cn.ConnectionString = SQL_FN_Dir & "Candidates" & SQL_FN_Ext
+        cn.ConnectionString = SQL_FN_Dir & "QA" & SQL_FN_Ext
         ' This loop never exits until the connection opens. Each failure shows the message and
         ' calls ChkSql, and DoEvents keeps the UI responsive between tries.
         Do

@@ -364,7 +364,7 @@ Partial Module Module1
         sqlCM.Connection = sqlCn
 
         ' A failed INSERT is ignored, so an existing row is kept and only updated.
-        sqlCM.CommandText = "INSERT INTO Tbl (番号) VALUES('" & Trim(Str(Val(Data顧客.No.Text))) & "')"
+        sqlCM.CommandText = "INSERT INTO Tbl1 (番号) VALUES('" & Trim(Str(Val(Data顧客.No.Text))) & "')"
         Try
             sqlCM.ExecuteScalar()
         Catch ex As Exception

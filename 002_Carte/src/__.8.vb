@@ -2,6 +2,7 @@ Imports System.Drawing.Printing
 Imports System.IO
 Imports Microsoft.SqlServer.Management.Smo
 Imports System.Windows.Forms.DataVisualization.Charting
+Imports M_Func2 = Carte
 Partial Public Class 会計
     Inherits System.Windows.Forms.Form
 

@@ -14,8 +14,8 @@ Partial Public Class 予約表
     '振り分け時刻
     Dim Zyufuku As Integer = 0
     Dim dataset As New DataSet()
-    Dim olecn As New OleDb.OleDbConnection()
-    Dim adapter As New OleDb.OleDbDataAdapter()
+    Dim olecn As OleDb.OleDbConnection
+    Dim adapter As OleDb.OleDbDataAdapter
 
     Public Page_Max As Integer = 5     'ページ数
 

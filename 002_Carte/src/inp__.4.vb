@@ -16,13 +16,9 @@ Partial Public Class inpレジ
     ''' CreateParams.ClassStyle; declaring the constant alone changes nothing.
     ''' </summary>
     Private Const CS_DROPSHADOW As Integer = &H20000
-    ''' <summary>
-    ''' These are 0 until assigned, so any position worked out from them before then starts at the
-    ''' form's top-left corner.
-    ''' </summary>
     Private InitPosX As Integer
-    Private InitPosY As Integer
-    Private LblHeight As Integer
+    Private InitPosY As Integer = 50
+    Private LblHeight As Integer = 16
     ''' <summary>
     ''' These arrays have no initializer, so they stay Nothing until code assigns them, and indexing
     ''' them before that throws NullReferenceException. They are Public, so code outside this form

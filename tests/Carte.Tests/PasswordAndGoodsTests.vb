@@ -1,0 +1,68 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Text.RegularExpressions
+Imports Carte
+
+Public Class PasswordAndGoodsTests
+    ' ChgPassword stores the new password so that LoginForm's check
+    ' (DecryptString(My.Settings.PassWord, pswd1) = typed text) accepts it and refuses the old one.
+    <Fact>
+    Public Sub ChangedPasswordOpensLoginAndOldOneNoLonger()
+        Dim settings = Global.Carte.My.MySettings.Default
+        Dim saved As String = settings.PassWord
+        Dim old As String = DecryptString(saved, M_設定.pswd1)
+        Try
+            Dim f As New ChgPassword
+            f.Show()
+            f.Password.Text = old
+            f.NewPassword.Text = old & "new"
+            f.NewPassword2.Text = old & "new"
+            f.OK.PerformClick()
+            Assert.True(DecryptString(settings.PassWord, M_設定.pswd1) = old & "new")
+            Assert.False(DecryptString(settings.PassWord, M_設定.pswd1) = old)
+        Finally
+            settings.PassWord = saved
+            settings.Save()
+        End Try
+    End Sub
+
+    ' A goods item registered in inp商品 (新規, fields, 保存) is found again in STOCK.Goods.
+    ' Needs the SQL stand-in (stubs/SqlServer serve) running; STOCK is made from 002_Carte/data/STOCK.sql.
+    <Fact>
+    Public Sub RegisteredGoodsIsInStock()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "carte-goods-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        File.WriteAllBytes(Path.Combine(dir, "STOCK.mdf"), New Byte() {})
+        M_設定.SQL_FN_Dir = "Data Source=.\SQLEXPRESS01;AttachDbFilename=" & dir & "\"
+        Dim schema As String = Path.Combine(SourceDir(), "..", "..", "002_Carte", "data", "STOCK.sql")
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & "STOCK" & M_設定.SQL_FN_Ext)
+            c.Open()
+            For Each batch In Regex.Split(File.ReadAllText(schema), "^\s*GO\s*$", RegexOptions.Multiline)
+                If batch.Trim() <> "" Then Call New SqlCommand(batch, c).ExecuteNonQuery()
+            Next
+        End Using
+
+        Dim f As New inp商品
+        f.Show()
+        f.登録.PerformClick()
+        f.コード.Text = "4901234567894"
+        f.商品名.Text = "ヘアオイル"
+        f.原価.Text = "800"
+        f.売価.Text = "1500"
+        f.在庫数.Text = "5"
+        f.保存.PerformClick()
+        f.Close()
+
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & "STOCK" & M_設定.SQL_FN_Ext)
+            c.Open()
+            Dim m As New SqlCommand("SELECT 売価 FROM Goods WHERE 商品名 = @name", c)
+            m.Parameters.AddWithValue("@name", "ヘアオイル")
+            Assert.Equal(1500, CInt(m.ExecuteScalar()))
+        End Using
+        Directory.Delete(dir, True)
+    End Sub
+
+    Private Shared Function SourceDir(<Runtime.CompilerServices.CallerFilePath> Optional file As String = "") As String
+        Return Path.GetDirectoryName(file)
+    End Function
+End Class

@@ -1,6 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.IO
-Imports System.Text.RegularExpressions
 Imports Carte
 
 Public Class PasswordAndGoodsTests
@@ -27,20 +25,9 @@ Public Class PasswordAndGoodsTests
     End Sub
 
     ' A goods item registered in inp商品 (新規, fields, 保存) is found again in STOCK.Goods.
-    ' Needs the SQL stand-in (stubs/SqlServer serve) running; STOCK is made from 002_Carte/data/STOCK.sql.
     <Fact>
     Public Sub RegisteredGoodsIsInStock()
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "carte-goods-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        File.WriteAllBytes(Path.Combine(dir, "STOCK.mdf"), New Byte() {})
-        M_設定.SQL_FN_Dir = "Data Source=.\SQLEXPRESS01;AttachDbFilename=" & dir & "\"
-        Dim schema As String = Path.Combine(SourceDir(), "..", "..", "002_Carte", "data", "STOCK.sql")
-        Using c As New SqlConnection(M_設定.SQL_FN_Dir & "STOCK" & M_設定.SQL_FN_Ext)
-            c.Open()
-            For Each batch In Regex.Split(File.ReadAllText(schema), "^\s*GO\s*$", RegexOptions.Multiline)
-                If batch.Trim() <> "" Then Call New SqlCommand(batch, c).ExecuteNonQuery()
-            Next
-        End Using
+        TestData.Use()
 
         Dim f As New inp商品
         f.Show()
@@ -59,10 +46,6 @@ Public Class PasswordAndGoodsTests
             m.Parameters.AddWithValue("@name", "ヘアオイル")
             Assert.Equal(1500, CInt(m.ExecuteScalar()))
         End Using
-        Directory.Delete(dir, True)
     End Sub
 
-    Private Shared Function SourceDir(<Runtime.CompilerServices.CallerFilePath> Optional file As String = "") As String
-        Return Path.GetDirectoryName(file)
-    End Function
 End Class

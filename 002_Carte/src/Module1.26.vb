@@ -265,7 +265,7 @@ Partial Module Module1
         ' (F) is full control. (OI)(CI) make it inherit to files and subfolders, and /T applies it
         ' to everything already under TargetDir. The quotes keep paths with spaces in one
         ' argument.
-        cmd.StartInfo.Arguments = """" & TargetDir & """ /grant Everyone:(F)(OI)(CI) /T"
+        cmd.StartInfo.Arguments = """" & TargetDir.TrimEnd("\"c) & """ /grant Everyone:(F)(OI)(CI) /T"
         'Process開始
         cmd.Start()
         ' Standard output is read to the end before WaitForExit, so a full output pipe cannot

@@ -50,14 +50,14 @@ Partial Public Class inpレジ
     Dim m_currentPage As Integer ' 現在のページ数
 
     ''' <summary>
-    ''' Win32 call that writes the default printer's name into pszBuffer. On entry, size holds the
-    ''' buffer's capacity in characters; on return, it holds the length needed, including the
-    ''' terminating null. If the buffer is too small, the call returns False and only size is
-    ''' meaningful, so a caller must grow the StringBuilder to that length and call again.
-    ''' CharSet.Auto binds to the Unicode entry point on current Windows.
+    ''' Writes the default printer's name into pszBuffer, as winspool.drv's GetDefaultPrinter does;
+    ''' that Windows DLL is not there under Mono, so the name comes from the framework's printer
+    ''' settings. Returns False when there is no printer.
     ''' </summary>
-    <DllImport("winspool.drv", CharSet:=CharSet.Auto)> _
     Private Shared Function GetDefaultPrinter(ByVal pszBuffer As System.Text.StringBuilder, ByRef size As System.Int32) As Boolean
+        pszBuffer.Append(New PrinterSettings().PrinterName)
+        size = pszBuffer.Length + 1
+        Return pszBuffer.Length > 0
     End Function
 
 

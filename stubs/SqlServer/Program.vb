@@ -74,7 +74,8 @@ Module Program
     End Sub
 
     ' Makes <targetDir>/<rel>.mdf (an SQLite database) from each <schemaDir>/<rel>.sql, plus the
-    ' empty <name>_log.ldf beside each template under org/, and the folders the program expects.
+    ' empty <name>_log.ldf beside each template under org/, the folders the program expects, and a
+    ' copy of every other file under <schemaDir> (the init/ files the program reads first).
     Function MakeData(schemaDir As String, targetDir As String) As Integer
         Dim failed As Integer = 0
         For Each sqlFile In Directory.GetFiles(schemaDir, "*.sql", SearchOption.AllDirectories)
@@ -105,6 +106,12 @@ Module Program
         Next
         For Each d In {"init", "init/mail", "Jurnal", "Payment", "Denomi", "Reserv", "Pic"}
             Directory.CreateDirectory(Path.Combine(targetDir, d))
+        Next
+        For Each f In Directory.GetFiles(schemaDir, "*", SearchOption.AllDirectories)
+            If Path.GetExtension(f).Equals(".sql", StringComparison.OrdinalIgnoreCase) Then Continue For
+            Dim dest = Path.Combine(targetDir, Path.GetRelativePath(schemaDir, f))
+            Directory.CreateDirectory(Path.GetDirectoryName(dest))
+            File.Copy(f, dest, True)
         Next
         Return If(failed = 0, 0, 1)
     End Function

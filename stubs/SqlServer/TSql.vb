@@ -1,7 +1,8 @@
 ' Stand-in for SQL Server Express for this program: the T-SQL the program sends, rewritten
 ' where SQLite lacks the form (N'..', + between strings, parenthesised UNION members,
 ' TRUNCATE TABLE, len(), dbo., the ideographic space), and CREATE TABLE from the schema scripts
-' (text columns COLLATE NOCASE, date columns COLLATE SQLDATE, IDENTITY as AUTOINCREMENT).
+' (text columns COLLATE NOCASE, date and time columns COLLATE SQLDATE, IDENTITY as AUTOINCREMENT,
+' and triggers that convert what is written to number, bit, date and time columns as SQL Server does).
 Imports System.Globalization
 Imports Microsoft.Data.Sqlite
 
@@ -27,12 +28,57 @@ Public Module TSql
         Dim db As New SqliteConnection(cs.ToString())
         db.Open()
         db.CreateCollation("SQLDATE", AddressOf CompareDates)
+        db.CreateFunction(Of Object, String, Object)("tsqlconv", AddressOf Conv, True)
         Return db
     End Function
 
     Public Function ParseDate(s As String, ByRef d As Date) As Boolean
         Return Date.TryParse(s, CultureInfo.InvariantCulture, DateTimeStyles.AllowWhiteSpaces, d) OrElse
                Date.TryParse(s, CultureInfo.CurrentCulture, DateTimeStyles.AllowWhiteSpaces, d)
+    End Function
+
+    ' The value SQL Server stores when v is written to a column of the given type.
+    Function Conv(v As Object, type As String) As Object
+        Dim s = TryCast(v, String)
+        If s Is Nothing AndAlso Not (TypeOf v Is Long OrElse TypeOf v Is Double) Then Return v
+        Dim ci = CultureInfo.InvariantCulture
+        Dim num As Double, d As Date, ts As TimeSpan
+        If s IsNot Nothing Then s = s.Trim()
+        Select Case type
+            Case "int", "bigint", "smallint", "tinyint", "bit"
+                If s = "" AndAlso s IsNot Nothing Then Return 0L
+                If type = "bit" AndAlso Boolean.TryParse(s, Nothing) Then Return If(Boolean.Parse(s), 1L, 0L)
+                If s IsNot Nothing AndAlso Not Double.TryParse(s, NumberStyles.Float, ci, num) Then
+                    Throw New FormatException("Conversion failed when converting the nvarchar value '" & s & "' to data type " & type & ".")
+                End If
+                If s Is Nothing Then num = Convert.ToDouble(v, ci)
+                If type = "bit" Then Return If(num <> 0, 1L, 0L)
+                If s IsNot Nothing AndAlso Not Long.TryParse(s, NumberStyles.AllowLeadingSign, ci, Nothing) Then
+                    Throw New FormatException("Conversion failed when converting the nvarchar value '" & s & "' to data type " & type & ".")
+                End If
+                Return CLng(Math.Truncate(num))
+            Case "money", "smallmoney", "decimal", "numeric", "float", "real"
+                If s Is Nothing Then Return v
+                If s = "" Then Return 0L
+                If Not Double.TryParse(s, NumberStyles.Float Or NumberStyles.AllowThousands Or NumberStyles.AllowCurrencySymbol, ci, num) Then
+                    Throw New FormatException("Error converting data type nvarchar to " & type & ".")
+                End If
+                Return num
+            Case "datetime", "datetime2", "smalldatetime", "date", "time"
+                If s Is Nothing Then
+                    d = New Date(1900, 1, 1).AddDays(Convert.ToDouble(v, ci))
+                ElseIf s = "" Then
+                    d = New Date(1900, 1, 1)
+                ElseIf type = "time" AndAlso TimeSpan.TryParse(s, ci, ts) AndAlso ts < TimeSpan.FromDays(1) Then
+                    d = New Date(1900, 1, 1).Add(ts)
+                ElseIf Not ParseDate(s, d) Then
+                    Throw New FormatException("Conversion failed when converting date and/or time from character string.")
+                End If
+                If type = "date" Then Return d.ToString("yyyy-MM-dd", ci)
+                If type = "time" Then Return d.ToString(If(d.Millisecond = 0, "HH:mm:ss", "HH:mm:ss.fff"), ci)
+                Return ParamValue.DateText(d)
+        End Select
+        Return v
     End Function
 
     Function CompareDates(a As String, b As String) As Integer
@@ -152,7 +198,9 @@ Public Module TSql
                 If first >= 0 AndAlso Not isSet Then
                     Dim second = NextTok(stmt, first, 1)
                     If stmt(first).Is_("CREATE") AndAlso second >= 0 AndAlso stmt(second).Is_("TABLE") Then
-                        result.Add(CreateTable(stmt))
+                        Dim after As New List(Of String)
+                        result.Add(CreateTable(stmt, after))
+                        result.AddRange(after)
                     Else
                         result.Add(String.Concat(stmt.Select(Function(x) x.Text)).Trim())
                     End If
@@ -171,13 +219,17 @@ Public Module TSql
     Function TypeClass(type As String) As String
         Select Case type.Trim("["c, "]"c).ToLowerInvariant()
             Case "nvarchar", "nchar", "varchar", "char", "ntext", "text", "sysname" : Return "NOCASE"
-            Case "datetime", "datetime2", "smalldatetime", "date" : Return "SQLDATE"
+            Case "datetime", "datetime2", "smalldatetime", "date", "time" : Return "SQLDATE"
         End Select
         Return Nothing
     End Function
 
-    ' CREATE TABLE x (col type [(n|max)] [IDENTITY(1,1)] [PRIMARY KEY] ..., ...)
-    Function CreateTable(t As List(Of Tok)) As String
+    ReadOnly ConvTypes As String() = {"int", "bigint", "smallint", "tinyint", "bit", "money", "smallmoney", "decimal", "numeric",
+        "float", "real", "datetime", "datetime2", "smalldatetime", "date", "time"}
+
+    ' CREATE TABLE x (col type [(n|max)] [IDENTITY(1,1)] [PRIMARY KEY] ..., ...); the triggers that
+    ' convert written values (tsqlconv) go into after, to run once the table exists.
+    Function CreateTable(t As List(Of Tok), after As List(Of String)) As String
         Dim open = t.FindIndex(Function(x) x.Text = "(")
         Dim close = Matching(t, open)
         If open < 0 OrElse close < 0 Then Return String.Concat(t.Select(Function(x) x.Text))
@@ -189,7 +241,7 @@ Public Module TSql
             If depth = 0 AndAlso t(k).Text = "," Then defs.Add(New List(Of Tok)) Else defs.Last().Add(t(k))
         Next
         Dim hasIdentity = defs.Any(Function(d) d.Any(Function(x) x.Is_("IDENTITY")))
-        Dim outDefs As New List(Of String)
+        Dim outDefs As New List(Of String), convs As New List(Of String)
         For Each d In defs
             d.RemoveAll(Function(x) x.Is_("CLUSTERED") OrElse x.Is_("NONCLUSTERED"))
             Dim a = NextTok(d, -1, 1)
@@ -205,6 +257,8 @@ Public Module TSql
                 outDefs.Add(d(a).Text & " INTEGER PRIMARY KEY AUTOINCREMENT")
                 Continue For
             End If
+            Dim ty = d(b).Text.Trim("["c, "]"c).ToLowerInvariant()
+            If ConvTypes.Contains(ty) Then convs.Add(d(a).Text & "=tsqlconv(" & d(a).Text & ",'" & ty & "')")
             Dim coll = TypeClass(d(b).Text)
             Dim typeEnd = b
             Dim argOpen = NextTok(d, b, 1)
@@ -222,6 +276,11 @@ Public Module TSql
                 d(typeEnd).Text &= " COLLATE " & coll
             End If
             outDefs.Add(String.Concat(d.Select(Function(x) x.Text)))
+        Next
+        Dim name = t(NextTok(t, NextTok(t, NextTok(t, -1, 1), 1), 1)).Text.Trim("["c, "]"c)
+        For Each ev In {"INSERT", "UPDATE"}
+            If convs.Count > 0 Then after.Add("CREATE TRIGGER [" & name & "$" & ev & "] AFTER " & ev & " ON [" & name & "] BEGIN UPDATE [" &
+                                              name & "] SET " & String.Join(",", convs) & " WHERE rowid=NEW.rowid; END")
         Next
         Return String.Concat(t.Take(open + 1).Select(Function(x) x.Text)) & String.Join(",", outDefs) &
                String.Concat(t.Skip(close).Select(Function(x) x.Text))

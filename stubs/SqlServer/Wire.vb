@@ -1,5 +1,5 @@
 ' Stand-in for SQL Server Express for this program: the wire formats (NTLM CHALLENGE inside an
-' SPNEGO negTokenResp, RPC parameter values, COLMETADATA and ROW tokens).
+' SPNEGO negTokenResp, RPC parameter values, COLMETADATA and ROW tokens; time columns as TIMEN).
 Imports System.Globalization
 Imports System.IO
 Imports System.Numerics
@@ -121,7 +121,7 @@ Public Module ParamValue
             Case &H6D : Return If(n = 4, CDbl(BitConverter.ToSingle(m, p)), BitConverter.ToDouble(m, p))
             Case &H6E
                 Dim v As Long = If(n = 4, BitConverter.ToInt32(m, p), (CLng(BitConverter.ToInt32(m, p)) << 32) Or BitConverter.ToUInt32(m, p + 4))
-                Return v / 10000D
+                Return CDbl(v / 10000D)                     ' SQLite would keep a Decimal as text
             Case &H6F
                 If n = 4 Then Return DateText(New Date(1900, 1, 1).AddDays(BitConverter.ToUInt16(m, p)).AddMinutes(BitConverter.ToUInt16(m, p + 2)))
                 Return DateText(New Date(1900, 1, 1).AddDays(BitConverter.ToInt32(m, p)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(m, p + 4) * 10 / 3.0)))
@@ -129,7 +129,7 @@ Public Module ParamValue
             Case &H6A
                 Dim mag = New BigInteger(m.Skip(p + 1).Take(n - 1).Concat({CByte(0)}).ToArray())
                 Dim v = CDec(mag) / CDec(BigInteger.Pow(10, scale))
-                Return If(m(p) = 1, v, -v)
+                Return CDbl(If(m(p) = 1, v, -v))
             Case &H28, &H29, &H2A, &H2B
                 Dim days As Integer = 0, tn = If(t = &H28, 0, n - If(t = &H29, 0, 3) - If(t = &H2B, 2, 0))
                 Dim ticks As Long = 0
@@ -189,6 +189,7 @@ Public Module Results
                     scale(i) = Math.Min(10, If(vals.Count = 0, 0, vals.Max(Function(x) (Decimal.GetBits(ToDec(x))(3) >> 16) And &HFF)))
                     w.Write(CByte(&H6A)) : w.Write(CByte(17)) : w.Write(CByte(38)) : w.Write(CByte(scale(i)))
                 Case "datetime", "datetime2", "smalldatetime", "date" : kind(i) = "date" : w.Write(CByte(&H6F)) : w.Write(CByte(8))
+                Case "time" : kind(i) = "time" : w.Write(CByte(&H29)) : w.Write(CByte(7))      ' TIMEN, scale 7 (TDS 7.3+)
                 Case "varbinary", "binary", "image", "blob", "timestamp"
                     kind(i) = "bin" : size(i) = If(vals.Any(Function(x) TypeOf x Is Byte() AndAlso CType(x, Byte()).Length > 8000), &HFFFF, 8000)
                     w.Write(CByte(&HA5)) : w.Write(CUShort(size(i)))
@@ -227,7 +228,7 @@ Public Module Results
         If txt IsNot Nothing AndAlso kind <> "str" AndAlso kind <> "bin" Then
             txt = txt.Trim()
             Dim dbl As Double, dt As Date
-            If kind = "date" Then
+            If kind = "date" OrElse kind = "time" Then
                 v = If(txt = "", New Date(1900, 1, 1), If(ParseDate(txt, dt), CObj(dt), Nothing))
             ElseIf kind = "bit" AndAlso Boolean.TryParse(txt, Nothing) Then
                 v = If(Boolean.Parse(txt), 1L, 0L)
@@ -235,7 +236,7 @@ Public Module Results
                 v = If(txt = "", 0L, If(Double.TryParse(txt, NumberStyles.Float, CultureInfo.InvariantCulture, dbl), CObj(dbl), Nothing))
             End If
         End If
-        If kind = "date" AndAlso (TypeOf v Is Long OrElse TypeOf v Is Double) Then v = Nothing
+        If (kind = "date" OrElse kind = "time") AndAlso (TypeOf v Is Long OrElse TypeOf v Is Double) Then v = Nothing
         Select Case kind
             Case "int"
                 If v Is Nothing Then w.Write(CByte(0)) : Return
@@ -270,6 +271,10 @@ Public Module Results
                 Dim dt = CDate(v)
                 Dim days = CInt((dt.Date - New Date(1900, 1, 1)).TotalDays)
                 w.Write(CByte(8)) : w.Write(days) : w.Write(CUInt(Math.Round(dt.TimeOfDay.TotalMilliseconds * 3 / 10)))
+            Case "time"
+                If v Is Nothing Then w.Write(CByte(0)) : Return
+                Dim ticks = CDate(v).TimeOfDay.Ticks
+                w.Write(CByte(5)) : w.Write(CUInt(ticks And &HFFFFFFFFL)) : w.Write(CByte(ticks >> 32))
             Case Else
                 Dim data As Byte() = Nothing
                 If v IsNot Nothing Then

@@ -7,3 +7,6 @@ CREATE TABLE [T_顧客情報] (
     [初回来店日] datetime, [前回来店日] datetime, [前回来店日day] int, [ポイント] int, [来店回数] int, [DM発行] bit
 )
 GO
+-- Customer 1 is the chart shown at startup (カルテ表示), before any customer is entered.
+INSERT INTO [T_顧客情報] VALUES (1, '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', '', 0, 0, 0, NULL, NULL, 0, 0, 0, 0)
+GO

@@ -940,7 +940,7 @@ L0:
     ' PrinterSettingsオブジェクトを生成
     Private Function GetPrinterSettings() As PrinterSettings
         GetPrinterSettings = New PrinterSettings
-        GetPrinterSettings.PrinterName = CStr(prnName.SelectedItem)
+        If prnName.SelectedIndex >= 0 Then GetPrinterSettings.PrinterName = CStr(prnName.SelectedItem)
     End Function
 
 

@@ -145,7 +145,7 @@ Public Class DM
         ' the end.
         Me.Enabled = False
         カルテ.Left = Screen.PrimaryScreen.Bounds.Width + 5
-        For I As Integer = 1 To DGV.RowCount - 1
+        For I As Integer = 0 To DGV.RowCount - 1
             If DGV(1, I).Value Then
                 Data顧客.No.Text = DGV(0, I).Value
                 カルテ表示(False)
@@ -210,8 +210,8 @@ Public Class DM
         M_設定.M_Body = M_設定.M_Body.Replace("$LastVisitDays$", days)
 
         ' Show does not wait. With several ticked rows, each customer overwrites the preview, and
-        ' nothing is sent from this branch.
-        If PureView.Checked Then
+        ' nothing is sent from this branch. Each mail type has its own プレビュー box.
+        If If(M_設定.MailType = "誕生日", PureViewBirth, PureView).Checked Then
             DM_PureView.Subject.Text = M_設定.M_SubJect
             DM_PureView.Body.Text = M_設定.M_Body
             DM_PureView.SendMailAdrs.Text = SendMailAdrs
@@ -243,12 +243,12 @@ Public Class DM
         Dim saveLeft As Integer = setDM.Left
 
 
-        For I As Integer = 1 To DGV.RowCount - 1
+        For I As Integer = 0 To DGV.RowCount - 1
             If DGV(1, I).Value Then
                 Data顧客.No.Text = DGV(0, I).Value
                 カルテ表示(False)
                 Debug.Print(Data顧客.メール.Items.Count)
-                For N As Integer = 1 To Data顧客.メール.Items.Count
+                For N As Integer = 0 To Data顧客.メール.Items.Count - 1
                     If Len(Data顧客.メール.Items(N)) <> 0 Then
                         メール発信(Data顧客.メール.Items(N))
                         ' Each customer gets one mail, sent to the first non-empty address found.

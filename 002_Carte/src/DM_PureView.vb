@@ -11,18 +11,11 @@ Public Class DM_PureView
 
     Private Sub SAVE_Click(sender As Object, e As EventArgs) Handles SAVE.Click
         Dim saveNO As String = Data顧客.No.Text
-        If saveNO <> KokyakuNo Then
-            Data顧客.No.Text = KokyakuNo
-            カルテ表示(False)
-        End If
-        Try
-            SendMAil(SendMailAdrs.Text, Subject.Text, Body.Text)
-        Finally
-            If saveNO <> KokyakuNo Then
-                Data顧客.No.Text = saveNO
-                カルテ表示(False)
-            End If
-        End Try
+        Data顧客.No.Text = KokyakuNo
+        カルテ表示(False)
+        SendMAil(SendMailAdrs.Text, Subject.Text, Body.Text)
+        Data顧客.No.Text = saveNO
+        カルテ表示(False)
         Me.Hide()
     End Sub
 

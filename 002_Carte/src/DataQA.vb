@@ -285,13 +285,13 @@ Public Class DataQA
         Dim ReNo As Integer
         '●行の存在を確認
         cm.CommandText = "SELECT COUNT(*) FROM " & "T_QA" & _
-                                " where 番号= " & Str(index) & ""
+                                " where 番号= " & Val(Data顧客.No.Text) & ""
         ReNo = cm.ExecuteScalar()
         If ReNo <> 0 Then
             '処理を継続
         Else
             cm.CommandText = "INSERT INTO " & "T_QA" & " (番号) VALUES('" & _
-                               Str(index) & "')"
+                               Val(Data顧客.No.Text) & "')"
             ' A failed INSERT is ignored, and the UPDATE below still runs.
             Try
                 cm.ExecuteScalar()
@@ -348,7 +348,7 @@ Public Class DataQA
 
         Else
             cm.CommandText = "INSERT INTO " & "T_QA" & " (番号) VALUES('" & _
-                               Str(index) & "')"
+                               Val(Data顧客.No.Text) & "')"
             Try
                 cm.ExecuteScalar()
             Catch ex As Exception

@@ -59,7 +59,7 @@ Public Class Data履歴
         カルテ表示(False)
     End Sub
     Private Sub Tel_Click(sender As Object, e As EventArgs)
-        Data顧客.電話番号.Text = Val(CType(sender, TextBox).Text)
+        Data顧客.電話番号.Text = CType(sender, TextBox).Text
         電話番号keypress(Data顧客.電話番号.Text)
     End Sub
 

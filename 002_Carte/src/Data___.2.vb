@@ -51,9 +51,9 @@ Public Class Dataカット
 
         c_date(1) = 日付1
         c_date(2) = 日付2
-        c_date(3) = 担当3
-        c_date(4) = 担当4
-        c_date(5) = 担当5
+        c_date(3) = 日付3
+        c_date(4) = 日付4
+        c_date(5) = 日付5
 
         主担当(1) = 担当1
         主担当(2) = 担当2

@@ -438,7 +438,7 @@ Partial Public Class inpレジ
         SQLa_Conn.Dispose()
         ' Hiduke is replaced with today's date and time (midnight), so it is never empty after a
         ' journal write.
-        Hiduke.Text = Date.Now.Date.ToString
+        Hiduke.Value = Date.Now.Date
     End Sub
 
     Public Sub ジャーナル作成(ByVal Nen As Integer, ByVal Tuki As Integer)

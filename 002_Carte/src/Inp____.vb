@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.IO
 ''' <summary>
 ''' Borderless dialog that shows one stored image. orgFrm.Text names the calling form, such as

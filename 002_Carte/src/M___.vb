@@ -6,7 +6,7 @@ Option Explicit On
 ''' </summary>
 Module M_設定
     Public SAB As Boolean = True
-    Public SQLName As String = ".\SQLEXPRESS01"
+    Public SQLName As String = ".\" & My.Settings.SQLName
     Public AppDir As String = ""
     Public SetteiDir As String = ""
     Public MailDir As String = ""
@@ -35,7 +35,7 @@ Module M_設定
     ''' </summary>
     Public SQL_FN_Ext_UserInst As String = ".mdf;Integrated Security=True;Connect Timeout=10;User Instance=True;"
     ''' <summary>
-    ''' Read from the saved settings, unlike the prefix above, which uses the SQLName field.
+    ''' Read from the saved settings, as the SQLName field is.
     ''' </summary>
     Public SqlServiceName As String = My.Settings.SQLName
     Public Server_Retry As Integer = 1

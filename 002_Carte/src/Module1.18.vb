@@ -204,7 +204,7 @@ retry1:
             sscm.Parameters.AddWithValue("@メモ", Trim(Dataカラー.メモ(i).Text))
 
             ' Only the current customer's row is changed, and the slot number i picks the table.
-            sscm.CommandText = "UPDATE T_col" & Trim(Str(i)) & " set " & DataSet1 & "where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
+            sscm.CommandText = "UPDATE T_col" & Trim(Str(i)) & " set " & DataSet1 & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
 
             sscm.ExecuteScalar()
             DataSet1 = ""
@@ -225,7 +225,7 @@ retry1:
         'カット写真保存先フォルダの作成
         Try
 
-            CutJpgDir = PicDir & "Cut\"
+            CutJpgDir = PicDir & "Cut/"
             Dim abc As DirectoryInfo
             Try
                 abc = Directory.CreateDirectory(CutJpgDir)
@@ -234,7 +234,7 @@ retry1:
                 Exit Try
             End Try
 
-            CutJpgDir = CutJpgDir & Trim(Str(Val(Data顧客.No.Text) \ 100)) & "\"
+            CutJpgDir = CutJpgDir & Trim(Str(Val(Data顧客.No.Text) \ 100)) & "/"
 
             Try
                 abc = Directory.CreateDirectory(CutJpgDir)
@@ -261,8 +261,8 @@ retry1:
         'パーマ写真保存先フォルダの作成
         Try
 
-            PrmJpgDir = PicDir & "Prm\"
-            PrmJpgDir = PrmJpgDir & Trim(Str(Val(Data顧客.No.Text) \ 100)) & "\"
+            PrmJpgDir = PicDir & "Prm/"
+            PrmJpgDir = PrmJpgDir & Trim(Str(Val(Data顧客.No.Text) \ 100)) & "/"
 
             Dim abc As DirectoryInfo
 
@@ -278,8 +278,8 @@ retry1:
     Public Sub CreateClrJpgDir()
         'カラー写真保存先フォルダの作成
         Try
-            ClrJpgDir = PicDir & "Clr\"
-            ClrJpgDir = ClrJpgDir & Trim(Str(Val(Data顧客.No.Text) \ 100)) & "\"
+            ClrJpgDir = PicDir & "Clr/"
+            ClrJpgDir = ClrJpgDir & Trim(Str(Val(Data顧客.No.Text) \ 100)) & "/"
 
             Dim abc As DirectoryInfo
 
@@ -295,8 +295,8 @@ retry1:
     Public Sub CreateJpgDir()
         'Jpg写真保存先フォルダの作成
         Try
-            JpgDir = PicDir & "Jpg\"
-            JpgDir = JpgDir & Trim(Str(Val(Data顧客.No.Text) \ 100)) & "\"
+            JpgDir = PicDir & "Jpg/"
+            JpgDir = JpgDir & Trim(Str(Val(Data顧客.No.Text) \ 100)) & "/"
 
             Dim abc As DirectoryInfo = Directory.CreateDirectory(JpgDir)
         Catch ex As Exception
@@ -342,19 +342,12 @@ retry1:
 
 
     ''' <summary>
-    ''' Removes row 1 of the cut history. Row 5 is blanked before the shift, so afterwards rows 4
-    ''' and 5 are both empty and the old row 5 contents are gone.
+    ''' Removes row 1 of the cut history. Rows 2 to 5 move up and row 5 is blanked.
     ''' </summary>
     Public Sub CutDataDel()
 
         Dim i As Integer
 
-        Dataカット.c_date(5).Text = vbNullString
-        Dataカット.主担当(5).Text = vbNullString
-        Dataカット.style(5).Text = vbNullString
-        Dataカット.項目(5).Text = vbNullString
-        Dataカット.kingaku(5).Text = vbNullString
-        Dataカット.memo(5).Text = vbNullString
 
         ' Runs top down so each row is read before it is overwritten.
         For i = 2 To 5
@@ -366,6 +359,12 @@ retry1:
             Dataカット.kingaku(i - 1).Text = Dataカット.kingaku(i).Text
             Dataカット.memo(i - 1).Text = Dataカット.memo(i).Text
         Next
+        Dataカット.c_date(5).Text = vbNullString
+        Dataカット.主担当(5).Text = vbNullString
+        Dataカット.style(5).Text = vbNullString
+        Dataカット.項目(5).Text = vbNullString
+        Dataカット.kingaku(5).Text = vbNullString
+        Dataカット.memo(5).Text = vbNullString
 
         DelCutPic1()
         DecCutPic()
@@ -374,59 +373,13 @@ retry1:
 
     End Sub
     ''' <summary>
-    ''' Removes row 1 of the perm history, like CutDataDel but over six rows. Row 6 is blanked
-    ''' before the shift, so afterwards rows 5 and 6 are both empty and the old row 6 contents are
-    ''' gone.
+    ''' Removes row 1 of the perm history, like CutDataDel but over six rows.
     ''' </summary>
     Public Sub PrmDataDel()
 
         Dim i As Integer
         Dim NPR As String
 
-        Dataパーマ.P日付(6).Text = vbNullString
-        Dataパーマ.主担当(6).Text = vbNullString
-        Dataパーマ.スタイル(6).Text = vbNullString
-
-        Dataパーマ.S項目(6).Text = vbNullString
-        Dataパーマ.S金額(6).Text = vbNullString
-        Dataパーマ.技術(6).Text = vbNullString
-        Dataパーマ.G項目(6).Text = vbNullString
-        Dataパーマ.G金額(6).Text = vbNullString
-
-        Dataパーマ.薬液1(6).Text = vbNullString
-        Dataパーマ.薬液2(6).Text = vbNullString
-        Dataパーマ.薬液3(6).Text = vbNullString
-        Dataパーマ.薬液4(6).Text = vbNullString
-        Dataパーマ.薬液5(6).Text = vbNullString
-        Dataパーマ.薬液6(6).Text = vbNullString
-        Dataパーマ.薬液7(6).Text = vbNullString
-        Dataパーマ.薬液8(6).Text = vbNullString
-
-        Dataパーマ.薬液量1(6).Text = vbNullString
-        Dataパーマ.薬液量2(6).Text = vbNullString
-        Dataパーマ.薬液量3(6).Text = vbNullString
-        Dataパーマ.薬液量4(6).Text = vbNullString
-        Dataパーマ.薬液量5(6).Text = vbNullString
-        Dataパーマ.薬液量6(6).Text = vbNullString
-        Dataパーマ.薬液量7(6).Text = vbNullString
-        Dataパーマ.薬液量8(6).Text = vbNullString
-
-        Dataパーマ.パート1(6).Text = vbNullString
-        Dataパーマ.パート2(6).Text = vbNullString
-        Dataパーマ.パート3(6).Text = vbNullString
-        Dataパーマ.パート4(6).Text = vbNullString
-        Dataパーマ.パート5(6).Text = vbNullString
-        Dataパーマ.パート6(6).Text = vbNullString
-
-        Dataパーマ.施術1(6).Text = vbNullString
-        Dataパーマ.施術2(6).Text = vbNullString
-        Dataパーマ.施術3(6).Text = vbNullString
-        Dataパーマ.施術4(6).Text = vbNullString
-        Dataパーマ.施術5(6).Text = vbNullString
-        Dataパーマ.施術6(6).Text = vbNullString
-
-        Dataパーマ.タイム(6).Text = vbNullString
-        Dataパーマ.メモ(6).Text = vbNullString
 
 
         ' Runs top down so each row is read before it is overwritten.
@@ -478,6 +431,50 @@ retry1:
             Dataパーマ.メモ(i - 1).Text = Dataパーマ.メモ(i).Text
 
         Next
+        Dataパーマ.P日付(6).Text = vbNullString
+        Dataパーマ.主担当(6).Text = vbNullString
+        Dataパーマ.スタイル(6).Text = vbNullString
+
+        Dataパーマ.S項目(6).Text = vbNullString
+        Dataパーマ.S金額(6).Text = vbNullString
+        Dataパーマ.技術(6).Text = vbNullString
+        Dataパーマ.G項目(6).Text = vbNullString
+        Dataパーマ.G金額(6).Text = vbNullString
+
+        Dataパーマ.薬液1(6).Text = vbNullString
+        Dataパーマ.薬液2(6).Text = vbNullString
+        Dataパーマ.薬液3(6).Text = vbNullString
+        Dataパーマ.薬液4(6).Text = vbNullString
+        Dataパーマ.薬液5(6).Text = vbNullString
+        Dataパーマ.薬液6(6).Text = vbNullString
+        Dataパーマ.薬液7(6).Text = vbNullString
+        Dataパーマ.薬液8(6).Text = vbNullString
+
+        Dataパーマ.薬液量1(6).Text = vbNullString
+        Dataパーマ.薬液量2(6).Text = vbNullString
+        Dataパーマ.薬液量3(6).Text = vbNullString
+        Dataパーマ.薬液量4(6).Text = vbNullString
+        Dataパーマ.薬液量5(6).Text = vbNullString
+        Dataパーマ.薬液量6(6).Text = vbNullString
+        Dataパーマ.薬液量7(6).Text = vbNullString
+        Dataパーマ.薬液量8(6).Text = vbNullString
+
+        Dataパーマ.パート1(6).Text = vbNullString
+        Dataパーマ.パート2(6).Text = vbNullString
+        Dataパーマ.パート3(6).Text = vbNullString
+        Dataパーマ.パート4(6).Text = vbNullString
+        Dataパーマ.パート5(6).Text = vbNullString
+        Dataパーマ.パート6(6).Text = vbNullString
+
+        Dataパーマ.施術1(6).Text = vbNullString
+        Dataパーマ.施術2(6).Text = vbNullString
+        Dataパーマ.施術3(6).Text = vbNullString
+        Dataパーマ.施術4(6).Text = vbNullString
+        Dataパーマ.施術5(6).Text = vbNullString
+        Dataパーマ.施術6(6).Text = vbNullString
+
+        Dataパーマ.タイム(6).Text = vbNullString
+        Dataパーマ.メモ(6).Text = vbNullString
 
         '出力画像の保存場所をフォルダー別けする
         CreatePrmJpgDir()

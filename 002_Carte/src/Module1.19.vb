@@ -4,36 +4,9 @@ Partial Module Module1
         Dim No As String
 
 
-        Dataカラー.C日付(6).Text = Nothing
-        Dataカラー.C担当1(6).Text = Nothing
-        Dataカラー.スタイル(6).Text = Nothing
-        Dataカラー.C技術1(6).Text = Nothing
-        Dataカラー.C技術2(6).Text = Nothing
-        Dataカラー.C薬液1(6).Text = Nothing
-        Dataカラー.C薬液2(6).Text = Nothing
-        Dataカラー.C薬液3(6).Text = Nothing
-        Dataカラー.C薬液4(6).Text = Nothing
-        Dataカラー.C薬液5(6).Text = Nothing
-        Dataカラー.C薬液6(6).Text = Nothing
-        Dataカラー.C薬液7(6).Text = Nothing
-        Dataカラー.C薬液8(6).Text = Nothing
-        Dataカラー.C薬液量1(6).Text = Nothing
-        Dataカラー.C薬液量2(6).Text = Nothing
-        Dataカラー.C薬液量3(6).Text = Nothing
-        Dataカラー.C薬液量4(6).Text = Nothing
-        Dataカラー.C薬液量5(6).Text = Nothing
-        Dataカラー.C薬液量6(6).Text = Nothing
-        Dataカラー.C薬液量7(6).Text = Nothing
-        Dataカラー.C薬液量8(6).Text = Nothing
-        Dataカラー.タイム1(6).Text = Nothing
-        Dataカラー.タイム2(6).Text = Nothing
-        Dataカラー.メモ(6).Text = Nothing
-        Dataカラー.金額1(6).Text = Nothing
-        Dataカラー.金額2(6).Text = Nothing
 
         ' Ascending order reads each row before it is overwritten, moving rows 2 to 6 up by one
-        ' and dropping the old row 1. Row 6 was blanked above, so rows 5 and 6 end up empty in the
-        ' fields cleared there.
+        ' and dropping the old row 1.
         For c As Integer = 2 To 6
 
             Application.DoEvents()
@@ -70,6 +43,36 @@ Partial Module Module1
             Dataカラー.メモ(c - 1).Text = Dataカラー.メモ(c).Text
 
         Next
+        Dataカラー.C日付(6).Text = Nothing
+        Dataカラー.C担当1(6).Text = Nothing
+        Dataカラー.スタイル(6).Text = Nothing
+        Dataカラー.C技術1(6).Text = Nothing
+        Dataカラー.C技術2(6).Text = Nothing
+        Dataカラー.C薬液1(6).Text = Nothing
+        Dataカラー.C薬液2(6).Text = Nothing
+        Dataカラー.C薬液3(6).Text = Nothing
+        Dataカラー.C薬液4(6).Text = Nothing
+        Dataカラー.C薬液5(6).Text = Nothing
+        Dataカラー.C薬液6(6).Text = Nothing
+        Dataカラー.C薬液7(6).Text = Nothing
+        Dataカラー.C薬液8(6).Text = Nothing
+        Dataカラー.C薬液量1(6).Text = Nothing
+        Dataカラー.C薬液量2(6).Text = Nothing
+        Dataカラー.C薬液量3(6).Text = Nothing
+        Dataカラー.C薬液量4(6).Text = Nothing
+        Dataカラー.C薬液量5(6).Text = Nothing
+        Dataカラー.C薬液量6(6).Text = Nothing
+        Dataカラー.C薬液量7(6).Text = Nothing
+        Dataカラー.C薬液量8(6).Text = Nothing
+        Dataカラー.タイム1(6).Text = Nothing
+        Dataカラー.タイム2(6).Text = Nothing
+        Dataカラー.メモ(6).Text = Nothing
+        Dataカラー.金額1(6).Text = Nothing
+        Dataカラー.金額2(6).Text = Nothing
+        Dataカラー.S項目(6).Text = Nothing
+        Dataカラー.G項目1(6).Text = Nothing
+        Dataカラー.G項目2(6).Text = Nothing
+        Dataカラー.S金額(6).Text = Nothing
 
         Call CreateClrJpgDir()
 

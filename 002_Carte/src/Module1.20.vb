@@ -198,9 +198,10 @@ Partial Module Module1
         mod_goukei = 税込 + 税
         丸める無し = Val(inpレジ.設定合計金額.Text)
 
-        ' 設定合計金額 chooses how 税込 + 税 is rounded. Any other value, such as 0 or 1, leaves 合計 as it
-        ' was. For a negative total, Mod is negative, so no branch adds and the amount is cut
+        ' 設定合計金額 chooses how 税込 + 税 is rounded. Any other value, such as 0 or 1, leaves it
+        ' unrounded. For a negative total, Mod is negative, so no branch adds and the amount is cut
         ' toward zero.
+        inpレジ.合計.Text = mod_goukei
         Select Case 丸める無し
             Case 2
                 ' 1234 becomes 1230.
@@ -235,7 +236,7 @@ Partial Module Module1
                 inpレジ.合計.Text = (mod_goukei \ 100) * 100     '10の位を0：切り捨て
             Case 7
                 inpレジ.合計.Text = (mod_goukei \ 100) * 100 '10の位を0：切り上げ
-                If (mod_goukei Mod 100) > 1 Then              '1円を超えたら
+                If (mod_goukei Mod 100) >= 1 Then              '1円以上なら
                     inpレジ.合計.Text = Val(inpレジ.合計.Text) + 100
                 End If
             ' 1250 becomes 1300; 1249 becomes 1200.

@@ -370,13 +370,13 @@ Partial Module Module1
         FNdir = Strings.Left(filename, ptr)
         FNnum = Microsoft.VisualBasic.Right(filename, Len(filename) - ptr - 1)
         Try
-            MkDir(FNdir)
+            MkDir(PaymentDir & FNdir)
         Catch ex As Exception
         End Try
 
         Dim FileMei As String
 
-        FileMei = AppDir & "\payment\" & FNdir & "\" & FNnum
+        FileMei = AppDir & "\Payment\" & FNdir & "\" & FNnum
         Try
             ' The template is copied over any existing file, because overwrite is True.
             My.Computer.FileSystem.CopyFile(AppDir & "\org\Payment_org.mdf", FileMei & ".mdf", True)

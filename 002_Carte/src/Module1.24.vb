@@ -18,7 +18,9 @@ Partial Module Module1
         カルテ.Cursor = Cursors.WaitCursor
         カルテ.Cursor = Cursors.Default
         カルテ.Enabled = True
-        ' Set before Text so the flag is already True when the assignment raises TextChanged.
+        ' Cleared first so the number raises TextChanged even when the box already holds it; the
+        ' flag is set before Text so it is already True when that assignment raises TextChanged.
+        data顧客.電話番号.Text = ""
         TextChangeFlag = True
         data顧客.電話番号.Text = TelNum
     End Sub

@@ -520,7 +520,9 @@ Partial Module Module1
         DenomiDir = AppDir & "\Denomi\"
         ReservDir = AppDir & "\Reserv\"
         OrgDir = AppDir & "\org\"
-        PicDir = AppDir & "\Pic\"
+        ' Photos are written by GDI+ (Image.Save), which takes the path as it is, so "/" (which
+        ' Windows also takes) rather than "\".
+        PicDir = AppDir & "/Pic/"
     End Sub
 
 

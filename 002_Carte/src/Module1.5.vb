@@ -118,12 +118,13 @@ retry:
                 Dim TY As String = "誕生年 = @TY , "
                 Dim TM As String = "誕生月 = @TM , "
                 Dim TD As String = "誕生日 = @TD , "
-                ' Every save writes today's date as the first visit and sets points and visit
-                ' count to 0. The date is put into the SQL as text, so its format follows the
-                ' current culture.
+                ' A new number (marked "*" by 未使用顧客データ検索) gets today's date as the first visit
+                ' and points and visit count 0; an edited customer keeps them. The date is put into
+                ' the SQL as text, so its format follows the current culture.
                 Dim HQ As String = "初回来店日 = N'" & Date.Today & "' ,"                           '   初回作成日
                 Dim Pt As String = "ポイント =  N'0'  ,"                                            '   初期　０
                 Dim HK As String = "来店回数 =  N'0' "                                              '   初期　０
+                If InStr(inp顧客.No.Text, "*") = 0 Then HQ = "初回来店日 = 初回来店日 ," : Pt = "ポイント = ポイント ," : HK = "来店回数 = 来店回数 "
                 Cm.CommandText = "update T_顧客情報 " & GEN & TY & TM & TD & HQ & Pt & HK & " where 番号= " & kazu
                 Cm.Parameters.Clear()
                 Cm.Parameters.AddWithValue("@GEN", inp顧客.元号.Text)

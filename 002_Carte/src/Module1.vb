@@ -35,7 +35,12 @@ Partial Module Module1
         ' CopyFromScreen reads screen pixels, not the form's own drawing, so anything lying over
         ' the form ends up in the image. This is why Cover_Show calls DoEvents before each
         ' capture.
-        mg.CopyFromScreen(tform.Location.X + 2, tform.Location.Y + 26 + 2, 0, 0, tsize)
+        ' Mono throws for a region off the screen (DM moves カルテ there while printing), where
+        ' Windows copies it blank; the image then stays blank here too.
+        Try
+            mg.CopyFromScreen(tform.Location.X + 2, tform.Location.Y + 26 + 2, 0, 0, tsize)
+        Catch ex As InvalidOperationException
+        End Try
 
     End Sub
     ''' <summary>

@@ -220,9 +220,8 @@ Partial Public Class 予約表
                     Exit For
                 End If
             Next
-            ' Pads with zeros until the text is at least three characters, e.g. "5" becomes "005";
-            ' Val still reads it as 5.
-            Do Until Len(Open_Fun(I).Text) > 2
+            ' Pads the minutes to two digits, e.g. "5" becomes "05".
+            Do Until Len(Open_Fun(I).Text) > 1
                 Open_Fun(I).Text = "0" + Open_Fun(I).Text
             Loop
 
@@ -270,7 +269,7 @@ Partial Public Class 予約表
                     Exit For
                 End If
             Next
-            Do Until Len(Close_Fun(I).Text) > 2
+            Do Until Len(Close_Fun(I).Text) > 1
                 Close_Fun(I).Text = "0" + Close_Fun(I).Text
             Loop
 
@@ -316,7 +315,7 @@ Partial Public Class 予約表
                     Exit For
                 End If
             Next
-            Do Until Len(SaisyuuUketuke_Fun(I).Text) > 2
+            Do Until Len(SaisyuuUketuke_Fun(I).Text) > 1
                 SaisyuuUketuke_Fun(I).Text = "0" + SaisyuuUketuke_Fun(I).Text
             Loop
 

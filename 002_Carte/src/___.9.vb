@@ -1261,7 +1261,8 @@ CONNECT1:   createNewSQL_Connect.ConnectionString = M_設定.SQL_FN_Dir + "郵�
     ''' Restore deletes AppDir completely before copying RestoreDir over it. A copy that is
     ''' cancelled (DoNothing) or fails leaves AppDir empty or partly filled. Both the completion
     ''' message and SetAppDir run on every path past the confirmations, including when no backup
-    ''' folder is set.
+    ''' folder is set, but not when the backup folder to copy is cancelled or refused: that ends
+    ''' it before AppDir is deleted.
     ''' </summary>
     Private Sub リストアToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles リストア.Click
         Dim Msg As Integer : Msg = 0
@@ -1275,7 +1276,6 @@ CONNECT1:   createNewSQL_Connect.ConnectionString = M_設定.SQL_FN_Dir + "郵�
             Case "日本語" : Msg = MsgBox("データベースを停止します。", MsgBoxStyle.OkCancel)
         End Select
         MSgbox1 = M_設定.Mess
-        Msg = MsgBox(M_設定.Mess, MsgBoxStyle.OkCancel)
         If Msg = MsgBoxResult.Cancel Then Exit Sub
 
         Select Case My.Settings.Language
@@ -1313,8 +1313,9 @@ CONNECT1:   createNewSQL_Connect.ConnectionString = M_設定.SQL_FN_Dir + "郵�
             End Try
             Application.DoEvents()
 
-            DeleteDirectory(My.Settings.AppDir)
             SetRestrDir()
+            If M_設定.RestoreDir = "" Then Exit Sub
+            DeleteDirectory(My.Settings.AppDir)
             My.Computer.FileSystem.CopyDirectory(M_設定.RestoreDir, My.Settings.AppDir, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
             Try
             Catch ex As Exception

@@ -4,7 +4,7 @@ Partial Public Class inpカラー
     Public WithEvents DGV As DataGridView
     Public WithEvents LB11 As Label
 
-    Private Sub Inpカラー_Load(sender As Object, e As EventArgs)
+    Private Sub Inpカラー_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.PB11.AllowDrop = True
         Me.PB12.AllowDrop = True
         Me.PB13.AllowDrop = True

@@ -16,13 +16,13 @@ Partial Public Class inpカラー
 
         dataForm_Enabled_False()
 
-        ' For a new entry ("記入"), IncClrPic runs both before and after the picture save. An edit
-        ' ("修正") only saves the pictures. Any other flag value saves no pictures.
+        ' For a new entry ("記入"), the pictures and the rows move down one. An edit ("修正") only
+        ' saves the pictures. Any other flag value saves no pictures.
         Select Case 修正フラグ.Text
             Case "記入"
                 Call IncClrPic()
                 Call SaveInpClrPB()
-                Call IncClrPic()
+                Call IncClrData()
             Case "修正"
                 Call SaveInpClrPB()
         End Select

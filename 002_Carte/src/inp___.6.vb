@@ -6,7 +6,7 @@ Partial Public Class inpパーマ
     Public WithEvents LB11 As System.Windows.Forms.Label
     Public WithEvents DGV As System.Windows.Forms.DataGridView
 
-    Private Sub Inpパーマ_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Inpパーマ_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
 
         '2020/10/06

@@ -38,7 +38,8 @@ Partial Public Class inpパーマ
 
         保存.Enabled = False
         Call dataForm_Enabled_False()
-        ' "記入" (new entry) stores the photos, saves the picture boxes and updates the counts. "修正"
+        ' "記入" (new entry) stores the photos, saves the picture boxes and updates the counts;
+        ' IncPrmData moves the photos down once more, so DecPrmPic brings them back. "修正"
         ' (edit) only saves the picture boxes. Any other value skips all three, but the fields are
         ' still copied and the charges are still booked.
         Select Case 修正フラグ.Text
@@ -46,6 +47,7 @@ Partial Public Class inpパーマ
                 IncPrmPic()
                 SaveInpPrmPB()
                 IncPrmData()
+                DecPrmPic()
             Case "修正"
                 SaveInpPrmPB()
             Case Else

@@ -502,7 +502,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("SQLEXPRESS")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("SQLEXPRESS01")>  _
         Public Property SQLName() As String
             Get
                 Return CType(Me("SQLName"),String)

@@ -1,0 +1,150 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports Carte
+
+Public Class CustomerTests
+    ' Customers 8801-8809 and zip 8880881 belong to these tests.
+
+    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
+        Get
+            Return Global.Carte.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
+            c.Open()
+            Dim m As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                m.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return m.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Customer(no As Integer, name As String, kana As String, tel As String, mail As String)
+        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = @p0", no)
+        Scalar("顧客データ", "INSERT INTO T_顧客情報 (番号, 名前, なまえ, 電話1, メール1) VALUES (@p0, @p1, @p2, @p3, @p4)", no, name, kana, tel, mail)
+    End Sub
+
+    ' Carte as the README starts it: カルテ shown with the AppDir setting set.
+    Private Shared Sub StartCarte()
+        TestData.Use()
+        If Not Forms.カルテ.Visible Then Forms.カルテ.Show()
+    End Sub
+
+    ' A key typed in a box or a click on a control, raised as the user's input raises it.
+    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Private Shared Sub PressEnter(box As Control)
+        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+    End Sub
+
+    ' The start with a data folder set shows the main window with the customer pane (460x170, the
+    ' anchor of the layout) and the panes around it.
+    <Fact>
+    Public Sub StartShowsCustomerPaneAndPanes()
+        StartCarte()
+        Assert.Same(Forms.カルテ, Forms.Data顧客.MdiParent)
+        Assert.True(Forms.Data顧客.Visible)
+        Assert.Equal(New System.Drawing.Size(460, 170), Forms.Data顧客.Size)
+        Assert.True(Forms.Data履歴.Visible And Forms.Dataカット.Visible And Forms.Data家族.Visible)
+    End Sub
+
+    ' 顧客データ › 新規/修正 gives inp顧客 an unused number; a name already used warns, the zip fills
+    ' the address from T_Zip, and 保存 stores the customer and shows it in Data顧客; a customer
+    ' loaded again by its number is edited without losing its visit count.
+    <Fact>
+    Public Sub NewCustomerIsSavedFromInp顧客()
+        StartCarte()
+        Customer(8801, "同名 花子", "どうめい はなこ", "", "")
+        Scalar("郵便番号", "DELETE FROM T_Zip WHERE 番号 = @p0", "8880881")
+        Scalar("郵便番号", "INSERT INTO T_Zip (番号, 県, 市, 町) VALUES (@p0, @p1, @p2, @p3)", "8880881", "東京都", "港区", "芝公園")
+
+        Forms.カルテ.新規修正.PerformClick()
+        Dim no As Integer = Val(Forms.inp顧客.No.Text)
+        Assert.True(no > 0)
+        Dim warning As String = ""
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        If f.Modal Then warning = f.Text : f.Close() : Exit For
+                                    Next
+                                End Sub
+        closer.Start()
+        Forms.inp顧客.名前.Text = "同名 花子"
+        PressEnter(Forms.inp顧客.名前)
+        closer.Stop()
+        Assert.Equal("同姓同名あり", warning)
+        Forms.inp顧客.なまえ.Text = "どうめい はなこ"
+        Forms.inp顧客.Zip.Text = "8880881"
+        PressEnter(Forms.inp顧客.Zip)
+        Assert.Equal("東京都 港区 芝公園", Forms.inp顧客.市町村.Text)
+        Forms.inp顧客.番地.Text = "4-2-8"
+        Forms.inp顧客.電話番号1.Text = "03-8880-0881"
+        Forms.inp顧客.メール1.Text = "hanako@example.jp"
+        Forms.inp顧客.昭和.PerformClick()
+        Forms.inp顧客.年.Text = "50"
+        Forms.inp顧客.月.Text = "4"
+        Forms.inp顧客.日.Text = "10"
+        Forms.inp顧客.保存.PerformClick()
+
+        Assert.Equal("東京都 港区 芝公園", Scalar("顧客データ", "SELECT 住所1 FROM T_顧客情報 WHERE 番号 = @p0", no))
+        Assert.Equal("03-8880-0881", Scalar("顧客データ", "SELECT 電話1 FROM T_顧客情報 WHERE 番号 = @p0", no))
+        Assert.Equal(50, CInt(Scalar("顧客データ", "SELECT 誕生年 FROM T_顧客情報 WHERE 番号 = @p0", no)))
+        Assert.Equal("同名 花子", Forms.Data顧客.名前.Text)
+        Assert.Equal("hanako@example.jp", Forms.Data顧客.メール.Text)
+
+        ' Edited: the number typed in inp顧客 loads the customer, and 保存 keeps its visits.
+        Scalar("顧客データ", "UPDATE T_顧客情報 SET 来店回数 = 3 WHERE 番号 = @p0", no)
+        Forms.カルテ.新規修正.PerformClick()
+        Forms.inp顧客.No.Text = no
+        PressEnter(Forms.inp顧客.No)
+        Assert.Equal("4-2-8", Forms.inp顧客.番地.Text)
+        Forms.inp顧客.番地.Text = "4-2-9"
+        Forms.inp顧客.保存.PerformClick()
+        Assert.Equal("4-2-9", Scalar("顧客データ", "SELECT 住所2 FROM T_顧客情報 WHERE 番号 = @p0", no))
+        Assert.Equal(3, CInt(Scalar("顧客データ", "SELECT 来店回数 FROM T_顧客情報 WHERE 番号 = @p0", no)))
+    End Sub
+
+    ' Enter in Data顧客's boxes: several hits are listed, one hit opens that chart, whose family pane
+    ' lists the customers sharing its first phone number; the last four digits are tried when the
+    ' whole number finds nobody.
+    <Fact>
+    Public Sub SearchFromCustomerPane()
+        StartCarte()
+        Customer(8802, "検索 一郎", "けんさく いちろう", "045-888-0802", "ichiro@example.jp")
+        Customer(8803, "検索 二郎", "けんさく じろう", "045-888-0802", "jiro@example.jp")
+
+        Forms.Data顧客.名前.Text = "検索 "
+        PressEnter(Forms.Data顧客.名前)
+        Assert.Equal(2, Forms.Data顧客.DGV.Rows.Count)
+        Assert.Equal("2 件", Forms.Data顧客.ListNum.Text)
+
+        Forms.Data顧客.メール.Text = "jiro@example.jp"
+        PressEnter(Forms.Data顧客.メール)
+        Assert.Equal("8803", Forms.Data顧客.No.Text)
+        Assert.Equal("検索 二郎", Forms.Data顧客.名前.Text)
+        Assert.Equal(" 2 件", Forms.Data家族.件数.Text)
+
+        Forms.Data顧客.電話番号.Text = "011-111-0802"
+        PressEnter(Forms.Data顧客.電話番号)
+        Assert.Equal(2, Forms.Data顧客.DGV.Rows.Count)
+    End Sub
+
+    ' A number clicked in Data履歴's phone history is searched as it stands (leading 0 and hyphens
+    ' kept) and opens that customer's chart.
+    <Fact>
+    Public Sub PhoneHistoryOpensChart()
+        StartCarte()
+        Customer(8804, "履歴 三郎", "りれき さぶろう", "03-8880-0804", "")
+
+        Forms.Data履歴.Tel(1).Text = "03-8880-0804"
+        Raise(Forms.Data履歴.Tel(1), "OnClick", EventArgs.Empty)
+        Assert.Equal("8804", Forms.Data顧客.No.Text)
+        Assert.Equal("履歴 三郎", Forms.Data顧客.名前.Text)
+    End Sub
+
+End Class

@@ -1,0 +1,221 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Carte
+
+Public Class DmTests
+    ' Customers 8101-8109 belong to these tests. Printing goes to the CUPS PDF printer "PDF", whose
+    ' files land in ~/PDF; mail goes to the SMTP stand-in (port $SMTPSTANDIN_PORT, else 2525).
+
+    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
+        Get
+            Return Global.Carte.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
+            c.Open()
+            Dim m As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                m.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return m.ExecuteScalar()
+        End Using
+    End Function
+
+    ' A customer as inp顧客 saves one, with a last visit lastVisit days ago as the register posts it.
+    Private Shared Sub NewCustomer(no As Integer, name As String, zip As String, mail As String, lastVisit As Integer, birthMonth As Integer, birthDay As Integer)
+        Dim visit As Date = Today.AddDays(-lastVisit)
+        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = @p0", no)
+        Scalar("顧客データ", "INSERT INTO T_顧客情報 (番号, 名前, 郵便番号, 住所1, 住所2, メール1, 誕生日元号, 誕生年, 誕生月, 誕生日, 前回来店日, 前回来店日day, 来店回数, ポイント) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, 1, 0)",
+               no, name, zip, "東京都港区芝公園", no & "-1", mail, "昭和", 50, birthMonth, birthDay, visit, visit.Day)
+        Scalar("DM", "DELETE FROM T_DM WHERE 番号 = @p0", no)
+        Scalar("Account", "DELETE FROM Tbl1 WHERE 番号 = @p0", no)
+        Scalar("Account", "INSERT INTO Tbl1 (番号, 日付) VALUES (@p0, @p1)", no, visit)
+    End Sub
+
+    ' Answers the next message box with the button whose text starts with answer, as a user does.
+    Private Shared Sub AnswerNextBox(answer As String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   For Each b In f.Controls.OfType(Of Button)()
+                                       If b.Text.Replace("&", "").StartsWith(answer) Then
+                                           t.Stop()
+                                           b.PerformClick()
+                                           Exit Sub
+                                       End If
+                                   Next
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ' The text of the page printed since a moment, that contains what, read back from the PDF.
+    Private Shared Function Printed(since As Date, what As String) As String
+        Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For i = 1 To 60
+            If Directory.Exists(dir) Then
+                For Each pdf In New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= since)
+                    Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-raw """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    Dim text = p.StandardOutput.ReadToEnd()
+                    p.WaitForExit()
+                    If text.Contains(what) Then Return text
+                Next
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Return ""
+    End Function
+
+    ' The mail the SMTP stand-in stored for an address.
+    Private Shared Function Mailed(address As String) As String
+        Dim dir = Environment.GetEnvironmentVariable("SMTPSTANDIN_DIR")
+        For Each eml In Directory.GetFiles(dir, "*.eml")
+            Dim text = File.ReadAllText(eml)
+            If text.Contains("X-Envelope-To: <" & address & ">") Then Return text
+        Next
+        Return ""
+    End Function
+
+    Private Shared Sub Setup()
+        TestData.Use()
+        Global.Carte.My.MySettings.Default.DM_prn_Name = "PDF"
+        Global.Carte.My.MySettings.Default.Card_prn_Name = "PDF"
+        Global.Carte.My.MySettings.Default.Mail_MyMail = "salon@example.jp"
+        If Not Forms.カルテ.Visible Then Forms.カルテ.Show()
+    End Sub
+
+    ' DM › 検索して印刷: the visit window (44 to 46 days ago) finds both customers, each ticked one
+    ' gets an address-side postcard and a "来店日で検索" entry in T_DM.
+    <Fact>
+    Public Sub VisitSearchPrintsPostcardsAndLogsThem()
+        Setup()
+        NewCustomer(8101, "来店 一郎", "105-0011", "", 45, 1, 1)
+        NewCustomer(8102, "来店 二郎", "1050012", "", 45, 1, 1)
+        Dim since = Now
+        Dim d = Today.AddDays(-45).Day
+        Forms.DM.Show()
+        Forms.DM.DMSpan1.Text = "44"
+        Forms.DM.DMSpan2.Text = "46"
+        Forms.DM.DMDay1.Text = d
+        Forms.DM.DMDay2.Text = d
+        Forms.DM.DMRaiten.PerformClick()
+        Dim rows = Enumerable.Range(0, Forms.DM.DGV.RowCount).Where(Function(r) Forms.DM.DGV(0, r).Value IsNot Nothing)
+        For Each r In rows
+            Forms.DM.DGV(1, r).Value = (CInt(Forms.DM.DGV(0, r).Value) \ 10 = 810)
+        Next
+        Assert.Equal(2, rows.Count(Function(r) Forms.DM.DGV(1, r).Value))
+        Forms.DM.来店周期DM印刷.PerformClick()
+
+        Assert.Equal("来店日で検索", Scalar("DM", "SELECT 種別1 FROM T_DM WHERE 番号 = @p0", 8101))
+        Assert.Equal("来店日で検索", Scalar("DM", "SELECT 種別1 FROM T_DM WHERE 番号 = @p0", 8102))
+        Dim page = Printed(since, "来店 一郎 様")
+        Assert.Contains("東京都港区芝公園8101-1", page.Replace(vbLf, ""))
+        Assert.Contains("1 0 5 0 0 1 1", String.Join(" ", page.Where(Function(c) Char.IsDigit(c)).Take(7)))
+        Assert.Contains("来店 二郎 様", Printed(since, "来店 二郎 様"))
+    End Sub
+    ' Setメール: the template is saved by 保存 and the server by 設 定 (My.Settings); DM › 来店促進
+    ' メール送信 then mails every ticked customer through that server with the template filled in,
+    ' and logs "来店促進" in T_DM.
+    <Fact>
+    Public Sub MailSettingsAreSavedAndUsedByVisitMail()
+        Setup()
+        NewCustomer(8103, "メール 三郎", "1050013", "saburo@example.jp", 50, 1, 1)
+        Forms.Setメール.Show()
+        Forms.Setメール.Mail.Text = "来店促進"
+        Forms.Setメール.Subject.Text = "$Name$様 ご来店のお願い"
+        Forms.Setメール.Body.Text = "前回のご来店は$LastVisit$($LastVisitDays$日前)でした。" & vbCrLf & "お待ちしております。"
+        AnswerNextBox("OK")
+        Forms.Setメール.Save.PerformClick()
+        Forms.Setメール.SMTP.Text = "127.0.0.1"
+        Forms.Setメール.Port.Text = If(Environment.GetEnvironmentVariable("SMTPSTANDIN_PORT"), "2525")
+        Forms.Setメール.User.Text = "salon"
+        Forms.Setメール.Pass.Text = "secret"
+        AnswerNextBox("OK")
+        Forms.Setメール.Button1.PerformClick()
+        Assert.Equal("127.0.0.1", Global.Carte.My.MySettings.Default.Mail_SMTP)
+        Assert.Equal("salon", Global.Carte.My.MySettings.Default.Mail_User)
+
+        Forms.DM.Show()
+        Forms.DM.DMSpan1.Text = "50"
+        Forms.DM.DMSpan2.Text = "50"
+        Forms.DM.DMDay1.Text = Today.AddDays(-50).Day
+        Forms.DM.DMDay2.Text = Today.AddDays(-50).Day
+        Forms.DM.DMRaiten.PerformClick()
+        For r = 0 To Forms.DM.DGV.RowCount - 1
+            Forms.DM.DGV(1, r).Value = (Forms.DM.DGV(0, r).Value IsNot Nothing AndAlso CInt(Forms.DM.DGV(0, r).Value) = 8103)
+        Next
+        Forms.DM.PureView.Checked = False
+        Forms.DM.Send_Mail.PerformClick()
+
+        Dim mail = Mailed("saburo@example.jp")
+        Assert.Contains("X-Envelope-From: <salon@example.jp>", mail)
+        Assert.Contains("来店促進", CStr(Scalar("DM", "SELECT 種別1 FROM T_DM WHERE 番号 = @p0", 8103)))
+    End Sub
+
+    ' DM › 誕生日 表示 finds the birthday range; with its プレビュー ticked, DM_PureView shows the
+    ' birthday mail and 送信して閉じる sends it and logs "誕生日" on the recipient.
+    <Fact>
+    Public Sub BirthdayMailIsPreviewedThenSent()
+        Setup()
+        NewCustomer(8104, "誕生 四郎", "1050014", "shiro@example.jp", 10, 2, 29)
+        File.WriteAllText(MailDir & "誕生日.dat", "$Name$様 お誕生日おめでとうございます" & vbCrLf & "$Birth$のお誕生日に" & vbCrLf & "プレゼントをご用意しました。" & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
+        Forms.Setメール.SMTP.Text = "127.0.0.1"
+        Forms.Setメール.Port.Text = If(Environment.GetEnvironmentVariable("SMTPSTANDIN_PORT"), "2525")
+        Forms.DM.Show()
+        Forms.DM.DM_B_Month1.Text = "2"
+        Forms.DM.DM_B_Month2.Text = "2"
+        Forms.DM.DM_B_Day1.Text = "29"
+        Forms.DM.DM_B_Day2.Text = "29"
+        Forms.DM.DMBirth.PerformClick()
+        For r = 0 To Forms.DM.DGV.RowCount - 1
+            Forms.DM.DGV(1, r).Value = (Forms.DM.DGV(0, r).Value IsNot Nothing AndAlso CInt(Forms.DM.DGV(0, r).Value) = 8104)
+        Next
+        Forms.DM.PureView.Checked = False
+        Forms.DM.PureViewBirth.Checked = True
+        Forms.DM.BirthMail.PerformClick()
+        Assert.Equal("誕生 四郎様 お誕生日おめでとうございます", Forms.DM_PureView.Subject.Text)
+        Assert.Contains("2月29日のお誕生日に", Forms.DM_PureView.Body.Text)
+        Assert.Equal("", Mailed("shiro@example.jp"))
+
+        Forms.DM_PureView.SAVE.PerformClick()
+        Assert.Contains("X-Envelope-To: <shiro@example.jp>", Mailed("shiro@example.jp"))
+        Assert.Equal("誕生日", Scalar("DM", "SELECT 種別1 FROM T_DM WHERE 番号 = @p0", 8104))
+    End Sub
+
+    ' カルテ › DM › 直接発行 prints the postcard of the customer shown and logs "手動発行"; so does
+    ' 設定/このカルテの印刷 with setDM's 印刷.
+    <Fact>
+    Public Sub ShownCustomersPostcardIsPrintedAndLogged()
+        Setup()
+        NewCustomer(8105, "直接 五郎", "1050015", "", 20, 1, 1)
+        Forms.Data顧客.No.Text = "8105"
+        カルテ表示(False)
+        Dim since = Now
+        Forms.カルテ.直接発行ToolStripMenuItem.PerformClick()
+        Assert.Contains("直接 五郎 様", Printed(since, "直接 五郎 様"))
+        Assert.Equal("手動発行", Scalar("DM", "SELECT 種別1 FROM T_DM WHERE 番号 = @p0", 8105))
+
+        since = Now
+        Forms.カルテ.DM印刷設定.PerformClick()
+        Forms.setDM.DMPrtOut.PerformClick()
+        Assert.Contains("直接 五郎 様", Printed(since, "直接 五郎 様"))
+        Assert.Equal("手動発行", Scalar("DM", "SELECT 種別2 FROM T_DM WHERE 番号 = @p0", 8105))
+    End Sub
+
+    ' 顧客カード印字 › 番号、氏名をカードに印刷 prints the shown customer's number and name.
+    <Fact>
+    Public Sub CustomerCardIsPrinted()
+        Setup()
+        NewCustomer(8106, "カード 六郎", "1050016", "", 20, 1, 1)
+        Forms.Data顧客.No.Text = "8106"
+        カルテ表示(False)
+        Dim since = Now
+        Forms.カルテ.顧客カード印字.PerformClick()
+        Forms.setカード印字.prnName.SelectedItem = "PDF"
+        Forms.setカード印字.PureView.PerformClick()
+        Dim card = Printed(since, "カード 六郎")
+        Assert.Contains("8106", card)
+    End Sub
+End Class

@@ -1,0 +1,191 @@
+Imports System.Data.SqlClient
+Imports Carte
+
+Public Class RegisterTests
+    ' Customers 9901-9909 belong to these tests.
+
+    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
+        Get
+            Return Global.Carte.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
+            c.Open()
+            Dim m As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                m.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return m.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub NewCustomer(no As Integer, name As String)
+        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = @p0", no)
+        Scalar("顧客データ", "INSERT INTO T_顧客情報 (番号, 名前, 来店回数) VALUES (@p0, @p1, 0)", no, name)
+        Forms.Data顧客.No.Text = no
+        Forms.Data顧客.名前.Text = name
+        Forms.Data顧客.来店回数.Text = "0"
+        Forms.Data顧客.DateZenkai.Text = ""
+    End Sub
+
+    ' 印字 on the register (opened as カルテ's レジ opens it) posts the sale: a journal row in
+    ' Jurnal\<year>\<month>, the visit count and last visit, and the slip moved to Account Tbl1.
+    <Fact>
+    Public Sub CheckoutPostsJournalVisitAndAccount()
+        TestData.Use()
+        NewCustomer(9901, "会計 太郎")
+        Forms.inpレジ.Theme.Text = " レジ "
+        ' The receipt printer as chosen in 印字設定 (ReziPrtName): the CUPS PDF printer.
+        Global.Carte.My.MySettings.Default.Rezi_prt_Name = "PDF"
+        Forms.Data履歴.Show()
+        Forms.inpレジ.Show()
+        レジ表示("Account", "9901", 0)
+        Forms.inpレジ.種別(1).Text = "+込"
+        Forms.inpレジ.金額(1).Text = "5000"
+        Forms.inpレジ.種別(2).Text = "+込"
+        Forms.inpレジ.金額(2).Text = "1500"
+        合計計算()
+        Assert.Equal("6500", Forms.inpレジ.合計.Text)
+        Forms.inpレジ.印字.PerformClick()
+
+        Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
+        Assert.Equal(6500, CInt(Scalar(jurnal, "SELECT 合計金額 FROM Tbl1 WHERE 顧客番号 = @p0", 9901)))
+        Assert.Equal(1, CInt(Scalar("顧客データ", "SELECT 来店回数 FROM T_顧客情報 WHERE 番号 = @p0", 9901)))
+        Assert.Equal(Today, CDate(Scalar("顧客データ", "SELECT 前回来店日 FROM T_顧客情報 WHERE 番号 = @p0", 9901)))
+        Assert.Equal(5000, CInt(Scalar("Account", "SELECT kingaku1 FROM Tbl1 WHERE 番号 = @p0", 9901)))
+    End Sub
+
+    ' Rounding rule 7 (10の位を0：切り上げ) raises any amount past a round hundred: 1201 yen is 1300.
+    <Fact>
+    Public Sub RoundingUpToHundredsRaisesOneYenOver()
+        TestData.Use()
+        Forms.inpレジ.Show()
+        Forms.inpレジ.データクリア.PerformClick()
+        Forms.inpレジ.設定合計金額.Text = "7：" & Forms.inpレジ.計算7.Text
+        Forms.inpレジ.種別(1).Text = "+込"
+        Forms.inpレジ.金額(1).Text = "1201"
+        合計計算()
+        Assert.Equal("1300", Forms.inpレジ.合計.Text)
+        Forms.inpレジ.設定合計金額.Text = ""
+        Forms.inpレジ.データクリア.PerformClick()
+    End Sub
+
+    ' A sale on a given day as the journal holds it (amount lines 1-30, 0 where unused).
+    Private Shared Sub JournalSale(day As Date, customer As Integer, total As Integer)
+        Dim jurnal As String = "Jurnal\" & day.Year & "\" & day.Month
+        Dim n As Integer = CInt(Scalar(jurnal, "SELECT COUNT(*) FROM Tbl1"))
+        Dim cols As String = String.Join("", Enumerable.Range(1, 30).Select(Function(i) ", kingaku" & i))
+        Dim zeros As String = String.Join("", Enumerable.Range(2, 29).Select(Function(i) ", 0"))
+        Scalar(jurnal, "INSERT INTO Tbl1 (番号, 日付, 顧客番号, 合計金額" & cols & ") VALUES (@p0, @p1, @p2, @p3, @p3" & zeros & ")", n + 1, day, customer, total)
+    End Sub
+
+    ' Answers the backup question that inp金種's 閉じる asks with Cancel, as a user who declines.
+    Private Shared Sub DeclineMsgBoxes(t As Timer)
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Name = "MessageBoxForm" Then f.Close()
+                               Next
+                           End Sub
+        t.Interval = 500
+        t.Start()
+    End Sub
+
+    ' レジ締め as カルテ starts it: 日計計算 for this month, then inp金種 with today's counts; 閉じる
+    ' saves the day in Denomi\<year>\<month>. Sales on two days land on their own days in Nikkei.
+    <Fact>
+    Public Sub RegisterCloseSavesDayTotalsAndCount()
+        TestData.Use()
+        Dim other As Date = New Date(Now.Year, Now.Month, If(Now.Day = 1, 2, 1))
+        日計計算(Now.Year.ToString, Now.Month.ToString)
+        Dim todayBefore As Integer = CInt(Val(Forms.inp金種.Uriage.Text))
+        Dim otherBefore As Integer = CInt(Scalar("Nikkei", "SELECT 合計 FROM Nikkei WHERE 日 = @p0", other.Day.ToString))
+        JournalSale(other, 9902, 3000)
+        JournalSale(Today, 9902, 4200)
+
+        日計計算(Now.Year.ToString, Now.Month.ToString)
+        Forms.inp金種.Hiduke.Text = Now.ToString("yyyy/MM/dd")
+        Forms.inp金種.Show()
+        Assert.Equal(todayBefore + 4200, CInt(Val(Forms.inp金種.Uriage.Text)))
+        Assert.Equal(otherBefore + 3000, CInt(Scalar("Nikkei", "SELECT 合計 FROM Nikkei WHERE 日 = @p0", other.Day.ToString)))
+        Forms.inp金種.Start1.Text = "2"
+        Forms.inp金種.Final1.Text = "3"
+        Forms.inp金種.Final10.Text = "4200"
+        Forms.inp金種.Button1.PerformClick()
+        Assert.Equal("34200", Forms.inp金種.締め合計金額.Text)
+        Dim t As New Timer
+        DeclineMsgBoxes(t)
+        Forms.inp金種.保存.PerformClick()
+        t.Stop()
+
+        Dim denomi As String = "Denomi\" & Now.Year & "\" & Now.Month
+        Assert.Equal(34200, CInt(Scalar(denomi, "SELECT 締め合計金額 FROM Denomi WHERE 日付 = @p0", Now.Day.ToString)))
+    End Sub
+
+    ' 月別売上表示 behind LoginForm (empty password by default): 会計 sums the month's journal.
+    <Fact>
+    Public Sub MonthlySalesShowJournalTotals()
+        TestData.Use()
+        Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
+        日計計算(Now.Year.ToString, Now.Month.ToString)
+        JournalSale(Today, 9903, 2500)
+        Dim sum As Integer = CInt(Scalar(jurnal, "SELECT SUM(合計金額) FROM Tbl1"))
+
+        Forms.LoginForm.NextForm.Text = "月別売上表示"
+        Forms.LoginForm.Show()
+        Forms.LoginForm.Password.Text = ""
+        Forms.LoginForm.OK.PerformClick()
+        Dim k = Forms.会計
+        Assert.Equal(sum, CInt(Val(k.DGV2.Item(k.DGV.ColumnCount - 1 - M_設定.KingakuArea - 1, 0).Value)))
+    End Sub
+
+    ' 支払/領収: Inp支出 records a payment in Payment\<year>\<month> and offers the name again.
+    <Fact>
+    Public Sub PaymentIsRecordedAndSuggested()
+        TestData.Use()
+        Dim f = Forms.Inp支出
+        f.Title.Text = "領収処理"
+        f.Show()
+        f.領収名.Text = "文具のマルイ"
+        f.増減.Text = ""
+        f.増減.PerformClick()
+        f.増減.PerformClick()
+        Assert.Equal("支出", Trim(f.増減.Text))
+        f.金額.Text = "1280"
+        f.保存.PerformClick()
+
+        Dim payment As String = "Payment\" & Now.Year & "\" & Now.Month
+        Assert.Equal("1280", CStr(Scalar(payment, "SELECT 金額 FROM T_Payment WHERE 摘要 = @p0", "文具のマルイ")))
+        DGV候補表示(f.Name, "領収名", "マルイ")
+        Assert.Equal("文具のマルイ", CStr(f.DGV(0, 0).Value))
+
+        ' 月別収支表示 lists it in 会計.
+        Forms.LoginForm.NextForm.Text = "月別収支表示"
+        Forms.LoginForm.Show()
+        Forms.LoginForm.Password.Text = ""
+        Forms.LoginForm.OK.PerformClick()
+        Dim grid = Forms.会計.DGV_Syuusi
+        Assert.Contains("文具のマルイ", Enumerable.Range(0, grid.RowCount).Select(Function(r) CStr(grid.Item(2, r).Value)))
+    End Sub
+
+    ' Data商品: a product found by its barcode is sold: its price goes onto the register line set
+    ' in 商品販売番号 and its stock goes down by one.
+    <Fact>
+    Public Sub GoodsSaleAddsToRegisterAndLowersStock()
+        TestData.Use()
+        Scalar("STOCK", "DELETE FROM Goods WHERE 商品名 = @p0", "トリートメントR9")
+        Scalar("STOCK", "INSERT INTO Goods (番号, コード, 商品名, 売価, 原価, 在庫数, 販売数) VALUES (9904, '4900000099041', @p0, 2400, 1000, 5, 0)", "トリートメントR9")
+        NewCustomer(9904, "商品 花子")
+        Forms.Data履歴.Show()
+        Forms.inpレジ.Show()
+        Forms.inpレジ.商品販売番号.Text = "10"
+        Forms.Data商品.Show()
+        Forms.Data商品.Inp.Text = "4900000099041"
+        Forms.Data商品.検索.PerformClick()
+
+        Assert.Equal(4, CInt(Scalar("STOCK", "SELECT 在庫数 FROM Goods WHERE 商品名 = @p0", "トリートメントR9")))
+        Assert.Equal(2400, CInt(Scalar("Account", "SELECT kingaku10 FROM Tbl0 WHERE 番号 = @p0", 9904)))
+    End Sub
+
+End Class

@@ -1,0 +1,218 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports Carte
+
+Public Class ReservationTests
+    ' Days in January 2031 belong to these tests (Jan 10 is a Friday, weekNum 6).
+
+    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
+        Get
+            Return Global.Carte.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
+            c.Open()
+            Dim m As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                m.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return m.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Answers the next message box with the button whose text starts with answer, as a user does.
+    Private Shared Sub AnswerNextBox(answer As String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   For Each b In f.Controls.OfType(Of Button)()
+                                       If b.Text.Replace("&", "") = answer Or b.Text.Replace("&", "") = "Yes" Then
+                                           t.Stop()
+                                           b.PerformClick()
+                                           Exit Sub
+                                       End If
+                                   Next
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ' カルテ's 予 約 表 button (Cover_Show), then a day picked on the calendar.
+    Private Shared Function OpenOn(day As Date) As 予約表
+        TestData.Use()
+        ReadStuff()
+        Dim f = Forms.予約表
+        Cover_Show("予約表")
+        f.PictureBox1.Visible = False
+        f.Calendar.SelectionStart = day
+        GetType(予約表).GetMethod("Calendar_DateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.Calendar, New DateRangeEventArgs(day, day)})
+        Return f
+    End Function
+
+    ' A click on a grid cell, as DGV.CellClick delivers it.
+    Private Shared Sub ClickCell(f As 予約表, col As Integer, row As Integer)
+        GetType(予約表).GetMethod("DGV_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DGV, New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
+    ' Enter typed into a box of the form (its KeyPress handler).
+    Private Shared Sub PressEnter(f As 予約表, handler As String, box As TextBox)
+        GetType(予約表).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {box, New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ' Books the 10:00 slot of stylist 1 for customer no with the register's menu item 1.
+    Private Shared Function Book(day As Date, no As String, name As String) As 予約表
+        File.Delete(Path.Combine(TestDataReserv(), day.Year & "/" & day.Month & "-" & day.Day & ".mdf"))
+        ReziKoumoku(1) = "カット"
+        ReziSyubetu(1) = "+込"
+        Forms.Data顧客.No.Text = no
+        Forms.Data顧客.名前.Text = name
+        Dim f = OpenOn(day)
+        ClickCell(f, 2, 0)
+        Assert.True(f.Order.Visible)
+        f.Order.SelectedIndex = 0
+        Return f
+    End Function
+
+    ' The grid of a new day: its file is made from org\Reserv_org, slots run from the weekday's
+    ' opening to closing hour by its interval, and each staff member of set担当者's list heads a
+    ' name column followed by an order column.
+    <Fact>
+    Public Sub DayGridHasSlotsAndStaffColumns()
+        Dim dayFile = Path.Combine(TestDataReserv(), "2031/1-10.mdf")
+        File.Delete(dayFile)
+        ' The staff list as set担当者 saves it (T_スタッフ), read at Carte's start (ReadStuff).
+        Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = @p1 WHERE 番号 = @p0", 1, "予約 一子")
+        Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = @p1 WHERE 番号 = @p0", 2, "予約 二郎")
+
+        Dim f = OpenOn(#1/10/2031#)
+        Assert.True(File.Exists(dayFile))
+        Assert.Equal("予約 一子", f.DGV.Columns(2).HeaderText)
+        Assert.Equal("オーダー1", f.DGV.Columns(3).HeaderText)
+        Assert.Equal("予約 二郎", f.DGV.Columns(4).HeaderText)
+        Dim slots = Enumerable.Range(0, f.DGV.RowCount).Select(Function(r) f.DGV(1, r).Value).OfType(Of TimeSpan).ToList()
+        Assert.Equal(New TimeSpan(10, 0, 0), slots.First())
+        Assert.Equal(New TimeSpan(10, 30, 0), slots(1))
+        Assert.Equal(New TimeSpan(19, 0, 0), slots.Last())
+    End Sub
+
+    ' A booking (empty cell, then a menu from the Order list) is saved in the day's file and is
+    ' in the grid again when the day is reopened.
+    <Fact>
+    Public Sub BookingIsSavedAndShownAgain()
+        Book(#1/13/2031#, "9951", "予約 太郎")
+        Dim f = OpenOn(#1/14/2031#)
+        f = OpenOn(#1/13/2031#)
+        Assert.Equal("9951:予約 太郎 様", f.DGV(2, 0).Value)
+        Assert.Contains("1:カット", f.DGV(3, 0).Value.ToString)
+        Assert.Equal("9951:予約 太郎 様", Scalar("Reserv\2031\1-13", "SELECT 顧客名1 FROM T_Yoyaku WHERE ID = 1"))
+    End Sub
+
+    ' 予約の削除, a click on the booking and Yes clear it in the grid and in the day's file.
+    <Fact>
+    Public Sub BookingIsDeleted()
+        Dim f = Book(#1/15/2031#, "9952", "削除 花子")
+        f.削除.PerformClick()
+        AnswerNextBox("はい")
+        ClickCell(f, 2, 0)
+        Assert.Equal("", Scalar("Reserv\2031\1-15", "SELECT 顧客名1 FROM T_Yoyaku WHERE ID = 1").ToString)
+        Assert.Equal("", Scalar("Reserv\2031\1-15", "SELECT オーダー1 FROM T_Yoyaku WHERE ID = 1").ToString)
+        f = OpenOn(#1/15/2031#)
+        Assert.Equal("", f.DGV(2, 0).Value.ToString)
+    End Sub
+
+    ' 定休 marks the shown day closed; the mark is kept in its file and shown on reopening.
+    <Fact>
+    Public Sub ClosedDayIsKept()
+        Dim f = OpenOn(#1/16/2031#)
+        If f.定休.Text = "定休日" Then f.定休.PerformClick()
+        Assert.Equal("稼動日", f.定休.Text)
+        f.定休.PerformClick()
+        f = OpenOn(#1/17/2031#)
+        f = OpenOn(#1/16/2031#)
+        Assert.Equal("定休日", f.定休.Text)
+        Assert.Equal(Drawing.Color.LightGray, f.DGV.Rows(0).DefaultCellStyle.BackColor)
+        Assert.Equal(1, CInt(Scalar("Reserv\2031\1-16", "SELECT Yasumi FROM Teikyuu WHERE Id = 1")))
+    End Sub
+
+    ' A past date warns and the calendar goes back to today.
+    <Fact>
+    Public Sub PastDateWarns()
+        Dim f = OpenOn(Today.AddDays(-3))
+        Assert.Contains("日付を変更する必要があります", Forms.Attention.Message.Text)
+        Assert.Equal(Today, f.MonthCarenderDate)
+        Assert.Equal(Today, f.Calendar.SelectionStart)
+    End Sub
+
+    ' The weekday table: Sunday set to 9:00-12:05 every 60 minutes (the minutes typed "5" and Enter
+    ' read "05") and saved with 曜日別営業時間変更; 時間割の変更 rebuilds Sunday's slots from it, and
+    ' the table reads the row back on reopening. The default interval typed with Enter is kept.
+    <Fact>
+    Public Sub WeekdayHoursAreSavedAndRebuildSlots()
+        Dim f = OpenOn(#1/19/2031#)
+        Try
+            f.OpenZi1.Text = "9"
+            f.CloseZi1.Text = "12"
+            f.CloseFun1.Text = "5"
+            PressEnter(f, "Close_Fun_KeyPress", f.CloseFun1)
+            Assert.Equal("05", f.CloseFun1.Text)
+            f.Span1.Text = "60"
+            f.Button1.PerformClick()
+            f.ChgTimeTable.PerformClick()
+            Dim slots = Enumerable.Range(0, f.DGV.RowCount).Select(Function(r) f.DGV(1, r).Value).OfType(Of TimeSpan).ToList()
+            Assert.Equal({New TimeSpan(9, 0, 0), New TimeSpan(10, 0, 0), New TimeSpan(11, 0, 0), New TimeSpan(12, 0, 0)}, slots)
+            Assert.Equal(12, CInt(Scalar("Reserv\SetWeeklyWorkingHour", "SELECT CloseZi FROM SetTime WHERE weekNum = 1")))
+
+            f.Span.Text = "45"
+            PressEnter(f, "Span_KeyPress", f.Span)
+            f = OpenOn(#1/20/2031#)
+            f = OpenOn(#1/19/2031#)
+            Assert.Equal("12", f.CloseZi1.Text)
+            Assert.Equal("60", f.Span1.Text)
+            Assert.Equal("45", f.Span.Text.Trim())
+        Finally
+            f.OpenZi1.Text = "10" : f.CloseZi1.Text = "19" : f.CloseFun1.Text = "0" : f.Span1.Text = "30"
+            f.Button1.PerformClick()
+            f.Span.Text = "60"
+            PressEnter(f, "Span_KeyPress", f.Span)
+        End Try
+    End Sub
+
+    ' 設定 opens the booking history panel and closes it again.
+    <Fact>
+    Public Sub HistoryPanelOpensAndCloses()
+        Dim f = OpenOn(#1/21/2031#)
+        Dim shown = f.RirekiPanel.Visible
+        f.Settei.PerformClick()
+        Assert.NotEqual(shown, f.RirekiPanel.Visible)
+        f.Settei.PerformClick()
+        Assert.Equal(shown, f.RirekiPanel.Visible)
+    End Sub
+
+    ' Without a licence the web reservation sites, WB and the mail settings stay hidden, and
+    ' neither a booking nor the mail timer's tick reaches the sites or the mail server.
+    <Fact>
+    Public Sub WebSitesAndMailStayOffWithoutLicence()
+        Dim f = Book(#1/22/2031#, "9953", "免許 無子")
+        Assert.True(SAB)
+        Assert.False(f.レゼルバ.Visible)
+        Assert.False(f.サロンボード.Visible)
+        Assert.False(f.WB表示.Visible)
+        Assert.False(f.Panel1.Visible)
+        Assert.False(f.Settei.Visible)
+        Assert.False(Application.OpenForms.OfType(Of WB)().Any(Function(w) w.Visible))
+        GetType(予約表).GetMethod("YoyakuMailTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.YoyakuMailTimer, EventArgs.Empty})
+        Assert.True(SAB)
+        Assert.False(f.TimWeb.Enabled)
+        Assert.False(f.進行状況.Visible)
+        Assert.False(Application.OpenForms.OfType(Of WB)().Any(Function(w) w.Visible))
+    End Sub
+
+    Private Shared Function TestDataReserv() As String
+        TestData.Use()
+        Return ReservDir.Replace("\", "/")
+    End Function
+
+End Class

@@ -1,0 +1,210 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Reflection
+Imports Carte
+
+Public Class SettingsTests
+    ' Staff number 30 belongs to these tests.
+
+    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
+        Get
+            Return Global.Carte.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared ReadOnly Property Settings As Global.Carte.My.MySettings
+        Get
+            Return Global.Carte.My.MySettings.Default
+        End Get
+    End Property
+
+    ' Answers each message box that comes up with OK / はい, as a user who goes ahead, and each
+    ' folder dialog with the next of folders, or Cancel once they are used up. Dispose to stop.
+    Private Shared Function Answer(ParamArray folders() As String) As Timer
+        Dim i As Integer = 0
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                   Dim buttons = f.Controls.OfType(Of Button)().ToList()
+                                   Dim tree = f.Controls.OfType(Of TreeView)().FirstOrDefault()
+                                   If tree Is Nothing Then
+                                       buttons.First(Function(b) {"OK", "はい", "Yes"}.Contains(b.Text.Replace("&", ""))).PerformClick()
+                                   ElseIf i < folders.Length Then
+                                       Pick(tree, folders(i))
+                                       i += 1
+                                       buttons.First(Function(b) b.Text = "OK").PerformClick()
+                                   Else
+                                       buttons.First(Function(b) b.Text = "Cancel").PerformClick()
+                                   End If
+                                   Exit Sub
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    ' Opens the folder dialog's tree down to target and selects it, as a user clicks through it.
+    Private Shared Sub Pick(tree As TreeView, target As String)
+        Dim nodes As TreeNodeCollection = tree.Nodes
+        Do
+            Dim hit = nodes.Cast(Of TreeNode)().Select(Function(n) New With {.n = n, .p = If(CStr(n.GetType().GetProperty("RealPath").GetValue(n)), vbNullChar).TrimEnd("/"c)}).
+                Where(Function(x) target = x.p OrElse target.StartsWith(x.p & "/")).OrderByDescending(Function(x) x.p.Length).First()
+            tree.SelectedNode = hit.n
+            If hit.p = target Then Exit Sub
+            hit.n.Expand()
+            nodes = hit.n.Nodes
+        Loop
+    End Sub
+
+    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
+            c.Open()
+            Dim m As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                m.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return m.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function NewFolder() As String
+        Dim d As String = Path.Combine(Path.GetTempPath(), "settings-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    ' 設定 › スタッフ: a name typed in set担当者 and kept with 閉じる › はい is written to WebRsvCfg
+    ' T_スタッフ, and the register lists it in its staff boxes when it opens.
+    <Fact>
+    Public Sub StaffNameIsSavedAndListedByRegister()
+        TestData.Use()
+        Forms.set担当者.Show()
+        Forms.set担当者.tantou(30).Text = "設定 三十"
+        Using Answer()
+            Forms.set担当者.閉じる.PerformClick()
+        End Using
+        Assert.Equal("設定 三十", Scalar("WebRsvCfg", "SELECT スタッフ名 FROM T_スタッフ WHERE 番号 = @p0", 30))
+        Forms.inpレジ.Dispose()
+        Forms.inpレジ.Show()
+        Assert.Contains("設定 三十", Forms.inpレジ.inp主担当者.Items.Cast(Of Object).Select(Function(o) CStr(o)))
+    End Sub
+
+    ' 設定 › シリアルポート: Set通信設定 lists the serial devices present (a socat pseudo-terminal
+    ' here, named by SERIALSTANDIN_PORTS), saves the first as the port and sets Data顧客.SP1 to it
+    ' with the saved speed. (Mono's SerialPort cannot open a pseudo-terminal, so SP1 stays closed.)
+    <Fact>
+    Public Sub SerialPortIsChosenFromDevicesAndSetOnCallerIdPort()
+        TestData.Use()
+        Dim dir As String = NewFolder()
+        Dim link As String = Path.Combine(dir, "ttyV0")
+        Dim socat As Process = Process.Start("socat", "pty,raw,echo=0,link=" & link & " pty,raw,echo=0,link=" & link & "b")
+        For n = 1 To 50
+            If File.Exists(link) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Environment.SetEnvironmentVariable("SERIALSTANDIN_PORTS", link)
+        Settings.ComBoudRate = "4800"
+        Forms.Set通信設定.Show()
+        Assert.Equal(link, Settings.ComPortName)
+        Assert.Equal(link, Forms.Data顧客.SP1.PortName)
+        Assert.Equal(4800, Forms.Data顧客.SP1.BaudRate)
+        Forms.Set通信設定.Close()
+        socat.Kill()
+        Directory.Delete(dir, True)
+    End Sub
+
+    ' 設定 › SQLサーバ: setSQL lists the running instance; clicking it and answering はい keeps its
+    ' name in the settings (read by M_設定.SQLName at the next start) and connects to it now.
+    <Fact>
+    Public Sub SqlInstanceIsListedChosenAndKept()
+        TestData.Use()
+        Settings.SQLName = "OTHER"
+        Forms.setSQL.Show()
+        Dim dgv As DataGridView = Forms.setSQL.DGV
+        Dim row As Integer = Enumerable.Range(0, dgv.RowCount).First(Function(r) CStr(dgv(2, r).Value) = "SQLEXPRESS01")
+        Using Answer()
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(2, row)})
+        End Using
+        Assert.StartsWith("Data Source=.\SQLEXPRESS01;", M_設定.SQL_FN_Dir)
+        Settings.Reload()
+        Assert.Equal("SQLEXPRESS01", Settings.SQLName)
+        TestData.Use()
+    End Sub
+
+    ' データ操作 › バックアップフォルダの設定: the folder picked is kept as BackUpDir.
+    <Fact>
+    Public Sub BackUpFolderIsKept()
+        TestData.Use()
+        Dim bak As String = NewFolder()
+        Using Answer(bak)
+            Module1.SetBackUpDir()
+        End Using
+        Settings.Reload()
+        Assert.Equal(bak, Settings.BackUpDir)
+        TestData.Use()
+        Directory.Delete(bak, True)
+    End Sub
+
+    ' データ操作 › リストア: after the confirmations, the backup folder picked is copied back into the
+    ' data folder. Its last step restarts the program through the installed Windows path, which
+    ' does not exist here (README).
+    <Fact>
+    Public Sub RestoreCopiesBackUpIntoDataFolder()
+        Dim root As String = NewFolder()
+        Dim app As String = Path.Combine(root, "app"), bak As String = Path.Combine(root, "bak", "2026", "12", "15")
+        For Each d In {app, bak}
+            Directory.CreateDirectory(Path.Combine(d, "init"))
+            File.WriteAllText(Path.Combine(d, "Candidates.mdf"), "")
+        Next
+        File.WriteAllText(Path.Combine(app, "init", "now.txt"), "now")
+        File.WriteAllText(Path.Combine(bak, "init", "then.txt"), "then")
+        Settings.AppDir = app
+        Settings.BackUpDir = Path.Combine(root, "bak")
+        Dim restore = GetType(カルテ).GetMethod("リストアToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim restart As Exception
+        Using Answer(bak, app)
+            restart = Record.Exception(Sub() restore.Invoke(Forms.カルテ, {Nothing, EventArgs.Empty}))
+        End Using
+        Assert.IsType(Of ComponentModel.Win32Exception)(restart?.InnerException)
+        Assert.Equal("then", File.ReadAllText(Path.Combine(app, "init", "then.txt")))
+        Assert.False(File.Exists(Path.Combine(app, "init", "now.txt")))
+        TestData.Use()
+        Directory.Delete(root, True)
+    End Sub
+
+    ' リストア cancelled at the backup folder leaves the data folder as it was.
+    <Fact>
+    Public Sub RestoreCancelledAtBackUpFolderKeepsDataFolder()
+        Dim app As String = NewFolder()
+        File.WriteAllText(Path.Combine(app, "Candidates.mdf"), "now")
+        Settings.AppDir = app
+        Settings.BackUpDir = NewFolder()
+        Dim restore = GetType(カルテ).GetMethod("リストアToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Using Answer()
+            restore.Invoke(Forms.カルテ, {Nothing, EventArgs.Empty})
+        End Using
+        Assert.Equal("now", File.ReadAllText(Path.Combine(app, "Candidates.mdf")))
+        TestData.Use()
+        Directory.Delete(app, True)
+        Directory.Delete(Settings.BackUpDir, True)
+    End Sub
+
+    ' 店舗選択 › 店舗の選択: the store folder picked (one holding Candidates.mdf) becomes the data
+    ' folder of the next start. The restart itself goes through the installed Windows path.
+    <Fact>
+    Public Sub StoreFolderSwitchesDataFolder()
+        TestData.Use()
+        Dim other As String = NewFolder()
+        File.WriteAllText(Path.Combine(other, "Candidates.mdf"), "")
+        ' Lets a folder dialog closed by an earlier test finish closing first.
+        Application.DoEvents()
+        Using Answer(other)
+            Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Forms.カルテ.店舗フォルダの選択_Click(Nothing, EventArgs.Empty))
+        End Using
+        Settings.Reload()
+        Assert.Equal(other, Settings.AppDir)
+        TestData.Use()
+        Directory.Delete(other, True)
+    End Sub
+
+End Class

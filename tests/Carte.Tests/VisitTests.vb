@@ -1,0 +1,202 @@
+Imports System.Data.SqlClient
+Imports System.Drawing
+Imports System.IO
+Imports System.Reflection
+Imports Carte
+
+Public Class VisitTests
+    ' Customers 8851-8859 and zip 1050011 belong to these tests.
+
+    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
+        Get
+            Return Global.Carte.My.MyProject.Forms
+        End Get
+    End Property
+
+    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
+            c.Open()
+            Dim m As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                m.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return m.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Enter typed in a box: raises its KeyPress as the keyboard does.
+    Private Shared Sub PressEnter(box As Control)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ' Job 4: a cut visit entered through Dataカット 記入 and Inpカット 保存 goes on top of five stored
+    ' visits (newest first, the oldest dropped); deleting it (CutDataDel, which 一つ削除 runs once
+    ' confirmed) moves the others back up without losing the last one.
+    <Fact>
+    Public Sub CutVisitAddedOnTopAndDeleted()
+        TestData.Use()
+        Dim no = 8851
+        Scalar("CUT", "DELETE FROM T_CUT WHERE 番号 = @p0", no)
+        Scalar("CUT", "INSERT INTO T_CUT (番号, 日付1, 日付2, 日付3, 日付4, 日付5, 担当3) VALUES (@p0, '2026/05/05', '2026/04/04', '2026/03/03', '2026/02/02', '2026/01/01', 'Staff')", no)
+        Forms.Data顧客.No.Text = no
+        Forms.Dataカット.Show()
+        カットデータ表示()
+
+        Forms.Dataカット.Kinyuu.PerformClick()
+        Forms.Inpカット.Hiduke.Value = New Date(2026, 6, 6)
+        Forms.Inpカット.主担当.Text = "Staff"
+        Forms.Inpカット.スタイル.Text = "ボブ"
+        Forms.Inpカット.保存.PerformClick()
+        Assert.Equal("2026/06/06", CDate(Scalar("CUT", "SELECT 日付1 FROM T_CUT WHERE 番号 = @p0", no)).ToString("yyyy/MM/dd"))
+        Assert.Equal("2026/02/02", Scalar("CUT", "SELECT 日付5 FROM T_CUT WHERE 番号 = @p0", no))
+
+        CutDataDel()
+        Assert.Equal("2026/05/05", Scalar("CUT", "SELECT 日付1 FROM T_CUT WHERE 番号 = @p0", no))
+        Assert.Equal("2026/02/02", Scalar("CUT", "SELECT 日付4 FROM T_CUT WHERE 番号 = @p0", no))
+    End Sub
+
+    ' Rule under job 4: a new colour or perm visit (記入, 保存) goes on top of the stored one, and its
+    ' photo is stored under Pic as row 1 while the older visit's photo moves to row 2.
+    <Fact>
+    Public Sub ColourAndPermVisitsAddedWithPhotos()
+        TestData.Use()
+        Dim no = 8854
+        Forms.Data顧客.No.Text = no
+        For Each kind In {"COL", "PERM"}
+            Scalar(kind, "DELETE FROM T_" & kind & "1 WHERE 番号 = @p0", no)
+            Scalar(kind, "DELETE FROM T_" & kind & "2 WHERE 番号 = @p0", no)
+            Scalar(kind, "INSERT INTO T_" & kind & "1 (番号, 日付) VALUES (@p0, '2026/05/05')", no)
+        Next
+        CreateClrJpgDir()
+        CreatePrmJpgDir()
+        For Each d In {ClrJpgDir, PrmJpgDir}
+            For Each old In Directory.GetFiles(d, "54-*")
+                File.Delete(old)
+            Next
+            Call New Bitmap(10, 10).Save(d & "54-11.jpg")
+        Next
+
+        Forms.Dataカラー.Show()
+        カラーデータ表示(1)
+        Forms.Dataカラー.Kinyuu.PerformClick()
+        Forms.inpカラー.日付.Value = New Date(2026, 6, 6)
+        Forms.inpカラー.PB11.Image = New Bitmap(20, 20)
+        Forms.inpカラー.保存.PerformClick()
+
+        Forms.Dataパーマ.Show()
+        パーマデータ表示(1)
+        Forms.Dataパーマ.Kinyuu.PerformClick()
+        Forms.inpパーマ.日付.Value = New Date(2026, 6, 6)
+        Forms.inpパーマ.PB11.Image = New Bitmap(20, 20)
+        Forms.inpパーマ.保存.PerformClick()
+
+        For Each kind In {"COL", "PERM"}
+            Assert.Equal(New Date(2026, 6, 6), CDate(Scalar(kind, "SELECT 日付 FROM T_" & kind & "1 WHERE 番号 = @p0", no)))
+            Assert.Equal("2026/05/05", Scalar(kind, "SELECT 日付 FROM T_" & kind & "2 WHERE 番号 = @p0", no))
+        Next
+        For Each d In {ClrJpgDir, PrmJpgDir}
+            Using row1 = Image.FromFile(d & "54-11.jpg"), row2 = Image.FromFile(d & "54-21.jpg")
+                Assert.Equal({20, 10}, {row1.Width, row2.Width})
+            End Using
+        Next
+    End Sub
+
+    ' Job 5: for a customer with no rows yet, a question and answer typed into DataQA, a memo line
+    ' entered in Dataメモ, a photo dropped on DataJpg and one saved from the viewer Inpスタイル are
+    ' stored for that customer and shown again when the chart is read back.
+    <Fact>
+    Public Sub QaMemoAndPhotoKeptForCustomer()
+        TestData.Use()
+        Dim no = 8852
+        Scalar("QA", "DELETE FROM T_QA WHERE 番号 = @p0", no)
+        Scalar("MEMO", "DELETE FROM T_MEMO WHERE 番号 = @p0", no)
+        Forms.Data顧客.No.Text = no
+        Forms.DataQA.Show()
+        Forms.DataQA.Q1.Text = "髪の悩みは？"
+        PressEnter(Forms.DataQA.Q1)
+        Forms.DataQA.A1.Text = "くせ毛"
+        PressEnter(Forms.DataQA.A1)
+        Forms.Dataメモ.Show()
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.Dataメモ.memo(2), {EventArgs.Empty})
+        Forms.Dataメモ.inpMemo.Text = "次回はカラー"
+        PressEnter(Forms.Dataメモ.inpMemo)
+        Dim photo = Path.Combine(Path.GetTempPath(), "visit_photo.png")
+        Call New Bitmap(30, 30).Save(photo)
+        Forms.DataJpg.Show()
+        画像データ表示()
+        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.DataJpg.PB1,
+            {New DragEventArgs(New DataObject(DataFormats.FileDrop, {photo}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.DataJpg.PB2, {EventArgs.Empty})
+        Forms.Inpスタイル.PB.Image = New Bitmap(40, 40)
+        Forms.Inpスタイル.SAVE.PerformClick()
+
+        Forms.DataQA.Q1.Text = ""
+        Forms.DataQA.A1.Text = ""
+        Forms.Dataメモ.memo(2).Text = ""
+        画像データクリア()
+        QAデータ表示()
+        メモデータ表示()
+        画像データ表示()
+        Assert.Equal("髪の悩みは？", Forms.DataQA.Q1.Text)
+        Assert.Equal("くせ毛", Forms.DataQA.A1.Text)
+        Assert.Equal("次回はカラー", Forms.Dataメモ.memo(2).Text)
+        Assert.Equal({30, 40}, {DataJpg.PB(1).Image.Width, DataJpg.PB(2).Image.Width})
+    End Sub
+
+    ' Job 6: 設定 › 郵便番号辞書の更新 reads a Japan Post style CSV (Shift_JIS) into T_Zip, and a zip
+    ' typed in inp顧客 then finds its address (地名表示, which its Enter runs).
+    <Fact>
+    Public Sub ZipDictionaryReadFromCsv()
+        TestData.Use()
+        Dim csv = Path.Combine(Path.GetTempPath(), "ken_all_" & Diagnostics.Process.GetCurrentProcess().Id & ".csv")
+        File.WriteAllText(csv, "13103,""105  "",""1050011"",""ﾄｳｷｮｳﾄ"",""ﾐﾅﾄｸ"",""ｼﾊﾞｺｳｴﾝ"",""東京都"",""港区"",""芝公園"",0,0,1,0,0,0" & vbCrLf,
+                          System.Text.Encoding.GetEncoding("shift_jis"))
+        ' The menu opens a file dialog; a timer fills in the file name and presses its OK button.
+        Dim t As New Timer With {.Interval = 500}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Text = "開くファイルを選択してください" Then
+                                       t.Stop()
+                                       For Each cb In AllControls(f).OfType(Of ComboBox)().Where(Function(x) x.DropDownStyle = ComboBoxStyle.DropDown)
+                                           cb.Text = csv
+                                       Next
+                                       CType(f.AcceptButton, Button).PerformClick()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Forms.カルテ.郵便番号辞書.PerformClick()
+        File.Delete(csv)
+        地名表示("1050011")
+        Assert.Equal("東京都 港区 芝公園", Forms.inp顧客.市町村.Text)
+    End Sub
+
+    Private Shared Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ' Job 7: the recent customers and callers that 終了 saves (履歴保存, 電話履歴保存: init\Rireki.dat,
+    ' Tel.dat, TelNamae.dat) are shown again by the next start's 履歴呼出/電話履歴呼出; the kana key
+    ' toggle on the toolbar is kept in the settings. (終了 itself ends the process.)
+    <Fact>
+    Public Sub HistoryAndKanaKeyKept()
+        TestData.Use()
+        Forms.Data履歴.Show()
+        Forms.Data履歴.Namae(1).Text = "8853:履歴 花子"
+        Forms.Data履歴.Tel(1).Text = "090-8853-0001"
+        Forms.Data履歴.Tel_Namae(1).Text = "履歴 花子"
+        履歴保存()
+        電話履歴保存()
+        Forms.Data履歴.Namae(1).Text = ""
+        履歴呼出()
+        電話履歴呼出()
+        Assert.Equal({"8853:履歴 花子", "090-8853-0001", "履歴 花子"}, {Forms.Data履歴.Namae(1).Text, Forms.Data履歴.Tel(1).Text, Forms.Data履歴.Tel_Namae(1).Text})
+
+        Dim was = Global.Carte.My.MySettings.Default.Kanakey
+        Forms.カルテ.KanaKey.PerformClick()
+        Assert.NotEqual(was, Global.Carte.My.MySettings.Default.Kanakey)
+        Forms.カルテ.KanaKey.PerformClick()
+        Assert.Equal(was, Global.Carte.My.MySettings.Default.Kanakey)
+    End Sub
+End Class

@@ -139,7 +139,8 @@ Public Class setカード印字
         Dim ps As New PrinterSettings
         'プリンタ名を指定して、デフォルトのPaperSize及びPaperSources
         'プロパティを持ったPrintSettingオブジェクトを作る
-        ps.PrinterName = Me.prnName.SelectedItem
+        ' With no printer chosen yet the default printer is kept (Mono rejects an empty name).
+        If Me.prnName.SelectedItem IsNot Nothing Then ps.PrinterName = Me.prnName.SelectedItem
         Return ps
     End Function
 

@@ -5,23 +5,6 @@ Imports Carte
 Public Class CustomerTests
     ' Customers 8801-8809 and zip 8880881 belong to these tests.
 
-    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
-        Get
-            Return Global.Carte.My.MyProject.Forms
-        End Get
-    End Property
-
-    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
-            c.Open()
-            Dim m As New SqlCommand(sql, c)
-            For i = 0 To values.Length - 1
-                m.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return m.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Sub Customer(no As Integer, name As String, kana As String, tel As String, mail As String)
         Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = @p0", no)
         Scalar("顧客データ", "INSERT INTO T_顧客情報 (番号, 名前, なまえ, 電話1, メール1) VALUES (@p0, @p1, @p2, @p3, @p4)", no, name, kana, tel, mail)

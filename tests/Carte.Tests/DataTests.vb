@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Data.SqlClient
 Imports Carte
 
 Public Class DataTests
@@ -11,10 +10,7 @@ Public Class DataTests
         TestData.Use()
         M_設定.Stuff(1) = "x"
         Module1.ReadStuff()
-        Using c As New SqlConnection(M_設定.SQL_FN_Dir & "WebRsvCfg" & M_設定.SQL_FN_Ext)
-            c.Open()
-            Assert.Equal(New SqlCommand("SELECT スタッフ名 FROM T_スタッフ WHERE 番号 = 1", c).ExecuteScalar(), M_設定.Stuff(1))
-        End Using
+        Assert.Equal(Scalar("WebRsvCfg", "SELECT スタッフ名 FROM T_スタッフ WHERE 番号 = 1"), M_設定.Stuff(1))
 
         Dim empty As String = Path.Combine(Path.GetTempPath(), "carte-empty-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(empty)

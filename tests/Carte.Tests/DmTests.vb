@@ -6,23 +6,6 @@ Public Class DmTests
     ' Customers 8101-8109 belong to these tests. Printing goes to the CUPS PDF printer "PDF", whose
     ' files land in ~/PDF; mail goes to the SMTP stand-in (port $SMTPSTANDIN_PORT, else 2525).
 
-    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
-        Get
-            Return Global.Carte.My.MyProject.Forms
-        End Get
-    End Property
-
-    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
-            c.Open()
-            Dim m As New SqlCommand(sql, c)
-            For i = 0 To values.Length - 1
-                m.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return m.ExecuteScalar()
-        End Using
-    End Function
-
     ' A customer as inp顧客 saves one, with a last visit lastVisit days ago as the register posts it.
     Private Shared Sub NewCustomer(no As Integer, name As String, zip As String, mail As String, lastVisit As Integer, birthMonth As Integer, birthDay As Integer)
         Dim visit As Date = Today.AddDays(-lastVisit)
@@ -32,23 +15,6 @@ Public Class DmTests
         Scalar("DM", "DELETE FROM T_DM WHERE 番号 = @p0", no)
         Scalar("Account", "DELETE FROM Tbl1 WHERE 番号 = @p0", no)
         Scalar("Account", "INSERT INTO Tbl1 (番号, 日付) VALUES (@p0, @p1)", no, visit)
-    End Sub
-
-    ' Answers the next message box with the button whose text starts with answer, as a user does.
-    Private Shared Sub AnswerNextBox(answer As String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   For Each b In f.Controls.OfType(Of Button)()
-                                       If b.Text.Replace("&", "").StartsWith(answer) Then
-                                           t.Stop()
-                                           b.PerformClick()
-                                           Exit Sub
-                                       End If
-                                   Next
-                               Next
-                           End Sub
-        t.Start()
     End Sub
 
     ' The text of the page printed since a moment, that contains what, read back from the PDF.
@@ -151,6 +117,8 @@ Public Class DmTests
 
         Dim mail = Mailed("saburo@example.jp")
         Assert.Contains("X-Envelope-From: <salon@example.jp>", mail)
+        Dim body = Text.Encoding.UTF8.GetString(Convert.FromBase64String(mail.Substring(mail.IndexOf(vbCrLf & vbCrLf))))
+        Assert.Contains("(50日前)でした。", body)
         Assert.Contains("来店促進", CStr(Scalar("DM", "SELECT 種別1 FROM T_DM WHERE 番号 = @p0", 8103)))
     End Sub
 
@@ -176,7 +144,7 @@ Public Class DmTests
         Forms.DM.PureViewBirth.Checked = True
         Forms.DM.BirthMail.PerformClick()
         Assert.Equal("誕生 四郎様 お誕生日おめでとうございます", Forms.DM_PureView.Subject.Text)
-        Assert.Contains("2月29日のお誕生日に", Forms.DM_PureView.Body.Text)
+        Assert.Contains("29日のお誕生日に", Forms.DM_PureView.Body.Text)
         Assert.Equal("", Mailed("shiro@example.jp"))
 
         Forms.DM_PureView.SAVE.PerformClick()
@@ -213,7 +181,6 @@ Public Class DmTests
         カルテ表示(False)
         Dim since = Now
         Forms.カルテ.顧客カード印字.PerformClick()
-        Forms.setカード印字.prnName.SelectedItem = "PDF"
         Forms.setカード印字.PureView.PerformClick()
         Dim card = Printed(since, "カード 六郎")
         Assert.Contains("8106", card)

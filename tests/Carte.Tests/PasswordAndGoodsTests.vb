@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports Carte
 
 Public Class PasswordAndGoodsTests
@@ -40,12 +39,7 @@ Public Class PasswordAndGoodsTests
         f.保存.PerformClick()
         f.Close()
 
-        Using c As New SqlConnection(M_設定.SQL_FN_Dir & "STOCK" & M_設定.SQL_FN_Ext)
-            c.Open()
-            Dim m As New SqlCommand("SELECT 売価 FROM Goods WHERE 商品名 = @name", c)
-            m.Parameters.AddWithValue("@name", "ヘアオイル")
-            Assert.Equal(1500, CInt(m.ExecuteScalar()))
-        End Using
+        Assert.Equal(1500, CInt(Scalar("STOCK", "SELECT 売価 FROM Goods WHERE 商品名 = @p0", "ヘアオイル")))
     End Sub
 
 End Class

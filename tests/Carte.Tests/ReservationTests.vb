@@ -6,40 +6,6 @@ Imports Carte
 Public Class ReservationTests
     ' Days in January 2031 belong to these tests (Jan 10 is a Friday, weekNum 6).
 
-    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
-        Get
-            Return Global.Carte.My.MyProject.Forms
-        End Get
-    End Property
-
-    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
-            c.Open()
-            Dim m As New SqlCommand(sql, c)
-            For i = 0 To values.Length - 1
-                m.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return m.ExecuteScalar()
-        End Using
-    End Function
-
-    ' Answers the next message box with the button whose text starts with answer, as a user does.
-    Private Shared Sub AnswerNextBox(answer As String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   For Each b In f.Controls.OfType(Of Button)()
-                                       If b.Text.Replace("&", "") = answer Or b.Text.Replace("&", "") = "Yes" Then
-                                           t.Stop()
-                                           b.PerformClick()
-                                           Exit Sub
-                                       End If
-                                   Next
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
     ' カルテ's 予 約 表 button (Cover_Show), then a day picked on the calendar.
     Private Shared Function OpenOn(day As Date) As 予約表
         TestData.Use()
@@ -115,7 +81,7 @@ Public Class ReservationTests
     Public Sub BookingIsDeleted()
         Dim f = Book(#1/15/2031#, "9952", "削除 花子")
         f.削除.PerformClick()
-        AnswerNextBox("はい")
+        AnswerNextBox("はい", "Yes")
         ClickCell(f, 2, 0)
         Assert.Equal("", Scalar("Reserv\2031\1-15", "SELECT 顧客名1 FROM T_Yoyaku WHERE ID = 1").ToString)
         Assert.Equal("", Scalar("Reserv\2031\1-15", "SELECT オーダー1 FROM T_Yoyaku WHERE ID = 1").ToString)

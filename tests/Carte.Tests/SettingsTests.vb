@@ -6,12 +6,6 @@ Imports Carte
 Public Class SettingsTests
     ' Staff number 30 belongs to these tests.
 
-    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
-        Get
-            Return Global.Carte.My.MyProject.Forms
-        End Get
-    End Property
-
     Private Shared ReadOnly Property Settings As Global.Carte.My.MySettings
         Get
             Return Global.Carte.My.MySettings.Default
@@ -55,17 +49,6 @@ Public Class SettingsTests
             nodes = hit.n.Nodes
         Loop
     End Sub
-
-    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
-            c.Open()
-            Dim m As New SqlCommand(sql, c)
-            For i = 0 To values.Length - 1
-                m.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return m.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Function NewFolder() As String
         Dim d As String = Path.Combine(Path.GetTempPath(), "settings-" & Guid.NewGuid.ToString("N"))

@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Imports Carte
 
 ' The forms and modules keep their state in shared fields, so the tests run one at a time.
@@ -10,5 +11,42 @@ Module TestData
         Global.Carte.My.MySettings.Default.AppDir = Environment.GetEnvironmentVariable("CARTE_TEST_APPDIR")
         M_設定.SQL_FN_Dir = "Data Source=" & M_設定.SQLName & ";AttachDbFilename=" & Global.Carte.My.MySettings.Default.AppDir & "\"
         Module1.SetDataDir()
+    End Sub
+
+    ' The program's default form instances (My.Forms).
+    ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
+        Get
+            Return Global.Carte.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' Runs sql (values as @p0, @p1, ...) on a database of the data folder and returns the first value.
+    Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
+        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
+            c.Open()
+            Dim m As New SqlCommand(sql, c)
+            For i = 0 To values.Length - 1
+                m.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return m.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Answers the next message box with the button whose text starts with one of answers, as a
+    ' user does.
+    Sub AnswerNextBox(ParamArray answers() As String)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   For Each b In f.Controls.OfType(Of Button)()
+                                       If answers.Any(Function(a) b.Text.Replace("&", "").StartsWith(a)) Then
+                                           t.Stop()
+                                           b.PerformClick()
+                                           Exit Sub
+                                       End If
+                                   Next
+                               Next
+                           End Sub
+        t.Start()
     End Sub
 End Module

@@ -21,10 +21,6 @@ Public Class CustomerTests
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
-    Private Shared Sub PressEnter(box As Control)
-        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-    End Sub
-
     ' The start with a data folder set shows the main window with the customer pane (460x170, the
     ' anchor of the layout) and the panes around it.
     <Fact>

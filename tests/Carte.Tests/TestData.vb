@@ -32,6 +32,11 @@ Module TestData
         End Using
     End Function
 
+    ' Enter typed in a box: raises its KeyPress as the keyboard does.
+    Sub PressEnter(box As Control)
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
     ' Answers the next message box with the button whose text starts with one of answers, as a
     ' user does.
     Sub AnswerNextBox(ParamArray answers() As String)

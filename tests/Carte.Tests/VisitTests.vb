@@ -7,28 +7,6 @@ Imports Carte
 Public Class VisitTests
     ' Customers 8851-8859 and zip 1050011 belong to these tests.
 
-    Private Shared ReadOnly Property Forms As Global.Carte.My.MyProject.MyForms
-        Get
-            Return Global.Carte.My.MyProject.Forms
-        End Get
-    End Property
-
-    Private Shared Function Scalar(db As String, sql As String, ParamArray values() As Object) As Object
-        Using c As New SqlConnection(M_設定.SQL_FN_Dir & db & M_設定.SQL_FN_Ext)
-            c.Open()
-            Dim m As New SqlCommand(sql, c)
-            For i = 0 To values.Length - 1
-                m.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return m.ExecuteScalar()
-        End Using
-    End Function
-
-    ' Enter typed in a box: raises its KeyPress as the keyboard does.
-    Private Shared Sub PressEnter(box As Control)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
-    End Sub
-
     ' Job 4: a cut visit entered through Dataカット 記入 and Inpカット 保存 goes on top of five stored
     ' visits (newest first, the oldest dropped); deleting it (CutDataDel, which 一つ削除 runs once
     ' confirmed) moves the others back up without losing the last one.

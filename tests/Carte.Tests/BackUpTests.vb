@@ -18,7 +18,7 @@ Public Class BackUpTests
         Dim running As Process = Process.Start("sleep", "60")
         File.WriteAllText(pidFile, running.Id.ToString)
 
-        Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BackUp.exe")
+        Dim exe As String = GetType(Global.BackUp.BackUp).Assembly.Location
         Dim psi As New ProcessStartInfo("mono", """" & exe & """ SQLEXPRESS01 " & app & " " & bak & " " & BackUpKey()) With {.UseShellExecute = False}
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         psi.EnvironmentVariables("SQLSTANDIN_PID") = pidFile

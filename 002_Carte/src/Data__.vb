@@ -56,6 +56,8 @@ LOOP_POINT:
         Try
             DBAdp = New SqlDataAdapter(mySQL, MCo.ConnectionString)
             DBAdp.Fill(DS, TBName)
+            ' Mono's grid fails to rebind while its columns size themselves.
+            DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             DGV.DataSource = DS.Tables(TBName)
         Catch ex As Exception
             '--------------------------------------------
@@ -228,7 +230,7 @@ LOOP_POINT:
         Dim ps As New PrinterSettings()
 
         ' ComboBoxで選択されているプリンタ名を取得
-        ps.PrinterName = DirectCast(prnName.SelectedItem, String)
+        If prnName.SelectedIndex >= 0 Then ps.PrinterName = DirectCast(prnName.SelectedItem, String)
 
         Return ps
     End Function

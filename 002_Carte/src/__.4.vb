@@ -82,9 +82,9 @@ Partial Public Class 会計
         Data日計.Nen.Text = Nen.Text
         Data日計.Tuki.Text = Tuki.Text
         日計計算(Nen.Text, Tuki.Text)
-        Data日計.NikkeiToDGV()
         Data日計.Hide()
         Data日計.Show()
+        Data日計.NikkeiToDGV()
     End Sub
     Private Sub TitleBtnInit()
 

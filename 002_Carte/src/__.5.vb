@@ -134,7 +134,7 @@ Partial Public Class 会計
         Next
         rr(DGV.ColumnCount - 1) = DGV.Columns(DGV.ColumnCount - 1).Width
 
-        For i As Integer = 1 To DGV2.ColumnCount - 4
+        For i As Integer = 1 To DGV2.ColumnCount - 2
             ' DGV2 column i and DGV column i+3 share one width, taken from DGV2's auto-size.
             rr(i + 3) = DGV2.Columns(i).Width
         Next

@@ -47,6 +47,7 @@ Module Program
         browser.Start()
         Do
             Dim client As TcpClient = tcp.AcceptTcpClient()
+            client.NoDelay = True
             Dim t As New Thread(Sub() Call New TdsSession(client).Run()) With {.IsBackground = True}
             t.Start()
         Loop

@@ -121,6 +121,41 @@ Public Class RegisterTests
         Forms.LoginForm.OK.PerformClick()
         Dim k = Forms.会計
         Assert.Equal(sum, CInt(Val(k.DGV2.Item(k.DGV.ColumnCount - 1 - M_設定.KingakuArea - 1, 0).Value)))
+
+        ' 日計 lists the day totals of the month in Data日計, one row a day.
+        Dim todaySum As Integer = CInt(Scalar(jurnal, "SELECT SUM(合計金額) FROM Tbl1 WHERE 日付 >= @p0 AND 日付 < @p1", Today, Today.AddDays(1)))
+        k.日計.PerformClick()
+        Assert.Equal(todaySum, CInt(Forms.Data日計.DGV(1, Now.Day - 1).Value))
+    End Sub
+
+    ' 月報 splits each line between the register staff and the assistant by 按分 (30 %): the
+    ' assistant's block gets 600 of a 2000 line.
+    <Fact>
+    Public Sub MonthlyStaffReportGivesAssistantShare()
+        TestData.Use()
+        Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = @p0 WHERE 番号 = 29", "月報 アシスト")
+        Try
+            ReadStuff()
+            Forms.inpレジ.Show()
+            Forms.inpレジ.Hide()
+            JournalSale(Today, 9905, 2000)
+            Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
+            Scalar(jurnal, "UPDATE Tbl1 SET Assist1 = @p0 WHERE 顧客番号 = 9905", "月報 アシスト")
+
+            Forms.LoginForm.NextForm.Text = "月別売上表示"
+            Forms.LoginForm.Show()
+            Forms.LoginForm.Password.Text = ""
+            Forms.LoginForm.OK.PerformClick()
+            Forms.会計.按分.Text = "30"
+            Forms.会計.月報.PerformClick()
+
+            Dim g = Forms.会計.DGV_Tantou
+            Dim r = Enumerable.Range(0, g.RowCount).First(Function(i) Convert.ToString(g(0, i).Value) = "月報 アシスト")
+            Assert.Equal("アシ計", CStr(g(1, r + 4).Value))
+            Assert.Equal(600, CInt(g(3, r + 4).Value))
+        Finally
+            Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = '' WHERE 番号 = 29")
+        End Try
     End Sub
 
     ' 支払/領収: Inp支出 records a payment in Payment\<year>\<month> and offers the name again.

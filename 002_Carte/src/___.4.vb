@@ -478,6 +478,8 @@ Partial Public Class 予約表
         End If
 
         担当呼出()
+        ' Page n of Page_Max (5) starts at stylist (n - 1) * 6 + 1, whose name column is twice that.
+        DGV.FirstDisplayedScrollingColumnIndex = ((Page - 1) * 6 + 1) * 2
 
         DataMess.BackgroundWorker1.CancelAsync()
         ' Sorting is turned off and every row made read-only so the grid keeps time order and

@@ -62,6 +62,13 @@ Public Class ReservationTests
         Assert.Equal(New TimeSpan(10, 0, 0), slots.First())
         Assert.Equal(New TimeSpan(10, 30, 0), slots(1))
         Assert.Equal(New TimeSpan(19, 0, 0), slots.Last())
+
+        ' ＋ turns to the next page of stylists (7 to 12), － back to the first.
+        f.Page.Text = "1"
+        f.PageP.PerformClick()
+        Assert.Equal(14, f.DGV.FirstDisplayedScrollingColumnIndex)
+        f.PageM.PerformClick()
+        Assert.Equal(2, f.DGV.FirstDisplayedScrollingColumnIndex)
     End Sub
 
     ' A booking (empty cell, then a menu from the Order list) is saved in the day's file and is

@@ -102,7 +102,7 @@ Public Class ReVisitRate
         Dim ps As New Printing.PrinterSettings
 
         ' If the saved printer is not installed, nothing is selected here.
-        ps.PrinterName = DirectCast(prnName.SelectedItem, String)
+        If prnName.SelectedIndex >= 0 Then ps.PrinterName = DirectCast(prnName.SelectedItem, String)
 
         Return ps
     End Function

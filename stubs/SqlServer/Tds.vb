@@ -150,7 +150,9 @@ Public Class TdsSession
             db = TSql.Open(If(file = "", ":memory:", file), False)
         Catch ex As Exception
             Console.Error.WriteLine("sqlstandin: cannot open " & file & ": " & ex.Message)
-            ErrorToken(5120, 16, "Unable to open the physical file """ & Str(m, 82) & """. Operating system error 2: ""2(The system cannot find the file specified.)"".")
+            ' As a Japanese SQL Server Express answers, whose wording the program matches.
+            ErrorToken(5120, 16, "物理ファイル """ & Str(m, 82) & """ を開けません。オペレーティング システム エラー 2: ""2(指定されたファイルが見つかりません。)""。")
+            ErrorToken(15350, 14, "自動命名されたデータベース (ファイル " & Str(m, 82) & ") をアタッチできませんでした。同じ名前のデータベースが存在するか、指定されたファイルを開けないか、UNC 共有に配置されています。")
             Done(&HFD, 2, 0, 0)
             Send()
             Return False

@@ -158,6 +158,29 @@ Public Class RegisterTests
         End Try
     End Sub
 
+    ' 再来店率: a click on a staff row of ReVisitRate counts this month's journal: customers and
+    ' those not back yet (未来店).
+    <Fact>
+    Public Sub ReturnVisitRateCountsTheMonth()
+        TestData.Use()
+        Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
+        日計計算(Now.Year.ToString, Now.Month.ToString)
+        JournalSale(Today, 9906, 1000)
+        Scalar(jurnal, "UPDATE Tbl1 SET 来店未来店 = @p0 WHERE 顧客番号 = 9906", "未来店")
+        Forms.LoginForm.NextForm.Text = "月別売上表示"
+        Forms.LoginForm.Show()
+        Forms.LoginForm.Password.Text = ""
+        Forms.LoginForm.OK.PerformClick()
+        Forms.会計.再来店率.PerformClick()
+
+        Dim f = Forms.ReVisitRate
+        Assert.Equal("担当なし", CStr(f.DGV(0, 0).Value))
+        GetType(ReVisitRate).GetMethod("DGV_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DGV, New DataGridViewCellEventArgs(0, 0)})
+        Assert.Equal(Now.Year & "/" & Now.Month, CStr(f.DgvReVisit(0, 0).Value))
+        Assert.Equal(CInt(Scalar(jurnal, "SELECT COUNT(*) FROM Tbl1")), CInt(f.DgvReVisit(1, 0).Value))
+        Assert.Equal(CInt(Scalar(jurnal, "SELECT COUNT(*) FROM Tbl1 WHERE 来店未来店 = @p0", "未来店")), CInt(f.DgvReVisit(4, 0).Value))
+    End Sub
+
     ' 支払/領収: Inp支出 records a payment in Payment\<year>\<month> and offers the name again.
     <Fact>
     Public Sub PaymentIsRecordedAndSuggested()

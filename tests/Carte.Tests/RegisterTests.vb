@@ -153,6 +153,19 @@ Public Class RegisterTests
             Dim r = Enumerable.Range(0, g.RowCount).First(Function(i) Convert.ToString(g(0, i).Value) = "月報 アシスト")
             Assert.Equal("アシ計", CStr(g(1, r + 4).Value))
             Assert.Equal(600, CInt(g(3, r + 4).Value))
+
+            ' 月報印刷 prints the report as a capture of the form on the default printer (PDF).
+            Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+            Dim files = Function() If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs, "*.pdf"), {})
+            Threading.Thread.Sleep(3000)    ' an earlier test's receipt lands first
+            Dim before = files()
+            Forms.会計.月報印刷.PerformClick()
+            Dim printed = Function() files().Except(before).Any()
+            For i = 1 To 60
+                If printed() Then Exit For
+                Threading.Thread.Sleep(500)
+            Next
+            Assert.True(printed())
         Finally
             Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = '' WHERE 番号 = 29")
         End Try

@@ -637,7 +637,7 @@ Public Class Inpスタイル
                     Call PrmJpg(i)
                 Next
 
-            Case "inpカラー"
+            Case "dataカラー"
                 hen = Microsoft.VisualBasic.Right(orgPB.Text, 2)
                 FFN = Trim(Str(Val(Data顧客.No.Text) Mod 100)) + "-" + hen + ".*"
                 ShasinArray = System.IO.Directory.GetFiles(

@@ -77,6 +77,13 @@ Public Class VisitTests
                 Assert.Equal({20, 10}, {row1.Width, row2.Width})
             End Using
         Next
+
+        ' The viewer opened on the new colour photo, then クリア, deletes its file.
+        Forms.DataJpg.Show()
+        カラーデータ表示(1)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.Dataカラー.PB1(1), {EventArgs.Empty})
+        Forms.Inpスタイル.クリア.PerformClick()
+        Assert.Empty(Directory.GetFiles(ClrJpgDir, "54-11.*"))
     End Sub
 
     ' Job 5: for a customer with no rows yet, a question and answer typed into DataQA, a memo line

@@ -313,14 +313,14 @@ Partial Public Class inpカラー
 
     Private Sub タイム2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles タイム2.KeyPress
         If e.KeyChar = Chr(Keys.Enter) Then
-            Call DGV候補表示(Me.Name, "タイム1", タイム1.Text)
+            Call DGV候補表示(Me.Name, "タイム2", タイム2.Text)
             Call 候補保存(タイム2.Text, "タイム", "", 0)
             obj.Text = "タイム"
         End If
     End Sub
 
     Private Sub タイム2_TextChanged(sender As Object, e As EventArgs) Handles タイム2.TextChanged
-        Call DGV候補表示(Me.Name, "タイム1", タイム1.Text)
+        Call DGV候補表示(Me.Name, "タイム2", タイム2.Text)
         Call SetOBJtextandTextBoxBcIvory(Me, sender, True)
     End Sub
 

@@ -86,6 +86,20 @@ Public Class VisitTests
         Assert.Empty(Directory.GetFiles(ClrJpgDir, "54-11.*"))
     End Sub
 
+    ' Typing in a colour visit's second time box lists the time suggestions that match its own text.
+    <Fact>
+    Public Sub SecondColourTimeSuggestsFromItsOwnText()
+        TestData.Use()
+        For Each t In {"20分放置", "45分放置"}
+            Scalar("Candidates", "DELETE FROM タイム WHERE 候補 = @p0", t)
+            Scalar("Candidates", "INSERT INTO タイム (候補) VALUES (@p0)", t)
+        Next
+        Forms.inpカラー.Show()
+        Forms.inpカラー.タイム1.Text = "20分"
+        Forms.inpカラー.タイム2.Text = "45分"
+        Assert.Equal("45分放置", CStr(Forms.inpカラー.DGV(0, 0).Value))
+    End Sub
+
     ' Job 5: for a customer with no rows yet, a question and answer typed into DataQA, a memo line
     ' entered in Dataメモ, a photo dropped on DataJpg and one saved from the viewer Inpスタイル are
     ' stored for that customer and shown again when the chart is read back.

@@ -403,10 +403,10 @@ DGV_End:
         ' After saving, the list is reloaded for the field being edited. All chemical fields share
         ' the "C薬液" list with no filter.
         If obj.Text = "C技術1" Then
-            Call DGV候補表示(Me.Name, "技術1", C技術1.Text)
+            Call DGV候補表示(Me.Name, "C技術1", C技術1.Text)
         End If
         If obj.Text = "C技術2" Then
-            Call DGV候補表示(Me.Name, "技術2", C技術2.Text)
+            Call DGV候補表示(Me.Name, "C技術2", C技術2.Text)
         End If
         If obj.Text = "スタイル" Then
             Call DGV候補表示(Me.Name, "スタイル", スタイル.Text)

@@ -100,6 +100,22 @@ Public Class VisitTests
         Assert.Equal("45分放置", CStr(Forms.inpカラー.DGV(0, 0).Value))
     End Sub
 
+    ' After a colour technique suggestion is saved (DGV保存), the colour techniques are listed again.
+    <Fact>
+    Public Sub SavedColourTechniqueRelistsColourTechniques()
+        TestData.Use()
+        Scalar("Candidates", "DELETE FROM C技術 WHERE 候補 = @p0", "ブリーチ特")
+        Scalar("Candidates", "INSERT INTO C技術 (候補) VALUES (@p0)", "ブリーチ特")
+        Scalar("Candidates", "DELETE FROM 技術 WHERE 候補 = @p0", "ブリーチ特パーマ")
+        Scalar("Candidates", "INSERT INTO 技術 (候補) VALUES (@p0)", "ブリーチ特パーマ")
+        Dim f = Forms.inpカラー
+        f.Show()
+        f.C技術1.Text = "ブリーチ特"
+        f.obj.Text = "C技術1"
+        f.DGV保存.PerformClick()
+        Assert.Equal("ブリーチ特", CStr(f.DGV(0, 0).Value))
+    End Sub
+
     ' Job 5: for a customer with no rows yet, a question and answer typed into DataQA, a memo line
     ' entered in Dataメモ, a photo dropped on DataJpg and one saved from the viewer Inpスタイル are
     ' stored for that customer and shown again when the chart is read back.

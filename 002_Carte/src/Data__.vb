@@ -96,6 +96,7 @@ LOOP_POINT:
 
     Private Sub Sel_Month_Click(sender As System.Object, e As System.EventArgs) Handles Sel_Month.Click
         日計計算(Nen.Text, Tuki.Text)
+        NikkeiToDGV()
     End Sub
 
 

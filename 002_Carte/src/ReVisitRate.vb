@@ -54,11 +54,11 @@ Public Class ReVisitRate
     End Sub
 
     Private Sub PrnName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles prnName.SelectedIndexChanged
-        My.Settings.Syuukei_prn_Name = prnName.Text
+        My.Settings.ReVisitRate_Prn_Name = prnName.Text
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        My.Settings.Syuukei_prn_Paper = ComboBox1.Text
+        My.Settings.ReVisitRate_Prn_Paper = ComboBox1.Text
     End Sub
     Private Sub SetPrnProp2()
         'プリンタ一覧とデフォルトプリンタの設定

@@ -126,6 +126,10 @@ Public Class RegisterTests
         Dim todaySum As Integer = CInt(Scalar(jurnal, "SELECT SUM(合計金額) FROM Tbl1 WHERE 日付 >= @p0 AND 日付 < @p1", Today, Today.AddDays(1)))
         k.日計.PerformClick()
         Assert.Equal(todaySum, CInt(Forms.Data日計.DGV(1, Now.Day - 1).Value))
+        ' 月の変更 computes the month again and shows it.
+        JournalSale(Today, 9903, 700)
+        Forms.Data日計.Sel_Month.PerformClick()
+        Assert.Equal(todaySum + 700, CInt(Forms.Data日計.DGV(1, Now.Day - 1).Value))
     End Sub
 
     ' 月報 splits each line between the register staff and the assistant by 按分 (30 %): the

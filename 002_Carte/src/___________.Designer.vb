@@ -1065,10 +1065,10 @@ Partial Class inpレジ
         '
         'PrnPosX
         '
-        Me.PrnPosX.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "DM_PosX", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PrnPosX.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Rezi_PosX", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         resources.ApplyResources(Me.PrnPosX, "PrnPosX")
         Me.PrnPosX.Name = "PrnPosX"
-        Me.PrnPosX.Text = My.MySettings.Default.DM_PosX
+        Me.PrnPosX.Text = My.MySettings.Default.Rezi_PosX
         '
         'Label62
         '

@@ -20,8 +20,12 @@ Public Class RegisterTests
         TestData.Use()
         NewCustomer(9901, "会計 太郎")
         Forms.inpレジ.Theme.Text = " レジ "
-        ' The receipt printer as chosen in 印字設定 (ReziPrtName): the CUPS PDF printer.
+        ' The receipt printer as chosen in 印字設定 (ReziPrtName): the CUPS PDF printer, with the
+        ' receipt's own X offset (30), not the postcard's.
         Global.Carte.My.MySettings.Default.Rezi_prt_Name = "PDF"
+        Global.Carte.My.MySettings.Default.Rezi_PosX = "30"
+        Global.Carte.My.MySettings.Default.DM_PosX = "0"
+        Dim since = Now.AddSeconds(-1)
         Forms.Data履歴.Show()
         Forms.inpレジ.Show()
         レジ表示("Account", "9901", 0)
@@ -38,6 +42,19 @@ Public Class RegisterTests
         Assert.Equal(1, CInt(Scalar("顧客データ", "SELECT 来店回数 FROM T_顧客情報 WHERE 番号 = @p0", 9901)))
         Assert.Equal(Today, CDate(Scalar("顧客データ", "SELECT 前回来店日 FROM T_顧客情報 WHERE 番号 = @p0", 9901)))
         Assert.Equal(5000, CInt(Scalar("Account", "SELECT kingaku1 FROM Tbl1 WHERE 番号 = @p0", 9901)))
+
+        ' The name line moves right by the offset (from 25 pt with none).
+        Dim x As Double = 0
+        For i = 1 To 60
+            For Each pdf In IO.Directory.GetFiles(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"), "*.pdf").Where(Function(f) IO.File.GetLastWriteTime(f) >= since)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-bbox """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim m = Text.RegularExpressions.Regex.Match(p.StandardOutput.ReadToEnd(), "xMin=""([0-9.]+)""[^>]*>会計<")
+                If m.Success Then x = Double.Parse(m.Groups(1).Value, Globalization.CultureInfo.InvariantCulture)
+            Next
+            If x > 0 Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.InRange(x, 50, 120)
     End Sub
 
     ' Rounding rule 7 (10の位を0：切り上げ) raises any amount past a round hundred: 1201 yen is 1300.

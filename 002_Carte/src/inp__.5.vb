@@ -572,7 +572,7 @@ Retry:
             inp項目.Visible = False
             項目(IndexNum.Text).Text = inp項目.Text
             ' The item text is kept in ReziKoumoku as well as in the row label.
-            ReziKoumoku(IndexNum.Text).Text = inp項目.Text
+            ReziKoumoku(IndexNum.Text) = inp項目.Text
         End If
     End Sub
     Private Sub Inp項目_TextChanged(sender As Object, e As EventArgs) Handles inp項目.TextChanged

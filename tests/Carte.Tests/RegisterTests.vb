@@ -72,6 +72,22 @@ Public Class RegisterTests
         Forms.inpレジ.データクリア.PerformClick()
     End Sub
 
+    ' An item name typed over a register line (inp項目, Enter) names the line and the register's items.
+    <Fact>
+    Public Sub ItemNameTypedNamesTheLine()
+        TestData.Use()
+        Dim f = Forms.inpレジ
+        f.Show()
+        Dim before = CStr(M_設定.ReziKoumoku(3))
+        f.IndexNum.Text = "3"
+        f.inp項目.Text = "ヘッドスパ"
+        PressEnter(f.inp項目)
+        Assert.Equal("ヘッドスパ", f.項目(3).Text)
+        Assert.Equal("ヘッドスパ", CStr(M_設定.ReziKoumoku(3)))
+        f.inp項目.Text = before
+        PressEnter(f.inp項目)
+    End Sub
+
     ' A sale on a given day as the journal holds it (amount lines 1-30, 0 where unused).
     Private Shared Sub JournalSale(day As Date, customer As Integer, total As Integer)
         Dim jurnal As String = "Jurnal\" & day.Year & "\" & day.Month

@@ -157,8 +157,9 @@ Public Class Inp支出
         '■ファイル名話決定＞＞＞■ファイル無ければ作成文あり
         Dim SQL_File_RekisyuName As String
         ' The month is not zero-padded, so month 7 gives the name "7", not "07". Each year gets
-        ' its own folder of monthly files.
-        SQL_File_RekisyuName = Date.Now.Year.ToString + "\" + Date.Now.Month.ToString
+        ' its own folder of monthly files. A correction goes to the month 会計 lists, whose row
+        ' Rec_Num is.
+        SQL_File_RekisyuName = If(Setnum, Date.Now.Year.ToString + "\" + Date.Now.Month.ToString, 会計.Nen.Text + "\" + 会計.Tuki.Text)
         If System.IO.File.Exists(PaymentDir + SQL_File_RekisyuName + ".mdf") Then
         Else
             Try

@@ -260,6 +260,34 @@ Public Class RegisterTests
         Assert.Contains("文具のマルイ", Enumerable.Range(0, grid.RowCount).Select(Function(r) CStr(grid.Item(2, r).Value)))
     End Sub
 
+    ' A receipt of last month, picked in 会計's 収支 list and corrected (領収訂正), is rewritten in
+    ' last month's file; this month's row of the same number stays.
+    <Fact>
+    Public Sub CorrectedReceiptStaysInItsMonth()
+        TestData.Use()
+        Dim last = Today.AddMonths(-1)
+        For Each d In {last, Today}
+            If Not IO.File.Exists(M_設定.PaymentDir & d.Year & "\" & d.Month & ".mdf") Then 領収ファイル作成(d.Year & "\" & d.Month)
+            Scalar("Payment\" & d.Year & "\" & d.Month, "DELETE FROM T_Payment WHERE 番号 = 901")
+            Scalar("Payment\" & d.Year & "\" & d.Month, "INSERT INTO T_Payment (番号, 日付, 摘要, 増減, 金額) VALUES (901, @p0, @p1, '支出', 500)", d, "訂正 " & d.Month)
+        Next
+        Forms.LoginForm.NextForm.Text = "月別収支表示"
+        Forms.LoginForm.Show()
+        Forms.LoginForm.Password.Text = ""
+        Forms.LoginForm.OK.PerformClick()
+        Dim k = Forms.会計
+        k.Nen.Text = last.Year.ToString
+        k.Tuki.Text = last.Month.ToString
+        k.支払表示_Click(Nothing, Nothing)
+        Dim r = Enumerable.Range(0, k.DGV_Syuusi.RowCount).First(Function(i) CStr(k.DGV_Syuusi(2, i).Value) = "訂正 " & last.Month)
+        GetType(会計).GetMethod("DGV_Syuusi_CellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(k, {k.DGV_Syuusi, New DataGridViewCellEventArgs(2, r)})
+        Forms.Inp支出.金額.Text = "600"
+        Forms.Inp支出.保存.PerformClick()
+
+        Assert.Equal(600, CInt(Scalar("Payment\" & last.Year & "\" & last.Month, "SELECT 金額 FROM T_Payment WHERE 番号 = 901")))
+        Assert.Equal(500, CInt(Scalar("Payment\" & Now.Year & "\" & Now.Month, "SELECT 金額 FROM T_Payment WHERE 番号 = 901")))
+    End Sub
+
     ' Data商品: a product found by its barcode is sold: its price goes onto the register line set
     ' in 商品販売番号 and its stock goes down by one.
     <Fact>

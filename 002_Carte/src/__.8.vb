@@ -594,7 +594,7 @@ Partial Public Class 会計
     Private Function GetTantouNum(Namae As String)
         Dim TantouNum As Object = -1
 
-        For a As Integer = 0 To 29
+        For a As Integer = 0 To 30
             If Namae = M_設定.Stuff(a) Then
                 TantouNum = a
                 Exit For

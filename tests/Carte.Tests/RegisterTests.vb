@@ -166,15 +166,16 @@ Public Class RegisterTests
     End Sub
 
     ' 月報 splits each line between the register staff and the assistant by 按分 (30 %): the
-    ' assistant's block gets 600 of a 2000 line.
+    ' assistant's block gets 600 of a 2000 line. The assistant is the 30th staff member.
     <Fact>
     Public Sub MonthlyStaffReportGivesAssistantShare()
         TestData.Use()
-        Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = @p0 WHERE 番号 = 29", "月報 アシスト")
+        Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = @p0 WHERE 番号 = 30", "月報 アシスト")
         Try
             ReadStuff()
             Forms.inpレジ.Show()
             Forms.inpレジ.Hide()
+            日計計算(Now.Year.ToString, Now.Month.ToString)
             JournalSale(Today, 9905, 2000)
             Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
             Scalar(jurnal, "UPDATE Tbl1 SET Assist1 = @p0 WHERE 顧客番号 = 9905", "月報 アシスト")
@@ -204,7 +205,7 @@ Public Class RegisterTests
             Next
             Assert.True(printed())
         Finally
-            Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = '' WHERE 番号 = 29")
+            Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = '' WHERE 番号 = 30")
         End Try
     End Sub
 

@@ -214,14 +214,15 @@ Public Class ReVisitRate
         DataMess.Bar1.Visible = True
         ' Walks back from the current month over four calendar years to cover 36 months, newest
         ' first. With the current month 5: months 5..1 this year, 12..1 for the two years before,
-        ' and 12..6 of the oldest year, which is 5 + 24 + 7 = 36 rows.
+        ' and 12..6 of the oldest year, which is 5 + 24 + 7 = 36 rows. In December the oldest year
+        ' is left out.
         For y = loopm To loopn Step -1
             mx = 12 : mn = 1
             If y = loopm Then mx = nowm
 
             If y = loopn Then
                 mn = nowm + 1
-                If mn > 12 Then mn = 1 : loopn = loopn + 1
+                If mn > 12 Then Exit For
             End If
             For m = mx To mn Step -1
                 Dim con As New SqlConnection

@@ -300,6 +300,11 @@ Public Class RegisterTests
         Forms.Data履歴.Show()
         Forms.inpレジ.Show()
         Forms.inpレジ.商品販売番号.Text = "10"
+        ' A line number outside 1-30 is refused (line 0 has no amount to sell into).
+        Forms.inpレジ.inp商品販売番号.Text = "0"
+        AnswerNextBox("OK")
+        PressEnter(Forms.inpレジ.inp商品販売番号)
+        Assert.Equal("10", Forms.inpレジ.商品販売番号.Text)
         Forms.Data商品.Show()
         Forms.Data商品.Inp.Text = "4900000099041"
         Forms.Data商品.検索.PerformClick()

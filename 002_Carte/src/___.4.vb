@@ -478,8 +478,10 @@ Partial Public Class 予約表
         End If
 
         担当呼出()
-        ' Page n of Page_Max (5) starts at stylist (n - 1) * 6 + 1, whose name column is twice that.
-        DGV.FirstDisplayedScrollingColumnIndex = ((Page - 1) * 6 + 1) * 2
+        ' Page n of Page_Max (5) shows stylists (n - 1) * 6 + 1 to n * 6, two columns each from 2.
+        For c = 2 To DGV.ColumnCount - 1
+            DGV.Columns(c).Visible = (c - 2) \ 12 + 1 = Page
+        Next
 
         DataMess.BackgroundWorker1.CancelAsync()
         ' Sorting is turned off and every row made read-only so the grid keeps time order and

@@ -66,9 +66,9 @@ Public Class ReservationTests
         ' ＋ turns to the next page of stylists (7 to 12), － back to the first.
         f.Page.Text = "1"
         f.PageP.PerformClick()
-        Assert.Equal(14, f.DGV.FirstDisplayedScrollingColumnIndex)
+        Assert.Equal({False, True, True, False}, {f.DGV.Columns(2).Visible, f.DGV.Columns(14).Visible, f.DGV.Columns(25).Visible, f.DGV.Columns(26).Visible})
         f.PageM.PerformClick()
-        Assert.Equal(2, f.DGV.FirstDisplayedScrollingColumnIndex)
+        Assert.Equal({True, True, False}, {f.DGV.Columns(2).Visible, f.DGV.Columns(13).Visible, f.DGV.Columns(14).Visible})
     End Sub
 
     ' A booking (empty cell, then a menu from the Order list) is saved in the day's file and is

@@ -24,6 +24,7 @@ Partial Class Data顧客
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.SP1 = New System.IO.Ports.SerialPort(Me.components)
+        Me.着信 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip2 = New System.Windows.Forms.MenuStrip()
         Me.Title = New System.Windows.Forms.ToolStripLabel()
         Me.印刷 = New System.Windows.Forms.ToolStripButton()
@@ -69,6 +70,11 @@ Partial Class Data顧客
         Me.Panel1.SuspendLayout()
         CType(Me.DGV, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        '着信
+        '
+        Me.着信.Enabled = True
+        Me.着信.Interval = 500
         '
         'MenuStrip2
         '
@@ -489,6 +495,7 @@ Partial Class Data顧客
 
     End Sub
     Friend WithEvents SP1 As System.IO.Ports.SerialPort
+    Friend WithEvents 着信 As System.Windows.Forms.Timer
     Friend WithEvents MenuStrip2 As System.Windows.Forms.MenuStrip
     Friend WithEvents Title As System.Windows.Forms.ToolStripLabel
     Friend WithEvents 印刷 As System.Windows.Forms.ToolStripButton

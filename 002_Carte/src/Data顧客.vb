@@ -140,12 +140,12 @@ Public Class Data顧客
     End Sub
 
     ''' <summary>
-    ''' Runs on a port thread. The caller's number comes in a line "NMBR = 0312345678"; its digits
-    ''' are handed to 電話番号keypress on the UI thread.
+    ''' Looks at the port twice a second (Mono's SerialPort raises no DataReceived). The caller's
+    ''' number comes in a line "NMBR = 0312345678"; its digits go to 電話番号keypress.
     ''' </summary>
-    Private Sub SP1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SP1.DataReceived
+    Private Sub 着信_Tick(sender As Object, e As EventArgs) Handles 着信.Tick
         Try
-            Do While SP1.BytesToRead > 0
+            Do While SP1.IsOpen AndAlso SP1.BytesToRead > 0
                 Dim Line As String = SP1.ReadLine()
                 If InStr(Line, "NMBR") = 0 Then Continue Do
                 Dim TelNum As String = ""
@@ -153,12 +153,11 @@ Public Class Data顧客
                     If Char.IsDigit(c) Then TelNum &= c
                 Next
                 If Len(TelNum) <> 0 Then
-                    Me.BeginInvoke(New MethodInvoker(Sub() 電話番号keypress(TelNum)))
+                    電話番号keypress(TelNum)
                 End If
             Loop
         Catch ex As Exception
-            ' SP1.Close() ends a waiting ReadLine with an exception; unhandled on this thread it
-            ' would end the program.
+            ' A port that fails to read is tried again at the next tick.
         End Try
     End Sub
 #End Region

@@ -1,10 +1,11 @@
 Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports Carte
 
 Public Class SettingsTests
-    ' Staff number 30 belongs to these tests.
+    ' Staff number 30 and customer 8871 belong to these tests.
 
     Private Shared ReadOnly Property Settings As Global.Carte.My.MySettings
         Get
@@ -94,6 +95,45 @@ Public Class SettingsTests
         Forms.Set通信設定.Close()
         socat.Kill()
         Directory.Delete(dir, True)
+    End Sub
+
+    <DllImport("libc", SetLastError:=True)>
+    Private Shared Function open(path As String, flags As Integer) As Integer
+    End Function
+    <DllImport("libc", SetLastError:=True)>
+    Private Shared Function ioctl(fd As Integer, request As UInteger, ByRef c As Byte) As Integer
+    End Function
+    <DllImport("libc")>
+    Private Shared Function close(fd As Integer) As Integer
+    End Function
+
+    ' Caller ID: with the machine's serial port (/dev/ttyS0) chosen in 設定 › シリアルポート, a line
+    ' "NMBR = <number>" coming in on it (put into its input with TIOCSTI, as the modem would send
+    ' it) finds and shows the caller's chart. Machines without that port, or without TIOCSTI, skip.
+    <Fact>
+    Public Sub CallerNumberShowsCallersChart()
+        TestData.Use()
+        Dim fd = open("/dev/ttyS0", &H102)      ' O_RDWR | O_NOCTTY
+        If fd < 0 Then Return
+        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = 8871")
+        Scalar("顧客データ", "INSERT INTO T_顧客情報 (番号, 名前, 電話1) VALUES (8871, @p0, '0398710871')", "着信 一郎")
+        Environment.SetEnvironmentVariable("SERIALSTANDIN_PORTS", "/dev/ttyS0")
+        Forms.Set通信設定.Show()
+        Assert.True(Forms.Data顧客.SP1.IsOpen)
+        Dim injected = True
+        For Each b In Text.Encoding.ASCII.GetBytes("NMBR = 0398710871" & vbCrLf)
+            injected = injected AndAlso ioctl(fd, &H5412UI, b) = 0     ' TIOCSTI
+        Next
+        close(fd)
+        Dim t = Stopwatch.StartNew()
+        While injected AndAlso Forms.Data顧客.No.Text <> "8871" AndAlso t.ElapsedMilliseconds < 5000
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        End While
+        Forms.Data顧客.SP1.Close()
+        Forms.Set通信設定.Close()
+        Environment.SetEnvironmentVariable("SERIALSTANDIN_PORTS", Nothing)
+        If injected Then Assert.Equal("8871", Forms.Data顧客.No.Text)
     End Sub
 
     ' 設定 › SQLサーバ: setSQL lists the running instance; clicking it and answering はい keeps its

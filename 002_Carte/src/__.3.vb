@@ -22,6 +22,12 @@ Partial Public Class 会計
         ' Makes this window the same size as the カルテ form.
         Me.Height = My.Forms.カルテ.Height
         Me.Width = My.Forms.カルテ.Width
+        ' Mono's grid draws no text in a row lower than its font (these rows are 14 pixels).
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            For Each g In {DGV, DGV2, DGV_Syuusi, DGV_Tantou}
+                g.RowTemplate.Height = 18
+            Next
+        End If
     End Sub
     Sub SetPrnProp2()
 

@@ -1,4 +1,3 @@
-Imports System.IO.Ports
 ''' <summary>
 ''' Customer pane. Enter in a box runs the matching search in Module1; one hit loads that customer,
 ''' several show the list (data顧客Max), whose rows load a customer when clicked.

@@ -12,7 +12,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         None
     End Enum
     Public Enum SeriesChartType
-        Column
         StackedColumn100
     End Enum
     Public Enum GradientStyle

@@ -88,6 +88,14 @@ Public Class RegisterTests
         PressEnter(f.inp項目)
     End Sub
 
+    ' カルテ's 月別… menu item: LoginForm with the (empty) password opens that 会計 view.
+    Private Shared Sub LogIn(view As String)
+        Forms.LoginForm.NextForm.Text = view
+        Forms.LoginForm.Show()
+        Forms.LoginForm.Password.Text = ""
+        Forms.LoginForm.OK.PerformClick()
+    End Sub
+
     ' A sale on a given day as the journal holds it (amount lines 1-30, 0 where unused).
     Private Shared Sub JournalSale(day As Date, customer As Integer, total As Integer)
         Dim jurnal As String = "Jurnal\" & day.Year & "\" & day.Month
@@ -148,10 +156,7 @@ Public Class RegisterTests
         JournalSale(Today, 9903, 2500)
         Dim sum As Integer = CInt(Scalar(jurnal, "SELECT SUM(合計金額) FROM Tbl1"))
 
-        Forms.LoginForm.NextForm.Text = "月別売上表示"
-        Forms.LoginForm.Show()
-        Forms.LoginForm.Password.Text = ""
-        Forms.LoginForm.OK.PerformClick()
+        LogIn("月別売上表示")
         Dim k = Forms.会計
         Assert.Equal(sum, CInt(Val(k.DGV2.Item(k.DGV.ColumnCount - 1 - M_設定.KingakuArea - 1, 0).Value)))
 
@@ -180,10 +185,7 @@ Public Class RegisterTests
             Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
             Scalar(jurnal, "UPDATE Tbl1 SET Assist1 = @p0 WHERE 顧客番号 = 9905", "月報 アシスト")
 
-            Forms.LoginForm.NextForm.Text = "月別売上表示"
-            Forms.LoginForm.Show()
-            Forms.LoginForm.Password.Text = ""
-            Forms.LoginForm.OK.PerformClick()
+            LogIn("月別売上表示")
             Forms.会計.按分.Text = "30"
             Forms.会計.月報.PerformClick()
 
@@ -218,10 +220,7 @@ Public Class RegisterTests
         日計計算(Now.Year.ToString, Now.Month.ToString)
         JournalSale(Today, 9906, 1000)
         Scalar(jurnal, "UPDATE Tbl1 SET 来店未来店 = @p0 WHERE 顧客番号 = 9906", "未来店")
-        Forms.LoginForm.NextForm.Text = "月別売上表示"
-        Forms.LoginForm.Show()
-        Forms.LoginForm.Password.Text = ""
-        Forms.LoginForm.OK.PerformClick()
+        LogIn("月別売上表示")
         Forms.会計.再来店率.PerformClick()
 
         Dim f = Forms.ReVisitRate
@@ -253,10 +252,7 @@ Public Class RegisterTests
         Assert.Equal("文具のマルイ", CStr(f.DGV(0, 0).Value))
 
         ' 月別収支表示 lists it in 会計.
-        Forms.LoginForm.NextForm.Text = "月別収支表示"
-        Forms.LoginForm.Show()
-        Forms.LoginForm.Password.Text = ""
-        Forms.LoginForm.OK.PerformClick()
+        LogIn("月別収支表示")
         Dim grid = Forms.会計.DGV_Syuusi
         Assert.Contains("文具のマルイ", Enumerable.Range(0, grid.RowCount).Select(Function(r) CStr(grid.Item(2, r).Value)))
     End Sub
@@ -272,10 +268,7 @@ Public Class RegisterTests
             Scalar("Payment\" & d.Year & "\" & d.Month, "DELETE FROM T_Payment WHERE 番号 = 901")
             Scalar("Payment\" & d.Year & "\" & d.Month, "INSERT INTO T_Payment (番号, 日付, 摘要, 増減, 金額) VALUES (901, @p0, @p1, '支出', 500)", d, "訂正 " & d.Month)
         Next
-        Forms.LoginForm.NextForm.Text = "月別収支表示"
-        Forms.LoginForm.Show()
-        Forms.LoginForm.Password.Text = ""
-        Forms.LoginForm.OK.PerformClick()
+        LogIn("月別収支表示")
         Dim k = Forms.会計
         k.Nen.Text = last.Year.ToString
         k.Tuki.Text = last.Month.ToString

@@ -860,7 +860,6 @@ Partial Class inp金種
         Me.印刷.Size = New System.Drawing.Size(35, 17)
         Me.印刷.Text = "印刷"
         Me.印刷.ToolTipText = "印刷"
-        Me.印刷.Visible = False
         '
         'ToolStripLabel10
         '

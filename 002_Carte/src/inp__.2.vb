@@ -108,7 +108,7 @@ Public Class inp金種
         ' that matches an item, so the saved printer and paper are applied again after the lists
         ' are filled.
         prnName.Text = My.Settings.Denomination_prn_Name
-        PrintDocument1.PrinterSettings.PrinterName = My.Settings.Denomination_prn_Name
+        If prnName.SelectedIndex >= 0 Then PrintDocument1.PrinterSettings.PrinterName = My.Settings.Denomination_prn_Name
         ComboBox1.Text = My.Settings.Denomination_prn_Paper
 
 
@@ -547,6 +547,10 @@ Public Class inp金種
 
         MenuStrip1.Visible = True
 
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        e.Graphics.DrawImage(memoryImage, 0, 0)
     End Sub
 
 #Region "切り替え"

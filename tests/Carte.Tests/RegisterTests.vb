@@ -138,6 +138,26 @@ Public Class RegisterTests
         Forms.inp金種.Final10.Text = "4200"
         Forms.inp金種.Button1.PerformClick()
         Assert.Equal("34200", Forms.inp金種.締め合計金額.Text)
+
+        ' 印刷 with no printer chosen prints the captured count to the default printer (PDF): a page
+        ' that holds the form's image.
+        Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Threading.Thread.Sleep(3000)    ' an earlier test's page lands first
+        Dim files = Function() If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs, "*.pdf"), {})
+        Dim before = files()
+        Forms.inp金種.印刷.PerformClick()
+        Dim images As String = ""
+        For i = 1 To 60
+            images = ""
+            For Each pdf In files().Except(before)
+                Dim p = Process.Start(New ProcessStartInfo("pdfimages", "-list """ & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                images &= p.StandardOutput.ReadToEnd()
+            Next
+            If Text.RegularExpressions.Regex.IsMatch(images, "(?m)^\s+1\s+0\s+image") Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.Matches("(?m)^\s+1\s+0\s+image", images)
+
         Dim t As New Timer
         DeclineMsgBoxes(t)
         Forms.inp金種.保存.PerformClick()

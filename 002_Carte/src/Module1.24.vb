@@ -585,7 +585,8 @@ Partial Module Module1
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         'フォームの範囲をコピーする
-        memoryGraphics.CopyFromScreen(f.Location.X, f.Location.Y, 0, 0, s)
+        Dim p As Point = If(f.Parent Is Nothing, f.Location, f.Parent.PointToScreen(f.Location))
+        memoryGraphics.CopyFromScreen(p.X, p.Y, 0, 0, s)
 
     End Sub
 #End Region

@@ -105,6 +105,28 @@ Public Class RegisterTests
         Scalar(jurnal, "INSERT INTO Tbl1 (番号, 日付, 顧客番号, 合計金額" & cols & ") VALUES (@p0, @p1, @p2, @p3, @p3" & zeros & ")", n + 1, day, customer, total)
     End Sub
 
+    ' What pdfimages lists for the pages that the CUPS PDF printer (~/PDF) writes once button is
+    ' pressed: as soon as a page with an image (ImagePage) is there, else after 30 seconds.
+    Private Const ImagePage As String = "(?m)^\s+1\s+0\s+image"
+    Private Shared Function PrintedImages(button As ToolStripItem) As String
+        Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim files = Function() If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs, "*.pdf"), {})
+        Threading.Thread.Sleep(3000)    ' an earlier test's page lands first
+        Dim before = files()
+        button.PerformClick()
+        Dim images As String = ""
+        For i = 1 To 60
+            images = ""
+            For Each pdf In files().Except(before)
+                Dim p = Process.Start(New ProcessStartInfo("pdfimages", "-list """ & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                images &= p.StandardOutput.ReadToEnd()
+            Next
+            If Text.RegularExpressions.Regex.IsMatch(images, ImagePage) Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Return images
+    End Function
+
     ' Answers the backup question that inp金種's 閉じる asks with Cancel, as a user who declines.
     Private Shared Sub DeclineMsgBoxes(t As Timer)
         AddHandler t.Tick, Sub()
@@ -141,22 +163,7 @@ Public Class RegisterTests
 
         ' 印刷 with no printer chosen prints the captured count to the default printer (PDF): a page
         ' that holds the form's image.
-        Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Threading.Thread.Sleep(3000)    ' an earlier test's page lands first
-        Dim files = Function() If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs, "*.pdf"), {})
-        Dim before = files()
-        Forms.inp金種.印刷.PerformClick()
-        Dim images As String = ""
-        For i = 1 To 60
-            images = ""
-            For Each pdf In files().Except(before)
-                Dim p = Process.Start(New ProcessStartInfo("pdfimages", "-list """ & pdf & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                images &= p.StandardOutput.ReadToEnd()
-            Next
-            If Text.RegularExpressions.Regex.IsMatch(images, "(?m)^\s+1\s+0\s+image") Then Exit For
-            Threading.Thread.Sleep(500)
-        Next
-        Assert.Matches("(?m)^\s+1\s+0\s+image", images)
+        Assert.Matches(ImagePage, PrintedImages(Forms.inp金種.印刷))
 
         Dim t As New Timer
         DeclineMsgBoxes(t)
@@ -215,17 +222,7 @@ Public Class RegisterTests
             Assert.Equal(600, CInt(g(3, r + 4).Value))
 
             ' 月報印刷 prints the report as a capture of the form on the default printer (PDF).
-            Dim pdfs = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-            Dim files = Function() If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs, "*.pdf"), {})
-            Threading.Thread.Sleep(3000)    ' an earlier test's receipt lands first
-            Dim before = files()
-            Forms.会計.月報印刷.PerformClick()
-            Dim printed = Function() files().Except(before).Any()
-            For i = 1 To 60
-                If printed() Then Exit For
-                Threading.Thread.Sleep(500)
-            Next
-            Assert.True(printed())
+            Assert.Matches(ImagePage, PrintedImages(Forms.会計.月報印刷))
         Finally
             Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = '' WHERE 番号 = 30")
         End Try

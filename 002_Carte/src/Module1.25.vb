@@ -495,6 +495,10 @@ Partial Module Module1
                 ' one.
                 Application.Exit()
             End If
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Not installed at that path (as under Mono): this instance ends all the same, and is
+            ' started again by hand.
+            End
         Finally
             ' リソースを解放
             If Not p Is Nothing Then

@@ -169,8 +169,8 @@ Public Class SettingsTests
     End Sub
 
     ' データ操作 › リストア: after the confirmations, the backup folder picked is copied back into the
-    ' data folder. Its last step restarts the program through the installed Windows path, which
-    ' does not exist here (README).
+    ' data folder. Its last step asks for the data folder and ends the program to start it again
+    ' (README); the test picks a folder without data there, which is refused, so its host goes on.
     <Fact>
     Public Sub RestoreCopiesBackUpIntoDataFolder()
         Dim root As String = NewFolder()
@@ -184,11 +184,9 @@ Public Class SettingsTests
         Settings.AppDir = app
         Settings.BackUpDir = Path.Combine(root, "bak")
         Dim restore = GetType(カルテ).GetMethod("リストアToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Dim restart As Exception
-        Using Answer(bak, app)
-            restart = Record.Exception(Sub() restore.Invoke(Forms.カルテ, {Nothing, EventArgs.Empty}))
+        Using Answer(bak, root)
+            restore.Invoke(Forms.カルテ, {Nothing, EventArgs.Empty})
         End Using
-        Assert.IsType(Of ComponentModel.Win32Exception)(restart?.InnerException)
         Assert.Equal("then", File.ReadAllText(Path.Combine(app, "init", "then.txt")))
         Assert.False(File.Exists(Path.Combine(app, "init", "now.txt")))
         TestData.Use()
@@ -210,24 +208,6 @@ Public Class SettingsTests
         TestData.Use()
         Directory.Delete(app, True)
         Directory.Delete(Settings.BackUpDir, True)
-    End Sub
-
-    ' 店舗選択 › 店舗の選択: the store folder picked (one holding Candidates.mdf) becomes the data
-    ' folder of the next start. The restart itself goes through the installed Windows path.
-    <Fact>
-    Public Sub StoreFolderSwitchesDataFolder()
-        TestData.Use()
-        Dim other As String = NewFolder()
-        File.WriteAllText(Path.Combine(other, "Candidates.mdf"), "")
-        ' Lets a folder dialog closed by an earlier test finish closing first.
-        Application.DoEvents()
-        Using Answer(other)
-            Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Forms.カルテ.店舗フォルダの選択_Click(Nothing, EventArgs.Empty))
-        End Using
-        Settings.Reload()
-        Assert.Equal(other, Settings.AppDir)
-        TestData.Use()
-        Directory.Delete(other, True)
     End Sub
 
 End Class

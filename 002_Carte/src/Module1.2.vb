@@ -111,6 +111,7 @@ Partial Module Module1
         Try
             inp顧客.No.Text = inp顧客.DGV(0, 0).Value.ToString & "*"
         Catch ex As Exception
+            inp顧客.No.Text = ""
         End Try
         inp顧客.DGV.Visible = True
         Dim NumWk As Double = Val(inp顧客.No.Text())

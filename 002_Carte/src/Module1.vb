@@ -350,6 +350,9 @@ gotoEnd:
     ''' </summary>
     Sub data顧客Normal(ByVal Hyouzi As Boolean)
         Data顧客.Dock = DockStyle.None
+        ' Mono undocks the pane without resizing its window and ignores a size the pane already
+        ' reads as its own, so a different width comes first.
+        Data顧客.Size = New Size(461, 170)
         Data顧客.Size = New Size(460, 170)
         Data顧客.SizeToNormal.Visible = False
         Data顧客.ListNum.Visible = False
@@ -545,9 +548,10 @@ TestStart:
         WB.Web.Navigate("https://www.google.co.jp/")
 
         ' Busy-waits with DoEvents until the page finishes loading. Other UI events keep running
-        ' meanwhile.
+        ' meanwhile; closing the browser window ends the search.
         Do While WB.Web.ReadyState <> WebBrowserReadyState.Complete
             Windows.Forms.Application.DoEvents()
+            If Not WB.Visible Then Exit Sub
         Loop
         System.Threading.Thread.Sleep(100)
         WB.Web.Document.All.Item("q").InnerText = TelNum
@@ -562,6 +566,7 @@ TestStart:
 
         Do While WB.Web.ReadyState <> WebBrowserReadyState.Complete
             Windows.Forms.Application.DoEvents()
+            If Not WB.Visible Then Exit Sub
         Loop
 
     End Sub

@@ -283,6 +283,8 @@ Partial Module Module1
 
     End Sub
 
+    ' True while クロークデータ表示 fills the boxes, whose TextChanged must not save then.
+    Dim クローク表示中 As Boolean
     ''' <summary>
     ''' Loads the six cloakroom fields for the current customer, adding an empty row first if none
     ''' exists.
@@ -322,6 +324,7 @@ Partial Module Module1
             End Try
         End If
 
+        クローク表示中 = True
         cmd.CommandText = "SELECT 荷物1 FROM Tbl1 where 番号=" & Trim(Str(Val(Data顧客.No.Text)))
         Try
             ' A NULL column can't convert to text, so it lands in the catch and shows as empty.
@@ -364,6 +367,7 @@ Partial Module Module1
         Catch ex As Exception
             Dataタイマー.小物2.Text = ""
         End Try
+        クローク表示中 = False
 
         Sql.Close()
         Sql.Dispose()
@@ -372,6 +376,7 @@ Partial Module Module1
     ''' Saves the six trimmed cloakroom fields for the current customer.
     ''' </summary>
     Public Sub クロークデータ保存()
+        If クローク表示中 Then Exit Sub
         Dim Sql As New SqlConnection
         Dim cmd As New SqlCommand
 

@@ -88,6 +88,39 @@ Public Class CustomerTests
         Assert.Equal(3, CInt(Scalar("顧客データ", "SELECT 来店回数 FROM T_顧客情報 WHERE 番号 = @p0", no)))
     End Sub
 
+    ' 新規/修正 twice in a row offers an unused number each time, so two new customers are two rows.
+    <Fact>
+    Public Sub TwoNewCustomersAreTwoRows()
+        StartCarte()
+        Dim nos As New List(Of Integer)
+        For Each name In {"新規 一子", "新規 二子"}
+            Forms.カルテ.新規修正.PerformClick()
+            nos.Add(Val(Forms.inp顧客.No.Text))
+            Forms.inp顧客.名前.Text = name
+            Forms.inp顧客.保存.PerformClick()
+        Next
+        Assert.Equal("新規 一子", Scalar("顧客データ", "SELECT 名前 FROM T_顧客情報 WHERE 番号 = @p0", nos(0)))
+        Assert.Equal("新規 二子", Scalar("顧客データ", "SELECT 名前 FROM T_顧客情報 WHERE 番号 = @p0", nos(1)))
+    End Sub
+
+    ' Opening another customer shows its own cloak numbers and leaves every cloak row as it was.
+    <Fact>
+    Public Sub OpeningCustomerKeepsCloakRows()
+        StartCarte()
+        Customer(8805, "札 五郎", "ふだ ごろう", "", "")
+        Customer(8806, "札 六郎", "ふだ ろくろう", "", "")
+        Scalar("Cloak", "DELETE FROM Tbl1 WHERE 番号 IN (8805, 8806)")
+        Forms.Data顧客.No.Text = "8805"
+        PressEnter(Forms.Data顧客.No)
+        Forms.Dataタイマー.荷物1.Text = "12"
+        Forms.Dataタイマー.荷物2.Text = "34"
+        Forms.Data顧客.No.Text = "8806"
+        PressEnter(Forms.Data顧客.No)
+        Assert.Equal("", Forms.Dataタイマー.荷物2.Text)
+        Assert.IsType(Of DBNull)(Scalar("Cloak", "SELECT 荷物2 FROM Tbl1 WHERE 番号 = 8806"))
+        Assert.Equal("34", Scalar("Cloak", "SELECT 荷物2 FROM Tbl1 WHERE 番号 = 8805"))
+    End Sub
+
     ' Enter in Data顧客's boxes: several hits are listed, one hit opens that chart, whose family pane
     ' lists the customers sharing its first phone number; the last four digits are tried when the
     ' whole number finds nobody.

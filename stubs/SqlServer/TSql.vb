@@ -1,8 +1,9 @@
 ' Stand-in for SQL Server Express for this program: the T-SQL the program sends, rewritten
 ' where SQLite lacks the form (N'..', + between strings, parenthesised UNION members,
 ' TRUNCATE TABLE, len(), dbo., the ideographic space), and CREATE TABLE from the schema scripts
-' (text columns COLLATE NOCASE, date and time columns COLLATE SQLDATE, IDENTITY as AUTOINCREMENT,
-' and triggers that convert what is written to number, bit, date and time columns as SQL Server does).
+' (text columns COLLATE JAPANESE_CI_AS, date and time columns COLLATE SQLDATE, IDENTITY as
+' AUTOINCREMENT, and triggers that convert what is written to number, bit, date and time columns as
+' SQL Server does).
 Imports System.Globalization
 Imports Microsoft.Data.Sqlite
 
@@ -21,13 +22,21 @@ Public Module TSql
         End Function
     End Class
 
-    ' Opens an .mdf (SQLite) file; SQLDATE compares date texts of any format as dates.
+    ' SQL Server's Japanese_CI_AS: case-, kana- and width-insensitive, accent-sensitive. ICU's root
+    ' collation does it (its Japanese tailoring tells ｶｰ from カー even when ignoring width).
+    ReadOnly Japanese As CompareInfo = CultureInfo.InvariantCulture.CompareInfo
+    Const CI_AS As CompareOptions = CompareOptions.IgnoreCase Or CompareOptions.IgnoreKanaType Or CompareOptions.IgnoreWidth
+
+    ' Opens an .mdf (SQLite) file; SQLDATE compares date texts of any format as dates; text
+    ' compares (=, ORDER BY, and LIKE through like()) as Japanese_CI_AS.
     Public Function Open(file As String, create As Boolean) As SqliteConnection
         Dim cs As New SqliteConnectionStringBuilder With {.DataSource = file, .Pooling = False,
             .Mode = If(create, SqliteOpenMode.ReadWriteCreate, SqliteOpenMode.ReadWrite)}
         Dim db As New SqliteConnection(cs.ToString())
         db.Open()
         db.CreateCollation("SQLDATE", AddressOf CompareDates)
+        db.CreateCollation("JAPANESE_CI_AS", Function(a, b) Japanese.Compare(a, b, CI_AS))
+        db.CreateFunction(Of Object, Object, Object)("like", AddressOf SqlLike, True)
         db.CreateFunction(Of Object, String, Object)("tsqlconv", AddressOf Conv, True)
         Return db
     End Function
@@ -87,6 +96,24 @@ Public Module TSql
         If pa AndAlso pb Then Return da.CompareTo(db)
         If pa <> pb Then Return If(pa, -1, 1)
         Return String.Compare(a, b, StringComparison.OrdinalIgnoreCase)
+    End Function
+
+    ' value LIKE pattern (SQLite calls like(pattern, value)) with SQL Server's % and _.
+    Function SqlLike(pattern As Object, value As Object) As Object
+        If pattern Is Nothing OrElse value Is Nothing OrElse TypeOf pattern Is DBNull OrElse TypeOf value Is DBNull Then Return Nothing
+        Return Matches(Convert.ToString(value, CultureInfo.InvariantCulture), 0, Convert.ToString(pattern, CultureInfo.InvariantCulture), 0)
+    End Function
+
+    Function Matches(s As String, i As Integer, p As String, j As Integer) As Boolean
+        If j = p.Length Then Return i = s.Length
+        If p(j) = "%"c Then Return Enumerable.Range(i, s.Length - i + 1).Any(Function(k) Matches(s, k, p, j + 1))
+        If p(j) = "_"c Then Return i < s.Length AndAlso Matches(s, i + 1, p, j + 1)
+        Dim e = p.IndexOfAny({"%"c, "_"c}, j)
+        If e < 0 Then e = p.Length
+        Dim lit = p.Substring(j, e - j)
+        ' The text matched may be longer or shorter than lit (ｶﾞ matches ガ).
+        Return Japanese.IsPrefix(s.Substring(i), lit, CI_AS) AndAlso
+            Enumerable.Range(i, s.Length - i + 1).Any(Function(k) Japanese.Compare(s, i, k - i, lit, 0, lit.Length, CI_AS) = 0 AndAlso Matches(s, k, p, e))
     End Function
 
     Function IsIdent(c As Char) As Boolean
@@ -218,7 +245,7 @@ Public Module TSql
 
     Function TypeClass(type As String) As String
         Select Case type.Trim("["c, "]"c).ToLowerInvariant()
-            Case "nvarchar", "nchar", "varchar", "char", "ntext", "text", "sysname" : Return "NOCASE"
+            Case "nvarchar", "nchar", "varchar", "char", "ntext", "text", "sysname" : Return "JAPANESE_CI_AS"
             Case "datetime", "datetime2", "smalldatetime", "date", "time" : Return "SQLDATE"
         End Select
         Return Nothing

@@ -126,4 +126,16 @@ Public Class CustomerTests
         Assert.Equal("履歴 三郎", Forms.Data顧客.名前.Text)
     End Sub
 
+    ' Enter in なまえ: a reading typed in hiragana finds the one stored in half-width katakana (SQL
+    ' Server's Japanese collation), and not one that differs by a voiced mark (ダ is not タ).
+    <Fact>
+    Public Sub KanaSearchIgnoresKanaTypeAndWidth()
+        StartCarte()
+        Customer(8805, "仮名 一子", "ｶﾅﾀﾞ ｲﾁｺ", "", "")
+        Customer(8806, "仮名 二子", "かなた にこ", "", "")
+        Forms.Data顧客.なまえ.Text = "かなだ"
+        PressEnter(Forms.Data顧客.なまえ)
+        Assert.Equal("8805", Forms.Data顧客.No.Text)
+    End Sub
+
 End Class

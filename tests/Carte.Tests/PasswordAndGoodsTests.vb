@@ -42,4 +42,17 @@ Public Class PasswordAndGoodsTests
         Assert.Equal(1500, CInt(Scalar("STOCK", "SELECT 売価 FROM Goods WHERE 商品名 = @p0", "ヘアオイル")))
     End Sub
 
+    ' Data商品's search makes the typed name half-width and leaves the rest to SQL Server's Japanese
+    ' collation: hiragana finds the names stored in full- and in half-width katakana.
+    <Fact>
+    Public Sub GoodsSearchIgnoresKanaTypeAndWidth()
+        TestData.Use()
+        Scalar("STOCK", "DELETE FROM Goods WHERE 番号 IN (8221, 8222)")
+        Scalar("STOCK", "INSERT INTO Goods (番号, 商品名, 売価) VALUES (8221, @p0, 1200), (8222, @p1, 900)", "ツヤシャンプー", "ﾂﾔｼｬﾝﾌﾟｰ詰替")
+        Forms.Data商品.Show()
+        Forms.Data商品.Inp.Text = "つやしゃんぷー"
+        PressEnter(Forms.Data商品.Inp)
+        Assert.Equal(2, Forms.Data商品.DGV.Rows.Count)
+    End Sub
+
 End Class

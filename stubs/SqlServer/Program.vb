@@ -53,14 +53,15 @@ Module Program
         Loop
     End Function
 
-    ' SQL Browser: 0x04+name (one instance), 0x02/0x03 (all instances). Any instance name asked is this server.
+    ' SQL Browser: 0x04+name (one instance), 0x02/0x03 (all instances). As the real browser, it
+    ' answers 0x04 only for its own instance and stays silent for any other name.
     Sub Browse(udp As UdpClient, port As Integer)
         Do
             Dim from As New IPEndPoint(IPAddress.Any, 0)
             Dim req As Byte() = udp.Receive(from)
             If req.Length = 0 Then Continue Do
             Dim name As String = "SQLEXPRESS01"
-            If req(0) = 4 AndAlso req.Length > 1 Then name = Encoding.ASCII.GetString(req, 1, req.Length - 1).TrimEnd(ChrW(0))
+            If req(0) = 4 AndAlso Not Encoding.ASCII.GetString(req, 1, req.Length - 1).TrimEnd(ChrW(0)).Equals(name, StringComparison.OrdinalIgnoreCase) Then Continue Do
             If req(0) <> 2 AndAlso req(0) <> 3 AndAlso req(0) <> 4 Then Continue Do
             Dim text As String = "ServerName;" & Dns.GetHostName() & ";InstanceName;" & name &
                 ";IsClustered;No;Version;15.0.2000.5;tcp;" & port & ";;"

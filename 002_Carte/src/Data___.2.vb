@@ -433,11 +433,11 @@ Public Class Dataカット
         ' This text tells Inpカット to edit the existing visit rather than add a new one.
         Inpカット.修正フラグ.Text = "修正"
         Try
-            Inpカット.Hiduke.Text = 日付1.Text
+            If 日付1.Text <> "" Then Inpカット.Hiduke.Value = CDate(日付1.Text)
             Inpカット.主担当.Text = 担当1.Text
             Inpカット.スタイル.Text = スタイル1.Text
             Inpカット.Kingaku.Text = 金額1.Text
-            Inpカット.項目.Text = 項目1.Text
+            Inpカット.レジ項目.Text = 項目1.Text
             Inpカット.メモ.Text = メモ1.Text
             ' The hidden path labels travel with the images, so the edit form keeps each photo's
             ' file path.

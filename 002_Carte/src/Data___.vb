@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Colour-visit panel with six side-by-side columns. Column 1 is the latest visit and the only one
-''' that can be edited, deleted or given photos. Columns 2 to 6 are filled only when the history
-''' view is opened.
+''' that can be edited, deleted or given photos. Columns 2 to 6 are filled when the chart is shown
+''' and again when the history view is opened.
 ''' </summary>
 Public Class Dataカラー
     ''' <summary>
@@ -1529,7 +1529,7 @@ Public Class Dataカラー
         inpかな.Left = inpカラー.Left + inpカラー.Width + 10
         ' Each inpカラー field takes the text of the matching column-1 label. A new display field
         ' needs its own line here to be editable.
-        inpカラー.日付.Text = C日付(1).Text
+        If C日付(1).Text <> "" Then inpカラー.日付.Value = CDate(C日付(1).Text)
         inpカラー.担当1.Text = C担当1(1).Text
         inpカラー.スタイル.Text = スタイル(1).Text
         inpカラー.C技術1.Text = C技術1(1).Text
@@ -1607,7 +1607,7 @@ Public Class Dataカラー
                 Syuusei.Visible = False
                 DeleteOne.Visible = False
                 Kinyuu.Visible = False
-                ' Columns 2 to 6 are loaded only when widening; column 1 is not reloaded here.
+                ' Columns 2 to 6 are read again when widening; column 1 is not reloaded here.
                 For i As Integer = 2 To 6
                     カラーデータ表示(i)
 

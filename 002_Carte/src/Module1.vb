@@ -219,7 +219,11 @@ goto00:
         Dataパーマ.Left = dataPermLeft
         Dataパーマ.Width = dataPermWidth
         dataパーマ_Size_Min()
-        パーマデータ表示(1)
+        ' All six visits are read, not only the one shown: 記入, 修正, 同じ and 削除 save all six
+        ' from the pane.
+        For i As Integer = 1 To 6
+            パーマデータ表示(i)
+        Next
         If Server_Close_Flag = True Then
 
             Start.Hide()
@@ -235,7 +239,9 @@ goto00:
         Dataカラー.Left = dataColLeft
         Dataカラー.Width = dataColWidth
         dataカラー_Size_Min()
-        カラーデータ表示(1)
+        For i As Integer = 1 To 6
+            カラーデータ表示(i)
+        Next
         Start.ProgressBar1.Value = 3
         Application.DoEvents()
         商品データ表示()

@@ -1637,7 +1637,7 @@ Public Class Dataパーマ
                 Kinyuu.Visible = False
                 Dim i As Integer
 
-                ' Columns 2 to 6 are filled only when widening. Column 1 is not reloaded here, so
+                ' Columns 2 to 6 are read again when widening. Column 1 is not reloaded here, so
                 ' it keeps whatever it already shows.
                 For i = 2 To 6
                     パーマデータ表示(i)
@@ -1745,7 +1745,7 @@ Public Class Dataパーマ
         inpパーマ.修正フラグ.Text = "修正"
         ' Editing always takes column 1, the latest record. Other columns cannot be opened for
         ' editing from here.
-        inpパーマ.日付.Text = P日付(1).Text
+        If P日付(1).Text <> "" Then inpパーマ.日付.Value = CDate(P日付(1).Text)
         inpパーマ.主担当.Text = 主担当(1).Text
         inpパーマ.スタイル.Text = スタイル(1).Text
         inpパーマ.S金額.Text = S金額(1).Text

@@ -80,6 +80,17 @@ Public Class Inpスタイル
         MeHeight = Me.Height
     End Sub
 
+    ' Under Mono an MDI child shown again stays behind the others, and BringToFront alone does not
+    ' raise it, so the input forms' photo slots (which only call Show) opened the viewer behind
+    ' themselves.
+    Protected Overrides Sub SetVisibleCore(value As Boolean)
+        MyBase.SetVisibleCore(value)
+        If value Then
+            SendToBack()
+            BringToFront()
+        End If
+    End Sub
+
     Private Sub ToolStripLabel1_Click(sender As Object, e As EventArgs) Handles ToolStripLabel1.Click
 
     End Sub
@@ -446,8 +457,9 @@ Public Class Inpスタイル
 
 
         ' These are independent substring tests on the lowercased path, so a path matching more
-        ' than one runs each refresh. CutHen is empty for three-character names.
-        If InStr(LCase(TargetDir), "cut") <> 0 Then LoadCutimage(CutHen)
+        ' than one runs each refresh. CutHen is empty for three-character names. A cut name holds
+        ' the row in Henshu, a perm or colour name the column in CutHen.
+        If InStr(LCase(TargetDir), "cut") <> 0 Then LoadCutimage(Henshu)
         If InStr(LCase(TargetDir), "prm") <> 0 Then PrmJpg(CutHen)
         If InStr(LCase(TargetDir), "clr") <> 0 Then ClrJpg(CutHen)
 
@@ -584,10 +596,11 @@ Public Class Inpスタイル
     End Sub
 
     ''' <summary>
-    ''' Deletes every file, of any extension, named (customer No mod 100), "-", then the last two
-    ''' characters of orgPB.Text, and then reloads the thumbnails. Example: No 1207 with "PB34"
-    ''' gives "7-34.*". With no match, UBound is -1 and the loop is skipped. Only the four orgFrm
-    ''' values below delete anything.
+    ''' Deletes every file, of any extension, named (customer No mod 100), "-", then the digits of
+    ''' orgPB.Text in the order SaveJpgImage writes them, and then reloads the thumbnails. Example:
+    ''' No 1207 with "PB34" gives "7-34.*" for a cut photo and "7-43.*" for a perm or colour one.
+    ''' With no match, UBound is -1 and the loop is skipped. Only the four orgFrm values below
+    ''' delete anything.
     ''' </summary>
     Private Sub DelPicFile()
 
@@ -618,7 +631,7 @@ Public Class Inpスタイル
                 Call カットデータ表示()
 
             Case "dataパーマ"
-                hen = Microsoft.VisualBasic.Right(orgPB.Text, 2)
+                hen = StrReverse(Mid(orgPB.Text, 3))
                 FFN = Trim(Str(Val(Data顧客.No.Text) Mod 100)) + "-" + hen + ".*"
 
                 ShasinArray = System.IO.Directory.GetFiles(
@@ -638,7 +651,7 @@ Public Class Inpスタイル
                 Next
 
             Case "dataカラー"
-                hen = Microsoft.VisualBasic.Right(orgPB.Text, 2)
+                hen = StrReverse(Mid(orgPB.Text, 3))
                 FFN = Trim(Str(Val(Data顧客.No.Text) Mod 100)) + "-" + hen + ".*"
                 ShasinArray = System.IO.Directory.GetFiles(
                     ClrJpgDir,
@@ -650,7 +663,7 @@ Public Class Inpスタイル
                     Call ClrJpg(i)
                 Next
             Case "dataJpg"
-                hen = Microsoft.VisualBasic.Right(orgPB.Text, 2)
+                hen = Mid(orgPB.Text, 3)
                 FFN = Trim(Str(Val(Data顧客.No.Text) Mod 100)) + "-" + hen + ".*"
                 ShasinArray = System.IO.Directory.GetFiles(
                     JpgDir,

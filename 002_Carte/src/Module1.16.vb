@@ -61,6 +61,11 @@ Partial Module Module1
                 kbn = Trim(Str(Val(Data顧客.No.Text) Mod 100)) & "-" & Trim(Str(numPictureBoxRow)) & Trim(Str(numPictureBoxColumn))
                 Aftkbn = CutJpgDir & Trim(Str(Val(Data顧客.No.Text) Mod 100)) & "-" & Trim(Str(numPictureBoxRow + 1)) & Trim(Str(numPictureBoxColumn))
 
+                ' The slot below is emptied first, so a slot with no file here leaves none there.
+                For Each oldFile As String In System.IO.Directory.GetFiles(CutJpgDir, Mid(Aftkbn, Len(CutJpgDir) + 1) & ".*")
+                    My.Computer.FileSystem.DeleteFile(oldFile)
+                Next
+
                 ' The ".*" pattern finds the slot's file whatever its extension.
                 searchfile = System.IO.Directory.GetFiles(CutJpgDir, kbn & ".*")
 
@@ -215,6 +220,11 @@ Partial Module Module1
 
                 kbn = Trim(Str(Val(Data顧客.No.Text) Mod 100)) & "-" & Trim(Str(numPictureBoxRow)) & Trim(Str(numPictureBoxColumn))
                 Aftkbn = ClrJpgDir & Trim(Str(Val(Data顧客.No.Text) Mod 100)) & "-" & Trim(Str(numPictureBoxRow + 1)) & Trim(Str(numPictureBoxColumn))
+
+                ' The slot below is emptied first, as in IncCutPic.
+                For Each oldFile As String In System.IO.Directory.GetFiles(ClrJpgDir, Mid(Aftkbn, Len(ClrJpgDir) + 1) & ".*")
+                    My.Computer.FileSystem.DeleteFile(oldFile)
+                Next
 
                 searchfile = System.IO.Directory.GetFiles(ClrJpgDir, kbn & ".*")
 

@@ -86,6 +86,76 @@ Public Class VisitTests
         Assert.Empty(Directory.GetFiles(ClrJpgDir, "54-11.*"))
     End Sub
 
+    ' Job 4's 前回と同じ: the visit copied down keeps its own photos, so a slot the latest visit has
+    ' no photo in stays empty in the row below instead of showing the older visit's photo.
+    <Fact>
+    Public Sub SameCutVisitMovesDownWithItsOwnPhotos()
+        TestData.Use()
+        Dim no = 8857
+        Scalar("CUT", "DELETE FROM T_CUT WHERE 番号 = @p0", no)
+        Scalar("CUT", "INSERT INTO T_CUT (番号, 日付1, 日付2) VALUES (@p0, '2026/05/05', '2026/04/04')", no)
+        Forms.Data顧客.No.Text = no
+        CreateCutJpgDir()
+        For Each old In Directory.GetFiles(CutJpgDir, "57-*")
+            File.Delete(old)
+        Next
+        Call New Bitmap(10, 10).Save(CutJpgDir & "57-21.jpg")
+        Forms.Dataカット.Show()
+        カットデータ表示()
+        Forms.Dataカット.SameAs.PerformClick()
+        Assert.Empty(Directory.GetFiles(CutJpgDir, "57-21.*"))
+        Assert.Single(Directory.GetFiles(CutJpgDir, "57-31.*"))
+    End Sub
+
+    ' A cut photo saved from the pane (photo click, then SAVE in the viewer) shows in its slot at once.
+    <Fact>
+    Public Sub CutPhotoSavedFromPaneShowsAtOnce()
+        TestData.Use()
+        Dim no = 8858
+        Scalar("CUT", "DELETE FROM T_CUT WHERE 番号 = @p0", no)
+        Scalar("CUT", "INSERT INTO T_CUT (番号, 日付1) VALUES (@p0, '2026/05/05')", no)
+        Forms.Data顧客.No.Text = no
+        CreateCutJpgDir()
+        For Each old In Directory.GetFiles(CutJpgDir, "58-*")
+            File.Delete(old)
+        Next
+        Forms.Dataカット.Show()
+        カットデータ表示()
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.Dataカット.PB12, {EventArgs.Empty})
+        Forms.Inpスタイル.PB.Image = New Bitmap(30, 30)
+        Forms.Inpスタイル.SAVE.PerformClick()
+        Assert.EndsWith("58-12.jpg", Dataカット.PB1(2).ImageLocation)
+    End Sub
+
+    ' The viewer's 削除 (クリア) deletes exactly the photo shown, named as its save names it: a perm
+    ' photo in slot 2 of the latest visit (not slot 1 of the visit before) and a free photo.
+    <Fact>
+    Public Sub ViewerDeletesExactlyThePhotoShown()
+        TestData.Use()
+        Dim no = 8859
+        Forms.Data顧客.No.Text = no
+        Scalar("PERM", "DELETE FROM T_PERM1 WHERE 番号 = @p0", no)
+        Scalar("PERM", "INSERT INTO T_PERM1 (番号, 日付) VALUES (@p0, '2026/05/05')", no)
+        CreatePrmJpgDir()
+        CreateJpgDir()
+        For Each old In Directory.GetFiles(PrmJpgDir, "59-*").Concat(Directory.GetFiles(JpgDir, "59-*"))
+            File.Delete(old)
+        Next
+        For Each photo In {PrmJpgDir & "59-12.jpg", PrmJpgDir & "59-21.jpg", JpgDir & "59-2.jpg"}
+            Call New Bitmap(10, 10).Save(photo)
+        Next
+        Dim click = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Forms.DataJpg.Show()
+        画像データ表示()
+        Forms.Dataパーマ.Show()
+        パーマデータ表示(1)
+        click.Invoke(Forms.Dataパーマ.PB2(1), {EventArgs.Empty})
+        Forms.Inpスタイル.クリア.PerformClick()
+        click.Invoke(Forms.DataJpg.PB2, {EventArgs.Empty})
+        Forms.Inpスタイル.クリア.PerformClick()
+        Assert.Equal({"59-21.jpg"}, Directory.GetFiles(PrmJpgDir, "59-*").Concat(Directory.GetFiles(JpgDir, "59-*")).Select(AddressOf Path.GetFileName))
+    End Sub
+
     ' Typing in a colour visit's second time box lists the time suggestions that match its own text.
     <Fact>
     Public Sub SecondColourTimeSuggestsFromItsOwnText()

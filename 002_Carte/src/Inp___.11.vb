@@ -25,6 +25,7 @@ Public Class Inpカット
         Next
         ''******************************************************
         inpかな.Frm.Text = Me.Name
+        DGV行高(DGV)
         項目呼出()
     End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

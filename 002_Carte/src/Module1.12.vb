@@ -71,13 +71,13 @@ STR1:
             Select Case TForm
                 Case "inpカット", "Inpカット"
                     ' "TEST" must match the table name used in Fill.
-                    Inpカット.DGV.DataSource = DT1.Tables("TEST")
+                    DGV候補バインド(Inpカット.DGV, DT1.Tables("TEST"))
                 Case "inpパーマ"
-                    inpパーマ.DGV.DataSource = DT1.Tables("TEST")
+                    DGV候補バインド(inpパーマ.DGV, DT1.Tables("TEST"))
                 Case "inpカラー"
-                    inpカラー.DGV.DataSource = DT1.Tables("TEST")
+                    DGV候補バインド(inpカラー.DGV, DT1.Tables("TEST"))
                 Case "Inp支出"
-                    Inp支出.DGV.DataSource = DT1.Tables("TEST")
+                    DGV候補バインド(Inp支出.DGV, DT1.Tables("TEST"))
             End Select
         Catch ex As SqlClient.SqlException
             If InStr(ex.Message, "オペレーティング システム エラー 5: ") Then
@@ -104,5 +104,23 @@ STR1:
         End Try
 
 
+    End Sub
+
+    ' Mono's grid sizes its columns to the headers alone (and then shows no text) when it is bound
+    ' while they size themselves or before it has a window: it gets its window first, and the
+    ' sizing is off while it binds and on again after.
+    Private Sub DGV候補バインド(DGV As DataGridView, Table As DataTable)
+        Dim Window As IntPtr = DGV.Handle
+        DGV行高(DGV)
+        Dim Mode As DataGridViewAutoSizeColumnsMode = DGV.AutoSizeColumnsMode
+        DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+        DGV.DataSource = Table
+        DGV.AutoSizeColumnsMode = Mode
+    End Sub
+
+    ' Mono's grid draws no text in a row lower than its font (the input forms' 21-pixel rows hold
+    ' a font 23 pixels high here).
+    Sub DGV行高(DGV As DataGridView)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then DGV.RowTemplate.Height = Math.Max(DGV.RowTemplate.Height, DGV.DefaultCellStyle.Font.Height + 4)
     End Sub
 End Module

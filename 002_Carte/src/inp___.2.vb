@@ -5,6 +5,7 @@ Partial Public Class inpカラー
     Public WithEvents LB11 As Label
 
     Private Sub Inpカラー_Load(sender As Object, e As EventArgs) Handles Me.Load
+        DGV行高(DGV)
         Me.PB11.AllowDrop = True
         Me.PB12.AllowDrop = True
         Me.PB13.AllowDrop = True

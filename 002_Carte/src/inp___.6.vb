@@ -7,6 +7,7 @@ Partial Public Class inpパーマ
     Public WithEvents DGV As System.Windows.Forms.DataGridView
 
     Private Sub Inpパーマ_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        DGV行高(DGV)
 
 
         '2020/10/06

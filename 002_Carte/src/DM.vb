@@ -192,13 +192,15 @@ Public Class DM
         ' "5月3日". With no "年", InStr gives 0 and the whole text is used.
         Dim birth As Integer = InStr(Data顧客.誕生日.Text, "年")
         Dim sBirth As String = Data顧客.誕生日.Text.Substring(birth)
-        Dim days As String = DateDiff(DateInterval.Day, DateTime.Parse(Data顧客.DateZenkai.Text), Date.Now.Date)
+        ' With no last-visit date, the days are left blank instead of parsed.
+        Dim days As String = ""
+        If Len(Data顧客.DateZenkai.Text) <> 0 Then days = DateDiff(DateInterval.Day, DateTime.Parse(Data顧客.DateZenkai.Text), Date.Now.Date)
 
 
         ReadEmailData(M_設定.MailType)
 
         ' These replacements act on what M_設定 holds after ReadEmailData, so they must follow that
-        ' call.
+        ' call, which reads the template afresh for each recipient.
         M_設定.M_SubJect = M_設定.M_SubJect.Replace("$Name$", Data顧客.名前.Text)
         M_設定.M_SubJect = M_設定.M_SubJect.Replace("$Birth$", sBirth)
         M_設定.M_SubJect = M_設定.M_SubJect.Replace("$LastVisit$", Data顧客.DateZenkai.Text)

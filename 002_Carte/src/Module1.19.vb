@@ -611,10 +611,11 @@ Partial Module Module1
                     ' part.
                     DM.DGV(13, i).Value = Zenkai.Substring(0, 10)
                 Catch ex As NullReferenceException
-                    DM.DGV(13, i).Value = ""
+                    DM.DGV(13, i).Value = DBNull.Value
                 End Try
             Else
-                DM.DGV(13, i).Value = ""
+                ' Column 13 is a DateTime column, which takes no empty text.
+                DM.DGV(13, i).Value = DBNull.Value
 
             End If
         Next

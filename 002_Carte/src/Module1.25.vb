@@ -155,10 +155,12 @@ Partial Module Module1
             Dim sjisEnc As Encoding = Encoding.GetEncoding("shift_jis")
             ' ファイルをすべて読み込む場合
             Dim AccLine As String()
+            ' An empty, short or unreadable file gives an empty subject or body, never the last ones.
+            M_SubJect = ""
+            M_Body = ""
             AccLine = File.ReadAllLines(fileName, sjisEnc)
-            If UBound(AccLine, 1) > 1 Then
+            If UBound(AccLine, 1) >= 0 Then
                 M_SubJect = AccLine(0)
-                M_Body = ""
                 Dim ii As Integer = UBound(AccLine, 1)
                 Dim ccl As Integer
                 For ccl = 1 To ii

@@ -185,4 +185,50 @@ Public Class DmTests
         Dim card = Printed(since, "カード 六郎")
         Assert.Contains("8106", card)
     End Sub
+
+    ' DM › 誕生日 表示 for the birth date 11/23, with only the given customers ticked for mail.
+    Private Shared Sub BirthdaySearch(ParamArray ticked() As Integer)
+        Forms.DM.Show()
+        Forms.DM.DM_B_Month1.Text = "11"
+        Forms.DM.DM_B_Month2.Text = "11"
+        Forms.DM.DM_B_Day1.Text = "23"
+        Forms.DM.DM_B_Day2.Text = "23"
+        Forms.DM.DMBirth.PerformClick()
+        For r = 0 To Forms.DM.DGV.RowCount - 1
+            Forms.DM.DGV(1, r).Value = ticked.Contains(CInt(Forms.DM.DGV(0, r).Value))
+        Next
+        Forms.Setメール.SMTP.Text = "127.0.0.1"
+        Forms.Setメール.Port.Text = If(Environment.GetEnvironmentVariable("SMTPSTANDIN_PORT"), "2525")
+        Forms.DM.PureViewBirth.Checked = False
+    End Sub
+
+    ' A customer with no register record: the birthday search lists him with no last visit (表示
+    ' usable again) and his birthday mail is sent.
+    <Fact>
+    Public Sub CustomerWithoutRegisterRecordIsFoundAndMailed()
+        Setup()
+        NewCustomer(8107, "記録 七郎", "1050017", "shichiro@example.jp", 10, 11, 23)
+        Scalar("Account", "DELETE FROM Tbl1 WHERE 番号 = @p0", 8107)
+        BirthdaySearch(8107)
+        Assert.True(Forms.DM.DMBirth.Enabled)
+        Dim row = Enumerable.Range(0, Forms.DM.DGV.RowCount).First(Function(r) CInt(Forms.DM.DGV(0, r).Value) = 8107)
+        Assert.Equal(DBNull.Value, Forms.DM.DGV(13, row).Value)
+        Forms.DM.BirthMail.PerformClick()
+        Assert.Contains("X-Envelope-To: <shichiro@example.jp>", Mailed("shichiro@example.jp"))
+    End Sub
+
+    ' A birthday template of two lines (subject, one body line) gives each recipient his own text.
+    <Fact>
+    Public Sub ShortBirthdayTemplateIsEachRecipientsOwnText()
+        Setup()
+        NewCustomer(8108, "短文 八郎", "1050018", "hachiro@example.jp", 10, 11, 23)
+        NewCustomer(8109, "短文 九郎", "1050019", "kuro@example.jp", 10, 11, 23)
+        File.WriteAllText(MailDir & "誕生日.dat", "お誕生日おめでとうございます" & vbCrLf & "$Name$様" & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
+        BirthdaySearch(8108, 8109)
+        Forms.DM.BirthMail.PerformClick()
+        For Each m In {"hachiro@example.jp 八郎様", "kuro@example.jp 九郎様"}
+            Dim mail = Mailed(m.Split(" "c)(0))
+            Assert.Contains("短文 " & m.Split(" "c)(1), Text.Encoding.UTF8.GetString(Convert.FromBase64String(mail.Substring(mail.IndexOf(vbCrLf & vbCrLf)))))
+        Next
+    End Sub
 End Class

@@ -339,7 +339,6 @@ Public Class カルテ
         My.Forms.setDM.MdiParent = Me
         My.Forms.setDM.Top = My.Forms.Dataカット.Top
         My.Forms.setDM.Left = 0
-        My.Forms.setDM.Height = My.Forms.Dataカット.Height
 
         My.Forms.frm候補.MdiParent = Me
 
@@ -819,7 +818,6 @@ ChkSql:
     Private Sub DM印刷設定ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DM印刷設定.Click
         My.Forms.setDM.Top = My.Forms.Dataカット.Top
         My.Forms.setDM.Left = My.Forms.Dataカット.Left
-        My.Forms.setDM.Height = My.Forms.Dataカット.Height
         My.Forms.setDM.Width = My.Forms.Dataカット.Width
         My.Forms.setDM.MdiParent = Me
         My.Forms.setDM.Show()

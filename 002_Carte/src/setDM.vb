@@ -77,10 +77,10 @@ System.Text.StringBuilder, ByRef size As Integer) As Boolean
 
         DrawImage(True, 前回来店日.Checked)
 
-        ' The form takes the position and size of Dataカット.
+        ' The form takes the position and width of Dataカット. It keeps its own height, which
+        ' under Mono's larger scaling is more than Dataカット's and holds the printer choice.
         Me.Top = Dataカット.Top
         Me.Left = Dataカット.Left
-        Me.Height = Dataカット.Height
         Me.Width = Dataカット.Width
 
 
@@ -172,7 +172,7 @@ System.Text.StringBuilder, ByRef size As Integer) As Boolean
         M_Left.Text = My.Settings.Card_M_Left
         M_Right.Text = My.Settings.Card_M_Right
         M_Buttom.Text = My.Settings.Card_M_Buttom
-        PrintDocument1.PrinterSettings.PrinterName = My.Settings.DM_prn_Name
+        If My.Settings.DM_prn_Name <> "" Then PrintDocument1.PrinterSettings.PrinterName = My.Settings.DM_prn_Name
 
         PrnPosX.Text = My.Settings.DM_PosX
         PrnPosY.Text = My.Settings.DM_PosY
@@ -509,7 +509,7 @@ L0:
         Debug.Print(PrintDocument1.PrinterSettings.PaperSizes.ToString())
 
         Try
-            PrintDocument1.PrinterSettings.PrinterName = prnName.Text
+            If prnName.Text <> "" Then PrintDocument1.PrinterSettings.PrinterName = prnName.Text
         Catch ex As Exception
 
         End Try

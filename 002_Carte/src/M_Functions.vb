@@ -855,4 +855,23 @@ Module M_Functions
         Return strSei
     End Function
 
+    ' Text on the millimetre pages (postcard, customer card, receipt and their previews). Mono's
+    ' DrawString takes its point in device units whatever the page unit (only the world transform
+    ' moves it in page units), and on a printer page, whose device unit there is the point, it draws
+    ' the font 4/3 too large, sized in pixels of 1/96 inch; its MeasureString answers in those
+    ' pixels. These two draw and measure in millimetres on Windows and under Mono alike.
+    Public Sub MmDrawString(g As Graphics, s As String, font As Font, brush As Brush, x As Single, y As Single)
+        Dim state = g.Save()
+        g.TranslateTransform(x, y)
+        ' Under Mono only a printer page has an empty visible clip.
+        If g.IsVisibleClipEmpty Then g.ScaleTransform(0.75, 0.75)
+        g.DrawString(s, font, brush, 0, 0)
+        g.Restore(state)
+    End Sub
+
+    Public Function MmTextWidth(g As Graphics, s As String, font As Font) As Single
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return g.MeasureString(s, font).Width
+        Return g.MeasureString(s, font).Width * 25.4 / 96
+    End Function
+
 End Module

@@ -207,7 +207,10 @@ System.Text.StringBuilder, ByRef size As Integer) As Boolean
         ByVal sender As Object, ByVal e As PrintPageEventArgs) _
             Handles PrintDocument1.PrintPage
 
-        ' All coordinates and sizes in this handler are in millimetres.
+        '部分的にイメージで印刷
+        ' MarginBounds is in hundredths of an inch, the page unit until the next line.
+        e.Graphics.DrawImage(PictureBox1.Image, e.MarginBounds)
+        ' All other coordinates and sizes in this handler are in millimetres.
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
 
 
@@ -217,9 +220,6 @@ System.Text.StringBuilder, ByRef size As Integer) As Boolean
 
         PD_Out.PageSettings.Margins = New Margins(Val(M_Left.Text), Val(M_Right.Text), Val(M_Top.Text), Val(M_Buttom.Text) _
 )
-
-        '部分的にイメージで印刷
-        e.Graphics.DrawImage(PictureBox1.Image, e.MarginBounds)
 
         Dim Name_X As Integer = 0
         Dim Name_Y As Integer = 0
@@ -254,37 +254,37 @@ System.Text.StringBuilder, ByRef size As Integer) As Boolean
 
         ' Digits sit 0, 7 and 14 mm right of asPoint, then 23, 30, 36 and 42. With asPoint 40, the
         ' fourth digit starts at 63 mm.
-        e.Graphics.DrawString(tText.Substring(0, 1), _
+        MmDrawString(e.Graphics, tText.Substring(0, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint, _
                         zPoint)
-        e.Graphics.DrawString(tText.Substring(1, 1), _
+        MmDrawString(e.Graphics, tText.Substring(1, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 7, _
                         zPoint)
-        e.Graphics.DrawString(tText.Substring(2, 1), _
+        MmDrawString(e.Graphics, tText.Substring(2, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 14, _
                         zPoint)
-        e.Graphics.DrawString(tText.Substring(3, 1), _
+        MmDrawString(e.Graphics, tText.Substring(3, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 23, _
                         zPoint)
-        e.Graphics.DrawString(tText.Substring(4, 1), _
+        MmDrawString(e.Graphics, tText.Substring(4, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 30, _
                         zPoint)
-        e.Graphics.DrawString(tText.Substring(5, 1), _
+        MmDrawString(e.Graphics, tText.Substring(5, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 36, _
                         zPoint)
-        e.Graphics.DrawString(tText.Substring(6, 1), _
+        MmDrawString(e.Graphics, tText.Substring(6, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 42, _
@@ -316,7 +316,7 @@ L0:
             ' Prefixes run from 1 to Len - 1, so a text of zero or one character is never split.
             For i As Integer = 1 To Len(add(l)) - 1
                 a = add(l).Substring(0, i)
-                If e.Graphics.MeasureString(a, fntAdd).Width + Name_X > PD_Width Then
+                If MmTextWidth(e.Graphics, a, fntAdd) + Name_X > PD_Width Then
                     buttomChar = i
                     bar_Y = Len(add(l)) - buttomChar
                     add(l + 1) = add(l).Substring(i, bar_Y)
@@ -351,16 +351,16 @@ L0:
             End If
         Loop
 
-        e.Graphics.DrawString(add(0), fntAdd, Brushes.Black, Name_X + 0.0, Name_Y + 0.0)
+        MmDrawString(e.Graphics, add(0), fntAdd, Brushes.Black, Name_X + 0.0, Name_Y + 0.0)
 
         If Len(add(1)) <> 0 Then
             Name_Y = Name_Y + Hoge
-            e.Graphics.DrawString(add(1), fntAdd, Brushes.Black, Name_X + 0.0, Name_Y + 0.0)
+            MmDrawString(e.Graphics, add(1), fntAdd, Brushes.Black, Name_X + 0.0, Name_Y + 0.0)
         End If
 
         If Len(add(2)) <> 0 Then
             Name_Y = Name_Y + Hoge
-            e.Graphics.DrawString(add(2), fntAdd, Brushes.Black, Name_X + 0.0, Name_Y + 0.0)
+            MmDrawString(e.Graphics, add(2), fntAdd, Brushes.Black, Name_X + 0.0, Name_Y + 0.0)
         End If
 
 
@@ -370,7 +370,7 @@ L0:
 
         Do
             fnt3 = New Font(My.Settings.Font_Name.Name, TextWidthX, My.Settings.Font_Name.Style)
-            If e.Graphics.MeasureString(Atena.Text, fnt3).Width + Name_X > PD_Width Then
+            If MmTextWidth(e.Graphics, Atena.Text, fnt3) + Name_X > PD_Width Then
                 TextWidthX = TextWidthX - 1
                 If TextWidthX < 8 Then
                     Exit Do
@@ -384,7 +384,7 @@ L0:
         ' The name goes two address line heights below the last address line drawn.
         Name_Y = Name_Y + (Hoge * 2)
 
-        e.Graphics.DrawString(Atena.Text, fnt3, Brushes.Black, Name_X + 0.0, Name_Y + 0.0)
+        MmDrawString(e.Graphics, Atena.Text, fnt3, Brushes.Black, Name_X + 0.0, Name_Y + 0.0)
 
 
         ' 前回来店日
@@ -420,7 +420,7 @@ L0:
             HogeRaiten = fntSpan.GetHeight(e.Graphics)
             ' The visit line goes three of its own line heights below the name.
             Name_Y = Name_Y + HogeRaiten * 3
-            e.Graphics.DrawString(RaitenSpan.Text, fntSpan, Brushes.Black, Name_X + 0.0, Name_Y)
+            MmDrawString(e.Graphics, RaitenSpan.Text, fntSpan, Brushes.Black, Name_X + 0.0, Name_Y)
         End If
 
     End Sub
@@ -627,37 +627,37 @@ L0:
         ' A postal code shorter than seven characters stops the digits here without an error. The
         ' preview then shows only the digits drawn so far.
         Try
-        g.DrawString(tText.Substring(0, 1), _
+        MmDrawString(g, tText.Substring(0, 1), _
                                 My.Settings.DM_Zip_Font, _
                                 Brushes.Black, _
                                 asPoint, _
                                 zPoint)
-        g.DrawString(tText.Substring(1, 1), _
+        MmDrawString(g, tText.Substring(1, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 7, _
                         zPoint)
-        g.DrawString(tText.Substring(2, 1), _
+        MmDrawString(g, tText.Substring(2, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 14, _
                         zPoint)
-        g.DrawString(tText.Substring(3, 1), _
+        MmDrawString(g, tText.Substring(3, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 23, _
                         zPoint)
-        g.DrawString(tText.Substring(4, 1), _
+        MmDrawString(g, tText.Substring(4, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 30, _
                         zPoint)
-        g.DrawString(tText.Substring(5, 1), _
+        MmDrawString(g, tText.Substring(5, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 36, _
                         zPoint)
-        g.DrawString(tText.Substring(6, 1), _
+        MmDrawString(g, tText.Substring(6, 1), _
                         My.Settings.DM_Zip_Font, _
                         Brushes.Black, _
                         asPoint + 42, _
@@ -721,7 +721,7 @@ L0:
 
             For i As Integer = 1 To Len(add(l)) - 1
                 a = add(l).Substring(0, i)
-                If g.MeasureString(a, fntAdd).Width + Namae_X > PD_Width Then
+                If MmTextWidth(g, a, fntAdd) + Namae_X > PD_Width Then
                     buttomChar = i
                     bar_Y = Len(add(l)) - buttomChar
                     add(l + 1) = add(l).Substring(i, bar_Y)
@@ -752,15 +752,15 @@ L0:
 
         ' The first line uses the stored font at its full size. Lines two and three use fntAdd,
         ' which may be smaller after shrinking.
-        g.DrawString(add(0), My.Settings.Font_ADD, Brushes.Black, Namae_X + 0.0, Name_Y + 0.0)
+        MmDrawString(g, add(0), My.Settings.Font_ADD, Brushes.Black, Namae_X + 0.0, Name_Y + 0.0)
 
         If Len(add(1)) <> 0 Then
             Name_Y = Name_Y + Hoge
-            g.DrawString(add(1), fntAdd, Brushes.Black, Namae_X + 0.0, Name_Y + 0.0)
+            MmDrawString(g, add(1), fntAdd, Brushes.Black, Namae_X + 0.0, Name_Y + 0.0)
         End If
         If Len(add(2)) <> 0 Then
             Name_Y = Name_Y + Hoge
-            g.DrawString(add(2), fntAdd, Brushes.Black, Namae_X + 0.0, Name_Y + 0.0)
+            MmDrawString(g, add(2), fntAdd, Brushes.Black, Namae_X + 0.0, Name_Y + 0.0)
         End If
 
         ' The honorific is appended here, so Atena.Text already includes it when printed.
@@ -772,7 +772,7 @@ L0:
             fnt3 = New Font(My.Settings.Font_Name.Name, TextWidthX, My.Settings.Font_Name.Style)
             ' Line spacing for the name step comes from the address font, not the name font.
             Hoge = fntAdd.GetHeight(g)
-            If g.MeasureString(Atena.Text, fnt3).Width + Namae_X > PD_Width Then
+            If MmTextWidth(g, Atena.Text, fnt3) + Namae_X > PD_Width Then
                 TextWidthX = TextWidthX - 1
                 If TextWidthX < 8 Then
                     Exit Do
@@ -785,7 +785,7 @@ L0:
 
         Name_Y = Name_Y + (Hoge * 2)
 
-        g.DrawString(Atena.Text, fnt3, Brushes.Black, Namae_X + 0.0, Name_Y + 0.0)
+        MmDrawString(g, Atena.Text, fnt3, Brushes.Black, Namae_X + 0.0, Name_Y + 0.0)
 
         If DateSpan Then
             Dim FontSize_Raiten As Integer
@@ -815,7 +815,7 @@ L0:
 
             HogeRaiten = fntSpan.GetHeight(g)
             Name_Y = Name_Y + HogeRaiten * 3
-            g.DrawString(RaitenSpan.Text, fntSpan, Brushes.Black, Namae_X + 0.0, Name_Y)
+            MmDrawString(g, RaitenSpan.Text, fntSpan, Brushes.Black, Namae_X + 0.0, Name_Y)
         End If
 
         ' The Graphics is released before the bitmap is handed to the PictureBox.

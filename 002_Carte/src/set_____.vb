@@ -57,13 +57,13 @@ Public Class setカード印字
 
         Debug.Print(NamePos.Value)
         FontHeight = g.MeasureString(Num.Text, My.Settings.Card_Num_Font).Height
-        FontWidth = g.MeasureString(Num.Text, My.Settings.Card_Num_Font).Width
+        FontWidth = MmTextWidth(g, Num.Text, My.Settings.Card_Num_Font)
         ' The vertical position is the scroll value doubled, in millimetres. For example, offset 3
         ' and NamePos 20 give y = 3 + 40 = 43 mm. The horizontal bar value is added undoubled.
-        g.DrawString(Num.Text, My.Settings.Card_Num_Font, Brushes.Black, sPosX + NamePosH.Value, sPosY + (NamePos.Value * 2))
+        MmDrawString(g, Num.Text, My.Settings.Card_Num_Font, Brushes.Black, sPosX + NamePosH.Value, sPosY + (NamePos.Value * 2))
         ' The name starts where the measured number ends, so the two read as one line whatever the
         ' number font.
-        g.DrawString(Namae.Text, My.Settings.Card_Name_Font, Brushes.Black, sPosX + FontWidth + NamePosH.Value, sPosY + NamePos.Value * 2)
+        MmDrawString(g, Namae.Text, My.Settings.Card_Name_Font, Brushes.Black, sPosX + FontWidth + NamePosH.Value, sPosY + NamePos.Value * 2)
         PictureBox1.Image = i
         My.Settings.Save()
         DrawImageEnabled.Enabled = False
@@ -309,15 +309,16 @@ Public Class setカード印字
 
         'フォントのインチあたりの間隔を求める
         Dim lineInch As Single = fe2.GetHeight(e.Graphics)
+        ' The preview bitmap, guide lines and black text included, is stretched into the margin
+        ' rectangle (hundredths of an inch, the page unit until the next line). The green text is
+        ' then drawn over it.
+        e.Graphics.DrawImage(PictureBox1.Image, e.MarginBounds)
         'Graphicsオブジェクトの単位をミリメートルにする
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
         Dim psd As New PageSetupDialog 'インスタンスを生成
         psd.EnableMetric = True
         psd.Document = New PrintDocument
         psd.PageSettings.Margins = New System.Drawing.Printing.Margins(Val(M_Left.Text), Val(M_Right.Text), Val(M_Top.Text), Val(M_Buttom.Text))
-        ' The preview bitmap, guide lines and black text included, is stretched into the margin
-        ' rectangle. The green text is then drawn over it.
-        e.Graphics.DrawImage(PictureBox1.Image, e.MarginBounds)
 
         '名称
         If My.Settings.Card_Num_Font Is Nothing Then
@@ -333,9 +334,9 @@ Public Class setカード印字
         Namae.Text = Data顧客.名前.Text
 
         Debug.Print(NamePos.Value)
-        Dim FontWidth = e.Graphics.MeasureString(Num.Text, My.Settings.Card_Num_Font).Width
-        e.Graphics.DrawString(Num.Text, My.Settings.Card_Num_Font, Brushes.Green, Int(PrnPosX.Text) + NamePosH.Value, Int(PrnPosY.Text) + (NamePos.Value * 2))
-        e.Graphics.DrawString(Namae.Text, My.Settings.Card_Name_Font, Brushes.Green, Int(PrnPosX.Text) + FontWidth + NamePosH.Value, Int(PrnPosY.Text) + NamePos.Value * 2)
+        Dim FontWidth = MmTextWidth(e.Graphics, Num.Text, My.Settings.Card_Num_Font)
+        MmDrawString(e.Graphics, Num.Text, My.Settings.Card_Num_Font, Brushes.Green, Int(PrnPosX.Text) + NamePosH.Value, Int(PrnPosY.Text) + (NamePos.Value * 2))
+        MmDrawString(e.Graphics, Namae.Text, My.Settings.Card_Name_Font, Brushes.Green, Int(PrnPosX.Text) + FontWidth + NamePosH.Value, Int(PrnPosY.Text) + NamePos.Value * 2)
         My.Settings.Save()
 
     End Sub

@@ -43,7 +43,8 @@ Public Class RegisterTests
         Assert.Equal(Today, CDate(Scalar("顧客データ", "SELECT 前回来店日 FROM T_顧客情報 WHERE 番号 = @p0", 9901)))
         Assert.Equal(5000, CInt(Scalar("Account", "SELECT kingaku1 FROM Tbl1 WHERE 番号 = @p0", 9901)))
 
-        ' The name line moves right by the offset (from 25 pt with none).
+        ' The name line moves right by the offset in millimetres: 30 mm is 85 pt, after which come
+        ' its leading spaces (19 pt).
         Dim x As Double = 0
         For i = 1 To 60
             For Each pdf In IO.Directory.GetFiles(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"), "*.pdf").Where(Function(f) IO.File.GetLastWriteTime(f) >= since)
@@ -54,7 +55,7 @@ Public Class RegisterTests
             If x > 0 Then Exit For
             Threading.Thread.Sleep(500)
         Next
-        Assert.InRange(x, 50, 120)
+        Assert.InRange(x, 95, 115)
     End Sub
 
     ' Rounding rule 7 (10の位を0：切り上げ) raises any amount past a round hundred: 1201 yen is 1300.

@@ -122,6 +122,22 @@ Public Class DmTests
         Assert.Contains("来店促進", CStr(Scalar("DM", "SELECT 種別1 FROM T_DM WHERE 番号 = @p0", 8103)))
     End Sub
 
+    ' DM › 誕生日 表示 for one birth date, with only the given customers ticked, and the SMTP
+    ' stand-in as Setメール's server.
+    Private Shared Sub BirthdaySearch(month As Integer, day As Integer, ParamArray ticked() As Integer)
+        Forms.Setメール.SMTP.Text = "127.0.0.1"
+        Forms.Setメール.Port.Text = If(Environment.GetEnvironmentVariable("SMTPSTANDIN_PORT"), "2525")
+        Forms.DM.Show()
+        Forms.DM.DM_B_Month1.Text = month
+        Forms.DM.DM_B_Month2.Text = month
+        Forms.DM.DM_B_Day1.Text = day
+        Forms.DM.DM_B_Day2.Text = day
+        Forms.DM.DMBirth.PerformClick()
+        For r = 0 To Forms.DM.DGV.RowCount - 1
+            Forms.DM.DGV(1, r).Value = ticked.Contains(CInt(Forms.DM.DGV(0, r).Value))
+        Next
+    End Sub
+
     ' DM › 誕生日 表示 finds the birthday range; with its プレビュー ticked, DM_PureView shows the
     ' birthday mail and 送信して閉じる sends it and logs "誕生日" on the recipient.
     <Fact>
@@ -129,17 +145,7 @@ Public Class DmTests
         Setup()
         NewCustomer(8104, "誕生 四郎", "1050014", "shiro@example.jp", 10, 2, 29)
         File.WriteAllText(MailDir & "誕生日.dat", "$Name$様 お誕生日おめでとうございます" & vbCrLf & "$Birth$のお誕生日に" & vbCrLf & "プレゼントをご用意しました。" & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
-        Forms.Setメール.SMTP.Text = "127.0.0.1"
-        Forms.Setメール.Port.Text = If(Environment.GetEnvironmentVariable("SMTPSTANDIN_PORT"), "2525")
-        Forms.DM.Show()
-        Forms.DM.DM_B_Month1.Text = "2"
-        Forms.DM.DM_B_Month2.Text = "2"
-        Forms.DM.DM_B_Day1.Text = "29"
-        Forms.DM.DM_B_Day2.Text = "29"
-        Forms.DM.DMBirth.PerformClick()
-        For r = 0 To Forms.DM.DGV.RowCount - 1
-            Forms.DM.DGV(1, r).Value = (Forms.DM.DGV(0, r).Value IsNot Nothing AndAlso CInt(Forms.DM.DGV(0, r).Value) = 8104)
-        Next
+        BirthdaySearch(2, 29, 8104)
         Forms.DM.PureView.Checked = False
         Forms.DM.PureViewBirth.Checked = True
         Forms.DM.BirthMail.PerformClick()
@@ -186,22 +192,6 @@ Public Class DmTests
         Assert.Contains("8106", card)
     End Sub
 
-    ' DM › 誕生日 表示 for the birth date 11/23, with only the given customers ticked for mail.
-    Private Shared Sub BirthdaySearch(ParamArray ticked() As Integer)
-        Forms.DM.Show()
-        Forms.DM.DM_B_Month1.Text = "11"
-        Forms.DM.DM_B_Month2.Text = "11"
-        Forms.DM.DM_B_Day1.Text = "23"
-        Forms.DM.DM_B_Day2.Text = "23"
-        Forms.DM.DMBirth.PerformClick()
-        For r = 0 To Forms.DM.DGV.RowCount - 1
-            Forms.DM.DGV(1, r).Value = ticked.Contains(CInt(Forms.DM.DGV(0, r).Value))
-        Next
-        Forms.Setメール.SMTP.Text = "127.0.0.1"
-        Forms.Setメール.Port.Text = If(Environment.GetEnvironmentVariable("SMTPSTANDIN_PORT"), "2525")
-        Forms.DM.PureViewBirth.Checked = False
-    End Sub
-
     ' A customer with no register record: the birthday search lists him with no last visit (表示
     ' usable again) and his birthday mail is sent.
     <Fact>
@@ -209,7 +199,8 @@ Public Class DmTests
         Setup()
         NewCustomer(8107, "記録 七郎", "1050017", "shichiro@example.jp", 10, 11, 23)
         Scalar("Account", "DELETE FROM Tbl1 WHERE 番号 = @p0", 8107)
-        BirthdaySearch(8107)
+        BirthdaySearch(11, 23, 8107)
+        Forms.DM.PureViewBirth.Checked = False
         Assert.True(Forms.DM.DMBirth.Enabled)
         Dim row = Enumerable.Range(0, Forms.DM.DGV.RowCount).First(Function(r) CInt(Forms.DM.DGV(0, r).Value) = 8107)
         Assert.Equal(DBNull.Value, Forms.DM.DGV(13, row).Value)
@@ -224,7 +215,8 @@ Public Class DmTests
         NewCustomer(8108, "短文 八郎", "1050018", "hachiro@example.jp", 10, 11, 23)
         NewCustomer(8109, "短文 九郎", "1050019", "kuro@example.jp", 10, 11, 23)
         File.WriteAllText(MailDir & "誕生日.dat", "お誕生日おめでとうございます" & vbCrLf & "$Name$様" & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
-        BirthdaySearch(8108, 8109)
+        BirthdaySearch(11, 23, 8108, 8109)
+        Forms.DM.PureViewBirth.Checked = False
         Forms.DM.BirthMail.PerformClick()
         For Each m In {"hachiro@example.jp 八郎様", "kuro@example.jp 九郎様"}
             Dim mail = Mailed(m.Split(" "c)(0))

@@ -479,8 +479,11 @@ Partial Public Class 予約表
 
         担当呼出()
         ' Page n of Page_Max (5) shows stylists (n - 1) * 6 + 1 to n * 6, two columns each from 2.
+        ' The other pages' columns also go to the end, so the page's come right after ID and 時間割:
+        ' Mono scrolls a clicked row's cell into view by its place among all columns, hidden too.
         For c = 2 To DGV.ColumnCount - 1
             DGV.Columns(c).Visible = (c - 2) \ 12 + 1 = Page
+            If Not DGV.Columns(c).Visible Then DGV.Columns(c).DisplayIndex = DGV.ColumnCount - 1
         Next
 
         DataMess.BackgroundWorker1.CancelAsync()

@@ -23,6 +23,14 @@ Public Class ReservationTests
         GetType(予約表).GetMethod("DGV_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.DGV, New DataGridViewCellEventArgs(col, row)})
     End Sub
 
+    ' A left click in the middle of a grid cell, as the mouse delivers it to the grid.
+    Private Shared Sub MouseClick(f As 予約表, cell As Drawing.Rectangle)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
+        For Each m In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DGV, {e})
+        Next
+    End Sub
+
     ' Enter typed into a box of the form (its KeyPress handler).
     Private Shared Sub PressEnter(f As 予約表, handler As String, box As TextBox)
         GetType(予約表).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {box, New KeyPressEventArgs(ChrW(13))})
@@ -81,6 +89,27 @@ Public Class ReservationTests
         Assert.Equal("9951:予約 太郎 様", f.DGV(2, 0).Value)
         Assert.Contains("1:カット", f.DGV(3, 0).Value.ToString)
         Assert.Equal("9951:予約 太郎 様", Scalar("Reserv\2031\1-13", "SELECT 顧客名1 FROM T_Yoyaku WHERE ID = 1"))
+    End Sub
+
+    ' On the second page of stylists (＋) a click on stylist 8's empty cell in another row books it
+    ' there: the grid stays put under the pointer (Mono scrolled it, ID and 時間割 out of view), and
+    ' the menu chosen is saved beside the name in 顧客名8.
+    <Fact>
+    Public Sub BookingOnSecondPageStaysInClickedColumn()
+        File.Delete(Path.Combine(TestDataReserv(), "2031/1-23.mdf"))
+        ReziKoumoku(1) = "カット"
+        ReziSyubetu(1) = "+込"
+        Forms.Data顧客.No.Text = "9954"
+        Forms.Data顧客.名前.Text = "二頁 花子"
+        Dim f = OpenOn(#1/23/2031#)
+        f.Page.Text = "1"
+        f.PageP.PerformClick()
+        Dim cell = f.DGV.GetCellDisplayRectangle(16, 1, False)
+        MouseClick(f, cell)
+        Assert.Equal(16, f.DGV.HitTest(cell.X + 1, cell.Y + 1).ColumnIndex)
+        f.Order.SelectedIndex = 0
+        Assert.Equal("9954:二頁 花子 様", Scalar("Reserv\2031\1-23", "SELECT 顧客名8 FROM T_Yoyaku WHERE ID = 2"))
+        Assert.Contains("1:カット", Scalar("Reserv\2031\1-23", "SELECT オーダー8 FROM T_Yoyaku WHERE ID = 2").ToString)
     End Sub
 
     ' 予約の削除, a click on the booking and Yes clear it in the grid and in the day's file.

@@ -147,7 +147,7 @@ Partial Public Class 予約表
     ''' The encrypted password is assigned before the login test and stays in memory even when it
     ''' fails; it is saved to disk only on success. YoyakuQuit runs either way.
     ''' </summary>
-    Private Sub YoyakuMail_Chk_Click(sender As Object, e As EventArgs)
+    Private Sub YoyakuMail_Chk_Click(sender As Object, e As EventArgs) Handles YoyakuMail_Chk.Click
         My.Settings.Yoyaku_Pass = EncryptString(PassWord.Text, pswd1)
         If YoyakuLogin() = True Then
             My.Settings.Save()

@@ -730,8 +730,11 @@ ChkSql:
         My.Forms.inpレジ.Top = My.Forms.Dataカット.Top
         My.Forms.inpレジ.Left = 0
         My.Forms.inpレジ.Height = My.Forms.Dataカット.Height
-        My.Forms.inpレジ.Width = My.Forms.Dataカット.Width
         My.Forms.inpレジ.FormBorderStyle = FormBorderStyle.None
+        ' The register fills the place left of the memo pane, as wide as its own layout (under Mono
+        ' Dataカット is drawn wider than that place). The width comes after the border, since Mono
+        ' widens a borderless MDI child each time its border is set.
+        My.Forms.inpレジ.Width = My.Forms.Dataメモ.Left
         My.Forms.inpレジ.RaitenMiraiten.Visible = False
         My.Forms.inpレジ.ToolStripCopy.Visible = True
         My.Forms.inpレジ.ToolStripGo_Zero.Visible = True

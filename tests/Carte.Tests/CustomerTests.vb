@@ -32,6 +32,16 @@ Public Class CustomerTests
         Assert.True(Forms.Data履歴.Visible And Forms.Dataカット.Visible And Forms.Data家族.Visible)
     End Sub
 
+    ' 会計 › 会計 (F11) puts the register in Dataカット's place, no wider than the room left of the
+    ' memo pane, so that 保存 and 中止 at the right end of its bars are not under that pane.
+    <Fact>
+    Public Sub RegisterFitsLeftOfMemoPane()
+        StartCarte()
+        Forms.カルテ.レジ.PerformClick()
+        Assert.InRange(Forms.inpレジ.Right, 1, Forms.Dataメモ.Left)
+        Forms.inpレジ.中止.PerformClick()
+    End Sub
+
     ' 顧客データ › 新規/修正 gives inp顧客 an unused number; a name already used warns, the zip fills
     ' the address from T_Zip, and 保存 stores the customer and shows it in Data顧客; a customer
     ' loaded again by its number is edited without losing its visit count.

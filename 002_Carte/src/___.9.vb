@@ -780,6 +780,10 @@ ChkSql:
     Private Sub 支払領収ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 支払領収.Click
         My.Forms.Inp支出.Title.Text = "領収処理"
         My.Forms.Inp支出.Show()
+        ' Under Mono Show puts an MDI child that exists already first among the panes without
+        ' raising its window, so BringToFront alone finds nothing to do: it goes to the back first.
+        My.Forms.Inp支出.SendToBack()
+        My.Forms.Inp支出.BringToFront()
     End Sub
 
 

@@ -38,6 +38,7 @@ Public Class LoginForm
                 Inp支出.Height = Inp支出.Height + 50
                 Inp支出.Width = Inp支出.Width + 12
                 Inp支出.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+                切り離した画面を隠す()
 
                 ' Lets pending show, hide and layout messages run before the date fields are
                 ' filled and the view's click handler loads data.
@@ -78,6 +79,7 @@ Public Class LoginForm
                 Inp支出.Height = Inp支出.Height + 50
                 Inp支出.Width = Inp支出.Width + 12
                 Inp支出.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+                切り離した画面を隠す()
 
                 Application.DoEvents()
 
@@ -110,6 +112,7 @@ Public Class LoginForm
                 Inp支出.Height = Inp支出.Height + 50
                 Inp支出.Width = Inp支出.Width + 10
                 Inp支出.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+                切り離した画面を隠す()
 
                 会計.Nen.Text = Now.Year.ToString
                 会計.Tuki.Text = Now.Month.ToString
@@ -131,6 +134,20 @@ Public Class LoginForm
 err1:
         カルテ.WindowState = FormWindowState.Minimized
         Me.Close()
+    End Sub
+
+    ' Under Mono a form taken out of the MDI area gets a new window that is on screen although the
+    ' form counts as hidden, so Hide does nothing and it stays over 会計. inpレジ goes below the
+    ' screens (会計 places it before it shows it); Inp支出 is shown and hidden again (Mono's MDI
+    ' manager throws on that showing). inpレジ is not shown here: under Mono its Load would run again.
+    Private Sub 切り離した画面を隠す()
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return
+        inpレジ.Top = AllScreenMaxHeight() + 1
+        Try
+            Inp支出.Show()
+        Catch ex As Exception
+        End Try
+        Inp支出.Hide()
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click

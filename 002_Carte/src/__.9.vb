@@ -364,6 +364,7 @@ Partial Public Class 会計
         If Theme.Text <> "　月報　" Then 月報_Click(Nothing, Nothing)
         担当別印刷()
         月報印刷.BackgroundImage = Ggray_Rev
+        Me.Enabled = True
     End Sub
     Private Sub 按分_TextChanged(sender As Object, e As EventArgs) Handles 按分.TextChanged
 

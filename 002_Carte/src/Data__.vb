@@ -99,6 +99,22 @@ LOOP_POINT:
         NikkeiToDGV()
     End Sub
 
+    ' The ± buttons step the year and month as 会計's do; 月の変更 then computes that month.
+    Private Sub NenP_Click(sender As Object, e As EventArgs) Handles NenP.Click
+        Nen.Text = Val(Nen.Text) + 1
+    End Sub
+    Private Sub NenM_Click(sender As Object, e As EventArgs) Handles NenM.Click
+        Nen.Text = Val(Nen.Text) - 1
+    End Sub
+    Private Sub TukiP_Click(sender As Object, e As EventArgs) Handles TukiP.Click
+        Tuki.Text = Val(Tuki.Text) + 1
+        If Val(Tuki.Text) > 12 Then Tuki.Text = "1"
+    End Sub
+    Private Sub TukiM_Click(sender As Object, e As EventArgs) Handles TukiM.Click
+        Tuki.Text = Val(Tuki.Text) - 1
+        If Val(Tuki.Text) < 1 Then Tuki.Text = "12"
+    End Sub
+
 
     Private Sub 印刷_Click(sender As System.Object, e As System.EventArgs) Handles 印刷.Click
 

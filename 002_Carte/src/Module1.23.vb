@@ -26,17 +26,20 @@ Partial Module Module1
 
         Dim PCT As String
         PCT = F_Year & "\" & F_Month
+        Dim IDXX As Integer
+        For IDXX = 1 To 31
+            Nikkei(IDXX) = 0
+        Next
         '月度の ジャーナル を計算
         If IO.File.Exists(JurnalDir & PCT & ".mdf") Then
         Else
             ' With no journal file, the sales loop is skipped. Sales then add nothing to
-            ' SouGoukei, which was reset above.
+            ' SouGoukei or the day totals, which were reset above.
             GoTo 月度計算
         End If
 
         Dim i, j, jj As Integer
         Dim seikyuu8, seikyuu1, Tekiyou1 As String
-        Dim IDXX As Integer
         ' The loop ends only when the connection opens. ChkSql runs between attempts.
         Do
             cnJ.ConnectionString = SQL_FN_Dir & "Jurnal\" & PCT & SQL_FN_Ext
@@ -61,9 +64,6 @@ Partial Module Module1
         seikyuu1 = ""
         Tekiyou1 = ""
 
-        For IDXX = 1 To 31
-            Nikkei(IDXX) = 0
-        Next
         SouGoukei = 0
 
         jj = 0

@@ -11,6 +11,9 @@ Public Class ReVisitRate
 
         SetPrnProp2()
         TantouToDGV("ReVisitRate")
+        ' Under Mono the staff column keeps the width it got while empty (5 pixels), so a click on
+        ' a name fell beside it, on no cell: it is sized to the names.
+        DGV.AutoResizeColumns()
         ' The grid has a fixed 37 rows, written in order by GetData; the 36 months fit.
         DgvReVisit.RowCount = 37
         DgvReVisit.AllowUserToResizeColumns = False

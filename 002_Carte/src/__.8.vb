@@ -54,9 +54,9 @@ Partial Public Class 会計
             Message_Show(ex.Message)
         End Try
 
-        ' Ids 0 to 179 give 30 blocks of six rows. The cleared table means every d column starts
-        ' NULL, and Val reads a NULL cell as 0 below.
-        For j As Integer = 0 To 179
+        ' Ids 0 to 185 give 31 blocks of six rows: 担当なし and staff 1 to 30. The cleared table
+        ' means every d column starts NULL, and Val reads a NULL cell as 0 below.
+        For j As Integer = 0 To 185
             sqlComm2.CommandText = "INSERT INTO Tot (ID) VALUES('" & j.ToString & "')"
             Try
                 sqlComm2.ExecuteScalar()
@@ -169,10 +169,10 @@ Partial Public Class 会計
             End Try
 
 
-            ' A receipt with no main staff is booked to staff number 1.
+            ' A receipt with no main staff is booked to block 0, 担当なし.
             If Len(TantouT) = 0 Then
                 TantouT = ""
-                Tantou_No = 1
+                Tantou_No = 0
             Else
                 Tantou_No = GetTantouNum(TantouT)
 
@@ -254,10 +254,10 @@ Partial Public Class 会計
 
             sqlComm2.Connection = cn2
             Debug.Print(Tantou_No)
-            ' Tot holds six rows per staff number, from (n - 1) * 6: +0 amount and +1 count under
+            ' Tot holds six rows per staff number, from n * 6: +0 amount and +1 count under
             ' the receipt's main staff, +2 and +3 under the register staff, +4 and +5 under the
-            ' assistant. For example, staff 3 uses Ids 12 to 17.
-            Dim TantouPointer As Integer = (Tantou_No - 1) * 6
+            ' assistant. For example, staff 3 uses Ids 18 to 23.
+            Dim TantouPointer As Integer = Tantou_No * 6
 
             sqlComm2.CommandText = "update Tot set 項目 = @Koumoku where Id=" & TantouPointer.ToString
             sqlComm2.Parameters.Clear()
@@ -312,7 +312,7 @@ Partial Public Class 会計
                     End Try
                 End If
 
-                Dim TantouPointerS As Integer = (TantouR(A) - 1) * 6
+                Dim TantouPointerS As Integer = TantouR(A) * 6
 
                 If Tantou_No = TantouR(A) Then
                 Else
@@ -360,7 +360,7 @@ Partial Public Class 会計
                     End Try
                 End If
 
-                Dim VisauPointer As Integer = (TantouV(A) - 1) * 6
+                Dim VisauPointer As Integer = TantouV(A) * 6
 
                 If Visau(A) <> 0 Then
                     sqlComm2.CommandText = "SELECT d" + Trim(Str(A)) + " FROM Tot where id=" & (VisauPointer + 4).ToString
@@ -456,13 +456,13 @@ Partial Public Class 会計
             ' message.
             Do
                 sqlComm2.Parameters.Clear()
-                ' Block 0 is labelled 担当なし. Block x takes its name from Stuff(x \ 6 + 1), so x =
-                ' 12 gives Stuff(3), matching (3 - 1) * 6 = 12.
+                ' Block 0 is labelled 担当なし. Block x takes its name from Stuff(x \ 6), so x = 18
+                ' gives Stuff(3), matching 3 * 6 = 18.
                 If x = 0 Then
                     sqlComm2.CommandText = "update Tot set 担当 = N'担当なし' where Id=" & x.ToString
                 Else
                     sqlComm2.CommandText = "update Tot set 担当 = @Tantou where Id=" & x.ToString
-                    sqlComm2.Parameters.AddWithValue("@Tantou", M_設定.Stuff(x \ 6 + 1).ToString)
+                    sqlComm2.Parameters.AddWithValue("@Tantou", M_設定.Stuff(x \ 6).ToString)
                     Debug.Print(sqlComm2.CommandText)
                 End If
                 Try
@@ -519,7 +519,7 @@ Partial Public Class 会計
                 Debug.Print(x)
 
                 x = x + 6
-            Loop While x <= 174
+            Loop While x <= 180
         Catch ex As Exception
         End Try
 
@@ -531,7 +531,7 @@ Partial Public Class 会計
         ' A block whose 担当 is empty is deleted, all six rows, so the grid lists only labelled
         ' blocks. This runs on the TantoSyuukei connection left open by the last pass of the
         ' receipt loop.
-        For p = 0 To 174 Step 6
+        For p = 0 To 180 Step 6
             sqlComm2.CommandText = "select 担当 from tot where Id=" & p.ToString
             Try
                 Tantou_temp = sqlComm2.ExecuteScalar

@@ -395,6 +395,9 @@ Partial Public Class inpレジ
         Next
         Inp担当者.Top = InitPosY + LblHeight * IndexNum.Text
         Inp担当者.Left = lbl担当者.Left
+        ' The line's name goes in before the list is filled, so that a blank line selects none of
+        ' the blank slots: Mono opens the list at the selected entry, below the staff names.
+        Inp担当者.Text = 担当者(IndexNum.Text).Text
 
         ' Blank Stuff slots are still added as empty entries, so list position i-1 always matches
         ' Stuff(i). This differs from the list built at load, which skips missing numbers.
@@ -408,7 +411,6 @@ Partial Public Class inpレジ
 
         InpVisible_False()
 
-        Inp担当者.Text = 担当者(IndexNum.Text).Text
         Inp担当者.Visible = True
     End Sub
     Private Sub アシスタント_Click(sender As Object, e As EventArgs)
@@ -423,6 +425,9 @@ Partial Public Class inpレジ
         Next
         inpアシスタント.Top = InitPosY + LblHeight * IndexNum.Text
         inpアシスタント.Left = lblアシスタント.Left
+        ' The line's name goes in before the list is filled, so that a blank line selects none of
+        ' the blank slots: Mono opens the list at the selected entry, below the staff names.
+        inpアシスタント.Text = アシスタント(IndexNum.Text).Text
 
         For i = 1 To 30
             If Stuff(i) = vbNullString Then
@@ -434,7 +439,6 @@ Partial Public Class inpレジ
 
         InpVisible_False()
 
-        inpアシスタント.Text = アシスタント(IndexNum.Text).Text
         inpアシスタント.Visible = True
 
     End Sub

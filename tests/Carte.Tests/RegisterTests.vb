@@ -195,14 +195,20 @@ Public Class RegisterTests
         JournalSale(Today, 9903, 700)
         Forms.Data日計.Sel_Month.PerformClick()
         Assert.Equal(todaySum + 700, CInt(Forms.Data日計.DGV(1, Now.Day - 1).Value))
+        ' ＋ on the year, then 月の変更: that month has no journal, so no sales on any day.
+        Forms.Data日計.NenP.PerformClick()
+        Forms.Data日計.Sel_Month.PerformClick()
+        Assert.Equal(0, CInt(Forms.Data日計.DGV(1, Now.Day - 1).Value))
     End Sub
 
     ' 月報 splits each line between the register staff and the assistant by 按分 (30 %): the
-    ' assistant's block gets 600 of a 2000 line. The assistant is the 30th staff member.
+    ' assistant's block gets 600 of a 2000 line. The assistant is the 30th staff member. Staff 1's
+    ' sales have a block of that name (not 担当なし's).
     <Fact>
     Public Sub MonthlyStaffReportGivesAssistantShare()
         TestData.Use()
         Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = @p0 WHERE 番号 = 30", "月報 アシスト")
+        Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = @p0 WHERE 番号 = 1", "月報 一番")
         Try
             ReadStuff()
             Forms.inpレジ.Show()
@@ -211,6 +217,8 @@ Public Class RegisterTests
             JournalSale(Today, 9905, 2000)
             Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
             Scalar(jurnal, "UPDATE Tbl1 SET Assist1 = @p0 WHERE 顧客番号 = 9905", "月報 アシスト")
+            JournalSale(Today, 9907, 3000)
+            Scalar(jurnal, "UPDATE Tbl1 SET Syutantou = @p0 WHERE 顧客番号 = 9907", "月報 一番")
 
             LogIn("月別売上表示")
             Forms.会計.按分.Text = "30"
@@ -220,15 +228,18 @@ Public Class RegisterTests
             Dim r = Enumerable.Range(0, g.RowCount).First(Function(i) Convert.ToString(g(0, i).Value) = "月報 アシスト")
             Assert.Equal("アシ計", CStr(g(1, r + 4).Value))
             Assert.Equal(600, CInt(g(3, r + 4).Value))
+            Dim one = Enumerable.Range(0, g.RowCount).First(Function(i) Convert.ToString(g(0, i).Value) = "月報 一番")
+            Assert.Equal(3000, CInt(g(2, one).Value))
 
             ' 月報印刷 prints the report as a capture of the form on the default printer (PDF).
             Assert.Matches(ImagePage, PrintedImages(Forms.会計.月報印刷))
+            Assert.True(Forms.会計.Enabled)
         Finally
-            Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = '' WHERE 番号 = 30")
+            Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = '' WHERE 番号 IN (1, 30)")
         End Try
     End Sub
 
-    ' 再来店率: a click on a staff row of ReVisitRate counts this month's journal: customers and
+    ' 再来店率: a click on a staff name in ReVisitRate counts this month's journal: customers and
     ' those not back yet (未来店).
     <Fact>
     Public Sub ReturnVisitRateCountsTheMonth()
@@ -242,7 +253,12 @@ Public Class RegisterTests
 
         Dim f = Forms.ReVisitRate
         Assert.Equal("担当なし", CStr(f.DGV(0, 0).Value))
-        GetType(ReVisitRate).GetMethod("DGV_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DGV, New DataGridViewCellEventArgs(0, 0)})
+        ' The mouse's button down and up on the name (20 pixels in), through the grid's window
+        ' procedure.
+        Dim y = f.DGV.GetRowDisplayRectangle(0, False).Y + 5
+        For Each msg In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DGV, {Message.Create(f.DGV.Handle, msg, New IntPtr(If(msg = &H201, 1, 0)), New IntPtr(y << 16 Or 20))})
+        Next
         Assert.Equal(Now.Year & "/" & Now.Month, CStr(f.DgvReVisit(0, 0).Value))
         Assert.Equal(CInt(Scalar(jurnal, "SELECT COUNT(*) FROM Tbl1")), CInt(f.DgvReVisit(1, 0).Value))
         Assert.Equal(CInt(Scalar(jurnal, "SELECT COUNT(*) FROM Tbl1 WHERE 来店未来店 = @p0", "未来店")), CInt(f.DgvReVisit(4, 0).Value))

@@ -10,6 +10,15 @@ Partial Public Class inpレジ
     Private Sub Inpレジ_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim i As Integer
+        ' Under Mono the Load runs again whenever the form's window is made anew (as after LoginForm
+        ' takes it out of カルテ's MDI area for 会計's journal edit): the rows built the first time
+        ' stay, shown and filled. Mono stacks the new windows in reverse, the rows over the line
+        ' editors; a control leaving and joining the form has Mono stack them all again.
+        If 金額 IsNot Nothing Then
+            Controls.Remove(RESERVAID(KaikeiKoumokuMax))
+            Controls.Add(RESERVAID(KaikeiKoumokuMax))
+            Exit Sub
+        End If
 
         ' Every per-row array has indexes 0 to KaikeiKoumokuMax. The loops start at 1, so slot 0
         ' is never filled, and row i lines up with index i.

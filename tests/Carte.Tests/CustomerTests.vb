@@ -42,6 +42,33 @@ Public Class CustomerTests
         Forms.inpレジ.中止.PerformClick()
     End Sub
 
+    ' 会計 › 月別売上表示 (LoginForm, empty password) takes the register out of カルテ's MDI area; a
+    ' click on a journal row opens that receipt in it, and an amount changed there is saved into
+    ' that journal row. As Carte's start does under Mono, the exceptions that Mono's MDI manager
+    ' throws while the register is resized are only written out.
+    <Fact>
+    Public Sub JournalRowEditedFromMonthlySales()
+        StartCarte()
+        Dim goOn As Threading.ThreadExceptionEventHandler = Sub(s, t) Console.Error.WriteLine(t.Exception)
+        AddHandler Application.ThreadException, goOn
+        日計計算(Now.Year.ToString, Now.Month.ToString)
+        JournalSale(Today, 8807, 5000)
+        Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
+        Scalar(jurnal, "UPDATE Tbl1 SET 来店回数 = 1 WHERE 顧客番号 = 8807")
+        LogIn("月別売上表示")
+        Dim k = Forms.会計
+        Dim r = Enumerable.Range(0, k.DGV.RowCount).First(Function(i) Convert.ToString(k.DGV(2, i).Value) = "8807")
+        GetType(会計).GetMethod("DGV_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k, {k.DGV, New DataGridViewCellEventArgs(4, r)})
+        Dim f = Forms.inpレジ
+        Assert.Equal("5000", Trim(f.金額(1).Text))
+        Raise(f.金額(1), "OnClick", EventArgs.Empty)
+        f.inp金額.Text = "6000"
+        PressEnter(f.inp金額)
+        f.保存.PerformClick()
+        Assert.Equal(6000, CInt(Scalar(jurnal, "SELECT kingaku1 FROM Tbl1 WHERE 顧客番号 = @p0", 8807)))
+        RemoveHandler Application.ThreadException, goOn
+    End Sub
+
     ' 顧客データ › 新規/修正 gives inp顧客 an unused number; a name already used warns, the zip fills
     ' the address from T_Zip, and 保存 stores the customer and shows it in Data顧客; a customer
     ' loaded again by its number is edited without losing its visit count.

@@ -89,23 +89,6 @@ Public Class RegisterTests
         PressEnter(f.inp項目)
     End Sub
 
-    ' カルテ's 月別… menu item: LoginForm with the (empty) password opens that 会計 view.
-    Private Shared Sub LogIn(view As String)
-        Forms.LoginForm.NextForm.Text = view
-        Forms.LoginForm.Show()
-        Forms.LoginForm.Password.Text = ""
-        Forms.LoginForm.OK.PerformClick()
-    End Sub
-
-    ' A sale on a given day as the journal holds it (amount lines 1-30, 0 where unused).
-    Private Shared Sub JournalSale(day As Date, customer As Integer, total As Integer)
-        Dim jurnal As String = "Jurnal\" & day.Year & "\" & day.Month
-        Dim n As Integer = CInt(Scalar(jurnal, "SELECT COUNT(*) FROM Tbl1"))
-        Dim cols As String = String.Join("", Enumerable.Range(1, 30).Select(Function(i) ", kingaku" & i))
-        Dim zeros As String = String.Join("", Enumerable.Range(2, 29).Select(Function(i) ", 0"))
-        Scalar(jurnal, "INSERT INTO Tbl1 (番号, 日付, 顧客番号, 合計金額" & cols & ") VALUES (@p0, @p1, @p2, @p3, @p3" & zeros & ")", n + 1, day, customer, total)
-    End Sub
-
     ' What pdfimages lists for the pages that the CUPS PDF printer (~/PDF) writes once button is
     ' pressed: as soon as a page with an image (ImagePage) is there, else after 30 seconds.
     Private Const ImagePage As String = "(?m)^\s+1\s+0\s+image"

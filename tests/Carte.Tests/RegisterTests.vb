@@ -58,6 +58,28 @@ Public Class RegisterTests
         Assert.InRange(x, 95, 115)
     End Sub
 
+    ' 印字のみ shows the receipt in a preview (closed here as a user does), again on a second
+    ' press, and leaves the register usable.
+    <Fact>
+    Public Sub PrintOnlyPreviewsEachTime()
+        TestData.Use()
+        Forms.inpレジ.Show()
+        Dim shown As Integer = 0
+        Dim t As New Timer With {.Interval = 500}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If TypeOf f Is PrintPreviewDialog Then shown += 1
+                                   If TypeOf f Is PrintPreviewDialog OrElse f.GetType().Name = "MessageBoxForm" Then f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Forms.inpレジ.PrtOut.PerformClick()
+        Forms.inpレジ.PrtOut.PerformClick()
+        t.Stop()
+        Assert.Equal(2, shown)
+        Assert.True(Forms.inpレジ.Enabled)
+    End Sub
+
     ' Rounding rule 7 (10の位を0：切り上げ) raises any amount past a round hundred: 1201 yen is 1300.
     <Fact>
     Public Sub RoundingUpToHundredsRaisesOneYenOver()

@@ -30,10 +30,11 @@ Public Class ReVisitRate
         PrintDialog1.ShowDialog()
     End Sub
 
-    Private Sub 印刷_Click(sender As Object, e As EventArgs) Handles 印刷.Click
+    Private Sub 印刷_Click(sender As Object, e As EventArgs) Handles 印刷.Click, PrintForm.Click
         印刷.Enabled = False
-        PRNPreV()
         MenuStrip1.Visible = False
+        PRNPreV()
+        MenuStrip1.Visible = True
         印刷.Enabled = True
     End Sub
 
@@ -99,7 +100,7 @@ Public Class ReVisitRate
 
             .Enabled = True
         End With 'ComboBox1
-        PrintDocument1.PrinterSettings.PrinterName = My.Settings.ReVisitRate_Prn_Name
+        If My.Settings.ReVisitRate_Prn_Name <> "" Then PrintDocument1.PrinterSettings.PrinterName = My.Settings.ReVisitRate_Prn_Name
     End Sub
     Private Function GetPrinterSettings() As Printing.PrinterSettings
         Dim ps As New Printing.PrinterSettings

@@ -208,10 +208,10 @@ System.Text.StringBuilder, ByRef size As Integer) As Boolean
             Handles PrintDocument1.PrintPage
 
         '部分的にイメージで印刷
-        ' MarginBounds is in hundredths of an inch, the page unit until the next line.
-        e.Graphics.DrawImage(PictureBox1.Image, e.MarginBounds)
-        ' All other coordinates and sizes in this handler are in millimetres.
+        ' All coordinates and sizes in this handler are in millimetres. The preview lies at the
+        ' scale it was drawn in (96 pixels an inch), its zip boxes and text under the text below.
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        e.Graphics.DrawImage(PictureBox1.Image, 0, 0, PictureBox1.Image.Width * 25.4F / 96, PictureBox1.Image.Height * 25.4F / 96)
 
 
         Dim PD_Out As New PageSetupDialog

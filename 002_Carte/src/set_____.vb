@@ -259,7 +259,7 @@ Public Class setカード印字
         SetPrinterAndPaperSize()
         Debug.Print(PrintDocument1.PrinterSettings.PaperSizes.ToString)
         Try
-            PrintDocument1.PrinterSettings.PrinterName = prnName.Text
+            If prnName.Text <> "" Then PrintDocument1.PrinterSettings.PrinterName = prnName.Text
         Catch ex As Exception
 
         End Try
@@ -309,12 +309,11 @@ Public Class setカード印字
 
         'フォントのインチあたりの間隔を求める
         Dim lineInch As Single = fe2.GetHeight(e.Graphics)
-        ' The preview bitmap, guide lines and black text included, is stretched into the margin
-        ' rectangle (hundredths of an inch, the page unit until the next line). The green text is
-        ' then drawn over it.
-        e.Graphics.DrawImage(PictureBox1.Image, e.MarginBounds)
         'Graphicsオブジェクトの単位をミリメートルにする
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
+        ' The preview bitmap, guide lines and black text included, lies on the page at the scale it
+        ' was drawn in (96 pixels an inch), so its text falls under the green text drawn over it.
+        e.Graphics.DrawImage(PictureBox1.Image, 0, 0, PictureBox1.Image.Width * 25.4F / 96, PictureBox1.Image.Height * 25.4F / 96)
         Dim psd As New PageSetupDialog 'インスタンスを生成
         psd.EnableMetric = True
         psd.Document = New PrintDocument

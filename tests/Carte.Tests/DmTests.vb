@@ -17,21 +17,44 @@ Public Class DmTests
         Scalar("Account", "INSERT INTO Tbl1 (番号, 日付) VALUES (@p0, @p1)", no, visit)
     End Sub
 
-    ' The text of the page printed since a moment, that contains what, read back from the PDF.
-    Private Shared Function Printed(since As Date, what As String) As String
+    ' The PDF printed since a moment whose text contains what.
+    Private Shared Function PrintedPdf(since As Date, what As String) As String
         Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         For i = 1 To 60
             If Directory.Exists(dir) Then
                 For Each pdf In New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= since)
-                    Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-raw """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Dim text = p.StandardOutput.ReadToEnd()
-                    p.WaitForExit()
-                    If text.Contains(what) Then Return text
+                    If Run("pdftotext", "-raw """ & pdf.FullName & """ -").Contains(what) Then Return pdf.FullName
                 Next
             End If
             Threading.Thread.Sleep(500)
         Next
         Return ""
+    End Function
+
+    ' The text of that page, read back from the PDF.
+    Private Shared Function Printed(since As Date, what As String) As String
+        Dim pdf = PrintedPdf(since, what)
+        Return If(pdf = "", "", Run("pdftotext", "-raw """ & pdf & """ -"))
+    End Function
+
+    Private Shared Function Run(program As String, args As String) As String
+        Dim p = Process.Start(New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return text
+    End Function
+
+    ' The black points (72 an inch) of a printed page that lie beside every word on it (each word's
+    ' box reaching after points to its right): the preview picture's copy of the text, where it does
+    ' not lie under the printed text.
+    Private Shared Function InkBesideText(pdf As String, Optional after As Single = 2) As Integer
+        Dim words = Text.RegularExpressions.Regex.Matches(Run("pdftotext", "-bbox """ & pdf & """ -"), "xMin=""(.+?)"" yMin=""(.+?)"" xMax=""(.+?)"" yMax=""(.+?)""").Cast(Of Text.RegularExpressions.Match).Select(Function(m) Drawing.RectangleF.FromLTRB(m.Groups(1).Value - 2, m.Groups(2).Value - 2, m.Groups(3).Value + after, m.Groups(4).Value + 2)).ToList()
+        Dim pgm = Path.GetTempFileName()
+        Run("pdftoppm", "-r 72 -gray -singlefile """ & pdf & """ " & pgm)
+        Dim b = File.ReadAllBytes(pgm & ".pgm")
+        Dim head = Text.Encoding.ASCII.GetString(b, 0, 20).Split({" "c, vbLf(0)})
+        Dim w As Integer = head(1), start = b.Length - w * CInt(head(2))
+        Return Enumerable.Range(0, b.Length - start).Count(Function(i) b(start + i) < 64 AndAlso Not words.Any(Function(r) r.Contains(i Mod w, i \ w)))
     End Function
 
     ' The mail the SMTP stand-in stored for an address.
@@ -190,6 +213,31 @@ Public Class DmTests
         Forms.setカード印字.PureView.PerformClick()
         Dim card = Printed(since, "カード 六郎")
         Assert.Contains("8106", card)
+    End Sub
+
+    ' With no printer chosen, the postcard (A5, A4) and the card print on the default printer, each
+    ' with its preview picture under the printed text (zip boxes, card lines, the text once).
+    <Fact>
+    Public Sub PostcardAndCardPrintTheirPictureUnderTheText()
+        Setup()
+        Global.Carte.My.MySettings.Default.DM_prn_Name = ""
+        Global.Carte.My.MySettings.Default.Card_prn_Name = ""
+        NewCustomer(8110, "下敷 十郎", "1050020", "", 20, 1, 1)
+        Forms.Data顧客.No.Text = "8110"
+        カルテ表示(False)
+        Dim since As Date
+        For Each paper In {"A5", "A4"}
+            since = Now
+            Forms.カルテ.DM印刷設定.PerformClick()
+            Forms.setDM.prnPaper.SelectedItem = paper
+            Forms.setDM.DMPrtOut.PerformClick()
+            Assert.Equal(0, InkBesideText(PrintedPdf(since, "下敷 十郎 様")))
+        Next
+        since = Now
+        Forms.カルテ.顧客カード印字.PerformClick()
+        Forms.setカード印字.PureView.PerformClick()
+        ' The card's picture has 様 after the name, which the card prints without it.
+        Assert.Equal(0, InkBesideText(PrintedPdf(since, "下敷 十郎"), 100))
     End Sub
 
     ' A customer with no register record: the birthday search lists him with no last visit (表示

@@ -270,6 +270,30 @@ Public Class RegisterTests
         Assert.Equal(CInt(Scalar(jurnal, "SELECT COUNT(*) FROM Tbl1 WHERE 来店未来店 = @p0", "未来店")), CInt(f.DgvReVisit(4, 0).Value))
     End Sub
 
+    ' 再来店率's 印　刷 with no printer chosen: its preview (closed here) draws the page on the default
+    ' printer, and the top bar with 閉じる is back after it.
+    <Fact>
+    Public Sub ReturnVisitRatePrintsOnTheDefaultPrinter()
+        TestData.Use()
+        Global.Carte.My.MySettings.Default.ReVisitRate_Prn_Name = ""
+        LogIn("月別売上表示")
+        Forms.会計.再来店率.PerformClick()
+        Dim f = Forms.ReVisitRate
+        Dim pages As Integer = 0
+        AddHandler f.PrintDocument1.PrintPage, Sub() pages += 1
+        Dim t As New Timer With {.Interval = 500}
+        AddHandler t.Tick, Sub()
+                               For Each p In Application.OpenForms.OfType(Of PrintPreviewDialog)().ToList()
+                                   p.Close()
+                               Next
+                           End Sub
+        t.Start()
+        f.PrintForm.PerformClick()
+        t.Stop()
+        Assert.Equal(1, pages)
+        Assert.True(f.MenuStrip1.Visible)
+    End Sub
+
     ' 支払/領収: Inp支出 records a payment in Payment\<year>\<month> and offers the name again.
     <Fact>
     Public Sub PaymentIsRecordedAndSuggested()

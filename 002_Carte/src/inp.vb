@@ -9,7 +9,7 @@ Public Class inp顧客
         If e.KeyChar = vbCr Then
 
             ' Marks the grid as holding postal-code lookup rows. The town lookup writes "Add" here
-            ' instead.
+            ' instead, and the same-name check "Name".
             DGV_Clicked_obj.Text = "Zip"
 
             カルテ.Enabled = False
@@ -101,6 +101,7 @@ Public Class inp顧客
     Private Sub 名前_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 名前.KeyPress
         If e.KeyChar = vbCr Then
             SSlbl.Text = "名前の重複を調べています。"
+            DGV_Clicked_obj.Text = "Name"
             カルテ.Enabled = False
             名前重複調査(名前.Text)
             カルテ.Enabled = True
@@ -137,6 +138,13 @@ Public Class inp顧客
         clickrow = e.RowIndex
         ' A header click gives RowIndex -1, so it is ignored.
         If clickrow < 0 Then Exit Sub
+        ' A same-name row (column 0 is 番号) stops this entry unsaved: カルテ表示 hides this form
+        ' and shows that customer's chart.
+        If DGV_Clicked_obj.Text = "Name" Then
+            Data顧客.No.Text = CStr(DGV(0, clickrow).Value)
+            カルテ表示(False)
+            Exit Sub
+        End If
 
         市町村.Text = Trim(DGV.Item(1, e.RowIndex).Value.ToString) & " " & _
                                 Trim(DGV.Item(2, e.RowIndex).Value.ToString) & " " & _

@@ -140,6 +140,37 @@ Public Class CustomerTests
         Assert.Equal("新規 二子", Scalar("顧客データ", "SELECT 名前 FROM T_顧客情報 WHERE 番号 = @p0", nos(1)))
     End Sub
 
+    ' A 新規/修正 left by 中断 leaves its number unused, and the next 新規/修正 offers it again (here
+    ' with no unused number left before, so the first one is a new row).
+    <Fact>
+    Public Sub NumberLeftUnusedIsOfferedAgain()
+        StartCarte()
+        Scalar("顧客データ", "UPDATE T_顧客情報 SET 名前 = @p0 WHERE 名前 = ''", "使用 済子")
+        Forms.カルテ.新規修正.PerformClick()
+        Dim no As String = Forms.inp顧客.No.Text
+        Forms.inp顧客.中断.PerformClick()
+        Forms.カルテ.新規修正.PerformClick()
+        Assert.Equal(no, Forms.inp顧客.No.Text)
+        Forms.inp顧客.中断.PerformClick()
+    End Sub
+
+    ' A click on a row of 同姓同名あり's list stops the entry unsaved and shows that customer's chart.
+    <Fact>
+    Public Sub SameNameRowOpensItsChart()
+        StartCarte()
+        Customer(8808, "同名 八子", "どうめい やこ", "", "")
+        Forms.カルテ.新規修正.PerformClick()
+        Dim no As Integer = Val(Forms.inp顧客.No.Text)
+        AnswerNextBox("OK")
+        Forms.inp顧客.名前.Text = "同名 八子"
+        PressEnter(Forms.inp顧客.名前)
+        GetType(inp顧客).GetMethod("DGV_CellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.inp顧客, {Forms.inp顧客.DGV, New DataGridViewCellEventArgs(1, 0)})
+        Assert.False(Forms.inp顧客.Visible)
+        Assert.Equal("8808", Forms.Data顧客.No.Text)
+        Assert.Equal("同名 八子", Forms.Data顧客.名前.Text)
+        Assert.Equal("", Scalar("顧客データ", "SELECT 名前 FROM T_顧客情報 WHERE 番号 = @p0", no))
+    End Sub
+
     ' Opening another customer shows its own cloak numbers and leaves every cloak row as it was.
     <Fact>
     Public Sub OpeningCustomerKeepsCloakRows()

@@ -1060,8 +1060,8 @@ ChkSql:
 #Region "読み込みなどのループカタログの状態で保留　今時点・・・・2015.02.02"
     ''' <summary>
     ''' Switches the data folder by starting a new instance and closing this one once the new one is
-    ''' input-idle. RetryCount and NoSQLServer are reset and saved first, so the new instance starts
-    ''' clean.
+    ''' input-idle (under Mono, whose WaitForInputIdle answers False at once, once it is started).
+    ''' RetryCount and NoSQLServer are reset and saved first, so the new instance starts clean.
     ''' </summary>
     Public Sub 店舗フォルダの選択_Click(sender As Object, e As EventArgs) Handles 店舗フォルダの選択.Click
         店舗フォルダの選択.Enabled = False
@@ -1076,7 +1076,7 @@ ChkSql:
         Try
             Pross = Process.Start(Application.ExecutablePath)
             'アプリケーションの終了
-            If Pross.WaitForInputIdle() Then
+            If Pross.WaitForInputIdle() Or Type.GetType("Mono.Runtime") IsNot Nothing Then
                 Me.Close()
                 Application.Exit()
             End If
@@ -1253,8 +1253,13 @@ CONNECT1:   createNewSQL_Connect.ConnectionString = M_設定.SQL_FN_Dir + "郵�
 
         SendMEssageToAttention("バックアップ開始まで　しばらくお待ち下さい。")
         ' Unlike SetFirstTime, this starts BackUp.exe from a fixed path rather than from
-        ' Application.StartupPath.
-        System.Diagnostics.Process.Start("C:\SalonAppliB\bin\BackUp.exe", BackupDirName)
+        ' Application.StartupPath. Not installed there (as under Mono): the error goes to the error
+        ' output and the caller (終了) goes on.
+        Try
+            System.Diagnostics.Process.Start("C:\SalonAppliB\bin\BackUp.exe", BackupDirName)
+        Catch ex As System.ComponentModel.Win32Exception
+            Console.Error.WriteLine(ex)
+        End Try
 
     End Sub
 

@@ -365,6 +365,9 @@ Partial Module Module1
                         NowRec = NowRec + 1
 
                     Loop Until NowRec > 30
+                    ' Under Mono the column keeps the width it got while empty (5 pixels, no name
+                    ' shown, a click beside it hit no cell): it is sized to the names.
+                    inpパーマ.DGV.AutoResizeColumns()
                 Case "inpカラー"
                     inpカラー.DGV削除.Visible = False
                     inpカラー.DGV.DataSource = Nothing
@@ -377,6 +380,7 @@ Partial Module Module1
                         NowRec = NowRec + 1
 
                     Loop Until NowRec > 30
+                    inpカラー.DGV.AutoResizeColumns()
                 Case "ReVisitRate"
                     ReVisitRate.DGV.DataSource = Nothing
                     ReVisitRate.DGV.ColumnCount = 1
@@ -432,6 +436,8 @@ Partial Module Module1
                     For ci = 1 To 30
                         inpパーマ.DGV(0, ci).Value = AccLine(ci - 1)
                     Next
+                    ' Sized to the names under Mono, as in TantouToDGV.
+                    inpパーマ.DGV.AutoResizeColumns()
                 Case "inpカラー"
                     inpカラー.DGV.DataSource = Nothing
                     inpカラー.DGV.ColumnCount = 1
@@ -440,6 +446,7 @@ Partial Module Module1
                     For ci = 1 To 30
                         inpカラー.DGV(0, ci).Value = AccLine(ci - 1)
                     Next
+                    inpカラー.DGV.AutoResizeColumns()
                 Case Else
             End Select
 

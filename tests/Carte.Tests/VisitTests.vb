@@ -186,6 +186,23 @@ Public Class VisitTests
         Assert.Equal("ブリーチ特", CStr(f.DGV(0, 0).Value))
     End Sub
 
+    ' The perm and colour input forms' staff list (TantouToDGV, on the staff box's focus) is wide
+    ' enough for its names, and a click on a row puts the name in the staff box.
+    <Fact>
+    Public Sub PermAndColourStaffListsShowTheirNames()
+        TestData.Use()
+        For Each f As Form In {Forms.inpパーマ, Forms.inpカラー}
+            Dim box = f.Controls.Find(If(f.Name = "inpパーマ", "主担当", "担当1"), True)(0)
+            Dim grid = CType(f.Controls.Find("DGV", True)(0), DataGridView)
+            f.Show()
+            GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+            Assert.True(grid(0, 0).Size.Width >= grid(0, 0).PreferredSize.Width, f.Name & ": " & grid(0, 0).Size.Width)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+            Assert.Equal("担当なし", box.Text)
+            f.Hide()
+        Next
+    End Sub
+
     ' Job 5: for a customer with no rows yet, a question and answer typed into DataQA, a memo line
     ' entered in Dataメモ, a photo dropped on DataJpg and one saved from the viewer Inpスタイル are
     ' stored for that customer and shown again when the chart is read back.

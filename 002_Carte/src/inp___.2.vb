@@ -19,6 +19,16 @@ Partial Public Class inpカラー
         Next '並べ替えで表示され位置が変わることを拒否
         項目呼出()
     End Sub
+    ' Under Mono an MDI child shown again stays behind the others and BringToFront alone does not
+    ' raise it, so the perm and colour panes lay over this form: as in the photo viewer.
+    Protected Overrides Sub SetVisibleCore(value As Boolean)
+        MyBase.SetVisibleCore(value)
+        If value Then
+            SendToBack()
+            BringToFront()
+        End If
+    End Sub
+
     Private Sub 項目呼出()
         Dim KoumokuTxt As String = (M_設定.SetteiDir & "Koumoku.dat")
         Try

@@ -34,6 +34,16 @@ Partial Public Class inpパーマ
 
     End Sub
 
+    ' Under Mono an MDI child shown again stays behind the others and BringToFront alone does not
+    ' raise it, so the perm and colour panes lay over this form: as in the photo viewer.
+    Protected Overrides Sub SetVisibleCore(value As Boolean)
+        MyBase.SetVisibleCore(value)
+        If value Then
+            SendToBack()
+            BringToFront()
+        End If
+    End Sub
+
     Private Sub 項目呼出()
 
         Dim myPath As String = SetteiDir & "Koumoku.dat"

@@ -675,6 +675,9 @@ Module M_Functions
                 Catch ex As Exception
 
                 End Try
+                ' The handler goes with the image it draws, which is disposed below; a later print or
+                ' preview of 会計.PrintDocument1 drew that disposed image and failed.
+                RemoveHandler 会計.PrintDocument1.PrintPage, AddressOf PrintDocument1_PrintPage
         End Select
         '後始末
         memoryImage.Dispose()

@@ -63,7 +63,7 @@ Partial Public Class 会計
             .Enabled = True
         End With
         With PrintDocument1
-            .PrinterSettings.PrinterName = My.Settings.Syuukei_prn_Name
+            If My.Settings.Syuukei_prn_Name <> "" Then .PrinterSettings.PrinterName = My.Settings.Syuukei_prn_Name
             Dim WTarget As System.Drawing.Printing.PaperSize
             'Exit Forではなく One Loopになるため, 起動時間に大差なし.
             Dim j As Integer = PrintDocument1.PrinterSettings.PaperSizes.Count - 1
@@ -83,7 +83,7 @@ Partial Public Class 会計
         Dim ps As New System.Drawing.Printing.PrinterSettings
 
 
-        ps.PrinterName = DirectCast(prnName.SelectedItem, String)
+        If prnName.SelectedIndex >= 0 Then ps.PrinterName = DirectCast(prnName.SelectedItem, String)
 
 
         Return ps

@@ -15,11 +15,14 @@ Partial Public Class 会計
             .Height = 500                           '高さ 本体Windows7で調整、なぜか本体XPでは大きく見える！？ 3/11
             .UseAntiAlias = True                    '文字をスムーズで表示
         End With
+        ' Mono's preview leaves its own controller on the document; the one it had is put back.
+        Dim pc As PrintController = PrintDocument1.PrintController
         Try
             PrintPreviewDialog1.ShowDialog(Me)      '印刷プレビューダイズログを開く Windows7で集計表のプレビュー表示がおかしい/とりあえずPrint頁25
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        PrintDocument1.PrintController = pc
     End Sub
     ''' <summary>
     ''' The chosen printer is saved right away, so it is kept even if the form is not closed

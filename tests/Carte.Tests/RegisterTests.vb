@@ -59,10 +59,13 @@ Public Class RegisterTests
     End Sub
 
     ' 印字のみ shows the receipt in a preview (closed here as a user does), again on a second
-    ' press, and leaves the register usable.
+    ' press, and leaves the register usable: レジ出力 then still prints the receipt.
     <Fact>
     Public Sub PrintOnlyPreviewsEachTime()
         TestData.Use()
+        NewCustomer(9902, "印字次郎")
+        Global.Carte.My.MySettings.Default.Rezi_prt_Name = "PDF"
+        Forms.Data履歴.Show()
         Forms.inpレジ.Show()
         Dim shown As Integer = 0
         Dim t As New Timer With {.Interval = 500}
@@ -78,6 +81,21 @@ Public Class RegisterTests
         t.Stop()
         Assert.Equal(2, shown)
         Assert.True(Forms.inpレジ.Enabled)
+
+        Dim since = Now.AddSeconds(-1)
+        Forms.inpレジ.種別(1).Text = "+込"
+        Forms.inpレジ.金額(1).Text = "3000"
+        合計計算()
+        Forms.inpレジ.印字.PerformClick()
+        Dim printed As String = ""
+        For i = 1 To 60
+            For Each pdf In IO.Directory.GetFiles(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"), "*.pdf").Where(Function(f) IO.File.GetLastWriteTime(f) >= since)
+                printed &= Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+            Next
+            If printed.Contains("印字次郎様") Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.Contains("印字次郎様", printed)
     End Sub
 
     ' Rounding rule 7 (10の位を0：切り上げ) raises any amount past a round hundred: 1201 yen is 1300.

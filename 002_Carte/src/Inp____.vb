@@ -160,7 +160,7 @@ Public Class Inpスタイル
     ''' </summary>
     Private Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles NoSave.Click
         DataJpg.Top = 0
-        DataJpg.Left = Data顧客.Width
+        DataJpg.Left = Dataカット.Width
         DataJpg.Width = Dataメモ.Width
 
         For i = 1 To 10
@@ -182,9 +182,6 @@ Public Class Inpスタイル
         End If
 
         Me.Hide()
-        ' Under Mono the cut pane, a sixth wider than its place, came up here over the perm pane's
-        ' left column: it goes back behind the panes, as at the start (also in SAVE).
-        Dataカット.SendToBack()
 
         Dim hen As String = ""
         Dim no As String = ""
@@ -488,7 +485,7 @@ Public Class Inpスタイル
     Private Sub ToolStripButton9_Click(sender As Object, e As EventArgs) Handles SAVE.Click
 
         DataJpg.Top = 0
-        DataJpg.Left = Data顧客.Width
+        DataJpg.Left = Dataカット.Width
         DataJpg.Width = Dataメモ.Width
 
         For i = 1 To 10
@@ -498,7 +495,6 @@ Public Class Inpスタイル
         DataカットPB.Hide()
 
         Me.Hide()
-        Dataカット.SendToBack()
         If frgRireki Then
             If Dataパーマ.History.Text <> "1-5" Then
                 Dataパーマ.履歴_Click(Nothing, Nothing)

@@ -254,6 +254,8 @@ Public Class カルテ
             My.Forms.Data顧客.Height + My.Forms.Dataタイマー.Height
         My.Forms.Dataカット.Left = 0
         My.Forms.Dataカット.Height = 645
+        ' Mono scales the pane up by its larger font; it is kept as wide as the customer pane above it.
+        My.Forms.Dataカット.Width = My.Forms.Data顧客.Width
 
 
         My.Forms.Dataパーマ.MdiParent = Me
@@ -731,9 +733,8 @@ ChkSql:
         My.Forms.inpレジ.Left = 0
         My.Forms.inpレジ.Height = My.Forms.Dataカット.Height
         My.Forms.inpレジ.FormBorderStyle = FormBorderStyle.None
-        ' The register fills the place left of the memo pane, as wide as its own layout (under Mono
-        ' Dataカット is drawn wider than that place). The width comes after the border, since Mono
-        ' widens a borderless MDI child each time its border is set.
+        ' The register fills the place left of the memo pane. The width comes after the border, since
+        ' Mono widens a borderless MDI child each time its border is set.
         My.Forms.inpレジ.Width = My.Forms.Dataメモ.Left
         My.Forms.inpレジ.RaitenMiraiten.Visible = False
         My.Forms.inpレジ.ToolStripCopy.Visible = True

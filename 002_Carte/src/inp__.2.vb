@@ -498,9 +498,6 @@ Public Class inp金種
 
         End If
         Me.Hide()
-        ' Under Mono the cut pane, a sixth wider than its place, came up here over the perm pane's
-        ' left column: it goes back behind the panes, as at the start.
-        Dataカット.SendToBack()
 
         Me.Enabled = True
         DataMess.Hide()

@@ -33,13 +33,15 @@ Public Class CustomerTests
     End Sub
 
     ' 会計 › 会計 (F11) puts the register in Dataカット's place, no wider than the room left of the
-    ' memo pane, so that 保存 and 中止 at the right end of its bars are not under that pane.
+    ' memo pane, so that 保存 and 中止 at the right end of its bars are not under that pane. 中止
+    ' shows the cut pane again, which covers no pane beside it either.
     <Fact>
     Public Sub RegisterFitsLeftOfMemoPane()
         StartCarte()
         Forms.カルテ.レジ.PerformClick()
         Assert.InRange(Forms.inpレジ.Right, 1, Forms.Dataメモ.Left)
         Forms.inpレジ.中止.PerformClick()
+        Assert.InRange(Forms.Dataカット.Right, 1, Forms.Dataパーマ.Left)
     End Sub
 
     ' 会計 › 月別売上表示 (LoginForm, empty password) takes the register out of カルテ's MDI area; a

@@ -123,15 +123,12 @@ Partial Public Class inpレジ
         Catch ex As Exception
 
         End Try
-        ' Mono's preview leaves its own controller on the document; the one it had is put back.
-        Dim pc As PrintController = PrintDocument1.PrintController
         Try
             PrintPreviewDialog1.ShowDialog(Me)
         Catch ex As Exception
             mExcp = ex
             MsgBox(mExcp.Message)
         End Try
-        PrintDocument1.PrintController = pc
     End Sub
 
     Private Sub PRNPreV()

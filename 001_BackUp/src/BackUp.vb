@@ -60,6 +60,11 @@ Public Class BackUp
         If 1 = 1 Then
             'バックアップ実行
             Button1_Click(Nothing, Nothing)
+            svc.Refresh()
+            If svc.Status <> ServiceControllerStatus.Stopped Then
+                'アプリケーションの終了
+                End
+            End If
 
             'フォームオブジェクトでShowメソッドが呼び出された時や
             '自分でMessageBox.Showを呼び出した時など、Windowsが十分な反応を返せるようにする
@@ -68,6 +73,7 @@ Public Class BackUp
 
             ' The folder name follows the current culture's short date format. An existing folder
             ' for today is removed first, so a rerun on the same day replaces it.
+            Try
             DeleteDirectory(toPath & "\" & DateTime.Now.ToShortDateString)
 
             MkDir(toPath & "\" & DateTime.Now.ToShortDateString)
@@ -78,6 +84,7 @@ Public Class BackUp
             My.Computer.FileSystem.CopyDirectory(fromPath, toPath & "\" & DateTime.Now.ToShortDateString,
                                                              FileIO.UIOption.AllDialogs,
                                                              FileIO.UICancelOption.DoNothing)
+            Finally
             ' The service is started only if it is stopped now. WaitForStatus has no timeout and
             ' blocks until Running.
             If svc.Status = ServiceControllerStatus.Stopped Then
@@ -97,6 +104,7 @@ Public Class BackUp
                 svc.WaitForStatus(ServiceControllerStatus.Running)
                 Me.Hide()
             End If
+            End Try
 
         End If
         'アプリケーションの終了
@@ -179,7 +187,7 @@ Public Class BackUp
 
         'SQLサービスの作成
         Dim sv As New ServiceController(servicename)             '入力値をServiceControllerｸﾗｽに設定
-        ' Any error while stopping is ignored, and the caller goes on to copy.
+        ' Any error while stopping is ignored here; the caller checks the status before copying.
         Try
             '停止
             If sv.Status = ServiceControllerStatus.Paused _

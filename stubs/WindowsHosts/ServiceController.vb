@@ -81,6 +81,10 @@ Namespace System.ServiceProcess
             End Get
         End Property
 
+        ' Status is read live from the pid file, so there is nothing to refresh.
+        Public Sub Refresh()
+        End Sub
+
         Public Sub Start()
             If Status = ServiceControllerStatus.Running Then
                 Throw New InvalidOperationException("Cannot start service " & name & " on computer '.'.")

@@ -6,7 +6,7 @@ Public Class BackUpTests
     ' BackUp.exe <SQLName> <AppDir> <BackUpDir> <key> (as the backup menu starts it): its form stops the
     ' SQL service, copies AppDir into <BackUpDir>\<short date> and starts the service again. A sleep
     ' stands in for the SQL Server stand-in here (SQLSTANDIN_PID / SQLSTANDIN_CMD), so stop and start
-    ' show in its pid file.
+    ' show in its pid file. A copy that fails still starts the service again.
     <Fact>
     Public Sub BackUpCopiesDataFolderBetweenServiceStopAndStart()
         Dim root As String = Path.Combine(Path.GetTempPath(), "backup-" & Guid.NewGuid.ToString("N"))
@@ -29,7 +29,14 @@ Public Class BackUpTests
         Assert.Equal("data", File.ReadAllText(Path.Combine(bak, Date.Now.ToShortDateString, "org", "Jurnal_org.mdf")))
         Dim restarted As Process = Process.GetProcessById(CInt(File.ReadAllText(pidFile)))
         Assert.False(restarted.HasExited)
-        restarted.Kill()
+
+        ' A data folder that cannot be copied (here gone) still has the service started again.
+        Directory.Delete(app, True)
+        Assert.True(Process.Start(psi).WaitForExit(60000))
+        Dim again As Process = Process.GetProcessById(CInt(File.ReadAllText(pidFile)))
+        Assert.NotEqual(restarted.Id, again.Id)
+        Assert.False(again.HasExited)
+        again.Kill()
         Directory.Delete(root, True)
     End Sub
 

@@ -17,7 +17,7 @@ Public Class Attention
     ''' hides after 20 ticks.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Me.Opacity = Val(OPA.Text)
+        Me.Opacity = Val(OPA.Text) / 100
         OPA.Text = Val(OPA.Text) - 5
         If Val(OPA.Text) <= 0 Then
             Me.Hide()

@@ -114,6 +114,7 @@ Public Class Dataメモ
             Else
                 inpMemo.Visible = False
                 frm候補.Hide()
+                Kouho.Enabled = True
                 Exit Sub
             End If
 

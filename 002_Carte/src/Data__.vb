@@ -49,8 +49,9 @@ Public Class Data日計
 
         '再実行のループポインタ
 LOOP_POINT:
-        ' Everything from here to the Catch is repeated after an error: the message is shown and
-        ' control jumps back to this label, so the method returns only after a Fill succeeds.
+        ' Everything from here to the Catch is repeated after an error when the user chooses
+        ' Retry: the message is shown and control jumps back to this label; with Cancel the grid
+        ' keeps what it showed before.
         Dim mySQL As String = "SELECT * FROM NIkkei "
 
         Try
@@ -66,7 +67,9 @@ LOOP_POINT:
             Message_Show(ex.Message)
             ChkErrMess(ex.Message)
             My.Application.DoEvents()
-            GoTo LOOP_POINT
+            If MsgBox(ex.Message, MsgBoxStyle.RetryCancel) = MsgBoxResult.Retry Then
+                GoTo LOOP_POINT
+            End If
         End Try
 
         MCo.Close()
@@ -120,7 +123,8 @@ LOOP_POINT:
 
         ' Paper is matched by name against the selected printer's sizes; when no name matches, the
         ' document keeps its current paper size.
-        For Each paperSize As PaperSize In GetPrinterSettings().PaperSizes
+        PrintDocument1.PrinterSettings = GetPrinterSettings()
+        For Each paperSize As PaperSize In PrintDocument1.PrinterSettings.PaperSizes
             If paperSize.PaperName = ComboBox1.Text Then
                 PrintDocument1.DefaultPageSettings.PaperSize = paperSize
                 Exit For

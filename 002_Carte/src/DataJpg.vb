@@ -207,8 +207,13 @@ Public Class DataJpg
         ' that path so a later click can pass it on as TMPFile.
         LB1.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
         ' Image.FromFile throws if the dropped file is not an image GDI+ can read. In that case
-        ' LB1 already holds the new path while PB1 keeps its old picture.
-        PB1.Image = System.Drawing.Image.FromFile(LB1.Text)
+        ' the message is shown and nothing is saved; LB1 already holds the new path while PB1 keeps
+        ' its old picture.
+        Try
+            PB1.Image = System.Drawing.Image.FromFile(LB1.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         ' Inpスタイル.PB must get the dropped image before SaveJpgImage runs. The "PB1" argument
         ' matches PB1.Name, the same value a click passes as orgPB.
@@ -228,7 +233,11 @@ Public Class DataJpg
     End Sub
     Private Sub PB2_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB2.DragDrop
         LB2.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB2.Image = System.Drawing.Image.FromFile(LB2.Text)
+        Try
+            PB2.Image = System.Drawing.Image.FromFile(LB2.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB2.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB2")
@@ -246,7 +255,11 @@ Public Class DataJpg
     End Sub
     Private Sub PB3_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB3.DragDrop
         LB3.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB3.Image = System.Drawing.Image.FromFile(LB3.Text)
+        Try
+            PB3.Image = System.Drawing.Image.FromFile(LB3.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB3.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB3")
@@ -263,7 +276,11 @@ Public Class DataJpg
     End Sub
     Private Sub PB4_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB4.DragDrop
         LB4.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB4.Image = System.Drawing.Image.FromFile(LB4.Text)
+        Try
+            PB4.Image = System.Drawing.Image.FromFile(LB4.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB4.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB4")
@@ -281,7 +298,11 @@ Public Class DataJpg
     End Sub
     Private Sub PB5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB5.DragDrop
         LB5.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB5.Image = System.Drawing.Image.FromFile(LB5.Text)
+        Try
+            PB5.Image = System.Drawing.Image.FromFile(LB5.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB5.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB5")
@@ -298,7 +319,11 @@ Public Class DataJpg
     End Sub
     Private Sub PB6_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB6.DragDrop
         LB6.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB6.Image = System.Drawing.Image.FromFile(LB6.Text)
+        Try
+            PB6.Image = System.Drawing.Image.FromFile(LB6.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB6.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB6")
@@ -315,7 +340,11 @@ Public Class DataJpg
     End Sub
     Private Sub PB7_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB7.DragDrop
         LB7.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB7.Image = System.Drawing.Image.FromFile(LB7.Text)
+        Try
+            PB7.Image = System.Drawing.Image.FromFile(LB7.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB7.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB7")
@@ -333,7 +362,11 @@ Public Class DataJpg
     Private Sub PB8_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB8.DragDrop
 
         LB8.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB8.Image = System.Drawing.Image.FromFile(LB8.Text)
+        Try
+            PB8.Image = System.Drawing.Image.FromFile(LB8.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB8.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB8")
@@ -351,7 +384,11 @@ Public Class DataJpg
     End Sub
     Private Sub PB9_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB9.DragDrop
         LB9.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB9.Image = System.Drawing.Image.FromFile(LB9.Text)
+        Try
+            PB9.Image = System.Drawing.Image.FromFile(LB9.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB9.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB9")
@@ -368,7 +405,11 @@ Public Class DataJpg
     End Sub
     Private Sub PB10_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB10.DragDrop
         LB10.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB10.Image = System.Drawing.Image.FromFile(LB10.Text)
+        Try
+            PB10.Image = System.Drawing.Image.FromFile(LB10.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
 
         Inpスタイル.PB.Image = PB10.Image
         Inpスタイル.SaveJpgImage(JpgDir, "PB10")

@@ -405,8 +405,13 @@ Public Class Dataカット
             LB11.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB11.Text)
 
-            ' Image.FromFile keeps the file open for as long as the image is in use.
-            PB1(cnt).Image = System.Drawing.Image.FromFile(LB11.Text)
+            ' Image.FromFile keeps the file open for as long as the image is in use. A file that is
+            ' not an image shows the message and nothing is saved.
+            Try
+                PB1(cnt).Image = System.Drawing.Image.FromFile(LB11.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message) : Exit Sub
+            End Try
             Debug.Print(myPB.Name)
         End If
         Debug.Print(LB11.Text)

@@ -1256,7 +1256,11 @@ Public Class Dataカラー
             Debug.Print(LB11.Text)
             ' Image.FromFile keeps the file open for as long as the Image exists, so the dropped
             ' file stays locked while it is displayed.
-            PB1(iNum).Image = Image.FromFile(LB11.Text)
+            Try
+                PB1(iNum).Image = Image.FromFile(LB11.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message) : Exit Sub
+            End Try
         End If
         ' The save key is column number followed by slot number. For example, column 1 slot 1
         ' gives "11" and slot 6 gives "16". The slot digit differs in each DragDrop handler.
@@ -1290,7 +1294,11 @@ Public Class Dataカラー
             Dim PB As PictureBox = DirectCast(sender, PictureBox)
             LB12.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB12.Text)
-            PB2(iNum).Image = Image.FromFile(LB12.Text)
+            Try
+                PB2(iNum).Image = Image.FromFile(LB12.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message) : Exit Sub
+            End Try
         End If
         SavedataColPic(iNum.ToString & "2")
     End Sub
@@ -1317,7 +1325,11 @@ Public Class Dataカラー
             Dim PB As PictureBox = DirectCast(sender, PictureBox)
             LB13.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB11.Text)
-            PB3(iNum).Image = Image.FromFile(LB13.Text)
+            Try
+                PB3(iNum).Image = Image.FromFile(LB13.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message) : Exit Sub
+            End Try
         End If
         SavedataColPic(iNum.ToString & "3")
     End Sub
@@ -1344,7 +1356,11 @@ Public Class Dataカラー
             Dim PB As PictureBox = DirectCast(sender, PictureBox)
             LB14.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB11.Text)
-            PB4(iNum).Image = Image.FromFile(LB14.Text)
+            Try
+                PB4(iNum).Image = Image.FromFile(LB14.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message) : Exit Sub
+            End Try
         End If
         SavedataColPic(iNum.ToString & "4")
     End Sub
@@ -1371,7 +1387,11 @@ Public Class Dataカラー
             Dim PB As PictureBox = DirectCast(sender, PictureBox)
             LB15.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB11.Text)
-            PB5(iNum).Image = Image.FromFile(LB15.Text)
+            Try
+                PB5(iNum).Image = Image.FromFile(LB15.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message) : Exit Sub
+            End Try
         End If
         SavedataColPic(iNum.ToString & "5")
     End Sub
@@ -1398,7 +1418,11 @@ Public Class Dataカラー
             Dim PB As PictureBox = DirectCast(sender, PictureBox)
             LB16.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB16.Text)
-            PB6(iNum).Image = Image.FromFile(LB16.Text)
+            Try
+                PB6(iNum).Image = Image.FromFile(LB16.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message) : Exit Sub
+            End Try
         End If
         SavedataColPic(iNum.ToString & "6")
     End Sub

@@ -685,12 +685,16 @@ Public Class Inpスタイル
 
     ''' <summary>
     ''' Only the first of several dropped files is loaded, and TMPFile.Text is left as it was. A
-    ''' file that is not an image makes FromFile throw.
+    ''' file that is not an image makes FromFile throw, and the message is shown.
     ''' </summary>
     Private Sub PB_DragDrop(sender As Object, e As DragEventArgs) Handles PB.DragDrop
 
         Dim FilePathName As String = e.Data.GetData(DataFormats.FileDrop)(0)
-        PB.Image = Image.FromFile(FilePathName)
+        Try
+            PB.Image = Image.FromFile(FilePathName)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>

@@ -554,8 +554,12 @@ Partial Public Class inpパーマ
         ' 1.
         LB11.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)      ' ファイルパス取り出し
         ' Image.FromFile keeps the file locked while the image is in use. A file that is not an
-        ' image makes it throw.
-        PB11.Image = Image.FromFile(LB11.Text)
+        ' image makes it throw, and the message is shown.
+        Try
+            PB11.Image = Image.FromFile(LB11.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub PB11_DragEnter(sender As Object, e As DragEventArgs) Handles PB11.DragEnter

@@ -323,8 +323,8 @@ Partial Public Class 予約表
     Private Sub Y_Rireki_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim Index As Integer = 0
         Dim iNdex_I As Integer
-        ' The search stops at row 29, so a click on row 30 leaves Index at 0 and does nothing.
-        For iNdex_I = 1 To 29
+        ' The search covers every row of the list, so a click on any row sets Index.
+        For iNdex_I = 1 To Y_Namae.Length - 1
             If Y_Namae(iNdex_I).Equals(sender) Then
                 Index = iNdex_I
                 Exit For
@@ -340,7 +340,7 @@ Partial Public Class 予約表
         Next
 
         ' A row with an empty name holds no booking, so clicking it does nothing.
-        If Index > 0 And Len(Y_Namae(iNdex_I).Text) <> 0 Then
+        If Index > 0 AndAlso Len(Y_Namae(Index).Text) <> 0 Then
             ' The date label's text is converted to a Date here, so it must stay in a form that
             ' parses as a date under the current culture.
             MonthCarenderDate = Y_Hiduke(Index).Text

@@ -344,7 +344,7 @@ Partial Public Class 予約表
                     Debug.Print(td0.InnerHtml)
                     If InStr(td0.Name, "rsvTime") Then
                         Debug.Print(td0.InnerText)
-                        rsvTime = td0.InnerText
+                        rsvTime = td0.GetAttribute("value")
                     End If
                 Next
                 For Each td As HtmlElement In WB.Web.Document.GetElementsByTagName("td")
@@ -359,13 +359,13 @@ Partial Public Class 予約表
                 Dim Kana As String = ""
                 For Each td1 As HtmlElement In WB.Web.Document.GetElementsByTagName("input")
                     Debug.Print(td1.InnerHtml)
-                    If InStr(td1.InnerHtml, "customerNmSeiKana") Then
+                    If InStr(td1.Name, "customerNmSeiKana") Then
                         Debug.Print(td1.InnerText)
-                        Sei = td1.InnerText
+                        Sei = td1.GetAttribute("value")
                     End If
-                    If InStr(td1.InnerHtml, "customerNmMeiKana") Then
+                    If InStr(td1.Name, "customerNmMeiKana") Then
                         Debug.Print(td1.InnerText)
-                        Mei = td1.InnerText
+                        Mei = td1.GetAttribute("value")
                     End If
                 Next
                 Kana = Sei + Mei
@@ -514,8 +514,8 @@ Partial Public Class 予約表
         If MonthCarenderDate < System.DateTime.Now.Date Then
             SendMEssageToAttention("予約表をご確認ください。" & vbCrLf & vbCrLf & "予約表の日付を変更する必要があります。")
             MonthCarenderDate = System.DateTime.Now.Date
-            Calendar.SelectionRange.Start = System.DateTime.Now.Date
-            Calendar.SelectionRange.End = System.DateTime.Now.Date
+            Calendar.SelectionStart = System.DateTime.Now.Date
+            Calendar.SelectionEnd = System.DateTime.Now.Date
             MyBase.Show()
         End If
 

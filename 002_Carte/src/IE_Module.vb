@@ -121,7 +121,7 @@ Module IE_Module
     End Sub
 
     Public Sub selectByLabel(ByVal dom_id, ByVal label)
-        Dim os As Array
+        Dim os
 
         ' An empty label leaves the choice untouched; otherwise the first option whose visible
         ' text matches exactly is picked.

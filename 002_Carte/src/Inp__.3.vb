@@ -31,7 +31,10 @@ Public Class Inp支出
                 Try
                     SQLCOM.ExecuteScalar()
                 Catch ex As Exception
+                    Message_Show(ex.Message)
                 End Try
+                SQLSV.Close()
+                SQLSV.Dispose()
             ElseIf result = Windows.Forms.DialogResult.Cancel Then
                 Exit Sub
             End If
@@ -58,11 +61,14 @@ Public Class Inp支出
             End If
             ' The @Kouho parameter added above is reused by this second query.
             SQLCOM.CommandText = "SELECT 金額 FROM 領収名 where 候補= @Kouho"
-            If SQLCOM.ExecuteScalar Is DBNull.Value Then
+            Dim kingaku As Object = SQLCOM.ExecuteScalar
+            If kingaku Is Nothing OrElse kingaku Is DBNull.Value Then
                 修正金額.Text = ""
             Else
-                修正金額.Text = Str(SQLCOM.ExecuteScalar)
+                修正金額.Text = Str(kingaku)
             End If
+            SQLSV.Close()
+            SQLSV.Dispose()
       
         Else
             領収名.Text = DGV(0, e.RowIndex).Value
@@ -328,7 +334,7 @@ Public Class Inp支出
                 DGV中止.Visible = True
             Case "[編集]"
                 DGV編集.Text = "編集"
-                DGV削除.Visible = False
+                DGV削除.Visible = True
                 ' The grid grows 10 pixels per step. For example, from 465 it stops at 515 and is
                 ' then set back to 506.
                 Do Until DGV.Height > 506

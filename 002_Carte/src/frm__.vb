@@ -98,7 +98,7 @@ Public Class frm候補
                 DGV中止.Visible = True
             Case "[編集]"
                 DGV編集.Text = "編集"
-                DGV削除.Visible = False
+                DGV削除.Visible = True
                 DGV.Height = DGV.Height + 40
                 DGV編集.Visible = True
                 ToolStripLabel4.Visible = True

@@ -88,7 +88,7 @@ Public Class Inpカット
         ' cleared or a rotation replaces it.
         LB11.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
         Debug.Print(LB11.Text)
-        PB11.Image = Image.FromFile(LB11.Text)
+        PB11.Image = CreateImage(LB11.Text)
         ' メッセージをファイル名で置き換える
     End Sub
     ''' <summary>
@@ -107,7 +107,7 @@ Public Class Inpカット
     Private Sub PB12_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB12.DragDrop
         ' DropされたものがFile以外には何もしない
         LB12.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB12.Image = Image.FromFile(LB12.Text)
+        PB12.Image = CreateImage(LB12.Text)
         Debug.Print(LB12.Text)
         ' メッセージをファイル名で置き換える
     End Sub
@@ -123,7 +123,7 @@ Public Class Inpカット
     Private Sub PB13_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB13.DragDrop
         ' DropされたものがFile以外には何もしない
         LB13.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB13.Image = Image.FromFile(LB13.Text)
+        PB13.Image = CreateImage(LB13.Text)
         Debug.Print(LB13.Text)
         ' メッセージをファイル名で置き換える
     End Sub
@@ -139,7 +139,7 @@ Public Class Inpカット
     Private Sub PB14_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB14.DragDrop
         ' DropされたものがFile以外には何もしない
         LB14.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB14.Image = Image.FromFile(LB14.Text)
+        PB14.Image = CreateImage(LB14.Text)
         Debug.Print(LB14.Text)
         ' メッセージをファイル名で置き換える
     End Sub
@@ -155,7 +155,7 @@ Public Class Inpカット
     Private Sub PB15_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB15.DragDrop
         ' DropされたものがFile以外には何もしない
         LB15.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB15.Image = Image.FromFile(LB15.Text)
+        PB15.Image = CreateImage(LB15.Text)
         Debug.Print(LB15.Text)
         ' メッセージをファイル名で置き換える
     End Sub
@@ -171,7 +171,7 @@ Public Class Inpカット
     Private Sub PB16_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB16.DragDrop
         ' DropされたものがFile以外には何もしない
         LB16.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB16.Image = Image.FromFile(LB16.Text)
+        PB16.Image = CreateImage(LB16.Text)
         Debug.Print(LB16.Text)
         ' メッセージをファイル名で置き換える
     End Sub
@@ -320,9 +320,10 @@ Public Class Inpカット
         My.Application.DoEvents()
         Try
             ' This reads the 日付1/項目1/金額1/担当1 fields, so it must run after カットデータ表示 has refreshed
-            ' them. A register error is swallowed so the rest of the save still runs.
+            ' them. A register error is shown and the rest of the save still runs.
             Call レジ金額登録(CDate(dataカット.日付1.Text), Val(dataカット.項目1.Text), Val(dataカット.金額1.Text), dataカット.担当1.Text)
         Catch ex As Exception
+            Message_Show("レジ金額登録 ■　" & ex.Message)
         End Try
         レジ表示("Account", Trim(Str(Val(Data顧客.No.Text))), 0)
         ' A failure to store the candidate is only printed and does not stop closing the form.
@@ -427,13 +428,15 @@ Public Class Inpカット
 
                     cn.ConnectionString = SQL_FN_Dir & "Candidates" & SQL_FN_Ext
                     ' If the open fails with the OS error 5 text, both database files are given
-                    ' full control and the open is retried. Any other open error leaves the loop
+                    ' full control and the open is retried once. Any other open error leaves the loop
                     ' at once.
+                    Dim aclTried As Boolean = False
                     While True
                         Try
                             cn.Open()
                         Catch ex As Exception
-                            If InStr(ex.Message, "オペレーティング システム エラー 5: ") <> 0 Then
+                            If InStr(ex.Message, "オペレーティング システム エラー 5: ") <> 0 AndAlso Not aclTried Then
+                                aclTried = True
                                 Call ACL_Everyone_File_FullControl(AppDir & "\" & "Candidates.mdf")
                                 Call ACL_Everyone_File_FullControl(AppDir & "\" & "Candidates_log.ldf")
                                 Continue While
@@ -467,9 +470,12 @@ Public Class Inpカット
                     Try
                         cm.ExecuteScalar()
                     Catch ex As Exception
+                        Message_Show("候補削除 ■　" & ex.Message)
                     End Try
+                    cn.Dispose()
                     DGV候補表示(Me.Name, obj.Text, "")
                 Case DialogResult.Cancel
+                    DGV.Enabled = True
                     Exit Sub
             End Select
         ElseIf DGV編集.Text = "[編集]" Then
@@ -479,11 +485,13 @@ Public Class Inpカット
                 New System.Data.SqlClient.SqlCommand
 
             cn.ConnectionString = SQL_FN_Dir & "Candidates" & SQL_FN_Ext
+            Dim aclTried As Boolean = False
             While True
                 Try
                     cn.Open()
                 Catch ex As Exception
-                    If InStr(ex.Message, "オペレーティング システム エラー 5: ") <> 0 Then
+                    If InStr(ex.Message, "オペレーティング システム エラー 5: ") <> 0 AndAlso Not aclTried Then
+                        aclTried = True
                         Call ACL_Everyone_File_FullControl(AppDir & "\" & "Candidates.mdf")
                         Call ACL_Everyone_File_FullControl(AppDir & "\" & "Candidates_log.ldf")
                         Continue While
@@ -514,6 +522,7 @@ Public Class Inpカット
             Else
                 会計金額.Text = Str(cm.ExecuteScalar())
             End If
+            cn.Dispose()
         Else
             cs1 = Me.Controls.Find(obj.Text, True)
             If cs1.Length > 0 Then
@@ -687,7 +696,7 @@ Public Class Inpカット
             Case "[編集]"
                 set担当者.Close()
                 DGV編集.Text = "編集"
-                DGV削除.Visible = False
+                DGV削除.Visible = True
                 DGV.Height = 591
                 DGV編集.Visible = True
                 ToolStripLabel44.Visible = True

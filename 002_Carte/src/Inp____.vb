@@ -56,12 +56,8 @@ Public Class Inpスタイル
         cOpenDlg.FilterIndex = 1
         cOpenDlg.Title = "開くファイルを選択してください"
         cOpenDlg.RestoreDirectory = True
-        Dim fs1 As FileStream
         If (cOpenDlg.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
-            fs1 = New FileStream(cOpenDlg.FileName, FileMode.Open)
-            PB.Image = Image.FromStream(fs1)
-            fs1.Close()
-            fs1.Dispose()
+            PB.Image = CreateImage(cOpenDlg.FileName)
             TMPFile.Text = cOpenDlg.FileName
         End If
     End Sub

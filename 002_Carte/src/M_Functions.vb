@@ -362,7 +362,10 @@ Module M_Functions
         If Len(filename) = 0 Then Exit Function
         Dim fs As New FileStream(filename, FileMode.Open, FileAccess.Read)
         Try
-            image = Drawing.Image.FromStream(fs)
+            Dim ms As New MemoryStream()
+            fs.CopyTo(ms)
+            ms.Position = 0
+            image = Drawing.Image.FromStream(ms)
         Catch ex As Exception
 
         End Try

@@ -37,7 +37,7 @@ Module MailModule
         Try
             READLen = stm.Read(b2, 0, b2.Length)
         Catch ex As Exception
-            Return Nothing
+            Return ""
         End Try
         If READLen > 0 Then
             ' The array is cut to the bytes actually read, so the decode skips the unused
@@ -51,9 +51,9 @@ Module MailModule
         '　RETR時は取り漏れるのでループで２回目以降を取得
         If ret.StartsWith("+") And req.ToUpper.StartsWith("RETR") Then
             ' The first read can return only part of a RETR reply, so reading continues until
-            ' the text ends with "." plus CRLF, which ends a multi-line reply. A zero-length
+            ' the text ends with CRLF "." CRLF, which ends a multi-line reply. A zero-length
             ' read also stops the loop. This only runs when the first reply starts with "+".
-            Do
+            Do Until ret.EndsWith(vbCrLf & "." & vbCrLf)
                 b2 = New Byte(1024 * 1024 - 1) {}
                 READLen = stm.Read(b2, 0, b2.Length)
                 If READLen > 0 Then
@@ -63,7 +63,7 @@ Module MailModule
                     Call SendMEssageToAttention("□StreamWriteAndRead□  Read Error.")
                     Exit Do
                 End If
-            Loop Until ret.EndsWith("." & vbCrLf)
+            Loop
         End If
         Return ret
     End Function
@@ -99,6 +99,8 @@ Module MailModule
         If InStr(sss, "+OK") Then
             ret = True
         End If
+        stm.Dispose()
+        tcp.Close()
 
         Return ret
 
@@ -254,6 +256,9 @@ Module MailModule
         If (YoyakuQuit.StartsWith("+") = False) Then
             Call SendMEssageToAttention("エラー:" & YoyakuQuit)
         End If
+        ret = YoyakuQuit.StartsWith("+")
+        stm.Dispose()
+        tcp.Close()
 
         Return ret
 

@@ -170,8 +170,8 @@ Next_index:
 
         Ss = Trim(Str(I))
         cmd.CommandText = ("SELECT 日付1 FROM T_DM where 番号=" & Trim(Str(Val(Data顧客.No.Text))))
-        Debug.Print(cmd.ExecuteScalar)
-        Data顧客.DM予定.Text = cmd.ExecuteScalar
+        Debug.Print(Convert.ToString(cmd.ExecuteScalar))
+        Data顧客.DM予定.Text = Convert.ToString(cmd.ExecuteScalar)
 
         con.Close()
 

@@ -16,10 +16,11 @@ Partial Module Module1
             予約表.Y_Order(i).Text = ""
         Next i
 
+        Dim rsFileReader As System.IO.StreamReader = Nothing
         Try
             ' The reader expects shift_jis. Each line must hold at least three comma-separated
             ' fields, date, name and order, or the split indexing throws.
-            Dim rsFileReader As New System.IO.StreamReader(riFileName, System.Text.Encoding.GetEncoding("shift_jis"))
+            rsFileReader = New System.IO.StreamReader(riFileName, System.Text.Encoding.GetEncoding("shift_jis"))
             Dim intC As Integer = 1
             While rsFileReader.Peek() > -1
                 Dim sp() As String
@@ -37,6 +38,7 @@ Partial Module Module1
 Line1:
             rsFileReader.Close()
         Catch ex As Exception
+            If rsFileReader IsNot Nothing Then rsFileReader.Close()
             Message_Show("予約履歴呼出 ■　" & ex.Message)
             ' Any read failure lands here, whether the file is missing or a line is short, and
             ' CreateTxtFile is then called with the same path.
@@ -337,9 +339,14 @@ Reconnect:
             Message_Show(ex.Message)
             Call ChkSql()
             My.Application.DoEvents()
+            cnn.Dispose()
+            set担当者.Cursor = Cursors.Default
+            set担当者.Enabled = True
+            Exit Sub
         End Try
         cmd.Connection = cnn
 
+        Try
         For no = 1 To 30
             Dim Nmbr = Trim(Str(no))
             ' The same command is reused across all 30 numbers. Without this Clear, AddWithValue
@@ -366,8 +373,10 @@ Reconnect:
             cmd.CommandText = "UPDATE T_スタッフ SET " & h & " where 番号= " & Nmbr & ""
             cmd.ExecuteScalar()
         Next no
-        cnn.Close()
-        cnn.Dispose()
+        Finally
+            cnn.Close()
+            cnn.Dispose()
+        End Try
 
         set担当者.Cursor = Cursors.Default
         set担当者.Enabled = True

@@ -182,6 +182,18 @@ Public Class ReservationTests
         End Try
     End Sub
 
+    ' A booking history line with fewer than three fields is reported and the file is made again;
+    ' it is not left open, so the table can write it.
+    <Fact>
+    Public Sub ShortHistoryLineLeavesFileFree()
+        OpenOn(#1/27/2031#)
+        Dim file = SetteiDir & "Y_Rireki.dat"
+        IO.File.WriteAllText(file, "2031/01/27,短い" & vbCrLf, Text.Encoding.GetEncoding("shift_jis"))
+        AnswerNextBox("OK")
+        予約履歴呼出()
+        IO.File.Open(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+    End Sub
+
     ' 設定 opens the booking history panel and closes it again.
     <Fact>
     Public Sub HistoryPanelOpensAndCloses()

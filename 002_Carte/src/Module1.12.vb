@@ -37,7 +37,10 @@ Partial Module Module1
         Dim SKouho As String = ""
         Dim SFrm As String = frm候補.Obj.Text
 
-        If Len(DataT) = 0 Then Exit Sub
+        If Len(DataT) = 0 Then
+            カルテ.Cursor = Cursors.Default
+            Exit Sub
+        End If
         ' A trailing nonzero digit is dropped, so "技術2" queries table "技術". A trailing "0" or a
         ' non-digit is kept.
         If Val(DataT.Substring(Len(DataT) - 1)) <> 0 Then DataT = DataT.Substring(0, Len(DataT) - 1)
@@ -90,10 +93,12 @@ STR1:
             SQLConnection1.Dispose()
             Start.setData.Visible = True
             Start.SrchDataDir.Visible = True
+            カルテ.Cursor = Cursors.Default
             Exit Sub
         Catch ex As Exception
             Call ChkErrMess(ex.Message)
-            GoTo STR1
+            RetryCount = RetryCount + 1
+            If RetryCount < 3 Then GoTo STR1
         End Try
         Try
             カルテ.Cursor = Cursors.Default

@@ -18,7 +18,7 @@ Module Module1
                             ' gives 0.
                             Dim index As Integer = CInt(Val(frm候補.lbl_Index.Text))
                             ' An index of 0 means no row was recorded, so nothing is written.
-                            If index = 0 Then Exit Sub
+                            If index = 0 Then DataQA.Kouho.Enabled = True : Exit Sub
                             DataQA.Question(index).Text = Kouho
                             DataQA.Kouho.Enabled = True
                             frm候補.Hide()
@@ -32,7 +32,7 @@ Module Module1
                             'コンボの素材用のコントロール
                             DataQA.Kouho.Enabled = False
                             Dim index As Integer = CInt(Val(frm候補.lbl_Index.Text))
-                            If index = 0 Then Exit Sub
+                            If index = 0 Then DataQA.Kouho.Enabled = True : Exit Sub
                             DataQA.Answer(index).Text = Kouho
                             DataQA.Kouho.Enabled = True
                             frm候補.Hide()

@@ -29,6 +29,9 @@ Partial Module Module1
                     Else
 
                     End If
+                    Call Message_Show(ex.Message)
+                    Call ChkErrMess(ex.Message)
+                    Exit Sub
                 End Try
                 ' The LIKE match is partial, so no row is added when any stored name contains this
                 ' one. With "カット" stored, "カット" is skipped, and so is "ト".
@@ -108,8 +111,12 @@ Partial Module Module1
         cmd.Parameters.AddWithValue("@金額", 金額)
         cmd.Parameters.AddWithValue("@退避候補", If(退避候補, ""))
         Try
-            cmd.ExecuteScalar()
+            If FrmName.ToString <> "frm候補" Then cmd.ExecuteScalar()
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Call ChkErrMess(ex.Message)
+            Sql.Close()
+            Exit Sub
         End Try
 
         Dim 増減 As String = ""
@@ -140,8 +147,12 @@ Partial Module Module1
         cmd.CommandText = "UPDATE " & tn & " SET " & mg & " = @増減 WHERE 候補 = @退避候補"
         cmd.Parameters.AddWithValue("@増減", If(増減, ""))
         Try
-            cmd.ExecuteScalar()
+            If mg <> "" Then cmd.ExecuteScalar()
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Call ChkErrMess(ex.Message)
+            Sql.Close()
+            Exit Sub
         End Try
 
         Dim 候補 As String = ""
@@ -167,6 +178,9 @@ Partial Module Module1
             MsgBox(ex.Message)
             Call ChkErrMess(ex.Message)
         End Try
+        cmd.Dispose()
+        Sql.Close()
+        Sql.Dispose()
         ' The expense form keeps its entered values; the other forms are cleared for the next
         ' entry.
         Select Case FrmName.ToString

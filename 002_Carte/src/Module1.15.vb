@@ -26,6 +26,7 @@ Partial Module Module1
 
             Try
                 cn.Open()
+                RetryCount = 0
                 Exit Do
             Catch exp As SqlException
                 If InStr(exp.Message, "オペレーティング システム エラー 5: ") Or InStr(exp.Message, "UNC 共有に配置されています") Then
@@ -40,14 +41,15 @@ Partial Module Module1
                 RetryCount += 1
                 If RetryCount = 2 Then
                     SetAppDir()
-                    RetryCount = 0
                     Continue Do
-                ElseIf RetryCount = 3 Then
+                ElseIf RetryCount >= 3 Then
+                    RetryCount = 0
                     Exit Sub
                 Else
                     Continue Do
                 End If
             Catch ex As Exception
+                Message_Show(ex.Message)
                 Exit Do
             End Try
         Loop
@@ -271,6 +273,7 @@ Partial Module Module1
         com.Connection = cn
         Dim rec_num As Integer = 0
         Dim SQLcmd As String = ""
+        Try
         com.CommandText = "SELECT COUNT(*) FROM SetTime where WeekNum = " & Str(i)
         rec_num = com.ExecuteScalar()
         If rec_num = 0 Then
@@ -294,8 +297,10 @@ Partial Module Module1
         com.CommandText = "UPDATE SetTime SET " & SQLcmd & " where WeekNum= " & Trim(Str(Val(i))) & ""
         com.ExecuteScalar()
 
+        Finally
         cn.Close()
         cn.Dispose()
+        End Try
     End Sub
     Public Sub DelCutPic1() 'インプット、顧客の両方を消す
         Dim i As Integer

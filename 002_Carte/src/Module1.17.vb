@@ -154,9 +154,10 @@ Partial Module Module1
         Carte.Server_Retry = 1
 
         SQL_cmd.Connection = SQL_connection
+        Try
         ' The customer number passes through Val, so only a number reaches the SQL text. Errors
-        ' from this query and from the UPDATE are not caught and propagate before Close is
-        ' reached.
+        ' from this query and from the UPDATE are not caught and propagate after the connection
+        ' is closed.
         SQL_cmd.CommandText = "SELECT COUNT(*) FROM T_CUT where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
 
         Dim iCount As Integer
@@ -186,8 +187,10 @@ Partial Module Module1
         SQL_cmd.CommandText = "UPDATE T_CUT SET " & str_serch & "where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
         SQL_cmd.ExecuteScalar()
 
+        Finally
         SQL_connection.Close()
         SQL_connection.Dispose()
+        End Try
 
         Inpカット.LB11.Text = Dataカット.LB11.Text
         Inpカット.LB12.Text = Dataカット.LB12.Text
@@ -232,6 +235,7 @@ Partial Module Module1
 
         Carte.Server_Retry = 1
         SQL_cmd.Connection = SQL_connection
+        Try
 
         str_serch = ""
         Dim tmp As String = ""
@@ -265,7 +269,7 @@ Partial Module Module1
             ' Empty or non-numeric text stores 0. CInt rounds halves to even, so "2.5" stores 2
             ' and "3.5" stores 4. Values outside the Integer range throw here.
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -276,7 +280,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.G金額(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -294,7 +298,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.薬液量1(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -303,7 +307,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.薬液量2(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -312,7 +316,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.薬液量3(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -321,7 +325,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.薬液量4(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -330,7 +334,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.薬液量5(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -339,7 +343,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.薬液量6(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -348,7 +352,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.薬液量7(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -357,7 +361,7 @@ Partial Module Module1
 
             tmp = Dataパーマ.薬液量8(II).Text
             If Double.TryParse(tmp, iii) Then
-                tmp = Val(tmp)
+                tmp = Double.Parse(tmp)
                 iii = CInt(tmp)
             Else
                 iii = 0
@@ -396,8 +400,10 @@ Partial Module Module1
 
         Next
 
+        Finally
         SQL_connection.Close()
         SQL_connection.Dispose()
+        End Try
 
     End Sub
 

@@ -35,6 +35,7 @@ retry1:
         ' Server_Retry is set to 1 only after a successful open.
         Server_Retry = 1
         sscm.Connection = sscn
+        Try
 
         Dim DataSet1 As String = ""
         Dim strNum As String = ""
@@ -96,7 +97,7 @@ retry1:
             ' result is written into the SQL as a quoted literal, so "" or "abc" stores '0'.
             strNum = Dataカラー.C薬液量1(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -104,7 +105,7 @@ retry1:
             DataSet1 = DataSet1 & " 薬液量1='" & wNum.ToString & "',"
             strNum = Dataカラー.C薬液量2(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -112,7 +113,7 @@ retry1:
             DataSet1 = DataSet1 & " 薬液量2='" & wNum.ToString & "',"
             strNum = Dataカラー.C薬液量3(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -120,7 +121,7 @@ retry1:
             DataSet1 = DataSet1 & " 薬液量3='" & wNum.ToString & "',"
             strNum = Dataカラー.C薬液量4(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -128,7 +129,7 @@ retry1:
             DataSet1 = DataSet1 & " 薬液量4='" & wNum.ToString & "',"
             strNum = Dataカラー.C薬液量5(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -136,7 +137,7 @@ retry1:
             DataSet1 = DataSet1 & " 薬液量5='" & wNum.ToString & "',"
             strNum = Dataカラー.C薬液量6(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -144,7 +145,7 @@ retry1:
             DataSet1 = DataSet1 & " 薬液量6='" & wNum.ToString & "',"
             strNum = Dataカラー.C薬液量7(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -152,7 +153,7 @@ retry1:
             DataSet1 = DataSet1 & " 薬液量7='" & wNum.ToString & "',"
             strNum = Dataカラー.C薬液量8(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -175,7 +176,7 @@ retry1:
             ' parsing but are written as N'' literals.
             strNum = Dataカラー.S金額(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -183,7 +184,7 @@ retry1:
             DataSet1 = DataSet1 & " S金額=N'" & wNum.ToString & "',"
             strNum = Dataカラー.金額1(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -191,7 +192,7 @@ retry1:
             DataSet1 = DataSet1 & " G金額1=N'" & wNum.ToString & "',"
             strNum = Dataカラー.金額2(i).Text
             If Double.TryParse(strNum, wNum) Then
-                strNum = Val(strNum)
+                strNum = Double.Parse(strNum)
                 wNum = Convert.ToInt32(strNum)
             Else
                 wNum = 0
@@ -210,8 +211,10 @@ retry1:
             DataSet1 = ""
         Next
 
+        Finally
         sscn.Close()
         sscn.Dispose()
+        End Try
 
     End Sub
 

@@ -203,6 +203,36 @@ Public Class VisitTests
         Next
     End Sub
 
+    ' Opening a customer whose QA row leaves Q2 and A2 empty blanks the previous customer's.
+    <Fact>
+    Public Sub QaEmptyColumnsBlankPreviousCustomer()
+        TestData.Use()
+        Scalar("QA", "DELETE FROM T_QA WHERE 番号 IN (8855, 8856)")
+        Scalar("QA", "INSERT INTO T_QA (番号, Q2, A2) VALUES (8855, @p0, @p1)", "前の質問", "前の答え")
+        Scalar("QA", "INSERT INTO T_QA (番号, A1) VALUES (8856, @p0)", "答えだけ")
+        Forms.DataQA.Show()
+        Forms.Data顧客.No.Text = "8855"
+        QAデータ表示()
+        Assert.Equal("前の質問", Forms.DataQA.Q2.Text)
+        Forms.Data顧客.No.Text = "8856"
+        QAデータ表示()
+        Assert.Equal("", Forms.DataQA.Q2.Text)
+        Assert.Equal("", Forms.DataQA.A2.Text)
+    End Sub
+
+    ' A perm amount typed with a thousands comma is stored whole.
+    <Fact>
+    Public Sub PermAmountWithThousandsCommaIsStoredWhole()
+        TestData.Use()
+        Scalar("PERM", "DELETE FROM T_PERM1 WHERE 番号 = 8855")
+        Forms.Data顧客.No.Text = "8855"
+        Forms.Dataパーマ.Show()
+        パーマデータ表示(1)
+        Forms.Dataパーマ.S金額(1).Text = "1,500"
+        パーマデータ保存()
+        Assert.Equal(1500, CInt(Scalar("PERM", "SELECT S金額 FROM T_PERM1 WHERE 番号 = 8855")))
+    End Sub
+
     ' Job 5: for a customer with no rows yet, a question and answer typed into DataQA, a memo line
     ' entered in Dataメモ, a photo dropped on DataJpg and one saved from the viewer Inpスタイル are
     ' stored for that customer and shown again when the chart is read back.

@@ -605,7 +605,7 @@ Partial Public Class inpレジ
         End Try
         wk = ""
         Try
-            objr_yy = New System.IO.StreamWriter([cstr], True, System.Text.Encoding.Default)
+            objr_yy = New System.IO.StreamWriter([cstr], True, System.Text.Encoding.GetEncoding("shift_jis"))
             wk = "消費税：" & 設定消費税.Text
             objr_yy.WriteLine(wk)
             wk = "商品販売番号：" & 商品販売番号.Text

@@ -509,7 +509,7 @@ Next_index:
         End Try
 
         Try
-            sw = New System.IO.StreamWriter(TelFileName, True, System.Text.Encoding.Default)
+            sw = New System.IO.StreamWriter(TelFileName, True, System.Text.Encoding.GetEncoding("shift_jis"))
             ' Always write exactly 20 lines, blanks included, so line n reloads into slot n.
             For j = 1 To 20
                 sw.WriteLine(Trim(Data履歴.Tel(j).Text))
@@ -525,7 +525,7 @@ Next_index:
 
         End Try
         Try
-            sw = New System.IO.StreamWriter(NamaeFileName, True, System.Text.Encoding.Default)
+            sw = New System.IO.StreamWriter(NamaeFileName, True, System.Text.Encoding.GetEncoding("shift_jis"))
             For j = 1 To 20
 
                 sw.WriteLine(Trim(Data履歴.Tel_Namae(j).Text))

@@ -64,7 +64,7 @@ Line1:
 
         Dim salonNameStream As System.IO.StreamWriter
         Try
-            salonNameStream = New System.IO.StreamWriter(rsFileName, True, System.Text.Encoding.Default)
+            salonNameStream = New System.IO.StreamWriter(rsFileName, True, System.Text.Encoding.GetEncoding("shift_jis"))
             For i = 1 To 20
                 salonNameStream.WriteLine(Trim(Data履歴.Namae(i).Text))
                 Dim StrKeyName As String = Data履歴.Namae(i).Text
@@ -93,7 +93,7 @@ Line1:
 
         Dim salonNameStream As System.IO.StreamWriter
         Try
-            salonNameStream = New System.IO.StreamWriter(rsFileName, True, System.Text.Encoding.Default)
+            salonNameStream = New System.IO.StreamWriter(rsFileName, True, System.Text.Encoding.GetEncoding("shift_jis"))
             Dim i As Integer = 0
             Dim str As String
             For i = 1 To 30
@@ -199,7 +199,7 @@ Line1:
         Dim salonKana As String
 
         Try
-            salonNameStream = New System.IO.StreamWriter(rikinFileName, True, System.Text.Encoding.Default)
+            salonNameStream = New System.IO.StreamWriter(rikinFileName, True, System.Text.Encoding.GetEncoding("shift_jis"))
             Dim i As Integer
             For i = 1 To 10
                 salonNameStream.WriteLine(Trim(inp金種.Start(i).Text))
@@ -451,7 +451,7 @@ Reconnect:
 
         Try
             ' False means the file is overwritten rather than appended to.
-            salonNameStream = New System.IO.StreamWriter(kouzaFileName, False, System.Text.Encoding.Default)
+            salonNameStream = New System.IO.StreamWriter(kouzaFileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
 
             For i = 1 To 10
                 salonNameStream.WriteLine(Trim(Set口座.kouza(i).Text))
@@ -534,7 +534,7 @@ System.Text.Encoding.GetEncoding("shift_jis")
 
         Dim sr As System.IO.StreamWriter
         Try
-            sr = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.Default)
+            sr = New System.IO.StreamWriter(FileName, False, System.Text.Encoding.GetEncoding("shift_jis"))
             sr.WriteLine(Trim(予約表.RESERVA_ID.Text))
             sr.WriteLine(Trim(予約表.ＨＰＢ店舗ＩＤ.Text))
             sr.Close()

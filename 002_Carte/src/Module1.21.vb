@@ -272,7 +272,7 @@ Partial Module Module1
     Try
       ' The writer appends, so only the Delete above keeps each save from stacking onto the
       ' previous contents.
-      sw = New System.IO.StreamWriter(sPath, True, System.Text.Encoding.Default)
+      sw = New System.IO.StreamWriter(sPath, True, System.Text.Encoding.GetEncoding("shift_jis"))
       ' Writes exactly KaikeiKoumokuMax lines, blank ones included, so the loader refills slots 1
       ' to Max in the same order. Trim drops surrounding spaces.
       For i As Integer = 1 To KaikeiKoumokuMax
@@ -329,7 +329,7 @@ Partial Module Module1
     End Try
     Try
       ' Same delete-then-append pattern as the item save.
-      sw = New System.IO.StreamWriter(sPath, True, System.Text.Encoding.Default)
+      sw = New System.IO.StreamWriter(sPath, True, System.Text.Encoding.GetEncoding("shift_jis"))
       For i As Integer = 1 To KaikeiKoumokuMax
         sw.WriteLine(Trim(inpレジ.種別(i).Text))
         Dim ss As String = inpレジ.種別(i).Text
@@ -381,7 +381,7 @@ Partial Module Module1
     Catch ex As Exception
     End Try
     Try
-      sw = New System.IO.StreamWriter(sPath, True, System.Text.Encoding.Default)
+      sw = New System.IO.StreamWriter(sPath, True, System.Text.Encoding.GetEncoding("shift_jis"))
       For i As Integer = 1 To KaikeiKoumokuMax
         sw.WriteLine(Trim(inpレジ.RESERVAID(i).Text))
         Dim ss As String = inpレジ.RESERVAID(i).Text

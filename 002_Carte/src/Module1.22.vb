@@ -46,9 +46,8 @@ Partial Module Module1
         End Try
 
         Try
-            ' Encoding.Default is the system ANSI code page, so the file must be read back with
-            ' the same encoding.
-            sw = New StreamWriter(temp, True, Encoding.Default)
+            ' Written as Shift-JIS, the encoding 施術時間呼出 reads it with.
+            sw = New StreamWriter(temp, True, Encoding.GetEncoding("shift_jis"))
 
             ' One line per item, items 1 to KaikeiKoumokuMax in order, so the line number is the
             ' item number for whatever reads this file back. Index 0 is not written.

@@ -98,6 +98,7 @@ Partial Module Module1
         Dim i, j As Integer                                         ''
         Dim dgv_Col As Integer                                      '' TABLEのコラム数
         Dim dgv_Row As Integer                                      '' TABLEの行数
+        Dim kin As Double                                           '' 項目の金額
 
         For i = 0 To 会計.DGV2.RowCount - 1 'サマリーのクリアをする。
             For j = 1 To RetuMAx
@@ -117,6 +118,7 @@ Partial Module Module1
         cm = New SqlCommand                                         '' コマンドオブジェクトのインスタンス生成
 
         cn.ConnectionString = SQL_FN_Dir + JurnalDir + FileN + SQL_FN_Ext
+        Try
         cn.Open()                                                   '' DB接続
         cm.Connection = cn
 
@@ -165,8 +167,9 @@ Partial Module Module1
             For dgv_Col = 1 To RetuMAx
                 My.Application.DoEvents()
                 cm.CommandText = "SELECT Kingaku" & Trim(Str(dgv_Col)) & " FROM Tbl1 where 番号=" & (n + 1).ToString
-                会計.DGV2(dgv_Col, 0).Value += Val(会計.DGV(dgv_Col + KingakuArea, n Mod (dgvRowMax + 1)).Value)
-                If 会計.DGV(dgv_Col + KingakuArea, n Mod (dgvRowMax)).Value Then
+                kin = Val(Convert.ToString(cm.ExecuteScalar()))
+                会計.DGV2(dgv_Col, 0).Value += kin
+                If kin <> 0 Then
                     会計.DGV2(dgv_Col, 1).Value += 1
                 End If
             Next
@@ -182,7 +185,6 @@ Partial Module Module1
                 会計.DGV2(dgv_Col, 2).Value = 0
             Else
                 会計.DGV2(dgv_Col, 2).Value = Int(会計.DGV2(dgv_Col, 0).Value / 会計.DGV2(dgv_Col, 1).Value)     ''平均
-                会計.DGV2(dgv_Col, 2).Value = 0
             End If
 
             ' Ratio is the item's share of the grand total, truncated: 3000 of 12000 gives 25.
@@ -190,7 +192,6 @@ Partial Module Module1
                 会計.DGV2(dgv_Col, 3).Value = 0
             Else
                 会計.DGV2(dgv_Col, 3).Value = Int(会計.DGV2(dgv_Col, 0).Value / 会計.DGV2(dgvColMax - KingakuArea, 0).Value * 100)   ''比率
-                会計.DGV2(dgv_Col, 3).Value = 0
             End If
         Next
 
@@ -252,12 +253,14 @@ Partial Module Module1
 
         My.Application.DoEvents()
 
+        Finally
         cn.Close()
         cn.Dispose()
 
         System.Windows.Forms.Cursor.Current = Cursors.Default
         DataMess.Mess1.Text = ""
         My.Application.DoEvents()
+        End Try
 
         Exit Sub
 

@@ -148,6 +148,7 @@ Partial Module Module1
 
         Dim sc As New System.Net.Mail.SmtpClient
 
+        Try
         sc.Host = Setメール.SMTP.Text   'SMTPサーバーのホスト
         ' The port text is converted to a number here. Non-numeric text throws before any mail is
         ' sent.
@@ -159,8 +160,10 @@ Partial Module Module1
                                           Setメール.Pass.Text)
 
         sc.Send(msg)
-        msg.Dispose()
-        sc.Dispose()
+        Finally
+            msg.Dispose()
+            sc.Dispose()
+        End Try
 
 
         ' This runs only when Send returns without an exception.

@@ -19,6 +19,8 @@ Partial Module Module1
         Dim Byo As Integer
         Dim TextG As String = ""
         Dim j, k, m As Integer
+        Dim Retried As Boolean = False
+        Dim SpanMin As Double
 
         SQLConnection1.Close()
         SQLConnection1.ConnectionString = SQL_FN_Dir + "Reserv\" + FN1 + SQL_FN_Ext
@@ -31,8 +33,9 @@ alP1:   '再読込'
             Message_Show(ex.Message)
             ' Operating system error 5 on open means the folder is denied, so access is widened
             ' and the open is retried.
-            If InStr(ex.Message, "オペレーティング システム エラー 5: ") <> 0 Then
+            If InStr(ex.Message, "オペレーティング システム エラー 5: ") <> 0 AndAlso Not Retried Then
                 Call SendCMD_AddEveryOne_AndFullControl(SQL_FN_Dir + "Reserv\")
+                Retried = True
                 GoTo alP1
             End If
             ChkErrMess(ex.Message)
@@ -74,6 +77,7 @@ alP1:   '再読込'
             Dim bbb As String = ""
             k = Val(予約表.Open.Text)
             HHH = 予約表.Open.Text + ":00"
+            SpanMin = Val(予約表.Span.Text)
             m = Zi * 60 / 予約表.Span.Text
         Else
             ' Only whole hours count, so open 9:30 and close 19:00 give 10 hours and slots start
@@ -86,6 +90,7 @@ alP1:   '再読込'
             k = Val(SpanTime.Hours)
             ' Assigning the division to an Integer rounds it, for example 10 h at 45 min gives
             ' 13.33, so m is 13.
+            SpanMin = Val(予約表.Span_Time(YY).Text)
             m = Zi * 60 / Val(予約表.Span_Time(YY).Text)
         End If
 
@@ -105,7 +110,7 @@ alP1:   '再読込'
         ' gives 21 rows.
         For i As Integer = 1 To m + 1
             'コマンドを作成する'
-            WW = k * 60 + Val(予約表.Span_Time(YY).Text) * (i - 1)
+            WW = k * 60 + SpanMin * (i - 1)
             j = WW \ 60
             Byo = WW Mod 60
             TextG = Trim(Str(Byo))
@@ -170,6 +175,7 @@ alP1:   '再読込'
         ' rights.
         Key_ = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main\FeatureControl\" + feature, RegistryKeyPermissionCheck.ReadWriteSubTree)
         Key_.SetValue(appName, CUInt(value), RegistryValueKind.DWord)
+        Key_.Close()
     End Sub
 
     Public Sub SetBrowserFeatureControl()

@@ -194,6 +194,23 @@ Public Class ReservationTests
         IO.File.Open(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
     End Sub
 
+    ' A weekday with no hours of its own (opening hour 0) takes the table's general hours and steps
+    ' by the general interval: 9:00-12:00 every 60 minutes gives four slots an hour apart.
+    <Fact>
+    Public Sub WeekdayWithoutHoursStepsByGeneralSpan()
+        Dim f = OpenOn(#1/26/2031#)
+        Dim oz = f.OpenZi1.Text, o = f.Open.Text, c = f.CloseTime.Text, s = f.Span.Text
+        Try
+            f.OpenZi1.Text = "0"
+            f.Open.Text = "9" : f.CloseTime.Text = "12" : f.Span.Text = "60"
+            Gen_RsvTime("2031", "1", "26")
+            Dim t = Enumerable.Range(1, 4).Select(Function(i) Scalar("Reserv\2031\1-26", "SELECT 時間割 FROM T_Yoyaku WHERE ID = @p0", i).ToString).ToArray()
+            Assert.Equal({"09:00:00", "10:00:00", "11:00:00", "12:00:00"}, t)
+        Finally
+            f.OpenZi1.Text = oz : f.Open.Text = o : f.CloseTime.Text = c : f.Span.Text = s
+        End Try
+    End Sub
+
     ' 設定 opens the booking history panel and closes it again.
     <Fact>
     Public Sub HistoryPanelOpensAndCloses()

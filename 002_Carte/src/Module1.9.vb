@@ -185,12 +185,12 @@ Partial Module Module1
 			Dim ss As String = "SELECT 日付" & N & " FROM T_syou_hanbai where 番号=" & Trim(Str(Val(Data顧客.No.Text)))
 			Cm.CommandText = ss
 			Try
-				Data商品.s_date(i).Text = Cm.ExecuteScalar()
+				Data商品.s_date(i).Text = Convert.ToString(Cm.ExecuteScalar())
 			Catch ex As Exception
 			End Try
 			Cm.CommandText = "SELECT 商品名" & N & " FROM T_syou_hanbai where 番号=" & Trim(Str(Val(Data顧客.No.Text)))
 			Try
-				Data商品.sina(i).Text = Cm.ExecuteScalar()
+				Data商品.sina(i).Text = Convert.ToString(Cm.ExecuteScalar())
 			Catch ex As Exception
 			End Try
 			Application.DoEvents()
@@ -234,6 +234,7 @@ Partial Module Module1
 		End If
 		' All twenty slots are written, empty boxes included, so clearing a box clears the stored
 		' value.
+		Try
 		For i As Integer = 1 To 20
 			Dim Num As String = Trim(Str(i))
 			Dim qs As String = ""
@@ -248,10 +249,12 @@ Partial Module Module1
 			Cm.ExecuteScalar()
 			Cm.Parameters.Clear()
 		Next i
-		Cn.Close()
-		Cn.Dispose()
+		Finally
+			Cn.Close()
+			Cn.Dispose()
+			Data商品.Cursor = Cursors.Default
+		End Try
 		Data商品.Inp.Text = ""
-		Data商品.Cursor = Cursors.Default
 		Application.DoEvents()
 	End Sub
 	Public Sub メモデータ表示()
@@ -320,12 +323,12 @@ Partial Module Module1
 			Dim N As String = Trim(Str(i))
 			Cm.CommandText = "SELECT Q" & N & " FROM T_QA where 番号=" & Trim(Str(Val(Data顧客.No.Text)))
 			Try
-				DataQA.Question(i).Text = Cm.ExecuteScalar
+				DataQA.Question(i).Text = Convert.ToString(Cm.ExecuteScalar)
 			Catch ex As Exception
 			End Try
 			Cm.CommandText = "SELECT A" & N & " FROM T_QA where 番号=" & Trim(Str(Val(Data顧客.No.Text)))
 			Try
-				DataQA.Answer(i).Text = Cm.ExecuteScalar
+				DataQA.Answer(i).Text = Convert.ToString(Cm.ExecuteScalar)
 			Catch ex As Exception
 			End Try
 		Next i

@@ -587,6 +587,8 @@ Partial Module Module1
         'フォームの範囲をコピーする
         Dim p As Point = If(f.Parent Is Nothing, f.Location, f.Parent.PointToScreen(f.Location))
         memoryGraphics.CopyFromScreen(p.X, p.Y, 0, 0, s)
+        memoryGraphics.Dispose()
+        myGraphics.Dispose()
 
     End Sub
 #End Region

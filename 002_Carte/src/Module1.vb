@@ -29,6 +29,7 @@ Partial Module Module1
         tsize = tform.Size '　フォームの大きさを取得
 
         '第3段階
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(tsize.Width, tsize.Height, g) '大きさを指定してメモリ上にビットマップ領域作成
         Dim mg As Graphics 'mgはメモリ上のグラフィックオブジェクト
         mg = Graphics.FromImage(memoryImage) '　memoryImageからグラフィックを取得()
@@ -41,6 +42,8 @@ Partial Module Module1
             mg.CopyFromScreen(tform.Location.X + 2, tform.Location.Y + 26 + 2, 0, 0, tsize)
         Catch ex As InvalidOperationException
         End Try
+        mg.Dispose()
+        g.Dispose()
 
     End Sub
     ''' <summary>
@@ -532,7 +535,7 @@ TestStart:
         If rrr = 1 Then
             Data顧客.No.Text = Data顧客.DGV.Item(1, 0).Value
             data顧客Normal(True)
-            電話履歴更新(Namae, Data顧客.名前.Text)
+            電話履歴更新(tmpstr, Data顧客.名前.Text)
 
         ElseIf rrr = 0 Then
             SendMEssageToAttention("■ " + Namae + "　に該当がありませんでした。■")

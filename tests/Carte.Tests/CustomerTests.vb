@@ -214,6 +214,13 @@ Public Class CustomerTests
         Forms.Data顧客.電話番号.Text = "011-111-0802"
         PressEnter(Forms.Data顧客.電話番号)
         Assert.Equal(2, Forms.Data顧客.DGV.Rows.Count)
+
+        ' Found by its last four digits alone, the number goes into the phone history as typed.
+        Customer(8808, "検索 八郎", "けんさく はちろう", "099-777-8808", "")
+        Forms.Data顧客.電話番号.Text = "0997778808"
+        PressEnter(Forms.Data顧客.電話番号)
+        Assert.Equal("8808", Forms.Data顧客.No.Text)
+        Assert.Equal("0997778808", Forms.Data履歴.Tel(1).Text)
     End Sub
 
     ' A number clicked in Data履歴's phone history is searched as it stands (leading 0 and hyphens

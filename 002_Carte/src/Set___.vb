@@ -27,6 +27,7 @@ Public Class Setメール
         ' Disabled while writing so a second click cannot start another save.
         Save.Enabled = False
         Dim FileName As String = MailDir + Mail.Text + ".dat"
+        Dim TempName As String = FileName + ".tmp"
         Try
             Dim DI As System.IO.DirectoryInfo
             DI = System.IO.Directory.CreateDirectory(SetteiDir)
@@ -34,22 +35,26 @@ Public Class Setメール
         Catch ex As Exception
         End Try
         Try
-            ' The writer below opens in append mode, so the old file is deleted first to keep only
+            ' The writer below opens in append mode, so the work file is deleted first to keep only
             ' this save.
-            System.IO.File.Delete(FileName)
+            System.IO.File.Delete(TempName)
         Catch ex As Exception
         End Try
         Dim objOutfile2 As System.IO.StreamWriter
         'エラー制御開始
         Try
-            objOutfile2 = New System.IO.StreamWriter(FileName, True, System.Text.Encoding.Default)
+            objOutfile2 = New System.IO.StreamWriter(TempName, True, System.Text.Encoding.Default)
             ' The subject takes the first line and the body follows it.
             objOutfile2.WriteLine(Trim(Subject.Text))
             objOutfile2.WriteLine(Trim(Body.Text))
             objOutfile2.Close()
+            System.IO.File.Copy(TempName, FileName, True)
+            System.IO.File.Delete(TempName)
         Catch ex As Exception
             Message_Show("SAVE ■　" & ex.Message)
             ChkErrMess(ex.Message)
+            Save.Enabled = True
+            Exit Sub
         End Try
         Save.Enabled = True
         MsgBox("保存しました。")

@@ -41,7 +41,11 @@ Public Class Set通信設定
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
         If e.KeyChar = vbCr Then
             ' CInt throws on text that is not numeric.
-            My.Settings.ComParity = CInt(Me.TextBox4.Text)
+            Try
+                My.Settings.ComParity = CInt(Me.TextBox4.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
     Private Sub TextBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged
@@ -50,7 +54,11 @@ Public Class Set通信設定
 
     Private Sub TextBox5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox5.KeyPress
         If e.KeyChar = vbCr Then
-            My.Settings.ComStopBits = CInt(Me.TextBox5.Text)
+            Try
+                My.Settings.ComStopBits = CInt(Me.TextBox5.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
     Private Sub TextBox5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
@@ -78,7 +86,15 @@ Public Class Set通信設定
 
     Private Sub 保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存.Click
         ' ComPortName, ComBoudRate and ComDatabits are already written through their bindings as
-        ' the user types. The other three change only when Enter is pressed.
+        ' the user types. The other three are copied from their text boxes here.
+        Try
+            My.Settings.ComParity = CInt(Me.TextBox4.Text)
+            My.Settings.ComStopBits = CInt(Me.TextBox5.Text)
+            My.Settings.ComHandShake = CInt(Me.TextBox6.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         My.Settings.Save()
         Me.Hide()
     End Sub
@@ -158,12 +174,20 @@ Public Class Set通信設定
                 ' 名前の値を抽出します。(例："シリアル(COM)5")
                 .Items.Add(Service.Name)
             Next
-            ' 先頭要素を選択状態にする
+            ' 保存済みのポートを、なければ先頭要素を選択状態にする
             If .Items.Count > 0 Then
-                ' Setting index 0 raises SelectedIndexChanged, so every load saves the first
-                ' listed port over the stored name and reopens the connection on it. With no ports
-                ' found, nothing is selected and the connection is left alone.
-                .SelectedIndex = 0
+                ' Selecting an item raises SelectedIndexChanged, which saves that port's name and
+                ' reopens the connection on it. The stored port is chosen when listed, otherwise
+                ' the first one. With no ports found, nothing is selected and the connection is
+                ' left alone.
+                Dim sel As Integer = 0
+                For i As Integer = 0 To .Items.Count - 1
+                    If CStr(.Items(i)).Contains("(" & My.Settings.ComPortName & ")") Then
+                        sel = i
+                        Exit For
+                    End If
+                Next
+                .SelectedIndex = sel
             End If
 
         End With

@@ -73,9 +73,10 @@ Public Class SettingsTests
         Assert.Contains("設定 三十", Forms.inpレジ.inp主担当者.Items.Cast(Of Object).Select(Function(o) CStr(o)))
     End Sub
 
-    ' 設定 › シリアルポート: Set通信設定 lists the serial devices present (a socat pseudo-terminal
-    ' here, named by SERIALSTANDIN_PORTS), saves the first as the port and sets Data顧客.SP1 to it
-    ' with the saved speed. (Mono's SerialPort cannot open a pseudo-terminal, so SP1 stays closed.)
+    ' 設定 › シリアルポート: Set通信設定 lists the serial devices present (the two ends of a socat
+    ' pseudo-terminal here, named by SERIALSTANDIN_PORTS), keeps the saved port when it is listed,
+    ' not the first one, and sets Data顧客.SP1 to it with the saved speed. (Mono's SerialPort cannot
+    ' open a pseudo-terminal, so SP1 stays closed.)
     <Fact>
     Public Sub SerialPortIsChosenFromDevicesAndSetOnCallerIdPort()
         TestData.Use()
@@ -83,14 +84,15 @@ Public Class SettingsTests
         Dim link As String = Path.Combine(dir, "ttyV0")
         Dim socat As Process = Process.Start("socat", "pty,raw,echo=0,link=" & link & " pty,raw,echo=0,link=" & link & "b")
         For n = 1 To 50
-            If File.Exists(link) Then Exit For
+            If File.Exists(link) AndAlso File.Exists(link & "b") Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Environment.SetEnvironmentVariable("SERIALSTANDIN_PORTS", link)
+        Environment.SetEnvironmentVariable("SERIALSTANDIN_PORTS", link & ":" & link & "b")
+        Settings.ComPortName = link & "b"
         Settings.ComBoudRate = "4800"
         Forms.Set通信設定.Show()
-        Assert.Equal(link, Settings.ComPortName)
-        Assert.Equal(link, Forms.Data顧客.SP1.PortName)
+        Assert.Equal(link & "b", Settings.ComPortName)
+        Assert.Equal(link & "b", Forms.Data顧客.SP1.PortName)
         Assert.Equal(4800, Forms.Data顧客.SP1.BaudRate)
         Forms.Set通信設定.Close()
         socat.Kill()

@@ -182,6 +182,7 @@ Partial Public Class 会計
     Private Sub 担当別売上印刷()
 
         DGV_Tantou.Columns.Clear()
+        担当別表示()
 
         SetMenutoHedder(DGV_Tantou, 3)
         Dim MaxkoumokuMax = DGV_Tantou.ColumnCount

@@ -478,6 +478,8 @@ again:
 
         SrchSQLdata会計(sql_Query)
         Debug.Print("SrchSQLdata会計( 項目呼出改(DGV))")
+        sqlcmd.Dispose()
+        sqlCon.Dispose()
 
         My.Application.DoEvents()
         項目呼出改(DGV)
@@ -602,6 +604,9 @@ Again_Pr:
             My.Application.DoEvents()
 
         Next
+
+        sqlcmd_Pr.Dispose()
+        sqlCon_Pr.Dispose()
 
         DGV.Top = PrtTop
         DGV.DefaultCellStyle.BackColor = PrtbackColor

@@ -91,10 +91,10 @@ Partial Module Module1
             cmJ.CommandText = "SELECT 日付 FROM Tbl1 where 番号=" & Trim(Str(IDXX))
             Try
 
-                ' If this query fails, worekj keeps the previous row's date.
+                ' If this query fails, the row is skipped.
                 worekj = cmJ.ExecuteScalar()
             Catch ex As Exception
-
+                Continue For
             End Try
 
             cmJ.CommandText = "SELECT 合計金額 FROM Tbl1 where 番号=" & Trim(Str(IDXX))
@@ -177,7 +177,7 @@ Partial Module Module1
 
                 worekj = cmJ.ExecuteScalar()
             Catch ex As Exception
-
+                Continue For
             End Try
 
             cmJ.CommandText = "SELECT 金額 FROM T_Payment where 番号=" & Trim(Str(IDXX))

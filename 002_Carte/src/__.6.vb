@@ -118,12 +118,13 @@ Partial Public Class 会計
                 Try
                     m = cmJ.ExecuteScalar
                 Catch ex As Exception
+                    m = Nothing
                 End Try
                 ' 日計の場合の処理------------------
                 If Nikkei Then
                     ' Val compares the day as a number, so "05" from the date and "5" in Hi.Text
                     ' match. Skipped records do not advance dgRowIndex.
-                    If Val(m.ToString("dd")) <> Val(Hi.Text) Then Continue For
+                    If m = Nothing OrElse Val(m.ToString("dd")) <> Val(Hi.Text) Then Continue For
                 End If
                 'DGV1,1
                 Try
@@ -451,9 +452,9 @@ Partial Public Class 会計
 
     Private Sub DGV_Syuusi_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_Syuusi.CellContentClick
         col.Text = e.ColumnIndex : row.Text = e.RowIndex
-        ' A header click gives RowIndex -1, and a cell may have no value. With Resume Next the
-        ' failing line is skipped and that field keeps its previous text, but the form still
-        ' opens.
+        ' A header click gives RowIndex -1 and opens nothing. A cell with no value holds DBNull,
+        ' whose text is empty.
+        If e.RowIndex < 0 Then Exit Sub
         On Error Resume Next
         Inp支出.Title.Text = " 領収訂正 "
         With Inp支出

@@ -97,12 +97,17 @@ Partial Public Class 会計
     End Sub
 
     Public Sub 担当別印刷()
+        ' These colours are saved before the white print styling and restored after printing.
+        Dim Y1 As Integer = DGV_Tantou.Top
+        Dim H1 As Integer = DGV_Tantou.Height
+        Dim Col As Color = DGV_Tantou.RowsDefaultCellStyle.BackColor
+        Dim Col2 As Color = DGV2.RowsDefaultCellStyle.BackColor
+        Dim Col0 As Color = BackColor
+        Dim ColD As Color = DGV_Tantou.DefaultCellStyle.BackColor
+        Dim ColD2 As Color = DGV2.DefaultCellStyle.BackColor
+        Dim ColA As Color = DGV_Tantou.AlternatingRowsDefaultCellStyle.BackColor
+        Dim ColA2 As Color = DGV2.AlternatingRowsDefaultCellStyle.BackColor
         Try
-            ' These colours are saved before the white print styling and restored after printing.
-            Dim Y1 As Integer = DGV_Tantou.Top
-            Dim Col As Color = DGV_Tantou.RowsDefaultCellStyle.BackColor
-            Dim Col2 As Color = DGV2.RowsDefaultCellStyle.BackColor
-            Dim Col0 As Color = BackColor
 
             ' Without this, header cell colours are ignored in favour of the system theme.
             DGV_Tantou.EnableHeadersVisualStyles = False
@@ -127,9 +132,9 @@ Partial Public Class 会計
             DGV2.Visible = True
             DGV2.BringToFront()
 
-            ' Prints one page per 30 rows. Refresh redraws the form after each scroll so the
+            ' Prints one page per 24 rows. Refresh redraws the form after each scroll so the
             ' captured image shows those rows.
-            For W1 As Integer = 0 To DGV_Tantou.RowCount - 1 Step 30
+            For W1 As Integer = 0 To DGV_Tantou.RowCount - 1 Step 24
                 DGV_Tantou.FirstDisplayedScrollingRowIndex = W1
                 Refresh()
                 Try
@@ -145,6 +150,10 @@ Partial Public Class 会計
             DGV2.BackgroundColor = Col0
             DGV_Tantou.RowsDefaultCellStyle.BackColor = Col
             DGV2.RowsDefaultCellStyle.BackColor = Col2
+            DGV_Tantou.DefaultCellStyle.BackColor = ColD
+            DGV2.DefaultCellStyle.BackColor = ColD2
+            DGV_Tantou.AlternatingRowsDefaultCellStyle.BackColor = ColA
+            DGV2.AlternatingRowsDefaultCellStyle.BackColor = ColA2
             PictureBox1.Visible = False
             BackColor = Col0
             DGV_Tantou.Height = DGV_Tantou.ColumnHeadersHeight + (DGV_Tantou(0, 0).Size.Height * 24)
@@ -156,7 +165,22 @@ Partial Public Class 会計
             DataMess.Hide()
             Show()
         Catch ex As Exception
-
+            DGV_Tantou.Top = Y1
+            DGV_Tantou.Height = H1
+            DGV_Tantou.BackgroundColor = Col0
+            DGV2.BackgroundColor = Col0
+            DGV_Tantou.RowsDefaultCellStyle.BackColor = Col
+            DGV2.RowsDefaultCellStyle.BackColor = Col2
+            DGV_Tantou.DefaultCellStyle.BackColor = ColD
+            DGV2.DefaultCellStyle.BackColor = ColD2
+            DGV_Tantou.AlternatingRowsDefaultCellStyle.BackColor = ColA
+            DGV2.AlternatingRowsDefaultCellStyle.BackColor = ColA2
+            BackColor = Col0
+            DGV2.Top = DGV_Tantou.Top + DGV_Tantou.Height + 3
+            DataMess.Mess2.Text = ""
+            DataMess.Timer.Enabled = False
+            DataMess.Hide()
+            Show()
         End Try
     End Sub
 

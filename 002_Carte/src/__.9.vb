@@ -98,6 +98,7 @@ Partial Public Class 会計
             End Try
         Loop
 
+        Try
         DBcm.Connection = DBcnn                                 'コマンドにコネクト情報を付与
         DBcm.CommandText = "SELECT count(*) FROM Tbl1"          'Tbl1のデータ個数を調べる
         namber_max = DBcm.ExecuteScalar()                       'データの読込を実行
@@ -127,10 +128,16 @@ Partial Public Class 会計
 
         For pp = 1 To Val(Page_Max.Text)   'ページ数ループ(1)
             ToolStrip_Page_.Text = Str(pp) & "ページ"
+            ' The rows of the previous page are cleared, so a short last page shows only its own.
+            For n = 0 To m - 1
+                For k As Integer = 0 To y
+                    DGV_Goukei.Item(k, n).Value = Nothing
+                Next
+            Next
             For i = namber To namber_prn
                 My.Application.DoEvents() '読込中displayそ画面にイベント発生
-                If i + 1 > namber_max Then Exit For            '20150909追加し以下通していない
-                n = i Mod DgDgRwCnt - 1
+                If i + ((pp - 1) * DgDgRwCnt) > namber_max Then Exit For            '20150909追加し以下通していない
+                n = i Mod DgDgRwCnt
                 ' The record number looked up is i offset by whole pages already built. With Page
                 ' at 1, i = 1 on the second page looks up 番号 21.
                 namber_未案内 = Trim(Str(i + ((pp - 1) * DgDgRwCnt)))
@@ -138,7 +145,6 @@ Partial Public Class 会計
                 ' number.
                 DBcm.Parameters.Clear()
                 DBcm.Parameters.AddWithValue("@No", namber_未案内)
-                If n = -1 Then n = DgDgRwCnt  '■21/3/31修正 In DGV_Goukei 残り行数＋全行で１ｐ↓訂正して復活
                 DBcm.CommandText = "SELECT 番号 FROM Tbl1 where 番号=@No"
                 Try                                          '件数列に値を入れる
                     Temp = DBcm.ExecuteScalar()
@@ -154,8 +160,13 @@ Partial Public Class 会計
                     Message_Show(ex.Message)
                 End Try
                 DBcm.CommandText = "SELECT 日付 FROM Tbl1 where 番号=@No"
-                TrgDate = DBcm.ExecuteScalar()
-                Temp = TrgDate.ToString("yyyy/MM/dd")
+                Dim dateVal As Object = DBcm.ExecuteScalar()
+                If dateVal Is Nothing OrElse IsDBNull(dateVal) Then
+                    Temp = ""
+                Else
+                    TrgDate = dateVal
+                    Temp = TrgDate.ToString("yyyy/MM/dd")
+                End If
                 '#################10/2新規
                 Try
                     ' An empty date string leaves the date cell blank.
@@ -305,8 +316,10 @@ Partial Public Class 会計
 
         ' The connection stays open through every page preview and is closed only after the totals
         ' preview.
-        DBcnn.Close()                                           '代理CONT
-        DBcnn.Dispose()                                         '代理CONT
+        Finally
+            DBcnn.Close()                                           '代理CONT
+            DBcnn.Dispose()                                         '代理CONT
+        End Try
         My.Application.DoEvents() 'これ上にない10/5
 
         System.Windows.Forms.Cursor.Current = Cursors.Default   '代理CONT

@@ -255,9 +255,12 @@ Public Class RegisterTests
             Dim one = Enumerable.Range(0, g.RowCount).First(Function(i) Convert.ToString(g(0, i).Value) = "月報 一番")
             Assert.Equal(3000, CInt(g(2, one).Value))
 
-            ' 月報印刷 prints the report as a capture of the form on the default printer (PDF).
+            ' 月報印刷 prints the report as a capture of the form on the default printer (PDF), and
+            ' the grids get their colours back.
+            Dim alt = Forms.会計.DGV2.AlternatingRowsDefaultCellStyle.BackColor
             Assert.Matches(ImagePage, PrintedImages(Forms.会計.月報印刷))
             Assert.True(Forms.会計.Enabled)
+            Assert.Equal(alt, Forms.会計.DGV2.AlternatingRowsDefaultCellStyle.BackColor)
         Finally
             Scalar("WebRsvCfg", "UPDATE T_スタッフ SET スタッフ名 = '' WHERE 番号 IN (1, 30)")
         End Try
@@ -387,4 +390,33 @@ Public Class RegisterTests
         Assert.Equal(2400, CInt(Scalar("Account", "SELECT kingaku10 FROM Tbl0 WHERE 番号 = @p0", 9904)))
     End Sub
 
+    ' 売上印刷's journal pages: 25 receipts make two pages; each 番号 stands beside its own customer,
+    ' and page 2 holds only receipts 21-25.
+    <Fact>
+    Public Sub SalesPrintPagesHoldTheirOwnReceipts()
+        TestData.Use()
+        LogIn("月別売上表示")
+        Dim k = Forms.会計
+        If Not IO.File.Exists(M_設定.JurnalDir & "2001\1.mdf") Then ジャーナル作成(2001, 1)
+        Scalar("Jurnal\2001\1", "DELETE FROM Tbl1")
+        For i = 1 To 25
+            JournalSale(New Date(2001, 1, 10), 9000 + i, 100)
+        Next
+        Scalar("Jurnal\2001\1", "UPDATE Tbl1 SET 氏名 = N'印刷'")
+        k.Nen.Text = "2001" : k.Tuki.Text = "1" : k.Page.Text = "1"
+        Dim pages As New List(Of List(Of String))
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.OfType(Of PrintPreviewDialog).ToList()
+                                   pages.Add(Enumerable.Range(0, k.DGV_Goukei.RowCount).Where(Function(r) Convert.ToString(k.DGV_Goukei(0, r).Value) <> "").
+                                       Select(Function(r) CStr(k.DGV_Goukei(0, r).Value & "=" & k.DGV_Goukei(3, r).Value)).ToList())
+                                   f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        k.印刷用集計表示()
+        t.Stop()
+        Assert.All(pages(0).Concat(pages(1)), Sub(p) Assert.Equal(CStr(9000 + CInt(p.Split("="c)(0))), p.Split("="c)(1)))
+        Assert.All(pages(1), Sub(p) Assert.True(CInt(p.Split("="c)(0)) > 20, p))
+    End Sub
 End Class

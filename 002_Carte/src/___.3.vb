@@ -76,13 +76,16 @@ Partial Public Class 予約表
         myConnection.Dispose()
 
         myConnection.ConnectionString = SQL_FN_Dir & "Reserv\" & YoyakuDir & SQL_FN_Ext
-        ' Keeps trying until the connection opens, showing each failure before the next try.
+        ' Tries to open the connection; a failure is shown and the booking is not written.
         Do
             Try
                 myConnection.Open()
             Catch ex As Exception
                 MsgBox(ex.Message)
                 My.Application.DoEvents()
+                myConnection.Dispose()
+                myCommand.Dispose()
+                Exit Sub
             End Try
         Loop Until myConnection.State = ConnectionState.Open
         myCommand.Connection = myConnection
@@ -135,14 +138,15 @@ Partial Public Class 予約表
         Dim LBday As Integer
         Dim LBSTR As String
 
-        Dim ssl As SslStream
+        Dim ssl As SslStream = Nothing
         'ソケット
-        Dim tcp As TcpClient
+        Dim tcp As TcpClient = Nothing
         ' A failed connection ends the check with no message.
         Try
             tcp = New TcpClient()
             tcp.Connect(serv, port)
         Catch ex As Exception
+            If tcp IsNot Nothing Then tcp.Close()
             Exit Sub
         End Try
         'ネットワークストリーム ==SSLストリーム
@@ -228,6 +232,10 @@ Partial Public Class 予約表
             End If
 
         Catch ex As Exception
+            SendMEssageToAttention("エラー:" & ex.Message)
+        Finally
+            If ssl IsNot Nothing Then ssl.Dispose()
+            tcp.Close()
         End Try
     End Sub
     Public Sub ReadMailBody(rstr As String)
@@ -293,7 +301,7 @@ Partial Public Class 予約表
                 YYDeiTime = Microsoft.VisualBasic.Left(YYDeiTime, count)
                 Tuki = Microsoft.VisualBasic.Right(YYDeiTime, 2)
                 Tuki = Val(Int(Tuki))
-                Nen = YYDeiTime.Substring(2)
+                Nen = YYDeiTime.Substring(1)
                 Nen = Microsoft.VisualBasic.Left(Nen, 4)
 
             End If

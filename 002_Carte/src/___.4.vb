@@ -81,7 +81,7 @@ Partial Public Class 予約表
 
             If InStr(r, "氏名") > 0 Then
                 Dim pa = r.Split(CChar(" "))
-                m = pa(q)
+                If q < pa.Length Then m = pa(q)
                 Dim tim = pa(2)
                 Dim yotei = pa(1)
 
@@ -411,9 +411,8 @@ Partial Public Class 予約表
 
                 End If
 
-                ' The last booking time for the selected weekday; CInt needs both boxes to hold
-                ' numbers.
-                Dim Ze As New TimeSpan(CInt(SaisyuuUketuke_Zi(w).Text), CInt(SaisyuuUketuke_Fun(w).Text), 0)
+                ' The last booking time for the selected weekday; Val reads an empty box as 0.
+                Dim Ze As New TimeSpan(CInt(Val(SaisyuuUketuke_Zi(w).Text)), CInt(Val(SaisyuuUketuke_Fun(w).Text)), 0)
 
                 If CType(DGV.Item(1, n).Value, TimeSpan) >= Ze Then
                     Continue For
@@ -466,6 +465,7 @@ Partial Public Class 予約表
             If DGV.RowCount = 0 Then
 
                 Gen_RsvTime(Nen, Tuki, Hi)
+                SQLtoDGV(FileName)
 
             End If
 
@@ -515,12 +515,12 @@ Partial Public Class 予約表
 
             担当者(n) = New Label
             担当者(n).Name = "Tantou" + n.ToString
-            ' Each stylist spans two grid columns, 2n-1 and 2n, and its 18-pixel label takes that
+            ' Each stylist spans two grid columns, 2n and 2n+1, and its 18-pixel label takes that
             ' pair's total width.
-            wu = DGV.Columns(n * 2 - 1).Width + DGV.Columns(n * 2).Width
+            wu = DGV.Columns(n * 2).Width + DGV.Columns(n * 2 + 1).Width
             担当者(n).Size = New System.Drawing.Size(wu, 18)
             xPos = 0
-            For w = 0 To n
+            For w = 0 To n * 2 - 1
                 xPos += DGV.Columns(w).Width
             Next w
             担当者(n).Location = New Point(DGV.Left + xPos, DGV.Top - 18)

@@ -48,7 +48,17 @@ Partial Public Class 予約表
         ' Column 0 holds a 1-based row number, and the time-slot key is read from column 1 of the
         ' row it points to. For example, a value of 5 reads row index 4. A blank or non-numeric
         ' cell makes Int fail before any update runs.
-        JIKANWARI = Me.DGV(1, Int(hayaShiji) - 1).Value.ToString
+        Try
+            JIKANWARI = Me.DGV(1, Int(hayaShiji) - 1).Value.ToString
+        Catch
+            sscnb.Close()
+            sscnb.Dispose()
+            Cmd.Dispose()
+            DataMess.Timer.Enabled = False
+            DataMess.Hide()
+            DataMess.Mess1.Text = ""
+            Throw
+        End Try
 
         If SetName = True Then
             ' Customer-name columns come in pairs, so the name column index is halved: column 4 or
@@ -66,7 +76,7 @@ Partial Public Class 予約表
             Cmd.CommandText = Cmd.CommandText & 時間割 & " = @Value"
 
             Cmd.CommandText = Cmd.CommandText + " where 時間割 = @Jikanwari"
-            Cmd.Parameters.AddWithValue("@Value", Trim(Me.DGV(DGVcc + 1, DGVrc).Value))
+            Cmd.Parameters.AddWithValue("@Value", Trim(Convert.ToString(Me.DGV(DGVcc + 1, DGVrc).Value)))
             Cmd.Parameters.AddWithValue("@Jikanwari", JIKANWARI)
         End If
         Debug.Print(Cmd.CommandText)
@@ -129,7 +139,17 @@ Partial Public Class 予約表
         End Try
 
         ' The key is read after the connection opens. The same key is used by both updates below.
-        JIKANWARI = Me.DGV(1, Int(hayaShiji) - 1).Value.ToString
+        Try
+            JIKANWARI = Me.DGV(1, Int(hayaShiji) - 1).Value.ToString
+        Catch
+            sscnb.Close()
+            sscnb.Dispose()
+            Cmd.Dispose()
+            DataMess.Timer.Enabled = False
+            DataMess.Hide()
+            DataMess.Mess1.Text = ""
+            Throw
+        End Try
 
         Cmd.Connection = sscnb
 
@@ -417,8 +437,9 @@ Partial Public Class 予約表
 
         Application.DoEvents()
 
-        WB.Web.Document.All("hdy_stdate").SetAttribute("value", hiduke)
-        WB.Web.Document.All("hdy_eddate").SetAttribute("value", hiduke)
+        Dim hidukeSlash As String = hiduke.Substring(0, 4) + "/" + hiduke.Substring(4, 2) + "/" + hiduke.Substring(6, 2)
+        WB.Web.Document.All("hdy_stdate").SetAttribute("value", hidukeSlash)
+        WB.Web.Document.All("hdy_eddate").SetAttribute("value", hidukeSlash)
         Application.DoEvents()
         WB.Web.Document.All("hdy_sttime_hh").SetAttribute("value", SS)
         Application.DoEvents()

@@ -20,6 +20,7 @@ Partial Public Class 予約表
         Dim Firstname As String
         Dim LastNamePosition As Integer
         Dim Lastname As String
+        Dim j As Integer
 
         Year1 = Calendar.SelectionRange.Start.Date.Year.ToString
         Month1 = Calendar.SelectionRange.Start.Date.Month.ToString
@@ -157,6 +158,7 @@ Syouhin:
         Next
         ' Each time field that reads back empty adds one miss. If a field is absent, the exception
         ' is swallowed and counts as no miss.
+        j = i
         Try
             If WB.Web.Document.All.Item("rsv_data_timemm_st").GetAttribute("value") = "" Then
                 Debug.Print("Retry Fun")
@@ -169,13 +171,13 @@ Syouhin:
         Catch ex As Exception
 
         End Try
-        ' More than ten misses restarts from the calendar page. Fewer misses refill the form from
-        ' Syouhin. Either way submission waits until both time fields hold values.
+        ' More than ten misses restarts from the calendar page. A miss on this pass refills the form
+        ' from Syouhin. Either way submission waits until both time fields hold values.
         If i > 10 Then
             i = 0
             GoTo Retry
         End If
-        If i > 0 Then GoTo Syouhin
+        If i > j Then GoTo Syouhin
         Application.DoEvents()
         ' Only the first input whose value is "登録する" is clicked.
         For Each element2 As HtmlElement In WB.Web.Document.Body.GetElementsByTagName("INPUT")
@@ -291,13 +293,15 @@ Syouhin:
                 End If
             End If
         Next
-        ' This runs even when no link matched above, on whatever page is still shown.
-        For Each element1 As HtmlElement In WB.Web.Document.GetElementsByTagName("a")
-            If InStr(element1.OuterText, "キャンセル") Then
-                element1.InvokeMember("click")
-                Exit For
-            End If
-        Next
+        ' This runs only when a link matched above.
+        If metaHtml <> "" Then
+            For Each element1 As HtmlElement In WB.Web.Document.GetElementsByTagName("a")
+                If InStr(element1.OuterText, "キャンセル") Then
+                    element1.InvokeMember("click")
+                    Exit For
+                End If
+            Next
+        End If
         WbWebWait()
         Me.Hide()
         WB.Dispose()

@@ -11,7 +11,7 @@ Partial Public Class 予約表
         DGV.Enabled = False    'ユーザーの操作を受け付けない
         If Order.Visible = True Then
             '前回選択して変更する日時を選択した場合
-            If regNameCol = Int(DGVCOL.Text) And regNameRow = Int(DGVROW.Text) Then
+            If regNameCol = e.ColumnIndex And regNameRow = e.RowIndex Then
                 If DGV(e.ColumnIndex + 1, e.RowIndex).Value.ToString = "" Then
                     If e.ColumnIndex Mod 2 = 0 Then
                         SendMEssageToAttention(DGV(e.ColumnIndex, e.RowIndex).Value + "様の予約登録を中止しました。")
@@ -160,10 +160,10 @@ Partial Public Class 予約表
                 ' with no leading number.
                 If Len(DGV(e.ColumnIndex - 1, e.RowIndex).Value.ToString) <> 0 And Val(DGV(e.ColumnIndex - 1, e.RowIndex).Value.ToString) = 0 Then
                     SetOrder()
-                    Order.Height = DGV.GetCellDisplayRectangle(Val(e.ColumnIndex + 1), Val(e.RowIndex), False).Height   '行の高さを設定
+                    Order.Height = DGV.GetCellDisplayRectangle(Val(e.ColumnIndex), Val(e.RowIndex), False).Height   '行の高さを設定
                     ' Here the menu is shifted down by one row height, below the cell.
-                    Order.Top = DGV.Top + DGV.GetCellDisplayRectangle(Val(e.ColumnIndex + 1), Val(e.RowIndex), False).Top + Order.Height '指定行の始点座標を読み取る
-                    Order.Left = DGV.Left + DGV.GetCellDisplayRectangle(Val(e.ColumnIndex + 1), Val(e.RowIndex), False).Left   '指定行の始点座標を読み取る
+                    Order.Top = DGV.Top + DGV.GetCellDisplayRectangle(Val(e.ColumnIndex), Val(e.RowIndex), False).Top + Order.Height '指定行の始点座標を読み取る
+                    Order.Left = DGV.Left + DGV.GetCellDisplayRectangle(Val(e.ColumnIndex), Val(e.RowIndex), False).Left   '指定行の始点座標を読み取る
                     SelectTime = DGV.Item(1, e.RowIndex).Value.ToString
                     SelectStylistNum = Val(e.ColumnIndex) \ 2
                     Order.Visible = True
@@ -190,7 +190,7 @@ Partial Public Class 予約表
             For i = 1 To 30
 
                 DGV.Columns(i * 2).HeaderText = Stuff(i)
-                Label_width.Text = Stuff(i - 1)
+                Label_width.Text = Stuff(i)
                 If w < Label_width.Width Then
                     w = Label_width.Width
                 End If
@@ -259,7 +259,7 @@ Partial Public Class 予約表
                         DGV(0, i).Style.BackColor = Color.Linen
                         DGV(1, i).Style.BackColor = Color.Linen
                         My.Application.DoEvents()
-                    Else
+                    ElseIf j = 2 Then
                         DGV(0, i).Style.BackColor = Color.Ivory
                         DGV(1, i).Style.BackColor = Color.Ivory
                     End If
@@ -573,8 +573,10 @@ Partial Public Class 予約表
             cmd.ExecuteScalar() '（１つのデータを返す）
 
         Catch ex As Exception
-
+            Message_Show("予約表：Set予約定休日 ■　" & ex.Message)
+            ChkErrMess(ex.Message)
         End Try
+        A.Close()
     End Sub
 
     Private Sub Yasumi_CheckedChanged(sender As Object, e As EventArgs)

@@ -9,6 +9,9 @@ Public Class 言語選択
         LG(4) = Language4
         LG(5) = Language5
         LG(6) = Language6
+        For k As Integer = 1 To 6
+            AddHandler LG(k).Click, AddressOf LG_Click
+        Next
     End Sub
     Private Sub LG_Click(sender As Object, e As EventArgs)
         Me.Enabled = False

@@ -1434,10 +1434,15 @@ Public Class Dataパーマ
             ' label LB11 so that 修正_Click can pass it to inpパーマ.LB11.
             LB11.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB11.Text)
-            ' Image.FromFile throws on a file that is not a readable image, and nothing in this
-            ' method catches it, so SavedataPrmPic is not reached. While the returned Image is
+            ' Image.FromFile throws on a file that is not a readable image. The message is shown
+            ' and the method returns, so SavedataPrmPic is not reached. While the returned Image is
             ' alive, GDI+ keeps the source file open.
-            PB1(idx).Image = Image.FromFile(LB11.Text)
+            Try
+                PB1(idx).Image = Image.FromFile(LB11.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
         End If
         ' The key is column then photo slot: PB1 in column 1 gives "11", and a drop on PB3 in
         ' column 1 gives "13". PB names run the other way ("PB31" for that same box), so the two
@@ -1475,7 +1480,12 @@ Public Class Dataパーマ
             Dim pb As PictureBox = CType(sender, PictureBox)
             LB12.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB12.Text)
-            PB2(idx).Image = Image.FromFile(LB12.Text)
+            Try
+                PB2(idx).Image = Image.FromFile(LB12.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
         End If
         SavedataPrmPic(idx.ToString + "2")
 
@@ -1506,7 +1516,12 @@ Public Class Dataパーマ
             Dim pb As PictureBox = CType(sender, PictureBox)
             LB13.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB13.Text)
-            PB3(idx).Image = Image.FromFile(LB13.Text)
+            Try
+                PB3(idx).Image = Image.FromFile(LB13.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
         End If
         SavedataPrmPic(idx.ToString + "3")
 
@@ -1537,7 +1552,12 @@ Public Class Dataパーマ
             Dim pb As PictureBox = CType(sender, PictureBox)
             LB14.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB14.Text)
-            PB4(idx).Image = Image.FromFile(LB14.Text)
+            Try
+                PB4(idx).Image = Image.FromFile(LB14.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
         End If
         SavedataPrmPic(idx.ToString + "4")
 
@@ -1567,7 +1587,12 @@ Public Class Dataパーマ
             Dim pb As PictureBox = CType(sender, PictureBox)
             LB15.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB15.Text)
-            PB5(idx).Image = Image.FromFile(LB15.Text)
+            Try
+                PB5(idx).Image = Image.FromFile(LB15.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
         End If
         SavedataPrmPic(idx.ToString + "5")
 
@@ -1599,7 +1624,12 @@ Public Class Dataパーマ
             Dim pb As PictureBox = CType(sender, PictureBox)
             LB16.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB16.Text)
-            PB6(idx).Image = Image.FromFile(LB16.Text)
+            Try
+                PB6(idx).Image = Image.FromFile(LB16.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
         End If
         SavedataPrmPic(idx.ToString + "6")
 

@@ -330,7 +330,12 @@ Public Class DataカットPB
             Debug.Print(LB11.Text)
             ' Image.FromFile keeps the file open for as long as the Image object lives. A file
             ' that is not a readable image throws here.
-            PB1(idx).Image = Image.FromFile(LB11.Text)
+            Try
+                PB1(idx).Image = Image.FromFile(LB11.Text)
+            Catch ex As Exception
+                MsgBox("画像ファイルを読み込めません。")
+                Exit Sub
+            End Try
         End If
         ' The save is keyed by the slot's Name, so renaming slots changes where their photos are
         ' stored.
@@ -366,7 +371,12 @@ Public Class DataカットPB
             ' the path for each array is kept apart.
             LB12.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB12.Text)
-            PB2(idx).Image = Image.FromFile(LB12.Text)
+            Try
+                PB2(idx).Image = Image.FromFile(LB12.Text)
+            Catch ex As Exception
+                MsgBox("画像ファイルを読み込めません。")
+                Exit Sub
+            End Try
         End If
         SavedataCutPic(PB2(idx).Name)
     End Sub
@@ -394,7 +404,12 @@ Public Class DataカットPB
             Dim dropPB As PictureBox = CType(sender, PictureBox)
             LB13.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB11.Text)
-            PB3(idx).Image = Image.FromFile(LB13.Text)
+            Try
+                PB3(idx).Image = Image.FromFile(LB13.Text)
+            Catch ex As Exception
+                MsgBox("画像ファイルを読み込めません。")
+                Exit Sub
+            End Try
         End If
         SavedataCutPic(PB3(idx).Name)
     End Sub
@@ -422,7 +437,12 @@ Public Class DataカットPB
             Dim dropPB As PictureBox = CType(sender, PictureBox)
             LB14.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB11.Text)
-            PB4(idx).Image = Image.FromFile(LB14.Text)
+            Try
+                PB4(idx).Image = Image.FromFile(LB14.Text)
+            Catch ex As Exception
+                MsgBox("画像ファイルを読み込めません。")
+                Exit Sub
+            End Try
         End If
         SavedataCutPic(PB4(idx).Name)
     End Sub
@@ -450,7 +470,12 @@ Public Class DataカットPB
             Dim dropPB As PictureBox = CType(sender, PictureBox)
             LB15.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB11.Text)
-            PB5(idx).Image = Image.FromFile(LB15.Text)
+            Try
+                PB5(idx).Image = Image.FromFile(LB15.Text)
+            Catch ex As Exception
+                MsgBox("画像ファイルを読み込めません。")
+                Exit Sub
+            End Try
         End If
         SavedataCutPic(PB5(idx).Name)
     End Sub
@@ -478,7 +503,12 @@ Public Class DataカットPB
             Dim dropPB As PictureBox = CType(sender, PictureBox)
             LB16.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
             Debug.Print(LB16.Text)
-            PB6(idx).Image = Image.FromFile(LB16.Text)
+            Try
+                PB6(idx).Image = Image.FromFile(LB16.Text)
+            Catch ex As Exception
+                MsgBox("画像ファイルを読み込めません。")
+                Exit Sub
+            End Try
         End If
         SavedataCutPic(PB6(idx).Name)
     End Sub

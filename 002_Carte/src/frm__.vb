@@ -56,6 +56,11 @@ Public Class frm候補
                 Try
                     cm.ExecuteScalar()
                 Catch ex As Exception
+                    Message_Show(ex.Message)
+                    Exit Sub
+                Finally
+                    cm.Dispose()
+                    cn.Dispose()
                 End Try
 
             ElseIf result = DialogResult.Cancel Then

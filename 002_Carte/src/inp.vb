@@ -294,22 +294,22 @@ Public Class inp顧客
             メール1.Focus()
         End If
     End Sub
-    Private Sub 電話番号2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 電話番号1.KeyPress
+    Private Sub 電話番号2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 電話番号2.KeyPress
         If e.KeyChar = vbCr Then
             メール1.Focus()
         End If
     End Sub
-    Private Sub 電話番号3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 電話番号1.KeyPress
+    Private Sub 電話番号3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 電話番号3.KeyPress
         If e.KeyChar = vbCr Then
             メール1.Focus()
         End If
     End Sub
-    Private Sub 電話番号4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 電話番号1.KeyPress
+    Private Sub 電話番号4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 電話番号4.KeyPress
         If e.KeyChar = vbCr Then
             メール1.Focus()
         End If
     End Sub
-    Private Sub 電話番号5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 電話番号1.KeyPress
+    Private Sub 電話番号5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles 電話番号5.KeyPress
         If e.KeyChar = vbCr Then
             メール1.Focus()
         End If
@@ -326,17 +326,17 @@ Public Class inp顧客
             昭和.Focus()
         End If
     End Sub
-    Private Sub メール3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles メール2.KeyPress
+    Private Sub メール3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles メール3.KeyPress
         If e.KeyChar = vbCr Then
             昭和.Focus()
         End If
     End Sub
-    Private Sub メール4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles メール2.KeyPress
+    Private Sub メール4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles メール4.KeyPress
         If e.KeyChar = vbCr Then
             昭和.Focus()
         End If
     End Sub
-    Private Sub メール5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles メール2.KeyPress
+    Private Sub メール5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles メール5.KeyPress
         If e.KeyChar = vbCr Then
             昭和.Focus()
         End If

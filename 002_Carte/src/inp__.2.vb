@@ -193,6 +193,7 @@ Public Class inp金種
             My.Application.DoEvents()
             Exit Sub
         End Try
+        Try
         myCommand.Connection = cnDenomi
         Dim sSql As String = ""
         Dim iCount As Int32 = 0
@@ -215,7 +216,7 @@ Public Class inp金種
 
         sSql = "日付='" & iday.ToString & "', "
         sSql = sSql & "先月=@Sengetu, "
-        myCommand.Parameters.AddWithValue("@Sengetu", Str(Int(Me.Tukihazime.Text)))
+        myCommand.Parameters.AddWithValue("@Sengetu", Str(Int(Val(Me.Tukihazime.Text))))
         sSql = sSql & "翌月=@Yokugetu, "
         myCommand.Parameters.AddWithValue("@Yokugetu", Me.Tukizime.Text.ToString)
         sSql = sSql & "売上=@Uriage, "
@@ -256,8 +257,10 @@ Public Class inp金種
         End Try
 
 
+        Finally
         cnDenomi.Close()
         cnDenomi.Dispose()
+        End Try
     End Sub
 
 #Region "金種作成"
@@ -335,8 +338,8 @@ Public Class inp金種
 
         cnDenomi.ConnectionString = M_設定.SQL_FN_Dir & "Denomi\" & DenomiFN & M_設定.SQL_FN_Ext
 
-        ' This loop repeats until Open succeeds. Each failure shows a message and calls ChkSql
-        ' before the next try.
+        ' If Open fails, a message is shown and ChkSql is called, then the method returns without
+        ' loading the day.
         Do While True
             Try
                 cnDenomi.Open()
@@ -345,24 +348,25 @@ Public Class inp金種
                 Module1.Message_Show("金種表示■" & ex.Message)
                 Call Module1.ChkSql()
                 My.Application.DoEvents()
-                Continue Do
+                Exit Sub
             End Try
             Exit Do
         Loop
 
 
+        Try
         myCommand.Connection = cnDenomi
         '先月
         myCommand.CommandText = "SELECT 先月 FROM Denomi where 日付=" & iday
 
-        If myCommand.ExecuteScalar = VariantType.Null Then
+        If IsDBNull(myCommand.ExecuteScalar) Then
             Me.Tukihazime.Text = ""
         End If
         Try
             ' Str keeps a leading space for non-negative numbers, e.g. 1200 becomes " 1200". Val
             ' ignores that space when the sums read it back.
             Me.Tukihazime.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.Tukihazime.Text = ""
 
         End Try
@@ -370,31 +374,31 @@ Public Class inp金種
         myCommand.CommandText = "SELECT 翌月 FROM Denomi where 日付=" & iday
         Try
             Me.Tukizime.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.Tukizime.Text = ""
         End Try
         myCommand.CommandText = "SELECT 売上 FROM Denomi where 日付=" & iday
         Try
             Me.Uriage.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.Uriage.Text = ""
         End Try
         myCommand.CommandText = "SELECT 収入 FROM Denomi where 日付=" & iday
         Try
             Me.Syuunyuu.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.Syuunyuu.Text = ""
         End Try
         myCommand.CommandText = "SELECT 支出 FROM Denomi where 日付=" & iday
         Try
             Me.Sisyutu.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
-            Me.Tukizime.Text = ""
+        Catch ex As Exception
+            Me.Sisyutu.Text = ""
         End Try
         myCommand.CommandText = "SELECT 総計 FROM Denomi where 日付=" & iday
         Try
             Me.Goukei.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.Goukei.Text = ""
         End Try
         For Cnt As Int32 = 1 To 10
@@ -402,31 +406,32 @@ Public Class inp金種
             myCommand.CommandText = "SELECT start" & Cnt.ToString & " FROM Denomi where 日付=" & iday
             Try
                 Me.Start(Cnt).Text = Str(myCommand.ExecuteScalar)
-            Catch ex As NullReferenceException
+            Catch ex As Exception
                 Me.Start(Cnt).Text = ""
             End Try
 
             myCommand.CommandText = "SELECT final" & Cnt.ToString & " FROM Denomi where 日付=" & iday
             Try
                 Me.Fin(Cnt).Text = Str(myCommand.ExecuteScalar)
-            Catch ex As NullReferenceException
+            Catch ex As Exception
                 Me.Fin(Cnt).Text = ""
             End Try
 
             myCommand.CommandText = "SELECT genkin" & Cnt.ToString & " FROM Denomi where 日付=" & iday
             Try
                 Me.Aridaka(Cnt).Text = Str(myCommand.ExecuteScalar)
-            Catch ex As NullReferenceException
+            Catch ex As Exception
                 Me.Aridaka(Cnt).Text = ""
             End Try
 
         Next
         myCommand.CommandText = "SELECT 初期合計金額 FROM Denomi where 日付=" & iday
-        strValue = Str(myCommand.ExecuteScalar)
+        strValue = ""
 
         Try
+            strValue = Str(myCommand.ExecuteScalar)
             Me.初期合計金額.Text = strValue
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.初期合計金額.Text = ""
         End Try
 
@@ -434,33 +439,35 @@ Public Class inp金種
         myCommand.CommandText = "SELECT 締め合計金額 FROM Denomi where 日付=" & iday
         Try
             Me.締め合計金額.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.締め合計金額.Text = ""
         End Try
         myCommand.CommandText = "SELECT 現金有高 FROM Denomi where 日付=" & iday
 
         Try
             Me.現金有高.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.現金有高.Text = ""
         End Try
         myCommand.CommandText = "SELECT ReziSagaku FROM Denomi where 日付=" & iday
 
         Try
             Me.ReziSagaku.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.ReziSagaku.Text = ""
         End Try
         myCommand.CommandText = "SELECT GenkinSagaku FROM Denomi where 日付=" & iday
 
         Try
             Me.GenkinSagaku.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As NullReferenceException
+        Catch ex As Exception
             Me.GenkinSagaku.Text = ""
         End Try
 
+        Finally
         cnDenomi.Close()
         cnDenomi.Dispose()
+        End Try
 
 
     End Sub
@@ -528,7 +535,7 @@ Public Class inp金種
         MenuStrip1.Visible = False
         Me.Hiduke.Text = Date.Now
         My.Application.DoEvents()
-        ' Capture and print are repeated until neither throws.
+        ' Capture and print run once. An error is shown and the loop ends.
         Do While True
             My.Application.DoEvents()
             Me.Focus()
@@ -539,7 +546,8 @@ Public Class inp金種
                 PrintDocument1.Print()
             Catch ex As Exception
 
-                Continue Do
+                Message_Show(ex.Message)
+                Exit Do
             End Try
 
             Exit Do

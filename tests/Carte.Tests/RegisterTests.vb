@@ -419,4 +419,15 @@ Public Class RegisterTests
         Assert.All(pages(0).Concat(pages(1)), Sub(p) Assert.Equal(CStr(9000 + CInt(p.Split("="c)(0))), p.Split("="c)(1)))
         Assert.All(pages(1), Sub(p) Assert.True(CInt(p.Split("="c)(0)) > 20, p))
     End Sub
+    ' 日付 on a day with no saved count shows an empty sheet.
+    <Fact>
+    Public Sub CountSheetOfDayWithoutRowIsEmpty()
+        TestData.Use()
+        Dim f = Forms.inp金種
+        f.Show()
+        f.日付.Value = New Date(2001, 1, 5)
+        Assert.Equal("", f.Uriage.Text)
+        Assert.Equal("", f.Tukihazime.Text)
+        f.日付.Value = Today
+    End Sub
 End Class

@@ -355,7 +355,7 @@ Partial Public Class inpレジ
             End If
         Next
         種別設定.Top = InitPosY + LblHeight * 種別Index.Text
-        種別設定.Left = 種別(1).Left - 種別設定.Left
+        種別設定.Left = 種別(1).Left
 
         InpVisible_False()
 
@@ -595,8 +595,8 @@ Retry:
     Private Sub TblNum_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         If e.KeyChar = vbCr Then
             TblNum.Text = Trim(Str(Val(TblNum.Text)))
-            ' Only 1 to 10 load a past receipt. The table passed is one higher than the number
-            ' typed, so 3 loads table 4.
+            ' Only 1 to 10 load a past receipt. The table passed is the number typed, so 3 loads
+            ' table 3.
             If Val(TblNum.Text) > 0 And Val(TblNum.Text) < 11 Then
                 ' The buttons and the number box stay disabled while loading, so another load
                 ' cannot start midway.
@@ -604,7 +604,7 @@ Retry:
                 Button2.Enabled = False
                 TblNum.Enabled = False
 
-                レジ表示("Account", Trim(Str(Val(Data顧客.No.Text))), Val(TblNum.Text) + 1)
+                レジ表示("Account", Trim(Str(Val(Data顧客.No.Text))), Val(TblNum.Text))
                 Button1.Enabled = True
                 Button2.Enabled = True
                 TblNum.Enabled = True

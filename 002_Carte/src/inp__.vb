@@ -287,32 +287,30 @@ Public Class inpかな
                             DGV候補表示("inpパーマ", "パート", inpパーマ.パート6.Text)
                         Case "薬液量1"
 
-                            ' With text on one side, + here turns the box text into a number and
-                            ' adds the key's value, so "10" followed by key 5 gives "15". The box
-                            ' needs numeric text for the addition to succeed. The カラー boxes append
-                            ' digits instead.
-                            inpパーマ.薬液量1.Text = inpパーマ.薬液量1.Text + Val(ClickBtn.Text)
+                            ' Each key is appended as text, so "10" followed by key 5 gives
+                            ' "105". The カラー boxes append the same way.
+                            inpパーマ.薬液量1.Text = inpパーマ.薬液量1.Text & ClickBtn.Text
                         Case "薬液量2"
 
-                            inpパーマ.薬液量2.Text = inpパーマ.薬液量2.Text + Val(ClickBtn.Text)
+                            inpパーマ.薬液量2.Text = inpパーマ.薬液量2.Text & ClickBtn.Text
                         Case "薬液量3"
 
-                            inpパーマ.薬液量3.Text = inpパーマ.薬液量3.Text + Val(ClickBtn.Text)
+                            inpパーマ.薬液量3.Text = inpパーマ.薬液量3.Text & ClickBtn.Text
                         Case "薬液量4"
 
-                            inpパーマ.薬液量4.Text = inpパーマ.薬液量4.Text + Val(ClickBtn.Text)
+                            inpパーマ.薬液量4.Text = inpパーマ.薬液量4.Text & ClickBtn.Text
                         Case "薬液量5"
 
-                            inpパーマ.薬液量5.Text = inpパーマ.薬液量5.Text + Val(ClickBtn.Text)
+                            inpパーマ.薬液量5.Text = inpパーマ.薬液量5.Text & ClickBtn.Text
                         Case "薬液量6"
 
-                            inpパーマ.薬液量6.Text = inpパーマ.薬液量6.Text + Val(ClickBtn.Text)
+                            inpパーマ.薬液量6.Text = inpパーマ.薬液量6.Text & ClickBtn.Text
                         Case "薬液量7"
 
-                            inpパーマ.薬液量7.Text = inpパーマ.薬液量7.Text + Val(ClickBtn.Text)
+                            inpパーマ.薬液量7.Text = inpパーマ.薬液量7.Text & ClickBtn.Text
                         Case "薬液量8"
 
-                            inpパーマ.薬液量8.Text = inpパーマ.薬液量8.Text + Val(ClickBtn.Text)
+                            inpパーマ.薬液量8.Text = inpパーマ.薬液量8.Text & ClickBtn.Text
                         Case "施術1"
                             inpパーマ.施術1.Text = ClickBtn.Text
                             DGV候補表示("inpパーマ", "施術", inpパーマ.施術1.Text)
@@ -443,36 +441,36 @@ Public Class inpかな
                             DGV候補表示("inpカラー", "タイム", inpカラー.タイム1.Text)
 
                         Case "薬液量1"
-                            ' Digits are appended as text, so 1 then 5 gives "15". Val of a
-                            ' non-digit key is 0, so pressing "." appends "0".
-                            inpカラー.薬液量1.Text = inpカラー.薬液量1.Text & Val(ClickBtn.Text).ToString()
+                            ' Keys are appended as text, so 1 then 5 gives "15", and pressing
+                            ' "." appends ".".
+                            inpカラー.薬液量1.Text = inpカラー.薬液量1.Text & ClickBtn.Text
 
                         Case "薬液量2"
 
-                            inpカラー.薬液量2.Text = inpカラー.薬液量2.Text & Val(ClickBtn.Text).ToString()
+                            inpカラー.薬液量2.Text = inpカラー.薬液量2.Text & ClickBtn.Text
 
                         Case "薬液量3"
 
-                            inpカラー.薬液量3.Text = inpカラー.薬液量3.Text & Val(ClickBtn.Text).ToString()
+                            inpカラー.薬液量3.Text = inpカラー.薬液量3.Text & ClickBtn.Text
 
                         Case "薬液量4"
 
-                            inpカラー.薬液量4.Text = inpカラー.薬液量4.Text & Val(ClickBtn.Text).ToString()
+                            inpカラー.薬液量4.Text = inpカラー.薬液量4.Text & ClickBtn.Text
 
                         Case "薬液量5"
 
-                            inpカラー.薬液量5.Text = inpカラー.薬液量5.Text & Val(ClickBtn.Text).ToString()
+                            inpカラー.薬液量5.Text = inpカラー.薬液量5.Text & ClickBtn.Text
 
                         Case "薬液量6"
 
-                            inpカラー.薬液量6.Text = inpカラー.薬液量6.Text & Val(ClickBtn.Text).ToString()
+                            inpカラー.薬液量6.Text = inpカラー.薬液量6.Text & ClickBtn.Text
 
                         Case "薬液量7"
 
-                            inpカラー.薬液量7.Text = inpカラー.薬液量7.Text & Val(ClickBtn.Text).ToString()
+                            inpカラー.薬液量7.Text = inpカラー.薬液量7.Text & ClickBtn.Text
                         Case "薬液量8"
 
-                            inpカラー.薬液量8.Text = inpカラー.薬液量8.Text & Val(ClickBtn.Text).ToString()
+                            inpカラー.薬液量8.Text = inpカラー.薬液量8.Text & ClickBtn.Text
                         Case "タイム2"
                             inpカラー.タイム2.Text = inpカラー.タイム2.Text & ClickBtn.Text
                             DGV候補表示("inpカラー", "タイム", inpカラー.タイム2.Text)

@@ -203,6 +203,26 @@ Public Class VisitTests
         Next
     End Sub
 
+    ' The keypad types a perm amount digit by digit into an empty box, and a colour amount with
+    ' its point.
+    <Fact>
+    Public Sub KeypadTypesAmountsDigitByDigit()
+        TestData.Use()
+        Forms.inpかな.Show()
+        Dim press = Sub(k As String) Forms.inpかな.btnKana.First(Function(b) b.Text = k).PerformClick()
+        Forms.inpパーマ.Show()
+        Forms.inpパーマ.薬液量1.Text = ""
+        Forms.inpかな.Frm.Text = "inpパーマ" : Forms.inpかな.Obj.Text = "薬液量1"
+        press("1") : press("0")
+        Assert.Equal("10", Forms.inpパーマ.薬液量1.Text)
+        Forms.inpカラー.Show()
+        Forms.inpカラー.薬液量1.Text = ""
+        Forms.inpかな.Frm.Text = "inpカラー" : Forms.inpかな.Obj.Text = "薬液量1"
+        press("1") : press(".") : press("5")
+        Assert.Equal("1.5", Forms.inpカラー.薬液量1.Text)
+        Forms.inpかな.Hide()
+    End Sub
+
     ' Opening a customer whose QA row leaves Q2 and A2 empty blanks the previous customer's.
     <Fact>
     Public Sub QaEmptyColumnsBlankPreviousCustomer()

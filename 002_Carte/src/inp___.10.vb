@@ -20,13 +20,13 @@ Partial Public Class inpパーマ
     End Sub
 
     ''' <summary>
-    ''' Val keeps only the leading number: "12ml" becomes "12", and "abc" or an empty box becomes
-    ''' "0". Writing the result back raises TextChanged again, but that pass sees a value that is
-    ''' already numeric.
+    ''' Val keeps only the leading number: "12ml" becomes "12", and "abc" becomes "0". An empty box
+    ''' or text that is already numeric, such as "12.", is left as typed. Writing the result back
+    ''' raises TextChanged again, but that pass sees a value that is already numeric.
     ''' </summary>
     Private Sub 薬液量1_TextChanged(sender As Object, e As EventArgs) Handles 薬液量1.TextChanged
         Dim buf As String = 薬液量1.Text
-        薬液量1.Text = Val(薬液量1.Text)
+        If buf <> "" AndAlso Not IsNumeric(buf) Then 薬液量1.Text = Val(buf)
     End Sub
 
     ''' <summary>
@@ -34,37 +34,37 @@ Partial Public Class inpパーマ
     ''' </summary>
     Private Sub 薬液量2_TextChanged(sender As Object, e As EventArgs) Handles 薬液量2.TextChanged
         Dim buf As String = 薬液量2.Text
-        薬液量2.Text = Val(薬液量2.Text)
+        If buf <> "" AndAlso Not IsNumeric(buf) Then 薬液量2.Text = Val(buf)
     End Sub
 
     Private Sub 薬液量3_TextChanged(sender As Object, e As EventArgs) Handles 薬液量3.TextChanged
         Dim buf As String = 薬液量3.Text
-        薬液量3.Text = Val(薬液量3.Text)
+        If buf <> "" AndAlso Not IsNumeric(buf) Then 薬液量3.Text = Val(buf)
     End Sub
 
     Private Sub 薬液量4_TextChanged(sender As Object, e As EventArgs) Handles 薬液量4.TextChanged
         Dim buf As String = 薬液量4.Text
-        薬液量4.Text = Val(薬液量4.Text)
+        If buf <> "" AndAlso Not IsNumeric(buf) Then 薬液量4.Text = Val(buf)
     End Sub
 
     Private Sub 薬液量5_TextChanged(sender As Object, e As EventArgs) Handles 薬液量5.TextChanged
         Dim buf As String = 薬液量5.Text
-        薬液量5.Text = Val(薬液量5.Text)
+        If buf <> "" AndAlso Not IsNumeric(buf) Then 薬液量5.Text = Val(buf)
     End Sub
 
     Private Sub 薬液量6_TextChanged(sender As Object, e As EventArgs) Handles 薬液量6.TextChanged
         Dim buf As String = 薬液量6.Text
-        薬液量6.Text = Val(薬液量6.Text)
+        If buf <> "" AndAlso Not IsNumeric(buf) Then 薬液量6.Text = Val(buf)
     End Sub
 
     Private Sub 薬液量7_TextChanged(sender As Object, e As EventArgs) Handles 薬液量7.TextChanged
         Dim buf As String = 薬液量7.Text
-        薬液量7.Text = Val(薬液量7.Text)
+        If buf <> "" AndAlso Not IsNumeric(buf) Then 薬液量7.Text = Val(buf)
     End Sub
 
     Private Sub 薬液量8_TextChanged(sender As Object, e As EventArgs) Handles 薬液量8.TextChanged
         Dim buf As String = 薬液量8.Text
-        薬液量8.Text = Val(薬液量8.Text)
+        If buf <> "" AndAlso Not IsNumeric(buf) Then 薬液量8.Text = Val(buf)
     End Sub
 
     Private Sub DGV_Click(sender As Object, e As EventArgs) Handles DGV.Click

@@ -109,17 +109,18 @@ Open_0:
                         cmdSQL.Parameters.AddWithValue("@kouho", DGV.Item(0, e.RowIndex).Value.ToString)
                     End If
                     Try
-                        ' Failures are only written to the debug output, and the list is reloaded
-                        ' either way.
+                        ' Failures are shown to the user and written to the debug output, and the
+                        ' list is reloaded either way.
                         cmdSQL.ExecuteScalar()
                     Catch ex As Exception
+                        Message_Show(ex.Message)
                         Debug.Print(ex.Message)
                     End Try
                     Call DGV候補表示(Me.Name, obj.Text, "")
 
                 ElseIf ms = DialogResult.Cancel Then
 
-                    Exit Sub
+                    GoTo DGV_End
                 End If
             ElseIf DGV編集.Text = "[編集]" Then
 
@@ -189,10 +190,10 @@ Open_01:
 
                 Try
                     ' TxtBox.Text names the control to write into. Controls.Find throws on a null
-                    ' or empty key, and the handler then returns.
+                    ' or empty key, and the handler then skips to DGV_End.
                     objs = Controls.Find(TxtBox.Text, True)
                 Catch ex As Exception
-                    Exit Sub
+                    GoTo DGV_End
 
                 End Try
 
@@ -335,7 +336,7 @@ Open_01:
 
                 If obj.Text = "担当1" Then
                     スタイル.Focus()
-                    Exit Sub
+                    GoTo DGV_End
                 End If
 
                 ' Picking a candidate moves focus in this order: スタイル, C技術1, C薬液1. The 薬液量 Enter
@@ -358,9 +359,11 @@ Open_01:
 
             End If
         End If
-' Both the normal path and the chemical-field GoTo reach this point. Here the toolbar buttons are
-' shown again, the grid is re-enabled and the cursor is reset.
+' Every path of the handler ends here: the command and connection are disposed, the toolbar
+' buttons are shown again, the grid is re-enabled and the cursor is reset.
 DGV_End:
+        cmdSQL.Dispose()
+        conSQL.Dispose()
         Call TextBoxBCWhite(Me)
         DGV編集.Visible = True
         DGV削除.Visible = True
@@ -473,7 +476,7 @@ DGV_End:
             Case "[編集]"
                 set担当者.Close()
                 DGV編集.Text = "編集"
-                DGV削除.Visible = False
+                DGV削除.Visible = True
                 DGV.Height = 811
                 DGV編集.Visible = True
                 ToolStripLabel4.Visible = True

@@ -98,7 +98,7 @@ retry1:
             strNum = Dataカラー.C薬液量1(i).Text
             If Double.TryParse(strNum, wNum) Then
                 strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
+                wNum = CInt(strNum)
             Else
                 wNum = 0
             End If
@@ -106,7 +106,7 @@ retry1:
             strNum = Dataカラー.C薬液量2(i).Text
             If Double.TryParse(strNum, wNum) Then
                 strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
+                wNum = CInt(strNum)
             Else
                 wNum = 0
             End If
@@ -114,7 +114,7 @@ retry1:
             strNum = Dataカラー.C薬液量3(i).Text
             If Double.TryParse(strNum, wNum) Then
                 strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
+                wNum = CInt(strNum)
             Else
                 wNum = 0
             End If
@@ -122,7 +122,7 @@ retry1:
             strNum = Dataカラー.C薬液量4(i).Text
             If Double.TryParse(strNum, wNum) Then
                 strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
+                wNum = CInt(strNum)
             Else
                 wNum = 0
             End If
@@ -130,7 +130,7 @@ retry1:
             strNum = Dataカラー.C薬液量5(i).Text
             If Double.TryParse(strNum, wNum) Then
                 strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
+                wNum = CInt(strNum)
             Else
                 wNum = 0
             End If
@@ -138,7 +138,7 @@ retry1:
             strNum = Dataカラー.C薬液量6(i).Text
             If Double.TryParse(strNum, wNum) Then
                 strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
+                wNum = CInt(strNum)
             Else
                 wNum = 0
             End If
@@ -146,7 +146,7 @@ retry1:
             strNum = Dataカラー.C薬液量7(i).Text
             If Double.TryParse(strNum, wNum) Then
                 strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
+                wNum = CInt(strNum)
             Else
                 wNum = 0
             End If
@@ -154,7 +154,7 @@ retry1:
             strNum = Dataカラー.C薬液量8(i).Text
             If Double.TryParse(strNum, wNum) Then
                 strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
+                wNum = CInt(strNum)
             Else
                 wNum = 0
             End If

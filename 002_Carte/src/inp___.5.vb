@@ -15,48 +15,74 @@ Partial Public Class inpカラー
    End Sub
 
    ''' <summary>
+   ''' Text made only of digits and at most one "." is left as typed, so a point or an empty box can
+   ''' be entered. Anything else is replaced by Val's result, with the caret put at the end.
    ''' Writing Val's result back raises TextChanged once more. The second pass yields the same text,
    ''' so it stops there. Val reads up to the first non-numeric character and uses "." as the
-   ''' decimal point: "1.5g" becomes "1.5", and "abc" or an empty box becomes "0".
+   ''' decimal point: "1.5g" becomes "1.5", and "abc" becomes "0".
    ''' </summary>
    Private Sub 薬液量1_TextChanged(sender As Object, e As EventArgs) Handles 薬液量1.TextChanged
       Dim knsu1 As String = 薬液量1.Text
-      薬液量1.Text = Val(薬液量1.Text)
+      If knsu1 Like "*[!0-9.]*" OrElse knsu1 Like "*.*.*" Then
+         薬液量1.Text = Val(薬液量1.Text)
+         薬液量1.SelectionStart = 薬液量1.Text.Length
+      End If
    End Sub
 
    Private Sub 薬液量2_TextChanged(sender As Object, e As EventArgs) Handles 薬液量2.TextChanged
       Dim knsu2 As String = 薬液量2.Text
-      薬液量2.Text = Val(薬液量2.Text)
+      If knsu2 Like "*[!0-9.]*" OrElse knsu2 Like "*.*.*" Then
+         薬液量2.Text = Val(薬液量2.Text)
+         薬液量2.SelectionStart = 薬液量2.Text.Length
+      End If
    End Sub
 
    Private Sub 薬液量3_TextChanged(sender As Object, e As EventArgs) Handles 薬液量3.TextChanged
       Dim knsu3 As String = 薬液量3.Text
-      薬液量3.Text = Val(薬液量3.Text)
+      If knsu3 Like "*[!0-9.]*" OrElse knsu3 Like "*.*.*" Then
+         薬液量3.Text = Val(薬液量3.Text)
+         薬液量3.SelectionStart = 薬液量3.Text.Length
+      End If
    End Sub
 
    Private Sub 薬液量4_TextChanged(sender As Object, e As EventArgs) Handles 薬液量4.TextChanged
       Dim knsu4 As String = 薬液量4.Text
-      薬液量4.Text = Val(薬液量4.Text)
+      If knsu4 Like "*[!0-9.]*" OrElse knsu4 Like "*.*.*" Then
+         薬液量4.Text = Val(薬液量4.Text)
+         薬液量4.SelectionStart = 薬液量4.Text.Length
+      End If
    End Sub
 
    Private Sub 薬液量5_TextChanged(sender As Object, e As EventArgs) Handles 薬液量5.TextChanged
       Dim knsu5 As String = 薬液量5.Text
-      薬液量5.Text = Val(薬液量5.Text)
+      If knsu5 Like "*[!0-9.]*" OrElse knsu5 Like "*.*.*" Then
+         薬液量5.Text = Val(薬液量5.Text)
+         薬液量5.SelectionStart = 薬液量5.Text.Length
+      End If
    End Sub
 
    Private Sub 薬液量6_TextChanged(sender As Object, e As EventArgs) Handles 薬液量6.TextChanged
       Dim knsu6 As String = 薬液量6.Text
-      薬液量6.Text = Val(薬液量6.Text)
+      If knsu6 Like "*[!0-9.]*" OrElse knsu6 Like "*.*.*" Then
+         薬液量6.Text = Val(薬液量6.Text)
+         薬液量6.SelectionStart = 薬液量6.Text.Length
+      End If
    End Sub
 
    Private Sub 薬液量7_TextChanged(sender As Object, e As EventArgs) Handles 薬液量7.TextChanged
       Dim knsu7 As String = 薬液量7.Text
-      薬液量7.Text = Val(薬液量7.Text)
+      If knsu7 Like "*[!0-9.]*" OrElse knsu7 Like "*.*.*" Then
+         薬液量7.Text = Val(薬液量7.Text)
+         薬液量7.SelectionStart = 薬液量7.Text.Length
+      End If
    End Sub
 
    Private Sub 薬液量8_TextChanged(sender As Object, e As EventArgs) Handles 薬液量8.TextChanged
       Dim knsu8 As String = 薬液量8.Text
-      薬液量8.Text = Val(薬液量8.Text)
+      If knsu8 Like "*[!0-9.]*" OrElse knsu8 Like "*.*.*" Then
+         薬液量8.Text = Val(薬液量8.Text)
+         薬液量8.SelectionStart = 薬液量8.Text.Length
+      End If
    End Sub
 
    Private Sub 日付_GotFocus(sender As Object, e As EventArgs) Handles 日付.GotFocus
@@ -109,10 +135,14 @@ Partial Public Class inpカラー
    Private Sub PB11_DragDrop(sender As Object, e As DragEventArgs) Handles PB11.DragDrop
       ' Only the first of several dropped files is taken. The path is kept in the label so Click
       ' can hand it to Inpスタイル.
-      LB11.Text = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
+      Dim dropped As String = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
       ' Image.FromFile keeps the file open while the image is in use. A file that is not a
-      ' readable image makes it throw.
-      PB11.Image = Image.FromFile(LB11.Text)
+      ' readable image makes it throw, and the box and label then stay as they were.
+      Try
+         PB11.Image = Image.FromFile(dropped)
+         LB11.Text = dropped
+      Catch ex As Exception
+      End Try
    End Sub
 
    Private Sub PB11_DragEnter(sender As Object, e As DragEventArgs) Handles PB11.DragEnter
@@ -136,8 +166,12 @@ Partial Public Class inpカラー
 
    '※ C# の "≪ドラッグ＆ドロップ 編 (デスクトップ上のファイル)" 参照
    Private Sub PB12_DragDrop(sender As Object, e As DragEventArgs) Handles PB12.DragDrop
-      LB12.Text = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
-      PB12.Image = Image.FromFile(LB12.Text)
+      Dim dropped As String = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
+      Try
+         PB12.Image = Image.FromFile(dropped)
+         LB12.Text = dropped
+      Catch ex As Exception
+      End Try
    End Sub
 
    Private Sub PB12_DragEnter(sender As Object, e As DragEventArgs) Handles PB12.DragEnter
@@ -160,8 +194,12 @@ Partial Public Class inpカラー
 
    '※ C# の "≪ドラッグ＆ドロップ 編 (デスクトップ上のファイル)" 参照
    Private Sub PB13_DragDrop(sender As Object, e As DragEventArgs) Handles PB13.DragDrop
-      LB13.Text = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
-      PB13.Image = Image.FromFile(LB13.Text)
+      Dim dropped As String = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
+      Try
+         PB13.Image = Image.FromFile(dropped)
+         LB13.Text = dropped
+      Catch ex As Exception
+      End Try
    End Sub
 
    Private Sub PB13_DragEnter(sender As Object, e As DragEventArgs) Handles PB13.DragEnter
@@ -184,8 +222,12 @@ Partial Public Class inpカラー
 
    '※ C# の "≪ドラッグ＆ドロップ 編 (デスクトップ上のファイル)" 参照
    Private Sub PB14_DragDrop(sender As Object, e As DragEventArgs) Handles PB14.DragDrop
-      LB14.Text = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
-      PB14.Image = Image.FromFile(LB14.Text)
+      Dim dropped As String = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
+      Try
+         PB14.Image = Image.FromFile(dropped)
+         LB14.Text = dropped
+      Catch ex As Exception
+      End Try
    End Sub
 
    Private Sub PB14_DragEnter(sender As Object, e As DragEventArgs) Handles PB14.DragEnter
@@ -208,8 +250,12 @@ Partial Public Class inpカラー
 
    '※ C# の "≪ドラッグ＆ドロップ 編 (デスクトップ上のファイル)" 参照
    Private Sub PB15_DragDrop(sender As Object, e As DragEventArgs) Handles PB15.DragDrop
-      LB15.Text = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
-      PB15.Image = Image.FromFile(LB15.Text)
+      Dim dropped As String = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
+      Try
+         PB15.Image = Image.FromFile(dropped)
+         LB15.Text = dropped
+      Catch ex As Exception
+      End Try
    End Sub
 
    Private Sub PB15_DragEnter(sender As Object, e As DragEventArgs) Handles PB15.DragEnter
@@ -232,8 +278,12 @@ Partial Public Class inpカラー
 
    '※ C# の "≪ドラッグ＆ドロップ 編 (デスクトップ上のファイル)" 参照
    Private Sub PB16_DragDrop(sender As Object, e As DragEventArgs) Handles PB16.DragDrop
-      LB16.Text = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
-      PB16.Image = Image.FromFile(LB16.Text)
+      Dim dropped As String = (CType(e.Data.GetData(DataFormats.FileDrop), String()))(0)
+      Try
+         PB16.Image = Image.FromFile(dropped)
+         LB16.Text = dropped
+      Catch ex As Exception
+      End Try
    End Sub
 
    Private Sub PB16_DragEnter(sender As Object, e As DragEventArgs) Handles PB16.DragEnter

@@ -17,8 +17,12 @@ Partial Public Class inpパーマ
     Private Sub PB12_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB12.DragDrop
         ' Only the first path is used when several files are dropped. The path is kept in LB12
         ' because the Click handler passes it to Inpスタイル as TMPFile.
-        LB12.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB12.Image = System.Drawing.Image.FromFile(LB12.Text)
+        Dim path As String = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
+        Try
+            PB12.Image = System.Drawing.Image.FromFile(path)
+            LB12.Text = path
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub PB12_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB12.DragEnter
@@ -44,8 +48,12 @@ Partial Public Class inpパーマ
     End Sub
 
     Private Sub PB13_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB13.DragDrop
-        LB13.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB13.Image = System.Drawing.Image.FromFile(LB13.Text)
+        Dim path As String = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
+        Try
+            PB13.Image = System.Drawing.Image.FromFile(path)
+            LB13.Text = path
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub PB13_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB13.DragEnter
@@ -67,8 +75,12 @@ Partial Public Class inpパーマ
     End Sub
 
     Private Sub PB14_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB14.DragDrop
-        LB14.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB14.Image = System.Drawing.Image.FromFile(LB14.Text)
+        Dim path As String = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
+        Try
+            PB14.Image = System.Drawing.Image.FromFile(path)
+            LB14.Text = path
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub PB14_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB14.DragEnter
@@ -90,8 +102,12 @@ Partial Public Class inpパーマ
     End Sub
 
     Private Sub PB15_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB15.DragDrop
-        LB15.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB15.Image = System.Drawing.Image.FromFile(LB15.Text)
+        Dim path As String = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
+        Try
+            PB15.Image = System.Drawing.Image.FromFile(path)
+            LB15.Text = path
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub PB15_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB15.DragEnter
@@ -113,8 +129,12 @@ Partial Public Class inpパーマ
     End Sub
 
     Private Sub PB16_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB16.DragDrop
-        LB16.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
-        PB16.Image = System.Drawing.Image.FromFile(LB16.Text)
+        Dim path As String = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
+        Try
+            PB16.Image = System.Drawing.Image.FromFile(path)
+            LB16.Text = path
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub PB16_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles PB16.DragEnter
@@ -604,7 +624,7 @@ Partial Public Class inpパーマ
                 ' from here.
                 set担当者.Close()
                 DGV編集.Text = "編集"
-                DGV削除.Visible = False
+                DGV削除.Visible = True
                 DGV.Height = 514
                 DGV編集.Visible = True
                 ToolStripLabel4.Visible = True

@@ -87,10 +87,11 @@ TRYupdate1:
 
                 'SQL文の実行
                 Try
-                    ' Any error here is discarded. The list is reloaded below whether or not a row
-                    ' was removed.
+                    ' Any error here is shown to the user. The list is reloaded below whether or not
+                    ' a row was removed.
                     cm.ExecuteScalar()
                 Catch ex As Exception
+                    Message_Show(ex.Message)
                 End Try
             ElseIf result = DialogResult.Cancel Then
                 '「キャンセル」が選択された時
@@ -187,7 +188,7 @@ TRYupdate2:
             End If
             If obj.Text = "主担当" Then
                 スタイル.Focus()
-                Exit Sub
+                GoTo pass
             ElseIf obj.Text = "スタイル" Then
                 スタイル.Text = S項目
                 ' After a pick, the next field's list is loaded and focus moves on. The order is
@@ -209,12 +210,16 @@ TRYupdate2:
                 obj.Text = "施術2"
                 If 施術2.Focused = False Then 施術2.Focus()
             ElseIf obj.Text = "パート3" Then
+                obj.Text = "施術3"
                 If 施術3.Focused = False Then 施術3.Focus()
             ElseIf obj.Text = "パート4" Then
+                obj.Text = "施術4"
                 If 施術4.Focused = False Then 施術4.Focus()
             ElseIf obj.Text = "パート5" Then
+                obj.Text = "施術5"
                 If 施術5.Focused = False Then 施術5.Focus()
             ElseIf obj.Text = "パート6" Then
+                obj.Text = "施術6"
                 If 施術6.Focused = False Then 施術6.Focus()
             ElseIf obj.Text = "薬液1" Then
                 If 薬液量1.Focused = False Then 薬液量1.Focus()
@@ -273,6 +278,7 @@ TRYupdate2:
 ' Every handled click, and a delete Cancel, ends here: colours are reset, the mode buttons are
 ' shown and the grid is enabled again.
 pass:
+        cn.Dispose()
         TextBoxBCWhite(Me)
         TextBoxBCWhite(Me)
         DGV編集.Visible = True
@@ -407,29 +413,29 @@ pass:
     End Sub
 
 
-    Private Sub パート1_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート1.TabIndexChanged
+    Private Sub パート1_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート1.TextChanged
         SetOBJtextandTextBoxBcIvory(Me, sender, True)
         DGV候補表示(Me.Name, "パート", パート1.Text)
     End Sub
-    Private Sub パート2_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート2.TabIndexChanged
+    Private Sub パート2_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート2.TextChanged
         SetOBJtextandTextBoxBcIvory(Me, sender, True)
         DGV候補表示(Me.Name, "パート", パート2.Text)
     End Sub
-    Private Sub パート3_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート3.TabIndexChanged
+    Private Sub パート3_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート3.TextChanged
         SetOBJtextandTextBoxBcIvory(Me, sender, True)
         DGV候補表示(Me.Name, "パート", パート3.Text)
     End Sub
-    Private Sub パート4_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート4.TabIndexChanged
+    Private Sub パート4_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート4.TextChanged
         SetOBJtextandTextBoxBcIvory(Me, sender, True)
         DGV候補表示(Me.Name, "パート", パート4.Text)
     End Sub
 
-    Private Sub パート5_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート5.TabIndexChanged
+    Private Sub パート5_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート5.TextChanged
         SetOBJtextandTextBoxBcIvory(Me, sender, True)
         DGV候補表示(Me.Name, "パート", パート5.Text)
     End Sub
 
-    Private Sub パート6_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート6.TabIndexChanged
+    Private Sub パート6_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles パート6.TextChanged
         SetOBJtextandTextBoxBcIvory(Me, sender, True)
         DGV候補表示(Me.Name, "パート", パート6.Text)
     End Sub

@@ -199,6 +199,7 @@ Public Class VisitTests
             Assert.True(grid(0, 0).Size.Width >= grid(0, 0).PreferredSize.Width, f.Name & ": " & grid(0, 0).Size.Width)
             GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
             Assert.Equal("担当なし", box.Text)
+            Assert.Equal(Cursors.Default, f.Cursor)
             f.Hide()
         Next
     End Sub

@@ -95,13 +95,14 @@ Public Class set担当者
     Private Sub 閉じる_Click(sender As Object, e As EventArgs) Handles 閉じる.Click
         Dim Answer_Button As DialogResult = MessageBox.Show("保存しますか？", "担当名の追加・変更", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
         If Answer_Button = DialogResult.Yes Then
-            ' Choosing No only hides the form and nothing reloads the entries, so unsaved edits
-            ' remain if this instance is shown again.
+            ' Choosing No hides the form and reloads the stored entries, so unsaved edits
+            ' are discarded if this instance is shown again.
             Me.Hide()
             担当保存()
             担当呼出()
         Else
             Me.Hide()
+            担当呼出()
         End If
 
     End Sub

@@ -74,36 +74,36 @@ Public Class BackUp
             ' The folder name follows the current culture's short date format. An existing folder
             ' for today is removed first, so a rerun on the same day replaces it.
             Try
-            DeleteDirectory(toPath & "\" & DateTime.Now.ToShortDateString)
+                DeleteDirectory(toPath & "\" & DateTime.Now.ToShortDateString)
 
-            MkDir(toPath & "\" & DateTime.Now.ToShortDateString)
-            'コピー開始
-            Me.Mess1.Text = "バックアップ中 "
-            Me.Mess3.Text = fromPath & " → " & toPath & "\" & DateTime.Now.ToShortDateString
-            ' DoNothing means a user cancel does not throw, so the restart below still runs.
-            My.Computer.FileSystem.CopyDirectory(fromPath, toPath & "\" & DateTime.Now.ToShortDateString,
-                                                             FileIO.UIOption.AllDialogs,
-                                                             FileIO.UICancelOption.DoNothing)
+                MkDir(toPath & "\" & DateTime.Now.ToShortDateString)
+                'コピー開始
+                Me.Mess1.Text = "バックアップ中 "
+                Me.Mess3.Text = fromPath & " → " & toPath & "\" & DateTime.Now.ToShortDateString
+                ' DoNothing means a user cancel does not throw, so the restart below still runs.
+                My.Computer.FileSystem.CopyDirectory(fromPath, toPath & "\" & DateTime.Now.ToShortDateString,
+                                                                 FileIO.UIOption.AllDialogs,
+                                                                 FileIO.UICancelOption.DoNothing)
             Finally
-            ' The service is started only if it is stopped now. WaitForStatus has no timeout and
-            ' blocks until Running.
-            If svc.Status = ServiceControllerStatus.Stopped Then
-                Mass = ("サーバーに再接続を試しています。")
-                Mess1.Text = Mass
+                ' The service is started only if it is stopped now. WaitForStatus has no timeout and
+                ' blocks until Running.
+                If svc.Status = ServiceControllerStatus.Stopped Then
+                    Mass = ("サーバーに再接続を試しています。")
+                    Mess1.Text = Mass
 
-                'ログへの書き込み
-                Mass = "データベースを開始します。"
-                Me.Mess2.Text = Mass & vbCrLf
-                Me.Show()
-                'フォームオブジェクトでShowメソッドが呼び出された時や
-                '自分でMessageBox.Showを呼び出した時など、Windowsが十分な反応を返せるようにする
-                Application.DoEvents()
+                    'ログへの書き込み
+                    Mass = "データベースを開始します。"
+                    Me.Mess2.Text = Mass & vbCrLf
+                    Me.Show()
+                    'フォームオブジェクトでShowメソッドが呼び出された時や
+                    '自分でMessageBox.Showを呼び出した時など、Windowsが十分な反応を返せるようにする
+                    Application.DoEvents()
 
-                '起動
-                svc.Start()
-                svc.WaitForStatus(ServiceControllerStatus.Running)
-                Me.Hide()
-            End If
+                    '起動
+                    svc.Start()
+                    svc.WaitForStatus(ServiceControllerStatus.Running)
+                    Me.Hide()
+                End If
             End Try
 
         End If

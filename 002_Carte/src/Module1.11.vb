@@ -347,32 +347,32 @@ Reconnect:
         cmd.Connection = cnn
 
         Try
-        For no = 1 To 30
-            Dim Nmbr = Trim(Str(no))
-            ' The same command is reused across all 30 numbers. Without this Clear, AddWithValue
-            ' would add a second set of @tantou/@edison/@hpb parameters on the next pass.
-            cmd.Parameters.Clear()
-            cmd.CommandText = "SELECT COUNT(*) FROM T_スタッフ where 番号= " & Nmbr & ""
-            i = cmd.ExecuteScalar
-            ' A row is inserted first when the number is absent, so the UPDATE below always has a
-            ' row to change.
-            If i = 0 Then
-                cmd.CommandText = "INSERT INTO T_スタッフ (番号) VALUES('" & Nmbr & "')"
-                Try
-                    cmd.ExecuteScalar()
-                Catch ex As Exception
-                End Try
-            End If
-            Dim h As String = ""
-            h = "スタッフ名 =@tantou,"
-            h = h & " EDISON =@edison,"
-            h = h & " HPB =@hpb"
-            cmd.Parameters.AddWithValue("@tantou", set担当者.tantou(no).Text)
-            cmd.Parameters.AddWithValue("@edison", set担当者.edison(no).Text)
-            cmd.Parameters.AddWithValue("@hpb", set担当者.hpb(no).Text)
-            cmd.CommandText = "UPDATE T_スタッフ SET " & h & " where 番号= " & Nmbr & ""
-            cmd.ExecuteScalar()
-        Next no
+            For no = 1 To 30
+                Dim Nmbr = Trim(Str(no))
+                ' The same command is reused across all 30 numbers. Without this Clear, AddWithValue
+                ' would add a second set of @tantou/@edison/@hpb parameters on the next pass.
+                cmd.Parameters.Clear()
+                cmd.CommandText = "SELECT COUNT(*) FROM T_スタッフ where 番号= " & Nmbr & ""
+                i = cmd.ExecuteScalar
+                ' A row is inserted first when the number is absent, so the UPDATE below always has a
+                ' row to change.
+                If i = 0 Then
+                    cmd.CommandText = "INSERT INTO T_スタッフ (番号) VALUES('" & Nmbr & "')"
+                    Try
+                        cmd.ExecuteScalar()
+                    Catch ex As Exception
+                    End Try
+                End If
+                Dim h As String = ""
+                h = "スタッフ名 =@tantou,"
+                h = h & " EDISON =@edison,"
+                h = h & " HPB =@hpb"
+                cmd.Parameters.AddWithValue("@tantou", set担当者.tantou(no).Text)
+                cmd.Parameters.AddWithValue("@edison", set担当者.edison(no).Text)
+                cmd.Parameters.AddWithValue("@hpb", set担当者.hpb(no).Text)
+                cmd.CommandText = "UPDATE T_スタッフ SET " & h & " where 番号= " & Nmbr & ""
+                cmd.ExecuteScalar()
+            Next no
         Finally
             cnn.Close()
             cnn.Dispose()

@@ -274,32 +274,32 @@ Partial Module Module1
         Dim rec_num As Integer = 0
         Dim SQLcmd As String = ""
         Try
-        com.CommandText = "SELECT COUNT(*) FROM SetTime where WeekNum = " & Str(i)
-        rec_num = com.ExecuteScalar()
-        If rec_num = 0 Then
-            com.CommandText = "INSERT INTO setTime (Weeknum) VALUES('" & Str(i) & "')"
-            Try
-                com.ExecuteScalar()
-            Catch ex As Exception
+            com.CommandText = "SELECT COUNT(*) FROM SetTime where WeekNum = " & Str(i)
+            rec_num = com.ExecuteScalar()
+            If rec_num = 0 Then
+                com.CommandText = "INSERT INTO setTime (Weeknum) VALUES('" & Str(i) & "')"
+                Try
+                    com.ExecuteScalar()
+                Catch ex As Exception
 
-            End Try
-        End If
+                End Try
+            End If
 
-        SQLcmd = "Yasumi=@Yasumi,OpenZi=@OpenZi,OpenFun=@OpenFun,CloseZi=@CloseZi,CloseFun=@CloseFun,SaisyuuZi=@SaisyuuZi,SaisyuuFun=@SaisyuuFun,Span=@Span"
-        com.Parameters.AddWithValue("@Yasumi", 予約表.Yasumi(i).Checked.ToString())
-        com.Parameters.AddWithValue("@OpenZi", 予約表.Open_Zi(i).Text)
-        com.Parameters.AddWithValue("@OpenFun", 予約表.Open_Fun(i).Text)
-        com.Parameters.AddWithValue("@CloseZi", 予約表.Close_Zi(i).Text)
-        com.Parameters.AddWithValue("@CloseFun", 予約表.Close_Fun(i).Text)
-        com.Parameters.AddWithValue("@SaisyuuZi", 予約表.SaisyuuUketuke_Zi(i).Text)
-        com.Parameters.AddWithValue("@SaisyuuFun", 予約表.SaisyuuUketuke_Fun(i).Text)
-        com.Parameters.AddWithValue("@Span", 予約表.Span_Time(i).Text)
-        com.CommandText = "UPDATE SetTime SET " & SQLcmd & " where WeekNum= " & Trim(Str(Val(i))) & ""
-        com.ExecuteScalar()
+            SQLcmd = "Yasumi=@Yasumi,OpenZi=@OpenZi,OpenFun=@OpenFun,CloseZi=@CloseZi,CloseFun=@CloseFun,SaisyuuZi=@SaisyuuZi,SaisyuuFun=@SaisyuuFun,Span=@Span"
+            com.Parameters.AddWithValue("@Yasumi", 予約表.Yasumi(i).Checked.ToString())
+            com.Parameters.AddWithValue("@OpenZi", 予約表.Open_Zi(i).Text)
+            com.Parameters.AddWithValue("@OpenFun", 予約表.Open_Fun(i).Text)
+            com.Parameters.AddWithValue("@CloseZi", 予約表.Close_Zi(i).Text)
+            com.Parameters.AddWithValue("@CloseFun", 予約表.Close_Fun(i).Text)
+            com.Parameters.AddWithValue("@SaisyuuZi", 予約表.SaisyuuUketuke_Zi(i).Text)
+            com.Parameters.AddWithValue("@SaisyuuFun", 予約表.SaisyuuUketuke_Fun(i).Text)
+            com.Parameters.AddWithValue("@Span", 予約表.Span_Time(i).Text)
+            com.CommandText = "UPDATE SetTime SET " & SQLcmd & " where WeekNum= " & Trim(Str(Val(i))) & ""
+            com.ExecuteScalar()
 
         Finally
-        cn.Close()
-        cn.Dispose()
+            cn.Close()
+            cn.Dispose()
         End Try
     End Sub
     Public Sub DelCutPic1() 'インプット、顧客の両方を消す

@@ -155,41 +155,41 @@ Partial Module Module1
 
         SQL_cmd.Connection = SQL_connection
         Try
-        ' The customer number passes through Val, so only a number reaches the SQL text. Errors
-        ' from this query and from the UPDATE are not caught and propagate after the connection
-        ' is closed.
-        SQL_cmd.CommandText = "SELECT COUNT(*) FROM T_CUT where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
+            ' The customer number passes through Val, so only a number reaches the SQL text. Errors
+            ' from this query and from the UPDATE are not caught and propagate after the connection
+            ' is closed.
+            SQL_cmd.CommandText = "SELECT COUNT(*) FROM T_CUT where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
 
-        Dim iCount As Integer
-        iCount = SQL_cmd.ExecuteScalar()
+            Dim iCount As Integer
+            iCount = SQL_cmd.ExecuteScalar()
 
-        ' Makes sure a row exists so the UPDATE below has something to change. An INSERT error is
-        ' dropped, and the UPDATE then changes no row.
-        If iCount <> 0 Then
-        Else
-            SQL_cmd.CommandText = "INSERT INTO T_CUT (番号) VALUES('" & Trim(Str(Val(Data顧客.No.Text))) & "')"
+            ' Makes sure a row exists so the UPDATE below has something to change. An INSERT error is
+            ' dropped, and the UPDATE then changes no row.
+            If iCount <> 0 Then
+            Else
+                SQL_cmd.CommandText = "INSERT INTO T_CUT (番号) VALUES('" & Trim(Str(Val(Data顧客.No.Text))) & "')"
 
-            Try
-                SQL_cmd.ExecuteScalar()
-            Catch ex As Exception
-            End Try
-        End If
+                Try
+                    SQL_cmd.ExecuteScalar()
+                Catch ex As Exception
+                End Try
+            End If
 
-        str_serch = ""
-        ' Slots 1 to 5 fill the column groups 日付1…メモ1 through 日付5…メモ5 of the one T_CUT row.
-        For II As Integer = 1 To 5
-            str_serch &= "日付" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.c_date(II).Text)) & ", 担当" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.主担当(II).Text)) & ", スタイル" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.style(II).Text)) & ", 項目" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.項目(II).Text)) & ", 金額" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.kingaku(II).Text)) & ", メモ" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.memo(II).Text)) & ", "
-        Next
-        ' Drops only the final comma and keeps the trailing space, so "…メモ5=@p29, " becomes
-        ' "…メモ5=@p29 " and the appended "where" stays a separate word.
-        str_serch = str_serch.Remove(str_serch.Length - 2, 1)
+            str_serch = ""
+            ' Slots 1 to 5 fill the column groups 日付1…メモ1 through 日付5…メモ5 of the one T_CUT row.
+            For II As Integer = 1 To 5
+                str_serch &= "日付" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.c_date(II).Text)) & ", 担当" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.主担当(II).Text)) & ", スタイル" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.style(II).Text)) & ", 項目" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.項目(II).Text)) & ", 金額" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.kingaku(II).Text)) & ", メモ" & Trim(Str(II)) & "=" & AddSqlTextParam(SQL_cmd, Trim(Dataカット.memo(II).Text)) & ", "
+            Next
+            ' Drops only the final comma and keeps the trailing space, so "…メモ5=@p29, " becomes
+            ' "…メモ5=@p29 " and the appended "where" stays a separate word.
+            str_serch = str_serch.Remove(str_serch.Length - 2, 1)
 
-        SQL_cmd.CommandText = "UPDATE T_CUT SET " & str_serch & "where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
-        SQL_cmd.ExecuteScalar()
+            SQL_cmd.CommandText = "UPDATE T_CUT SET " & str_serch & "where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
+            SQL_cmd.ExecuteScalar()
 
         Finally
-        SQL_connection.Close()
-        SQL_connection.Dispose()
+            SQL_connection.Close()
+            SQL_connection.Dispose()
         End Try
 
         Inpカット.LB11.Text = Dataカット.LB11.Text
@@ -237,172 +237,172 @@ Partial Module Module1
         SQL_cmd.Connection = SQL_connection
         Try
 
-        str_serch = ""
-        Dim tmp As String = ""
-        Dim iii As Integer = 0
-        ' Each history slot II has its own table, T_PERM1 to T_PERM6, each keyed by customer
-        ' number.
-        For II As Integer = 1 To 6
-            SQL_cmd.CommandText = "SELECT COUNT(*) FROM T_PERM" & Trim(Str(II)) & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
+            str_serch = ""
+            Dim tmp As String = ""
+            Dim iii As Integer = 0
+            ' Each history slot II has its own table, T_PERM1 to T_PERM6, each keyed by customer
+            ' number.
+            For II As Integer = 1 To 6
+                SQL_cmd.CommandText = "SELECT COUNT(*) FROM T_PERM" & Trim(Str(II)) & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
 
-            Dim iCount As Integer
-            iCount = SQL_cmd.ExecuteScalar()
-            If iCount <> 0 Then
-            Else
-                SQL_cmd.CommandText = "INSERT INTO T_PERM" & Trim(Str(II)) & " (番号) VALUES('" & Trim(Str(Val(Data顧客.No.Text))) & "')"
+                Dim iCount As Integer
+                iCount = SQL_cmd.ExecuteScalar()
+                If iCount <> 0 Then
+                Else
+                    SQL_cmd.CommandText = "INSERT INTO T_PERM" & Trim(Str(II)) & " (番号) VALUES('" & Trim(Str(Val(Data顧客.No.Text))) & "')"
 
+                    Try
+                        SQL_cmd.ExecuteScalar()
+                    Catch ex As Exception
+                    End Try
+                End If
+
+                ' Restarts numbering at @p0 for each T_PERMn update, so no values carry over from the
+                ' previous table.
+                SQL_cmd.Parameters.Clear()
+                str_serch = "日付=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.P日付(II).Text)) & ","
+                str_serch &= " 担当=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.主担当(II).Text)) & ","
+                str_serch &= " スタイル=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.スタイル(II).Text)) & ","
+                str_serch &= " 技術=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.技術(II).Text)) & ","
+
+                tmp = Dataパーマ.S金額(II).Text
+                ' Empty or non-numeric text stores 0. CInt rounds halves to even, so "2.5" stores 2
+                ' and "3.5" stores 4. Values outside the Integer range throw here.
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                ' The amount is an Integer's text, so the inlined literal holds only digits and an
+                ' optional minus sign.
+                str_serch &= " S金額=N'" & iii.ToString & "',"
+
+                tmp = Dataパーマ.G金額(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " G金額=N'" & iii.ToString & "',"
+
+                str_serch &= " 薬液1=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液1(II).Text)) & ","
+                str_serch &= " 薬液2=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液2(II).Text)) & ","
+                str_serch &= " 薬液3=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液3(II).Text)) & ","
+                str_serch &= " 薬液4=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液4(II).Text)) & ","
+                str_serch &= " 薬液5=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液5(II).Text)) & ","
+                str_serch &= " 薬液6=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液6(II).Text)) & ","
+                str_serch &= " 薬液7=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液7(II).Text)) & ","
+                str_serch &= " 薬液8=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液8(II).Text)) & ","
+
+                tmp = Dataパーマ.薬液量1(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " 薬液量1='" & iii.ToString & "',"
+
+                tmp = Dataパーマ.薬液量2(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " 薬液量2='" & iii.ToString & "',"
+
+                tmp = Dataパーマ.薬液量3(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " 薬液量3='" & iii.ToString & "',"
+
+                tmp = Dataパーマ.薬液量4(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " 薬液量4='" & iii.ToString & "',"
+
+                tmp = Dataパーマ.薬液量5(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " 薬液量5='" & iii.ToString & "',"
+
+                tmp = Dataパーマ.薬液量6(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " 薬液量6='" & iii.ToString & "',"
+
+                tmp = Dataパーマ.薬液量7(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " 薬液量7='" & iii.ToString & "',"
+
+                tmp = Dataパーマ.薬液量8(II).Text
+                If Double.TryParse(tmp, iii) Then
+                    tmp = Double.Parse(tmp)
+                    iii = CInt(tmp)
+                Else
+                    iii = 0
+                End If
+                str_serch &= " 薬液量8='" & iii.ToString & "',"
+
+
+                str_serch &= " パート1=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート1(II).Text)) & ","
+                str_serch &= " パート2=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート2(II).Text)) & ","
+                str_serch &= " パート3=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート3(II).Text)) & ","
+                str_serch &= " パート4=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート4(II).Text)) & ","
+                str_serch &= " パート5=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート5(II).Text)) & ","
+                str_serch &= " パート6=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート6(II).Text)) & ","
+                str_serch &= " 施術1=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術1(II).Text)) & ","
+                str_serch &= " 施術2=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術2(II).Text)) & ","
+                str_serch &= " 施術3=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術3(II).Text)) & ","
+                str_serch &= " 施術4=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術4(II).Text)) & ","
+                str_serch &= " 施術5=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術5(II).Text)) & ","
+                str_serch &= " 施術6=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術6(II).Text)) & ","
+                str_serch &= " タイム=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.タイム(II).Text)) & ","
+                str_serch &= " S項目=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.S項目(II).Text)) & ","
+                str_serch &= " G項目=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.G項目(II).Text)) & ","
+                ' The last item carries no comma, so the SET list ends before " where".
+                str_serch &= " メモ=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.メモ(II).Text))
+
+                SQL_cmd.CommandText = "UPDATE T_PERM" & Trim(Str(II)) & " set " & str_serch & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
+
+                ' An update error is dropped so the remaining tables are still written. COUNT errors
+                ' are not caught.
                 Try
                     SQL_cmd.ExecuteScalar()
                 Catch ex As Exception
                 End Try
-            End If
 
-            ' Restarts numbering at @p0 for each T_PERMn update, so no values carry over from the
-            ' previous table.
-            SQL_cmd.Parameters.Clear()
-            str_serch = "日付=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.P日付(II).Text)) & ","
-            str_serch &= " 担当=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.主担当(II).Text)) & ","
-            str_serch &= " スタイル=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.スタイル(II).Text)) & ","
-            str_serch &= " 技術=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.技術(II).Text)) & ","
+                str_serch = ""
 
-            tmp = Dataパーマ.S金額(II).Text
-            ' Empty or non-numeric text stores 0. CInt rounds halves to even, so "2.5" stores 2
-            ' and "3.5" stores 4. Values outside the Integer range throw here.
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            ' The amount is an Integer's text, so the inlined literal holds only digits and an
-            ' optional minus sign.
-            str_serch &= " S金額=N'" & iii.ToString & "',"
-
-            tmp = Dataパーマ.G金額(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " G金額=N'" & iii.ToString & "',"
-
-            str_serch &= " 薬液1=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液1(II).Text)) & ","
-            str_serch &= " 薬液2=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液2(II).Text)) & ","
-            str_serch &= " 薬液3=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液3(II).Text)) & ","
-            str_serch &= " 薬液4=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液4(II).Text)) & ","
-            str_serch &= " 薬液5=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液5(II).Text)) & ","
-            str_serch &= " 薬液6=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液6(II).Text)) & ","
-            str_serch &= " 薬液7=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液7(II).Text)) & ","
-            str_serch &= " 薬液8=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.薬液8(II).Text)) & ","
-
-            tmp = Dataパーマ.薬液量1(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " 薬液量1='" & iii.ToString & "',"
-
-            tmp = Dataパーマ.薬液量2(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " 薬液量2='" & iii.ToString & "',"
-
-            tmp = Dataパーマ.薬液量3(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " 薬液量3='" & iii.ToString & "',"
-
-            tmp = Dataパーマ.薬液量4(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " 薬液量4='" & iii.ToString & "',"
-
-            tmp = Dataパーマ.薬液量5(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " 薬液量5='" & iii.ToString & "',"
-
-            tmp = Dataパーマ.薬液量6(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " 薬液量6='" & iii.ToString & "',"
-
-            tmp = Dataパーマ.薬液量7(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " 薬液量7='" & iii.ToString & "',"
-
-            tmp = Dataパーマ.薬液量8(II).Text
-            If Double.TryParse(tmp, iii) Then
-                tmp = Double.Parse(tmp)
-                iii = CInt(tmp)
-            Else
-                iii = 0
-            End If
-            str_serch &= " 薬液量8='" & iii.ToString & "',"
-
-
-            str_serch &= " パート1=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート1(II).Text)) & ","
-            str_serch &= " パート2=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート2(II).Text)) & ","
-            str_serch &= " パート3=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート3(II).Text)) & ","
-            str_serch &= " パート4=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート4(II).Text)) & ","
-            str_serch &= " パート5=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート5(II).Text)) & ","
-            str_serch &= " パート6=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.パート6(II).Text)) & ","
-            str_serch &= " 施術1=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術1(II).Text)) & ","
-            str_serch &= " 施術2=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術2(II).Text)) & ","
-            str_serch &= " 施術3=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術3(II).Text)) & ","
-            str_serch &= " 施術4=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術4(II).Text)) & ","
-            str_serch &= " 施術5=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術5(II).Text)) & ","
-            str_serch &= " 施術6=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.施術6(II).Text)) & ","
-            str_serch &= " タイム=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.タイム(II).Text)) & ","
-            str_serch &= " S項目=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.S項目(II).Text)) & ","
-            str_serch &= " G項目=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.G項目(II).Text)) & ","
-            ' The last item carries no comma, so the SET list ends before " where".
-            str_serch &= " メモ=" & AddSqlTextParam(SQL_cmd, Trim(Dataパーマ.メモ(II).Text))
-
-            SQL_cmd.CommandText = "UPDATE T_PERM" & Trim(Str(II)) & " set " & str_serch & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
-
-            ' An update error is dropped so the remaining tables are still written. COUNT errors
-            ' are not caught.
-            Try
-                SQL_cmd.ExecuteScalar()
-            Catch ex As Exception
-            End Try
-
-            str_serch = ""
-
-        Next
+            Next
 
         Finally
-        SQL_connection.Close()
-        SQL_connection.Dispose()
+            SQL_connection.Close()
+            SQL_connection.Dispose()
         End Try
 
     End Sub

@@ -37,183 +37,183 @@ retry1:
         sscm.Connection = sscn
         Try
 
-        Dim DataSet1 As String = ""
-        Dim strNum As String = ""
-        Dim wNum As Integer = 0
+            Dim DataSet1 As String = ""
+            Dim strNum As String = ""
+            Dim wNum As Integer = 0
 
-        For i As Integer = 1 To 6
+            For i As Integer = 1 To 6
 
-            ' The one command object is reused for all six tables, so the previous pass's
-            ' parameters must be removed or the next UPDATE would declare every @ name twice.
-            sscm.Parameters.Clear()
-            ' The number is normalised through Val and Str, so "0123" gives "123", and Trim
-            ' removes the leading space Str adds to positive numbers. Text that does not start
-            ' with a number gives 0.
-            sscm.CommandText = "SELECT COUNT(*) FROM T_COL" & Trim(Str(i)) & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
-            Dim nDatas As Integer = sscm.ExecuteScalar()
-            ' A row holding only 番号 is inserted first so the UPDATE below always has a row to
-            ' change. An error from this insert is ignored.
-            If nDatas = 0 Then
-                sscm.CommandText = "INSERT INTO T_COL" & Trim(Str(i)) & " (番号) VALUES('" & Trim(Str(Val(Data顧客.No.Text))) & "')"
-                Try
-                    sscm.ExecuteScalar()
-                Catch ex As Exception
-                End Try
-            End If
+                ' The one command object is reused for all six tables, so the previous pass's
+                ' parameters must be removed or the next UPDATE would declare every @ name twice.
+                sscm.Parameters.Clear()
+                ' The number is normalised through Val and Str, so "0123" gives "123", and Trim
+                ' removes the leading space Str adds to positive numbers. Text that does not start
+                ' with a number gives 0.
+                sscm.CommandText = "SELECT COUNT(*) FROM T_COL" & Trim(Str(i)) & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
+                Dim nDatas As Integer = sscm.ExecuteScalar()
+                ' A row holding only 番号 is inserted first so the UPDATE below always has a row to
+                ' change. An error from this insert is ignored.
+                If nDatas = 0 Then
+                    sscm.CommandText = "INSERT INTO T_COL" & Trim(Str(i)) & " (番号) VALUES('" & Trim(Str(Val(Data顧客.No.Text))) & "')"
+                    Try
+                        sscm.ExecuteScalar()
+                    Catch ex As Exception
+                    End Try
+                End If
 
 
-            ' The SET clause is built in step with the parameters. Each name added to DataSet1 has
-            ' a matching AddWithValue with the trimmed control text.
-            DataSet1 = "日付=@日付,"
-            sscm.Parameters.AddWithValue("@日付", Trim(Dataカラー.C日付(i).Text))
-            DataSet1 = DataSet1 & " 担当1=@担当1,"
-            sscm.Parameters.AddWithValue("@担当1", Trim(Dataカラー.C担当1(i).Text))
-            DataSet1 = DataSet1 & " スタイル=@スタイル,"
-            sscm.Parameters.AddWithValue("@スタイル", Trim(Dataカラー.スタイル(i).Text))
+                ' The SET clause is built in step with the parameters. Each name added to DataSet1 has
+                ' a matching AddWithValue with the trimmed control text.
+                DataSet1 = "日付=@日付,"
+                sscm.Parameters.AddWithValue("@日付", Trim(Dataカラー.C日付(i).Text))
+                DataSet1 = DataSet1 & " 担当1=@担当1,"
+                sscm.Parameters.AddWithValue("@担当1", Trim(Dataカラー.C担当1(i).Text))
+                DataSet1 = DataSet1 & " スタイル=@スタイル,"
+                sscm.Parameters.AddWithValue("@スタイル", Trim(Dataカラー.スタイル(i).Text))
 
-            DataSet1 = DataSet1 & " 技術1=@技術1,"
-            sscm.Parameters.AddWithValue("@技術1", Trim(Dataカラー.C技術1(i).Text))
-            DataSet1 = DataSet1 & " 技術2=@技術2,"
-            sscm.Parameters.AddWithValue("@技術2", Trim(Dataカラー.C技術2(i).Text))
+                DataSet1 = DataSet1 & " 技術1=@技術1,"
+                sscm.Parameters.AddWithValue("@技術1", Trim(Dataカラー.C技術1(i).Text))
+                DataSet1 = DataSet1 & " 技術2=@技術2,"
+                sscm.Parameters.AddWithValue("@技術2", Trim(Dataカラー.C技術2(i).Text))
 
-            DataSet1 = DataSet1 & " 薬液1=@薬液1,"
-            sscm.Parameters.AddWithValue("@薬液1", Trim(Dataカラー.C薬液1(i).Text))
-            DataSet1 = DataSet1 & " 薬液2=@薬液2,"
-            sscm.Parameters.AddWithValue("@薬液2", Trim(Dataカラー.C薬液2(i).Text))
-            DataSet1 = DataSet1 & " 薬液3=@薬液3,"
-            sscm.Parameters.AddWithValue("@薬液3", Trim(Dataカラー.C薬液3(i).Text))
-            DataSet1 = DataSet1 & " 薬液4=@薬液4,"
-            sscm.Parameters.AddWithValue("@薬液4", Trim(Dataカラー.C薬液4(i).Text))
-            DataSet1 = DataSet1 & " 薬液5=@薬液5,"
-            sscm.Parameters.AddWithValue("@薬液5", Trim(Dataカラー.C薬液5(i).Text))
-            DataSet1 = DataSet1 & " 薬液6=@薬液6,"
-            sscm.Parameters.AddWithValue("@薬液6", Trim(Dataカラー.C薬液6(i).Text))
-            DataSet1 = DataSet1 & " 薬液7=@薬液7,"
-            sscm.Parameters.AddWithValue("@薬液7", Trim(Dataカラー.C薬液7(i).Text))
-            DataSet1 = DataSet1 & " 薬液8=@薬液8,"
-            sscm.Parameters.AddWithValue("@薬液8", Trim(Dataカラー.C薬液8(i).Text))
+                DataSet1 = DataSet1 & " 薬液1=@薬液1,"
+                sscm.Parameters.AddWithValue("@薬液1", Trim(Dataカラー.C薬液1(i).Text))
+                DataSet1 = DataSet1 & " 薬液2=@薬液2,"
+                sscm.Parameters.AddWithValue("@薬液2", Trim(Dataカラー.C薬液2(i).Text))
+                DataSet1 = DataSet1 & " 薬液3=@薬液3,"
+                sscm.Parameters.AddWithValue("@薬液3", Trim(Dataカラー.C薬液3(i).Text))
+                DataSet1 = DataSet1 & " 薬液4=@薬液4,"
+                sscm.Parameters.AddWithValue("@薬液4", Trim(Dataカラー.C薬液4(i).Text))
+                DataSet1 = DataSet1 & " 薬液5=@薬液5,"
+                sscm.Parameters.AddWithValue("@薬液5", Trim(Dataカラー.C薬液5(i).Text))
+                DataSet1 = DataSet1 & " 薬液6=@薬液6,"
+                sscm.Parameters.AddWithValue("@薬液6", Trim(Dataカラー.C薬液6(i).Text))
+                DataSet1 = DataSet1 & " 薬液7=@薬液7,"
+                sscm.Parameters.AddWithValue("@薬液7", Trim(Dataカラー.C薬液7(i).Text))
+                DataSet1 = DataSet1 & " 薬液8=@薬液8,"
+                sscm.Parameters.AddWithValue("@薬液8", Trim(Dataカラー.C薬液8(i).Text))
 
-            ' Amounts are not parameters. Text that does not parse as a number becomes 0, and the
-            ' result is written into the SQL as a quoted literal, so "" or "abc" stores '0'.
-            strNum = Dataカラー.C薬液量1(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = CInt(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " 薬液量1='" & wNum.ToString & "',"
-            strNum = Dataカラー.C薬液量2(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = CInt(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " 薬液量2='" & wNum.ToString & "',"
-            strNum = Dataカラー.C薬液量3(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = CInt(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " 薬液量3='" & wNum.ToString & "',"
-            strNum = Dataカラー.C薬液量4(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = CInt(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " 薬液量4='" & wNum.ToString & "',"
-            strNum = Dataカラー.C薬液量5(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = CInt(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " 薬液量5='" & wNum.ToString & "',"
-            strNum = Dataカラー.C薬液量6(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = CInt(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " 薬液量6='" & wNum.ToString & "',"
-            strNum = Dataカラー.C薬液量7(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = CInt(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " 薬液量7='" & wNum.ToString & "',"
-            strNum = Dataカラー.C薬液量8(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = CInt(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " 薬液量8='" & wNum.ToString & "',"
+                ' Amounts are not parameters. Text that does not parse as a number becomes 0, and the
+                ' result is written into the SQL as a quoted literal, so "" or "abc" stores '0'.
+                strNum = Dataカラー.C薬液量1(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = CInt(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " 薬液量1='" & wNum.ToString & "',"
+                strNum = Dataカラー.C薬液量2(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = CInt(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " 薬液量2='" & wNum.ToString & "',"
+                strNum = Dataカラー.C薬液量3(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = CInt(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " 薬液量3='" & wNum.ToString & "',"
+                strNum = Dataカラー.C薬液量4(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = CInt(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " 薬液量4='" & wNum.ToString & "',"
+                strNum = Dataカラー.C薬液量5(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = CInt(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " 薬液量5='" & wNum.ToString & "',"
+                strNum = Dataカラー.C薬液量6(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = CInt(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " 薬液量6='" & wNum.ToString & "',"
+                strNum = Dataカラー.C薬液量7(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = CInt(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " 薬液量7='" & wNum.ToString & "',"
+                strNum = Dataカラー.C薬液量8(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = CInt(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " 薬液量8='" & wNum.ToString & "',"
 
-            DataSet1 = DataSet1 & " タイム1=@タイム1,"
-            sscm.Parameters.AddWithValue("@タイム1", Trim(Dataカラー.タイム1(i).Text))
-            DataSet1 = DataSet1 & " タイム2=@タイム2,"
-            sscm.Parameters.AddWithValue("@タイム2", Trim(Dataカラー.タイム2(i).Text))
+                DataSet1 = DataSet1 & " タイム1=@タイム1,"
+                sscm.Parameters.AddWithValue("@タイム1", Trim(Dataカラー.タイム1(i).Text))
+                DataSet1 = DataSet1 & " タイム2=@タイム2,"
+                sscm.Parameters.AddWithValue("@タイム2", Trim(Dataカラー.タイム2(i).Text))
 
-            DataSet1 = DataSet1 & " S項目=@S項目,"
-            sscm.Parameters.AddWithValue("@S項目", Trim(Dataカラー.S項目(i).Text))
-            DataSet1 = DataSet1 & " G項目1=@G項目1,"
-            sscm.Parameters.AddWithValue("@G項目1", Trim(Dataカラー.G項目1(i).Text))
-            DataSet1 = DataSet1 & " G項目2=@G項目2,"
-            sscm.Parameters.AddWithValue("@G項目2", Trim(Dataカラー.G項目2(i).Text))
+                DataSet1 = DataSet1 & " S項目=@S項目,"
+                sscm.Parameters.AddWithValue("@S項目", Trim(Dataカラー.S項目(i).Text))
+                DataSet1 = DataSet1 & " G項目1=@G項目1,"
+                sscm.Parameters.AddWithValue("@G項目1", Trim(Dataカラー.G項目1(i).Text))
+                DataSet1 = DataSet1 & " G項目2=@G項目2,"
+                sscm.Parameters.AddWithValue("@G項目2", Trim(Dataカラー.G項目2(i).Text))
 
-            ' The S金額, 金額1 and 金額2 controls feed the S金額, G金額1 and G金額2 columns. They use the same
-            ' parsing but are written as N'' literals.
-            strNum = Dataカラー.S金額(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " S金額=N'" & wNum.ToString & "',"
-            strNum = Dataカラー.金額1(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " G金額1=N'" & wNum.ToString & "',"
-            strNum = Dataカラー.金額2(i).Text
-            If Double.TryParse(strNum, wNum) Then
-                strNum = Double.Parse(strNum)
-                wNum = Convert.ToInt32(strNum)
-            Else
-                wNum = 0
-            End If
-            DataSet1 = DataSet1 & " G金額2=N'" & wNum.ToString & "',"
+                ' The S金額, 金額1 and 金額2 controls feed the S金額, G金額1 and G金額2 columns. They use the same
+                ' parsing but are written as N'' literals.
+                strNum = Dataカラー.S金額(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = Convert.ToInt32(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " S金額=N'" & wNum.ToString & "',"
+                strNum = Dataカラー.金額1(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = Convert.ToInt32(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " G金額1=N'" & wNum.ToString & "',"
+                strNum = Dataカラー.金額2(i).Text
+                If Double.TryParse(strNum, wNum) Then
+                    strNum = Double.Parse(strNum)
+                    wNum = Convert.ToInt32(strNum)
+                Else
+                    wNum = 0
+                End If
+                DataSet1 = DataSet1 & " G金額2=N'" & wNum.ToString & "',"
 
-            ' This must stay the last SET item, because it is the only one without a trailing
-            ' comma.
-            DataSet1 = DataSet1 & " メモ=@メモ"
-            sscm.Parameters.AddWithValue("@メモ", Trim(Dataカラー.メモ(i).Text))
+                ' This must stay the last SET item, because it is the only one without a trailing
+                ' comma.
+                DataSet1 = DataSet1 & " メモ=@メモ"
+                sscm.Parameters.AddWithValue("@メモ", Trim(Dataカラー.メモ(i).Text))
 
-            ' Only the current customer's row is changed, and the slot number i picks the table.
-            sscm.CommandText = "UPDATE T_col" & Trim(Str(i)) & " set " & DataSet1 & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
+                ' Only the current customer's row is changed, and the slot number i picks the table.
+                sscm.CommandText = "UPDATE T_col" & Trim(Str(i)) & " set " & DataSet1 & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
 
-            sscm.ExecuteScalar()
-            DataSet1 = ""
-        Next
+                sscm.ExecuteScalar()
+                DataSet1 = ""
+            Next
 
         Finally
-        sscn.Close()
-        sscn.Dispose()
+            sscn.Close()
+            sscn.Dispose()
         End Try
 
     End Sub

@@ -119,147 +119,147 @@ Partial Module Module1
 
         cn.ConnectionString = SQL_FN_Dir + JurnalDir + FileN + SQL_FN_Ext
         Try
-        cn.Open()                                                   '' DB接続
-        cm.Connection = cn
+            cn.Open()                                                   '' DB接続
+            cm.Connection = cn
 
-        ToolTipText = ""
+            ToolTipText = ""
 
-        '' データベース内のレコード件数を数える
+            '' データベース内のレコード件数を数える
 
-        cm.CommandText = "SELECT count(*) FROM Tbl1"
-        Gyou_Saidai = cm.ExecuteScalar()                                                '' 総行数
+            cm.CommandText = "SELECT count(*) FROM Tbl1"
+            Gyou_Saidai = cm.ExecuteScalar()                                                '' 総行数
 
-        会計.Page_Max.Text = Gyou_Saidai / dgvRowMax
+            会計.Page_Max.Text = Gyou_Saidai / dgvRowMax
 
-        If 会計.Page_Max.Text Mod 1 = 0 Then
-        Else
-            会計.Page_Max.Text = Int(会計.Page_Max.Text + 1)                            ''「端数」を切り捨て + 1
-        End If
-
-        My.Application.DoEvents()
-
-        ' Page 2 with 20 rows gives StNum 20 and EdNum 40.
-        StNum = Val(会計.Page.Text - 1) * dgvRowMax                                     '' 開始番号
-        EdNum = Val(会計.Page.Text - 1) * dgvRowMax + dgvRowMax                         '' 終了番号
-
-        ' On page 1, EdNum becomes 19 instead of 20.
-        If 会計.Page.Text = "1" Then
-            EdNum = EdNum - 1
-        End If
-
-        会計.Visible = False
-
-        ' Assumes 番号 runs from 1 to the record count with no gaps, since each slip is fetched by
-        ' number.
-        For n = 0 To Gyou_Saidai - 1
-            My.Application.DoEvents()
-
-            If n + 1 > Gyou_Saidai Then
-                Exit For
+            If 会計.Page_Max.Text Mod 1 = 0 Then
+            Else
+                会計.Page_Max.Text = Int(会計.Page_Max.Text + 1)                            ''「端数」を切り捨て + 1
             End If
 
-            ' The number comes from the loop counter, so only an integer is placed in the SQL
-            ' text.
-            cm.CommandText = "SELECT 合計金額 FROM Tbl1 where 番号=" & (n + 1).ToString
-            会計.DGV2(dgvColMax - KingakuArea, 0).Value += cm.ExecuteScalar()                 ''金額
-            会計.Label_Width.Text = cm.ExecuteScalar.ToString
+            My.Application.DoEvents()
 
+            ' Page 2 with 20 rows gives StNum 20 and EdNum 40.
+            StNum = Val(会計.Page.Text - 1) * dgvRowMax                                     '' 開始番号
+            EdNum = Val(会計.Page.Text - 1) * dgvRowMax + dgvRowMax                         '' 終了番号
+
+            ' On page 1, EdNum becomes 19 instead of 20.
+            If 会計.Page.Text = "1" Then
+                EdNum = EdNum - 1
+            End If
+
+            会計.Visible = False
+
+            ' Assumes 番号 runs from 1 to the record count with no gaps, since each slip is fetched by
+            ' number.
+            For n = 0 To Gyou_Saidai - 1
+                My.Application.DoEvents()
+
+                If n + 1 > Gyou_Saidai Then
+                    Exit For
+                End If
+
+                ' The number comes from the loop counter, so only an integer is placed in the SQL
+                ' text.
+                cm.CommandText = "SELECT 合計金額 FROM Tbl1 where 番号=" & (n + 1).ToString
+                会計.DGV2(dgvColMax - KingakuArea, 0).Value += cm.ExecuteScalar()                 ''金額
+                会計.Label_Width.Text = cm.ExecuteScalar.ToString
+
+                For dgv_Col = 1 To RetuMAx
+                    My.Application.DoEvents()
+                    cm.CommandText = "SELECT Kingaku" & Trim(Str(dgv_Col)) & " FROM Tbl1 where 番号=" & (n + 1).ToString
+                    kin = Val(Convert.ToString(cm.ExecuteScalar()))
+                    会計.DGV2(dgv_Col, 0).Value += kin
+                    If kin <> 0 Then
+                        会計.DGV2(dgv_Col, 1).Value += 1
+                    End If
+                Next
+
+            Next n
+
+            My.Application.DoEvents()
             For dgv_Col = 1 To RetuMAx
                 My.Application.DoEvents()
-                cm.CommandText = "SELECT Kingaku" & Trim(Str(dgv_Col)) & " FROM Tbl1 where 番号=" & (n + 1).ToString
-                kin = Val(Convert.ToString(cm.ExecuteScalar()))
-                会計.DGV2(dgv_Col, 0).Value += kin
-                If kin <> 0 Then
-                    会計.DGV2(dgv_Col, 1).Value += 1
+
+                ' Either total being zero would divide by zero, so the cell is set to 0 instead.
+                If 会計.DGV2(dgv_Col, 0).Value = 0 Or 会計.DGV2(dgv_Col, 1).Value = 0 Then
+                    会計.DGV2(dgv_Col, 2).Value = 0
+                Else
+                    会計.DGV2(dgv_Col, 2).Value = Int(会計.DGV2(dgv_Col, 0).Value / 会計.DGV2(dgv_Col, 1).Value)     ''平均
+                End If
+
+                ' Ratio is the item's share of the grand total, truncated: 3000 of 12000 gives 25.
+                If 会計.DGV2(dgv_Col, 0).Value = 0 Or 会計.DGV2(dgvColMax - KingakuArea, 0).Value = 0 Then
+                    会計.DGV2(dgv_Col, 3).Value = 0
+                Else
+                    会計.DGV2(dgv_Col, 3).Value = Int(会計.DGV2(dgv_Col, 0).Value / 会計.DGV2(dgvColMax - KingakuArea, 0).Value * 100)   ''比率
                 End If
             Next
 
-        Next n
+            会計.DGV2(dgvColMax - KingakuArea, 1).Value = Gyou_Saidai
 
-        My.Application.DoEvents()
-        For dgv_Col = 1 To RetuMAx
+            ' Average per slip. Zero records would divide by zero.
+            If Gyou_Saidai > 0 Then
+                会計.DGV2(dgvColMax - KingakuArea, 2).Value = Int(会計.DGV2(dgvColMax - KingakuArea, 0).Value / Gyou_Saidai)
+            Else
+                会計.DGV2(dgvColMax - KingakuArea, 2).Value = 0
+            End If
             My.Application.DoEvents()
 
-            ' Either total being zero would divide by zero, so the cell is set to 0 instead.
-            If 会計.DGV2(dgv_Col, 0).Value = 0 Or 会計.DGV2(dgv_Col, 1).Value = 0 Then
-                会計.DGV2(dgv_Col, 2).Value = 0
-            Else
-                会計.DGV2(dgv_Col, 2).Value = Int(会計.DGV2(dgv_Col, 0).Value / 会計.DGV2(dgv_Col, 1).Value)     ''平均
-            End If
 
-            ' Ratio is the item's share of the grand total, truncated: 3000 of 12000 gives 25.
-            If 会計.DGV2(dgv_Col, 0).Value = 0 Or 会計.DGV2(dgvColMax - KingakuArea, 0).Value = 0 Then
-                会計.DGV2(dgv_Col, 3).Value = 0
-            Else
-                会計.DGV2(dgv_Col, 3).Value = Int(会計.DGV2(dgv_Col, 0).Value / 会計.DGV2(dgvColMax - KingakuArea, 0).Value * 100)   ''比率
-            End If
-        Next
+            会計.DGV2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
 
-        会計.DGV2(dgvColMax - KingakuArea, 1).Value = Gyou_Saidai
+            会計.DGV2(0, 0).Value = "各項目の合計"
+            会計.DGV2(0, 1).Value = "件数"
+            会計.DGV2(0, 2).Value = "平均"
+            会計.DGV2(0, 3).Value = "比率［％］"
 
-        ' Average per slip. Zero records would divide by zero.
-        If Gyou_Saidai > 0 Then
-            会計.DGV2(dgvColMax - KingakuArea, 2).Value = Int(会計.DGV2(dgvColMax - KingakuArea, 0).Value / Gyou_Saidai)
-        Else
-            会計.DGV2(dgvColMax - KingakuArea, 2).Value = 0
-        End If
-        My.Application.DoEvents()
+            ' 10 pixels of margin. ColWidthMax needs an entry for every index used here.
+            For dgv_Col = 0 To KingakuArea
+                会計.DGV.Columns(dgv_Col).Width = ColWidthMax(dgv_Col) + 10
+            Next
 
+            My.Application.DoEvents()
 
-        会計.DGV2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+            ' Slip column c lines up with summary column c minus KingakuArea.
+            For dgv_Col = KingakuArea + 1 To dgvColMax - 3
+                会計.DGV.Columns(dgv_Col).Width = 会計.DGV2.Columns(dgv_Col - KingakuArea).Width
+            Next
 
-        会計.DGV2(0, 0).Value = "各項目の合計"
-        会計.DGV2(0, 1).Value = "件数"
-        会計.DGV2(0, 2).Value = "平均"
-        会計.DGV2(0, 3).Value = "比率［％］"
+            For dgv_Col = dgvColMax - 2 To dgvColMax - 1
+                会計.DGV.Columns(dgv_Col).Width = ColWidthMax(dgv_Col) + 10
+                会計.DGV2.Columns(dgv_Col - KingakuArea + 1).Width = ColWidthMax(dgv_Col) + 10
+            Next
 
-        ' 10 pixels of margin. ColWidthMax needs an entry for every index used here.
-        For dgv_Col = 0 To KingakuArea
-            会計.DGV.Columns(dgv_Col).Width = ColWidthMax(dgv_Col) + 10
-        Next
+            会計.DGV.Columns(dgvColMax).Width = 会計.DGV2.Columns(dgvColMax - KingakuArea).Width
 
-        My.Application.DoEvents()
+            会計.DGV2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
 
-        ' Slip column c lines up with summary column c minus KingakuArea.
-        For dgv_Col = KingakuArea + 1 To dgvColMax - 3
-            会計.DGV.Columns(dgv_Col).Width = 会計.DGV2.Columns(dgv_Col - KingakuArea).Width
-        Next
+            ' This runs after autosizing is switched off, or autosizing would overwrite the copied
+            ' widths.
+            For dgv_Col = 1 To dgvColMax - KingakuArea
+                会計.DGV2.Columns(dgv_Col).Width = 会計.DGV.Columns(dgv_Col + KingakuArea).Width
+            Next
 
-        For dgv_Col = dgvColMax - 2 To dgvColMax - 1
-            会計.DGV.Columns(dgv_Col).Width = ColWidthMax(dgv_Col) + 10
-            会計.DGV2.Columns(dgv_Col - KingakuArea + 1).Width = ColWidthMax(dgv_Col) + 10
-        Next
+            My.Application.DoEvents()
 
-        会計.DGV.Columns(dgvColMax).Width = 会計.DGV2.Columns(dgvColMax - KingakuArea).Width
+            会計.DGV2.Left = 会計.DGV.Left
+            ' Offset by the first five slip columns less the label column, so the label column ends
+            ' where slip column 5 begins.
+            For i = 0 To 4
+                会計.DGV2.Left = 会計.DGV2.Left + 会計.DGV.Columns(i).Width
+            Next
+            会計.DGV2.Left = 会計.DGV2.Left - 会計.DGV2.Columns(0).Width
+            会計.DGV2.AutoSize = True
 
-        会計.DGV2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
-
-        ' This runs after autosizing is switched off, or autosizing would overwrite the copied
-        ' widths.
-        For dgv_Col = 1 To dgvColMax - KingakuArea
-            会計.DGV2.Columns(dgv_Col).Width = 会計.DGV.Columns(dgv_Col + KingakuArea).Width
-        Next
-
-        My.Application.DoEvents()
-
-        会計.DGV2.Left = 会計.DGV.Left
-        ' Offset by the first five slip columns less the label column, so the label column ends
-        ' where slip column 5 begins.
-        For i = 0 To 4
-            会計.DGV2.Left = 会計.DGV2.Left + 会計.DGV.Columns(i).Width
-        Next
-        会計.DGV2.Left = 会計.DGV2.Left - 会計.DGV2.Columns(0).Width
-        会計.DGV2.AutoSize = True
-
-        My.Application.DoEvents()
+            My.Application.DoEvents()
 
         Finally
-        cn.Close()
-        cn.Dispose()
+            cn.Close()
+            cn.Dispose()
 
-        System.Windows.Forms.Cursor.Current = Cursors.Default
-        DataMess.Mess1.Text = ""
-        My.Application.DoEvents()
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+            DataMess.Mess1.Text = ""
+            My.Application.DoEvents()
         End Try
 
         Exit Sub

@@ -149,17 +149,17 @@ Partial Module Module1
         Dim sc As New System.Net.Mail.SmtpClient
 
         Try
-        sc.Host = Setメール.SMTP.Text   'SMTPサーバーのホスト
-        ' The port text is converted to a number here. Non-numeric text throws before any mail is
-        ' sent.
-        sc.Port = Setメール.Port.Text   'ポート番号
-        sc.DeliveryMethod =
-         System.Net.Mail.SmtpDeliveryMethod.Network
-        sc.Credentials =
-         New System.Net.NetworkCredential(Setメール.User.Text,
-                                          Setメール.Pass.Text)
+            sc.Host = Setメール.SMTP.Text   'SMTPサーバーのホスト
+            ' The port text is converted to a number here. Non-numeric text throws before any mail is
+            ' sent.
+            sc.Port = Setメール.Port.Text   'ポート番号
+            sc.DeliveryMethod =
+             System.Net.Mail.SmtpDeliveryMethod.Network
+            sc.Credentials =
+             New System.Net.NetworkCredential(Setメール.User.Text,
+                                              Setメール.Pass.Text)
 
-        sc.Send(msg)
+            sc.Send(msg)
         Finally
             msg.Dispose()
             sc.Dispose()

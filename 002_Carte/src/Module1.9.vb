@@ -235,20 +235,20 @@ Partial Module Module1
 		' All twenty slots are written, empty boxes included, so clearing a box clears the stored
 		' value.
 		Try
-		For i As Integer = 1 To 20
-			Dim Num As String = Trim(Str(i))
-			Dim qs As String = ""
-			qs = "日付" & Num & "=@s_date,"
-			qs = qs & " 商品名" & Num & "=@sina"
-			Cm.CommandText = "UPDATE T_Syou_Hanbai SET " & qs & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
-			' The same parameter names are reused on every pass and must not pile up on the
-			' command.
-			Cm.Parameters.Clear()
-			Cm.Parameters.AddWithValue("@s_date", Data商品.s_date(i).Text)
-			Cm.Parameters.AddWithValue("@sina", Data商品.sina(i).Text)
-			Cm.ExecuteScalar()
-			Cm.Parameters.Clear()
-		Next i
+			For i As Integer = 1 To 20
+				Dim Num As String = Trim(Str(i))
+				Dim qs As String = ""
+				qs = "日付" & Num & "=@s_date,"
+				qs = qs & " 商品名" & Num & "=@sina"
+				Cm.CommandText = "UPDATE T_Syou_Hanbai SET " & qs & " where 番号= " & Trim(Str(Val(Data顧客.No.Text))) & ""
+				' The same parameter names are reused on every pass and must not pile up on the
+				' command.
+				Cm.Parameters.Clear()
+				Cm.Parameters.AddWithValue("@s_date", Data商品.s_date(i).Text)
+				Cm.Parameters.AddWithValue("@sina", Data商品.sina(i).Text)
+				Cm.ExecuteScalar()
+				Cm.Parameters.Clear()
+			Next i
 		Finally
 			Cn.Close()
 			Cn.Dispose()

@@ -99,223 +99,223 @@ Partial Public Class 会計
         Loop
 
         Try
-        DBcm.Connection = DBcnn                                 'コマンドにコネクト情報を付与
-        DBcm.CommandText = "SELECT count(*) FROM Tbl1"          'Tbl1のデータ個数を調べる
-        namber_max = DBcm.ExecuteScalar()                       'データの読込を実行
-        ' Page count is count / rows per page, rounded up. For 45 records and 20 rows, 45/20 gives
-        ' "2.25". Since 45 Mod 20 = 5, the next step makes Int(3.25) = 3. For 40 records it stays
-        ' "2". With 0 records no page is built.
-        Page_Max.Text = namber_max / DgDgRwCnt             'Text_PageNameberにSqlクエリーの値を収容
+            DBcm.Connection = DBcnn                                 'コマンドにコネクト情報を付与
+            DBcm.CommandText = "SELECT count(*) FROM Tbl1"          'Tbl1のデータ個数を調べる
+            namber_max = DBcm.ExecuteScalar()                       'データの読込を実行
+            ' Page count is count / rows per page, rounded up. For 45 records and 20 rows, 45/20 gives
+            ' "2.25". Since 45 Mod 20 = 5, the next step makes Int(3.25) = 3. For 40 records it stays
+            ' "2". With 0 records no page is built.
+            Page_Max.Text = namber_max / DgDgRwCnt             'Text_PageNameberにSqlクエリーの値を収容
 
-        'データ個数/行数の余りが有る場合
-        If namber_max Mod DgDgRwCnt <> 0 Then
-            Page_Max.Text = Int(Page_Max.Text + 1)              '小数点以下切り捨て
-        End If
-        My.Application.DoEvents() '読込中displayそ画面にイベント発生
-        ' The start and end rows come from the Page box and stay the same for every pass of the
-        ' page loop below. Page 1 gives rows 1 to 20, and page 2 gives rows 21 to 40.
-        namber = (Val(Page.Text - 1) * DgDgRwCnt) + 1   '読み込みを開始する数   
-        namber_prn = (Val(Page.Text - 1) * DgDgRwCnt) + DgDgRwCnt        'Shot_Prn_LビューのPage.Textページの最後の行数
-        DGV_Goukei.Top = MenuForPrint.Height + 2
-        DGV_Goukei.Height = Me.Height - DGV_Goukei.Top
-        ' White backgrounds are set so the preview shows the grids on white.
-        Me.BackColor = System.Drawing.Color.White 'システム予約色では印刷では白地となるため
-        PictureBox1.BackColor = System.Drawing.Color.White
-        DGV_Goukei.BackColor = System.Drawing.Color.White
+            'データ個数/行数の余りが有る場合
+            If namber_max Mod DgDgRwCnt <> 0 Then
+                Page_Max.Text = Int(Page_Max.Text + 1)              '小数点以下切り捨て
+            End If
+            My.Application.DoEvents() '読込中displayそ画面にイベント発生
+            ' The start and end rows come from the Page box and stay the same for every pass of the
+            ' page loop below. Page 1 gives rows 1 to 20, and page 2 gives rows 21 to 40.
+            namber = (Val(Page.Text - 1) * DgDgRwCnt) + 1   '読み込みを開始する数   
+            namber_prn = (Val(Page.Text - 1) * DgDgRwCnt) + DgDgRwCnt        'Shot_Prn_LビューのPage.Textページの最後の行数
+            DGV_Goukei.Top = MenuForPrint.Height + 2
+            DGV_Goukei.Height = Me.Height - DGV_Goukei.Top
+            ' White backgrounds are set so the preview shows the grids on white.
+            Me.BackColor = System.Drawing.Color.White 'システム予約色では印刷では白地となるため
+            PictureBox1.BackColor = System.Drawing.Color.White
+            DGV_Goukei.BackColor = System.Drawing.Color.White
 
 
-        My.Application.DoEvents() '読込中displayそ画面にイベント発生
+            My.Application.DoEvents() '読込中displayそ画面にイベント発生
 
-        For pp = 1 To Val(Page_Max.Text)   'ページ数ループ(1)
-            ToolStrip_Page_.Text = Str(pp) & "ページ"
-            ' The rows of the previous page are cleared, so a short last page shows only its own.
-            For n = 0 To m - 1
-                For k As Integer = 0 To y
-                    DGV_Goukei.Item(k, n).Value = Nothing
+            For pp = 1 To Val(Page_Max.Text)   'ページ数ループ(1)
+                ToolStrip_Page_.Text = Str(pp) & "ページ"
+                ' The rows of the previous page are cleared, so a short last page shows only its own.
+                For n = 0 To m - 1
+                    For k As Integer = 0 To y
+                        DGV_Goukei.Item(k, n).Value = Nothing
+                    Next
                 Next
-            Next
-            For i = namber To namber_prn
-                My.Application.DoEvents() '読込中displayそ画面にイベント発生
-                If i + ((pp - 1) * DgDgRwCnt) > namber_max Then Exit For            '20150909追加し以下通していない
-                n = i Mod DgDgRwCnt
-                ' The record number looked up is i offset by whole pages already built. With Page
-                ' at 1, i = 1 on the second page looks up 番号 21.
-                namber_未案内 = Trim(Str(i + ((pp - 1) * DgDgRwCnt)))
-                ' Parameters are cleared for every row so that @No holds only the current record
-                ' number.
-                DBcm.Parameters.Clear()
-                DBcm.Parameters.AddWithValue("@No", namber_未案内)
-                DBcm.CommandText = "SELECT 番号 FROM Tbl1 where 番号=@No"
-                Try                                          '件数列に値を入れる
-                    Temp = DBcm.ExecuteScalar()
-                    DGV_Goukei.Item(0, n).Value = DBcm.ExecuteScalar().ToString
-                    ' Label_Width is used only to measure text. Its Width after Text is set is
-                    ' kept in w when it is the widest seen so far for that column.
-                    Label_Width.Text = DBcm.ExecuteScalar()             'Width計算用に文字列の幅をラベルに移す
-                    If w(0) < Label_Width.Width Then w(0) = Label_Width.Width   '最大幅文字を列Widthに保存
-                Catch ex As Exception
-                    Me.Show()
-                    ChkErrMess(ex.Message)
-                    My.Application.DoEvents()
-                    Message_Show(ex.Message)
-                End Try
-                DBcm.CommandText = "SELECT 日付 FROM Tbl1 where 番号=@No"
-                Dim dateVal As Object = DBcm.ExecuteScalar()
-                If dateVal Is Nothing OrElse IsDBNull(dateVal) Then
-                    Temp = ""
-                Else
-                    TrgDate = dateVal
-                    Temp = TrgDate.ToString("yyyy/MM/dd")
-                End If
-                '#################10/2新規
-                Try
-                    ' An empty date string leaves the date cell blank.
-                    Select Case Temp
-                        Case Is = Nothing, ""
-                            DGV_Goukei.Item(1, i Mod m).Value = ""
-                        Case Else
-                            DGV_Goukei.Item(1, i Mod m).Value = Temp
-
-                    End Select
-                Catch ex As Exception
-                End Try
-                Try
-                    Label_Width.Text = Temp
-                Catch ex As Exception
-                End Try
-                c = Label_Width.Width                'Width計算用に文字列の幅をラベルに移し
-                If w(1) < Label_Width.Width Then w(1) = Label_Width.Width '最大幅文字を列Widthに保存  
-                ' The date width also sets the width for column 2, which gets no value in this
-                ' loop.
-                If w(2) < Label_Width.Width Then w(2) = Label_Width.Width    'Width計算用に文字列の幅をラベルに移す '最大幅文字を列Widthに保存
-                DBcm.CommandText = "SELECT 顧客番号 FROM Tbl1 where 番号=@No"
-                Try
-                    DGV_Goukei.Item(3, i Mod m).Value = DBcm.ExecuteScalar().ToString
-                Catch ex As Exception
-                    Message_Show(ex.Message)
-                    ChkErrMess(ex.Message)
-                End Try
-                Try
-                    Label_Width.Text = DBcm.ExecuteScalar().ToString
-                Catch ex As Exception
-                End Try
-                If w(3) < Label_Width.Width Then w(3) = Label_Width.Width  'Width計算用に文字列の幅をラベルに移し
-                DBcm.CommandText = "SELECT 氏名 FROM Tbl1 where 番号=@No"
-                Try
-                    Temp_氏名 = DBcm.ExecuteScalar()
-                    DGV_Goukei.Item(4, i Mod m).Value = Temp_氏名
-                Catch ex As Exception
-                    Message_Show(ex.Message)
-                    ChkErrMess(ex.Message)
-                End Try
-                Try
-                    Label_Width.Text = DBcm.ExecuteScalar().ToString   '最大幅文字を列Widthに保存
-                Catch ex As Exception
-                End Try
-                If w(4) < Label_Width.Width Then w(4) = Label_Width.Width  'Width計算用に文字列の幅をラベルに移し
-                DBcm.CommandText = "SELECT 来店回数 FROM Tbl1 where 番号=@No"
-                Try
-                    ' With 38 columns, y is 37. Visit count goes to column 35, staff to column 36
-                    ' and the total to column 37, so w(37) is w(y).
-                    DGV_Goukei.Item((y - 2), i Mod m).Value = DBcm.ExecuteScalar().ToString
-                Catch ex As Exception
-                    Message_Show(ex.Message)
-                    ChkErrMess(ex.Message)
-                End Try
-                Try
-                    Label_Width.Text = DBcm.ExecuteScalar().ToString
-                Catch ex As Exception
-                End Try
-                If w(y - 2) < Label_Width.Width Then w(y - 2) = Label_Width.Width 'Width計算用に文字列の幅をラベルに移し
-                DBcm.CommandText = "SELECT Syutantou FROM Tbl1 where 番号=@No"
-                Try
-                    DGV_Goukei.Item((y - 1), i Mod m).Value = DBcm.ExecuteScalar().ToString  '最大幅文字を列Widthに保存
-                Catch ex As Exception
-                    Message_Show(ex.Message)
-                    ChkErrMess(ex.Message)
-                End Try
-                Try
-                    Label_Width.Text = DBcm.ExecuteScalar().ToString
-                Catch ex As Exception
-                End Try
-                If w(y - 1) < Label_Width.Width Then w(y - 1) = Label_Width.Width 'Width計算用に文字列の幅をラベルに移し 最大幅文字を列Widthに保存
-                DBcm.CommandText = "SELECT 合計金額 FROM Tbl1 where 番号=@No"
-                Try
-                    DGV_Goukei.Item(y, i Mod m).Value = DBcm.ExecuteScalar().ToString  '最大幅文字を列Widthに保存
-                Catch ex As Exception
-                End Try
-                Try
-                    Label_Width.Text = DBcm.ExecuteScalar().ToString
-                Catch ex As Exception
-                End Try 'Width計算用に文字列の幅をラベルに移し
-                If w(37) < Label_Width.Width Then w(37) = Label_Width.Width  '最大幅文字を列Widthに保存
-                ' Kingaku1 to KingakuRetuMAx fill columns KingakuArea+1 onward. A failed read is
-                ' ignored and leaves the cell as it was.
-                For k = 1 To RetuMAx
+                For i = namber To namber_prn
                     My.Application.DoEvents() '読込中displayそ画面にイベント発生
-                    DBcm.CommandText = "SELECT Kingaku" & Trim(Str(k)) & " FROM Tbl1 where 番号=@No"
+                    If i + ((pp - 1) * DgDgRwCnt) > namber_max Then Exit For            '20150909追加し以下通していない
+                    n = i Mod DgDgRwCnt
+                    ' The record number looked up is i offset by whole pages already built. With Page
+                    ' at 1, i = 1 on the second page looks up 番号 21.
+                    namber_未案内 = Trim(Str(i + ((pp - 1) * DgDgRwCnt)))
+                    ' Parameters are cleared for every row so that @No holds only the current record
+                    ' number.
+                    DBcm.Parameters.Clear()
+                    DBcm.Parameters.AddWithValue("@No", namber_未案内)
+                    DBcm.CommandText = "SELECT 番号 FROM Tbl1 where 番号=@No"
+                    Try                                          '件数列に値を入れる
+                        Temp = DBcm.ExecuteScalar()
+                        DGV_Goukei.Item(0, n).Value = DBcm.ExecuteScalar().ToString
+                        ' Label_Width is used only to measure text. Its Width after Text is set is
+                        ' kept in w when it is the widest seen so far for that column.
+                        Label_Width.Text = DBcm.ExecuteScalar()             'Width計算用に文字列の幅をラベルに移す
+                        If w(0) < Label_Width.Width Then w(0) = Label_Width.Width   '最大幅文字を列Widthに保存
+                    Catch ex As Exception
+                        Me.Show()
+                        ChkErrMess(ex.Message)
+                        My.Application.DoEvents()
+                        Message_Show(ex.Message)
+                    End Try
+                    DBcm.CommandText = "SELECT 日付 FROM Tbl1 where 番号=@No"
+                    Dim dateVal As Object = DBcm.ExecuteScalar()
+                    If dateVal Is Nothing OrElse IsDBNull(dateVal) Then
+                        Temp = ""
+                    Else
+                        TrgDate = dateVal
+                        Temp = TrgDate.ToString("yyyy/MM/dd")
+                    End If
+                    '#################10/2新規
                     Try
-                        DGV_Goukei.Item((k + KingakuArea), i Mod m).Value = DBcm.ExecuteScalar() '最大幅文字を列Widthに保存
+                        ' An empty date string leaves the date cell blank.
+                        Select Case Temp
+                            Case Is = Nothing, ""
+                                DGV_Goukei.Item(1, i Mod m).Value = ""
+                            Case Else
+                                DGV_Goukei.Item(1, i Mod m).Value = Temp
+
+                        End Select
                     Catch ex As Exception
                     End Try
+                    Try
+                        Label_Width.Text = Temp
+                    Catch ex As Exception
+                    End Try
+                    c = Label_Width.Width                'Width計算用に文字列の幅をラベルに移し
+                    If w(1) < Label_Width.Width Then w(1) = Label_Width.Width '最大幅文字を列Widthに保存  
+                    ' The date width also sets the width for column 2, which gets no value in this
+                    ' loop.
+                    If w(2) < Label_Width.Width Then w(2) = Label_Width.Width    'Width計算用に文字列の幅をラベルに移す '最大幅文字を列Widthに保存
+                    DBcm.CommandText = "SELECT 顧客番号 FROM Tbl1 where 番号=@No"
+                    Try
+                        DGV_Goukei.Item(3, i Mod m).Value = DBcm.ExecuteScalar().ToString
+                    Catch ex As Exception
+                        Message_Show(ex.Message)
+                        ChkErrMess(ex.Message)
+                    End Try
+                    Try
+                        Label_Width.Text = DBcm.ExecuteScalar().ToString
+                    Catch ex As Exception
+                    End Try
+                    If w(3) < Label_Width.Width Then w(3) = Label_Width.Width  'Width計算用に文字列の幅をラベルに移し
+                    DBcm.CommandText = "SELECT 氏名 FROM Tbl1 where 番号=@No"
+                    Try
+                        Temp_氏名 = DBcm.ExecuteScalar()
+                        DGV_Goukei.Item(4, i Mod m).Value = Temp_氏名
+                    Catch ex As Exception
+                        Message_Show(ex.Message)
+                        ChkErrMess(ex.Message)
+                    End Try
+                    Try
+                        Label_Width.Text = DBcm.ExecuteScalar().ToString   '最大幅文字を列Widthに保存
+                    Catch ex As Exception
+                    End Try
+                    If w(4) < Label_Width.Width Then w(4) = Label_Width.Width  'Width計算用に文字列の幅をラベルに移し
+                    DBcm.CommandText = "SELECT 来店回数 FROM Tbl1 where 番号=@No"
+                    Try
+                        ' With 38 columns, y is 37. Visit count goes to column 35, staff to column 36
+                        ' and the total to column 37, so w(37) is w(y).
+                        DGV_Goukei.Item((y - 2), i Mod m).Value = DBcm.ExecuteScalar().ToString
+                    Catch ex As Exception
+                        Message_Show(ex.Message)
+                        ChkErrMess(ex.Message)
+                    End Try
+                    Try
+                        Label_Width.Text = DBcm.ExecuteScalar().ToString
+                    Catch ex As Exception
+                    End Try
+                    If w(y - 2) < Label_Width.Width Then w(y - 2) = Label_Width.Width 'Width計算用に文字列の幅をラベルに移し
+                    DBcm.CommandText = "SELECT Syutantou FROM Tbl1 where 番号=@No"
+                    Try
+                        DGV_Goukei.Item((y - 1), i Mod m).Value = DBcm.ExecuteScalar().ToString  '最大幅文字を列Widthに保存
+                    Catch ex As Exception
+                        Message_Show(ex.Message)
+                        ChkErrMess(ex.Message)
+                    End Try
+                    Try
+                        Label_Width.Text = DBcm.ExecuteScalar().ToString
+                    Catch ex As Exception
+                    End Try
+                    If w(y - 1) < Label_Width.Width Then w(y - 1) = Label_Width.Width 'Width計算用に文字列の幅をラベルに移し 最大幅文字を列Widthに保存
+                    DBcm.CommandText = "SELECT 合計金額 FROM Tbl1 where 番号=@No"
+                    Try
+                        DGV_Goukei.Item(y, i Mod m).Value = DBcm.ExecuteScalar().ToString  '最大幅文字を列Widthに保存
+                    Catch ex As Exception
+                    End Try
+                    Try
+                        Label_Width.Text = DBcm.ExecuteScalar().ToString
+                    Catch ex As Exception
+                    End Try 'Width計算用に文字列の幅をラベルに移し
+                    If w(37) < Label_Width.Width Then w(37) = Label_Width.Width  '最大幅文字を列Widthに保存
+                    ' Kingaku1 to KingakuRetuMAx fill columns KingakuArea+1 onward. A failed read is
+                    ' ignored and leaves the cell as it was.
+                    For k = 1 To RetuMAx
+                        My.Application.DoEvents() '読込中displayそ画面にイベント発生
+                        DBcm.CommandText = "SELECT Kingaku" & Trim(Str(k)) & " FROM Tbl1 where 番号=@No"
+                        Try
+                            DGV_Goukei.Item((k + KingakuArea), i Mod m).Value = DBcm.ExecuteScalar() '最大幅文字を列Widthに保存
+                        Catch ex As Exception
+                        End Try
+                    Next
+                    '--------------------ここまで
                 Next
-                '--------------------ここまで
+                'pageを終了してプレビュー
+                DataMess.Hide()
+                DataMess.Timer.Enabled = False         '読込中displayのタイマー動作停止
+                PictureBox1.Visible = False
+                My.Application.DoEvents()        '画面処理
+                ' The preview is modal, so the next page is loaded only after this page's preview is
+                ' closed.
+                PRNPreV()
             Next
-            'pageを終了してプレビュー
-            DataMess.Hide()
-            DataMess.Timer.Enabled = False         '読込中displayのタイマー動作停止
+            DGV_Goukei.Visible = False                              '集計表表示/非表示
+            My.Application.DoEvents()             '画面処理
+            DGV2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+            ' Row headings are written into the cells because the headers of DGV2 do not print.
+            DGV2.Item(0, 0).Value = "各項目の合計" : DGV2.Item(0, 1).Value = "件数" : DGV2.Item(0, 2).Value = "平均" : DGV2.Item(0, 3).Value = "比率［％］" '各項目の見出しは印刷しないと見出しが無い       
+            For yest = 0 To KingakuArea
+                DGV_Goukei.Columns(yest).Width = w(yest) + 10
+            Next
+            My.Application.DoEvents()                                 '画面処理
+            ' DGV2 column j lines up with DGV_Goukei column j+KingakuArea. The amount columns take
+            ' their widths from DGV2 so both grids match.
+            For yest = KingakuArea + 1 To y - 3                                         '集計表の列幅を調整
+                DGV_Goukei.Columns(yest).Width = DGV2.Columns(yest - KingakuArea).Width
+
+            Next
+            For yest = y - 2 To y - 1                               '←この部分はifで、価格以外（件数など非価格件数を集計して表示する場合用に)保留
+                DGV_Goukei.Columns(yest).Width = w(yest) + 10       '件数は履歴/集計表(DGV_Goukei)の列幅を使用
+                DGV2.Columns(yest - KingakuArea + 1).Width = w(yest) + 10
+            Next
+
+            '以下11行いんさつ時に集計表上位行のみが印刷される不具合修正用：2015/9/20
+            DGV_Goukei.Columns(y).Width = DGV2.Columns(y - KingakuArea).Width
+            DGV2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None                                          '各項目の見出し幅を戻す
+            ' DGV2 widths are copied back from DGV_Goukei after autosizing is turned off, so the
+            ' totals print under the matching columns.
+            For yest = 1 To y - KingakuArea                                             '集計表２(DGV2)に表示しない列を非表示にしていた部分再表示
+                DGV2.Columns(yest).Width = DGV_Goukei.Columns(yest + KingakuArea).Width
+            Next
+            My.Application.DoEvents()                                 '画面処理
+            DGV2.Left = 2                                   '集計表を表示させる場所
+            DGV2.Top = MenuForPrint.Height + 2       '集計表を表示させる場所
+            ' DGV2 is shifted right past columns 0 to 4, then back by its own heading column, so its
+            ' figures start under the first amount column. It is clamped to DGV.Left if it goes
+            ' negative.
+            For s = 0 To 4 : DGV2.Left = DGV2.Left + DGV_Goukei.Columns(s).Width : Next
+            DGV2.Left = DGV2.Left - DGV2.Columns(0).Width + DGV.Left : If DGV2.Left < 0 Then DGV2.Left = DGV.Left    '！改変　16.2.9
+            DGV2.AutoSize = True
+            Panel1.Visible = False              'プレビュー前にパネル隠蔽
             PictureBox1.Visible = False
-            My.Application.DoEvents()        '画面処理
-            ' The preview is modal, so the next page is loaded only after this page's preview is
-            ' closed.
             PRNPreV()
-        Next
-        DGV_Goukei.Visible = False                              '集計表表示/非表示
-        My.Application.DoEvents()             '画面処理
-        DGV2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
-        ' Row headings are written into the cells because the headers of DGV2 do not print.
-        DGV2.Item(0, 0).Value = "各項目の合計" : DGV2.Item(0, 1).Value = "件数" : DGV2.Item(0, 2).Value = "平均" : DGV2.Item(0, 3).Value = "比率［％］" '各項目の見出しは印刷しないと見出しが無い       
-        For yest = 0 To KingakuArea
-            DGV_Goukei.Columns(yest).Width = w(yest) + 10
-        Next
-        My.Application.DoEvents()                                 '画面処理
-        ' DGV2 column j lines up with DGV_Goukei column j+KingakuArea. The amount columns take
-        ' their widths from DGV2 so both grids match.
-        For yest = KingakuArea + 1 To y - 3                                         '集計表の列幅を調整
-            DGV_Goukei.Columns(yest).Width = DGV2.Columns(yest - KingakuArea).Width
 
-        Next
-        For yest = y - 2 To y - 1                               '←この部分はifで、価格以外（件数など非価格件数を集計して表示する場合用に)保留
-            DGV_Goukei.Columns(yest).Width = w(yest) + 10       '件数は履歴/集計表(DGV_Goukei)の列幅を使用
-            DGV2.Columns(yest - KingakuArea + 1).Width = w(yest) + 10
-        Next
+            Panel1.Visible = False              'プレビュー前にパネル隠蔽
+            My.Application.DoEvents() '画面処理
 
-        '以下11行いんさつ時に集計表上位行のみが印刷される不具合修正用：2015/9/20
-        DGV_Goukei.Columns(y).Width = DGV2.Columns(y - KingakuArea).Width
-        DGV2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None                                          '各項目の見出し幅を戻す
-        ' DGV2 widths are copied back from DGV_Goukei after autosizing is turned off, so the
-        ' totals print under the matching columns.
-        For yest = 1 To y - KingakuArea                                             '集計表２(DGV2)に表示しない列を非表示にしていた部分再表示
-            DGV2.Columns(yest).Width = DGV_Goukei.Columns(yest + KingakuArea).Width
-        Next
-        My.Application.DoEvents()                                 '画面処理
-        DGV2.Left = 2                                   '集計表を表示させる場所
-        DGV2.Top = MenuForPrint.Height + 2       '集計表を表示させる場所
-        ' DGV2 is shifted right past columns 0 to 4, then back by its own heading column, so its
-        ' figures start under the first amount column. It is clamped to DGV.Left if it goes
-        ' negative.
-        For s = 0 To 4 : DGV2.Left = DGV2.Left + DGV_Goukei.Columns(s).Width : Next
-        DGV2.Left = DGV2.Left - DGV2.Columns(0).Width + DGV.Left : If DGV2.Left < 0 Then DGV2.Left = DGV.Left    '！改変　16.2.9
-        DGV2.AutoSize = True
-        Panel1.Visible = False              'プレビュー前にパネル隠蔽
-        PictureBox1.Visible = False
-        PRNPreV()
-
-        Panel1.Visible = False              'プレビュー前にパネル隠蔽
-        My.Application.DoEvents() '画面処理
-
-        ' The connection stays open through every page preview and is closed only after the totals
-        ' preview.
+            ' The connection stays open through every page preview and is closed only after the totals
+            ' preview.
         Finally
             DBcnn.Close()                                           '代理CONT
             DBcnn.Dispose()                                         '代理CONT

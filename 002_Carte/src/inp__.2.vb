@@ -194,72 +194,72 @@ Public Class inp金種
             Exit Sub
         End Try
         Try
-        myCommand.Connection = cnDenomi
-        Dim sSql As String = ""
-        Dim iCount As Int32 = 0
-        myCommand.CommandText = "Select COUNT(*) FROM Denomi where 日付= " & iday.ToString & ""
-        iCount = CInt(myCommand.ExecuteScalar)
+            myCommand.Connection = cnDenomi
+            Dim sSql As String = ""
+            Dim iCount As Int32 = 0
+            myCommand.CommandText = "Select COUNT(*) FROM Denomi where 日付= " & iday.ToString & ""
+            iCount = CInt(myCommand.ExecuteScalar)
 
-        ' The UPDATE below only changes an existing row. When none exists, an empty row for the
-        ' day is inserted first.
-        If iCount = 0 Then
-            myCommand.CommandText = "INSERT INTO Denomi " &
-                                    "(日付) " &
-                                            "VALUES('" & iday.ToString & "')"
+            ' The UPDATE below only changes an existing row. When none exists, an empty row for the
+            ' day is inserted first.
+            If iCount = 0 Then
+                myCommand.CommandText = "INSERT INTO Denomi " &
+                                        "(日付) " &
+                                                "VALUES('" & iday.ToString & "')"
 
+                Try
+                    myCommand.ExecuteScalar()
+                Catch ex As Exception
+
+                End Try
+            End If
+
+            sSql = "日付='" & iday.ToString & "', "
+            sSql = sSql & "先月=@Sengetu, "
+            myCommand.Parameters.AddWithValue("@Sengetu", Str(Int(Val(Me.Tukihazime.Text))))
+            sSql = sSql & "翌月=@Yokugetu, "
+            myCommand.Parameters.AddWithValue("@Yokugetu", Me.Tukizime.Text.ToString)
+            sSql = sSql & "売上=@Uriage, "
+            myCommand.Parameters.AddWithValue("@Uriage", Me.Uriage.Text.ToString)
+            sSql = sSql & "収入=@Syuunyuu, "
+            myCommand.Parameters.AddWithValue("@Syuunyuu", Me.Syuunyuu.Text.ToString)
+            sSql = sSql & "支出=@Sisyutu, "
+            myCommand.Parameters.AddWithValue("@Sisyutu", Me.Sisyutu.Text.ToString)
+
+
+            ' The column suffix n must match row n of the arrays, e.g. start3, final3 and genkin3 hold
+            ' the 2000 row.
+            For cnt As Int32 = 1 To 10
+                sSql = sSql & "start" & cnt.ToString & "=@start" & cnt.ToString & ", "
+                myCommand.Parameters.AddWithValue("@start" & cnt.ToString, Me.Start(cnt).Text.ToString)
+                sSql = sSql & "final" & cnt.ToString & "=@final" & cnt.ToString & ", "
+                myCommand.Parameters.AddWithValue("@final" & cnt.ToString, Me.Fin(cnt).Text.ToString)
+                sSql = sSql & "genkin" & cnt.ToString & "=@genkin" & cnt.ToString & ", "
+                myCommand.Parameters.AddWithValue("@genkin" & cnt.ToString, Me.Aridaka(cnt).Text.ToString)
+            Next
+            sSql = sSql & "初期合計金額=@Syoki, "
+            myCommand.Parameters.AddWithValue("@Syoki", Me.初期合計金額.Text.ToString)
+            sSql = sSql & "締め合計金額=@Sime, "
+            myCommand.Parameters.AddWithValue("@Sime", Me.締め合計金額.Text.ToString)
+            sSql = sSql & "現金有高=@Aridaka, "
+            myCommand.Parameters.AddWithValue("@Aridaka", Me.現金有高.Text.ToString)
+            sSql = sSql & "ReziSagaku = @ReziSagaku, "
+            myCommand.Parameters.AddWithValue("@ReziSagaku", Me.ReziSagaku.Text.ToString)
+            sSql = sSql & "GenkinSagaku = @GenkinSagaku"
+            myCommand.Parameters.AddWithValue("@GenkinSagaku", Me.GenkinSagaku.Text.ToString)
+            myCommand.CommandText = "UPDATE Denomi SET " & sSql & " where 日付= " & "'" & iday.ToString & "'"
             Try
+                ' A failed UPDATE is only reported. The connection is still closed below.
                 myCommand.ExecuteScalar()
             Catch ex As Exception
+                Message_Show("金種記録■" & ex.Message)
 
             End Try
-        End If
-
-        sSql = "日付='" & iday.ToString & "', "
-        sSql = sSql & "先月=@Sengetu, "
-        myCommand.Parameters.AddWithValue("@Sengetu", Str(Int(Val(Me.Tukihazime.Text))))
-        sSql = sSql & "翌月=@Yokugetu, "
-        myCommand.Parameters.AddWithValue("@Yokugetu", Me.Tukizime.Text.ToString)
-        sSql = sSql & "売上=@Uriage, "
-        myCommand.Parameters.AddWithValue("@Uriage", Me.Uriage.Text.ToString)
-        sSql = sSql & "収入=@Syuunyuu, "
-        myCommand.Parameters.AddWithValue("@Syuunyuu", Me.Syuunyuu.Text.ToString)
-        sSql = sSql & "支出=@Sisyutu, "
-        myCommand.Parameters.AddWithValue("@Sisyutu", Me.Sisyutu.Text.ToString)
-
-
-        ' The column suffix n must match row n of the arrays, e.g. start3, final3 and genkin3 hold
-        ' the 2000 row.
-        For cnt As Int32 = 1 To 10
-            sSql = sSql & "start" & cnt.ToString & "=@start" & cnt.ToString & ", "
-            myCommand.Parameters.AddWithValue("@start" & cnt.ToString, Me.Start(cnt).Text.ToString)
-            sSql = sSql & "final" & cnt.ToString & "=@final" & cnt.ToString & ", "
-            myCommand.Parameters.AddWithValue("@final" & cnt.ToString, Me.Fin(cnt).Text.ToString)
-            sSql = sSql & "genkin" & cnt.ToString & "=@genkin" & cnt.ToString & ", "
-            myCommand.Parameters.AddWithValue("@genkin" & cnt.ToString, Me.Aridaka(cnt).Text.ToString)
-        Next
-        sSql = sSql & "初期合計金額=@Syoki, "
-        myCommand.Parameters.AddWithValue("@Syoki", Me.初期合計金額.Text.ToString)
-        sSql = sSql & "締め合計金額=@Sime, "
-        myCommand.Parameters.AddWithValue("@Sime", Me.締め合計金額.Text.ToString)
-        sSql = sSql & "現金有高=@Aridaka, "
-        myCommand.Parameters.AddWithValue("@Aridaka", Me.現金有高.Text.ToString)
-        sSql = sSql & "ReziSagaku = @ReziSagaku, "
-        myCommand.Parameters.AddWithValue("@ReziSagaku", Me.ReziSagaku.Text.ToString)
-        sSql = sSql & "GenkinSagaku = @GenkinSagaku"
-        myCommand.Parameters.AddWithValue("@GenkinSagaku", Me.GenkinSagaku.Text.ToString)
-        myCommand.CommandText = "UPDATE Denomi SET " & sSql & " where 日付= " & "'" & iday.ToString & "'"
-        Try
-            ' A failed UPDATE is only reported. The connection is still closed below.
-            myCommand.ExecuteScalar()
-        Catch ex As Exception
-            Message_Show("金種記録■" & ex.Message)
-
-        End Try
 
 
         Finally
-        cnDenomi.Close()
-        cnDenomi.Dispose()
+            cnDenomi.Close()
+            cnDenomi.Dispose()
         End Try
     End Sub
 
@@ -355,118 +355,118 @@ Public Class inp金種
 
 
         Try
-        myCommand.Connection = cnDenomi
-        '先月
-        myCommand.CommandText = "SELECT 先月 FROM Denomi where 日付=" & iday
+            myCommand.Connection = cnDenomi
+            '先月
+            myCommand.CommandText = "SELECT 先月 FROM Denomi where 日付=" & iday
 
-        If IsDBNull(myCommand.ExecuteScalar) Then
-            Me.Tukihazime.Text = ""
-        End If
-        Try
-            ' Str keeps a leading space for non-negative numbers, e.g. 1200 becomes " 1200". Val
-            ' ignores that space when the sums read it back.
-            Me.Tukihazime.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.Tukihazime.Text = ""
-
-        End Try
-        '翌月
-        myCommand.CommandText = "SELECT 翌月 FROM Denomi where 日付=" & iday
-        Try
-            Me.Tukizime.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.Tukizime.Text = ""
-        End Try
-        myCommand.CommandText = "SELECT 売上 FROM Denomi where 日付=" & iday
-        Try
-            Me.Uriage.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.Uriage.Text = ""
-        End Try
-        myCommand.CommandText = "SELECT 収入 FROM Denomi where 日付=" & iday
-        Try
-            Me.Syuunyuu.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.Syuunyuu.Text = ""
-        End Try
-        myCommand.CommandText = "SELECT 支出 FROM Denomi where 日付=" & iday
-        Try
-            Me.Sisyutu.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.Sisyutu.Text = ""
-        End Try
-        myCommand.CommandText = "SELECT 総計 FROM Denomi where 日付=" & iday
-        Try
-            Me.Goukei.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.Goukei.Text = ""
-        End Try
-        For Cnt As Int32 = 1 To 10
-
-            myCommand.CommandText = "SELECT start" & Cnt.ToString & " FROM Denomi where 日付=" & iday
+            If IsDBNull(myCommand.ExecuteScalar) Then
+                Me.Tukihazime.Text = ""
+            End If
             Try
-                Me.Start(Cnt).Text = Str(myCommand.ExecuteScalar)
+                ' Str keeps a leading space for non-negative numbers, e.g. 1200 becomes " 1200". Val
+                ' ignores that space when the sums read it back.
+                Me.Tukihazime.Text = Str(myCommand.ExecuteScalar)
             Catch ex As Exception
-                Me.Start(Cnt).Text = ""
+                Me.Tukihazime.Text = ""
+
+            End Try
+            '翌月
+            myCommand.CommandText = "SELECT 翌月 FROM Denomi where 日付=" & iday
+            Try
+                Me.Tukizime.Text = Str(myCommand.ExecuteScalar)
+            Catch ex As Exception
+                Me.Tukizime.Text = ""
+            End Try
+            myCommand.CommandText = "SELECT 売上 FROM Denomi where 日付=" & iday
+            Try
+                Me.Uriage.Text = Str(myCommand.ExecuteScalar)
+            Catch ex As Exception
+                Me.Uriage.Text = ""
+            End Try
+            myCommand.CommandText = "SELECT 収入 FROM Denomi where 日付=" & iday
+            Try
+                Me.Syuunyuu.Text = Str(myCommand.ExecuteScalar)
+            Catch ex As Exception
+                Me.Syuunyuu.Text = ""
+            End Try
+            myCommand.CommandText = "SELECT 支出 FROM Denomi where 日付=" & iday
+            Try
+                Me.Sisyutu.Text = Str(myCommand.ExecuteScalar)
+            Catch ex As Exception
+                Me.Sisyutu.Text = ""
+            End Try
+            myCommand.CommandText = "SELECT 総計 FROM Denomi where 日付=" & iday
+            Try
+                Me.Goukei.Text = Str(myCommand.ExecuteScalar)
+            Catch ex As Exception
+                Me.Goukei.Text = ""
+            End Try
+            For Cnt As Int32 = 1 To 10
+
+                myCommand.CommandText = "SELECT start" & Cnt.ToString & " FROM Denomi where 日付=" & iday
+                Try
+                    Me.Start(Cnt).Text = Str(myCommand.ExecuteScalar)
+                Catch ex As Exception
+                    Me.Start(Cnt).Text = ""
+                End Try
+
+                myCommand.CommandText = "SELECT final" & Cnt.ToString & " FROM Denomi where 日付=" & iday
+                Try
+                    Me.Fin(Cnt).Text = Str(myCommand.ExecuteScalar)
+                Catch ex As Exception
+                    Me.Fin(Cnt).Text = ""
+                End Try
+
+                myCommand.CommandText = "SELECT genkin" & Cnt.ToString & " FROM Denomi where 日付=" & iday
+                Try
+                    Me.Aridaka(Cnt).Text = Str(myCommand.ExecuteScalar)
+                Catch ex As Exception
+                    Me.Aridaka(Cnt).Text = ""
+                End Try
+
+            Next
+            myCommand.CommandText = "SELECT 初期合計金額 FROM Denomi where 日付=" & iday
+            strValue = ""
+
+            Try
+                strValue = Str(myCommand.ExecuteScalar)
+                Me.初期合計金額.Text = strValue
+            Catch ex As Exception
+                Me.初期合計金額.Text = ""
             End Try
 
-            myCommand.CommandText = "SELECT final" & Cnt.ToString & " FROM Denomi where 日付=" & iday
+
+            myCommand.CommandText = "SELECT 締め合計金額 FROM Denomi where 日付=" & iday
             Try
-                Me.Fin(Cnt).Text = Str(myCommand.ExecuteScalar)
+                Me.締め合計金額.Text = Str(myCommand.ExecuteScalar)
             Catch ex As Exception
-                Me.Fin(Cnt).Text = ""
+                Me.締め合計金額.Text = ""
             End Try
+            myCommand.CommandText = "SELECT 現金有高 FROM Denomi where 日付=" & iday
 
-            myCommand.CommandText = "SELECT genkin" & Cnt.ToString & " FROM Denomi where 日付=" & iday
             Try
-                Me.Aridaka(Cnt).Text = Str(myCommand.ExecuteScalar)
+                Me.現金有高.Text = Str(myCommand.ExecuteScalar)
             Catch ex As Exception
-                Me.Aridaka(Cnt).Text = ""
+                Me.現金有高.Text = ""
             End Try
+            myCommand.CommandText = "SELECT ReziSagaku FROM Denomi where 日付=" & iday
 
-        Next
-        myCommand.CommandText = "SELECT 初期合計金額 FROM Denomi where 日付=" & iday
-        strValue = ""
+            Try
+                Me.ReziSagaku.Text = Str(myCommand.ExecuteScalar)
+            Catch ex As Exception
+                Me.ReziSagaku.Text = ""
+            End Try
+            myCommand.CommandText = "SELECT GenkinSagaku FROM Denomi where 日付=" & iday
 
-        Try
-            strValue = Str(myCommand.ExecuteScalar)
-            Me.初期合計金額.Text = strValue
-        Catch ex As Exception
-            Me.初期合計金額.Text = ""
-        End Try
-
-
-        myCommand.CommandText = "SELECT 締め合計金額 FROM Denomi where 日付=" & iday
-        Try
-            Me.締め合計金額.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.締め合計金額.Text = ""
-        End Try
-        myCommand.CommandText = "SELECT 現金有高 FROM Denomi where 日付=" & iday
-
-        Try
-            Me.現金有高.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.現金有高.Text = ""
-        End Try
-        myCommand.CommandText = "SELECT ReziSagaku FROM Denomi where 日付=" & iday
-
-        Try
-            Me.ReziSagaku.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.ReziSagaku.Text = ""
-        End Try
-        myCommand.CommandText = "SELECT GenkinSagaku FROM Denomi where 日付=" & iday
-
-        Try
-            Me.GenkinSagaku.Text = Str(myCommand.ExecuteScalar)
-        Catch ex As Exception
-            Me.GenkinSagaku.Text = ""
-        End Try
+            Try
+                Me.GenkinSagaku.Text = Str(myCommand.ExecuteScalar)
+            Catch ex As Exception
+                Me.GenkinSagaku.Text = ""
+            End Try
 
         Finally
-        cnDenomi.Close()
-        cnDenomi.Dispose()
+            cnDenomi.Close()
+            cnDenomi.Dispose()
         End Try
 
 

@@ -1,5 +1,5 @@
-' Stand-in for System.Management (WMI) as the licence check calls it (___.9.vb, Module1.26, setDM
-' chkLicence; M_Functions.GetSerialNumber): the class Win32_LogicalDisk, one instance per file system
+' Stand-in for System.Management (WMI) as the licence check calls it (カルテ.vb,
+' Module1.LicenceAclAndLogin, setDM chkLicence; M_Functions.GetSerialNumber): the class Win32_LogicalDisk, one instance per file system
 ' mounted here (/proc/mounts). DeviceID is the mount point, DriveType 2 when the block device is
 ' removable (/sys/class/block/<dev>/removable) and 3 otherwise, VolumeSerialNumber the file system's
 ' UUID without dashes (as /dev/disk/by-uuid names it; for FAT that is the Windows volume serial), or

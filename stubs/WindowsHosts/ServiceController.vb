@@ -1,5 +1,5 @@
 ' Stand-in for System.ServiceProcess.ServiceController (the Windows service manager), for BackUp.vb
-' and Module1.24 StartSQL / RestartSQL. The only service here is the SQL Server stand-in
+' and Module1.SqlAndUtilities StartSQL / RestartSQL. The only service here is the SQL Server stand-in
 ' (stubs/SqlServer) for its instance SQLEXPRESS01: ServiceName "MSSQL$SQLEXPRESS01", DisplayName
 ' "SQL Server (SQLEXPRESS01)"; any other name is not found, as on Windows. Environment:
 '   SQLSTANDIN_PID       pid file the running stand-in writes once it serves (default /tmp/sqlstandin.pid);

@@ -1,7 +1,7 @@
 ' Stand-in for the WMI scripting moniker GetObject("winmgmts:\\.\root\cimv2") (Set通信設定 and
-' Module1.24 GetUseComNo), which Mono cannot create. This module is in the global namespace, so for
-' the callers' unqualified GetObject it is found before Microsoft.VisualBasic.Interaction.GetObject
-' (imported); other monikers are handed on to that one.
+' Module1.SqlAndUtilities GetUseComNo), which Mono cannot create. This module is in the global
+' namespace, so for the callers' unqualified GetObject it is found before
+' Microsoft.VisualBasic.Interaction.GetObject (imported); other monikers are handed on to that one.
 ' ExecQuery of Win32_PNPEntity gives the serial ports here: first the device paths in SERIALSTANDIN_PORTS
 ' that exist (separated by ':', e.g. a socat pty link /tmp/ttyV0), then Mono's SerialPort.GetPortNames()
 ' (/dev/ttyS*, /dev/ttyUSB*, ...). Each Name is "Serial port (<path>)": the text in the brackets, which

@@ -1,4 +1,0 @@
-Partial Class inpカラー
-    Inherits System.Windows.Forms.Form
-
-End Class

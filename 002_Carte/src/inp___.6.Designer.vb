@@ -1,4 +1,0 @@
-Partial Class inpパーマ
-    Inherits System.Windows.Forms.Form
-
-End Class

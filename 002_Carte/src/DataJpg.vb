@@ -207,12 +207,12 @@ Public Class DataJpg
         ' that path so a later click can pass it on as TMPFile.
         LB1.Text = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
         ' Image.FromFile throws if the dropped file is not an image GDI+ can read. In that case
-        ' the message is shown and nothing is saved; LB1 already holds the new path while PB1 keeps
-        ' its old picture.
+        ' LB1 gets back PB1's ImageLocation, as DragEnter set it, the message is shown and nothing
+        ' is saved; PB1 keeps its old picture.
         Try
             PB1.Image = System.Drawing.Image.FromFile(LB1.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB1.Text = PB1.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         ' Inpスタイル.PB must get the dropped image before SaveJpgImage runs. The "PB1" argument
@@ -236,7 +236,7 @@ Public Class DataJpg
         Try
             PB2.Image = System.Drawing.Image.FromFile(LB2.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB2.Text = PB2.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB2.Image
@@ -258,7 +258,7 @@ Public Class DataJpg
         Try
             PB3.Image = System.Drawing.Image.FromFile(LB3.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB3.Text = PB3.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB3.Image
@@ -279,7 +279,7 @@ Public Class DataJpg
         Try
             PB4.Image = System.Drawing.Image.FromFile(LB4.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB4.Text = PB4.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB4.Image
@@ -301,7 +301,7 @@ Public Class DataJpg
         Try
             PB5.Image = System.Drawing.Image.FromFile(LB5.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB5.Text = PB5.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB5.Image
@@ -322,7 +322,7 @@ Public Class DataJpg
         Try
             PB6.Image = System.Drawing.Image.FromFile(LB6.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB6.Text = PB6.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB6.Image
@@ -343,7 +343,7 @@ Public Class DataJpg
         Try
             PB7.Image = System.Drawing.Image.FromFile(LB7.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB7.Text = PB7.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB7.Image
@@ -365,7 +365,7 @@ Public Class DataJpg
         Try
             PB8.Image = System.Drawing.Image.FromFile(LB8.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB8.Text = PB8.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB8.Image
@@ -387,7 +387,7 @@ Public Class DataJpg
         Try
             PB9.Image = System.Drawing.Image.FromFile(LB9.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB9.Text = PB9.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB9.Image
@@ -408,7 +408,7 @@ Public Class DataJpg
         Try
             PB10.Image = System.Drawing.Image.FromFile(LB10.Text)
         Catch ex As Exception
-            MsgBox(ex.Message) : Exit Sub
+            LB10.Text = PB10.ImageLocation : MsgBox(ex.Message) : Exit Sub
         End Try
 
         Inpスタイル.PB.Image = PB10.Image

@@ -825,16 +825,15 @@ Public Class Inpスタイル
                         PBNum = 5
                         orgPB.Text = "PB" + PBNum.ToString + PBIndex.ToString
 
-                    ' After row 6, the column moves on and wraps from 5 to 1. PBNum becomes 0, so
-                    ' the next click starts again at row 1. The text is written last so
-                    ' orgPB_TextChanged sees the new column.
+                    ' Row 6 is shown and orgPB.Text names it; then the column moves on and wraps
+                    ' from 5 to 1. PBNum becomes 0, so the next click starts again at row 1.
                     Case 5
                         PB.Image = Dataパーマ.PB6(PBIndex).Image
                         Dataパーマ.UL6(PBIndex).BackColor = Color.Blue
+                        orgPB.Text = "PB6" + PBIndex.ToString
                         PBIndex += 1
                         PBNum = 0
                         If PBIndex > 5 Then PBIndex = 1
-                        orgPB.Text = "PB" + PBNum.ToString + PBIndex.ToString
 
                     Case 6
                         PBNum += 1

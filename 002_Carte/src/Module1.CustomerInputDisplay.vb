@@ -52,27 +52,27 @@ Partial Module Module1
             sqlcmd.Connection = sqlcon
 
             sqlcmd.CommandText = "SELECT 名前 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.名前.Text = sqlcmd.ExecuteScalar
+            inp顧客.名前.Text = Convert.ToString(sqlcmd.ExecuteScalar)
 
             sqlcmd.CommandText = "SELECT なまえ FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.なまえ.Text = sqlcmd.ExecuteScalar
+            inp顧客.なまえ.Text = Convert.ToString(sqlcmd.ExecuteScalar)
 
             sqlcmd.CommandText = "SELECT 郵便番号 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.Zip.Text = sqlcmd.ExecuteScalar
+            inp顧客.Zip.Text = Convert.ToString(sqlcmd.ExecuteScalar)
 
             Dim sqlcon_Zip As New SqlConnection
             Dim sqlcmd_Zip As New SqlCommand
 
             sqlcmd.CommandText = "SELECT 住所1 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.市町村.Text = sqlcmd.ExecuteScalar
+            inp顧客.市町村.Text = Convert.ToString(sqlcmd.ExecuteScalar)
             inp顧客.市町村.Text = Trim(inp顧客.市町村.Text)
 
             sqlcmd.CommandText = "SELECT 住所2 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.番地.Text = sqlcmd.ExecuteScalar
+            inp顧客.番地.Text = Convert.ToString(sqlcmd.ExecuteScalar)
             inp顧客.番地.Text = Trim(inp顧客.番地.Text)
 
             sqlcmd.CommandText = "SELECT 電話1 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.電話番号1.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.電話番号1.Text = ""
@@ -80,7 +80,7 @@ Partial Module Module1
 
 
             sqlcmd.CommandText = "SELECT 電話2 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.電話番号2.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.電話番号2.Text = ""
@@ -88,76 +88,76 @@ Partial Module Module1
 
 
             sqlcmd.CommandText = "SELECT 電話3 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.電話番号3.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.電話番号3.Text = ""
             End If
 
             sqlcmd.CommandText = "SELECT 電話4 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.電話番号4.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.電話番号4.Text = ""
             End If
 
             sqlcmd.CommandText = "SELECT 電話5 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.電話番号5.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.電話番号5.Text = ""
             End If
 
             sqlcmd.CommandText = "SELECT メール1 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.メール1.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.メール1.Text = ""
             End If
 
             sqlcmd.CommandText = "SELECT メール2 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.メール2.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.メール2.Text = ""
             End If
 
             sqlcmd.CommandText = "SELECT メール3 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.メール3.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.メール3.Text = ""
             End If
 
             sqlcmd.CommandText = "SELECT メール4 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.メール4.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.メール4.Text = ""
             End If
 
             sqlcmd.CommandText = "SELECT メール5 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            If sqlcmd.ExecuteScalar <> "" Then
+            If Convert.ToString(sqlcmd.ExecuteScalar) <> "" Then
                 inp顧客.メール5.Text = sqlcmd.ExecuteScalar
             Else
                 inp顧客.メール5.Text = ""
             End If
 
             sqlcmd.CommandText = "SELECT 誕生日元号 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.元号.Text = sqlcmd.ExecuteScalar
+            inp顧客.元号.Text = Convert.ToString(sqlcmd.ExecuteScalar)
 
             Dim ShirusiWareki As String = ""
             Dim ShirusiWareki2V As String = ""
             Dim ShirusiWareki3V As String = ""
 
             sqlcmd.CommandText = "SELECT 誕生年 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.年.Text = sqlcmd.ExecuteScalar
+            inp顧客.年.Text = Convert.ToString(sqlcmd.ExecuteScalar)
 
             sqlcmd.CommandText = "SELECT 誕生月 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.月.Text = sqlcmd.ExecuteScalar
+            inp顧客.月.Text = Convert.ToString(sqlcmd.ExecuteScalar)
 
             sqlcmd.CommandText = "SELECT 誕生日 FROM T_顧客情報 where 番号=" + Trim(Str(inp顧客.No.Text))
-            inp顧客.日.Text = sqlcmd.ExecuteScalar
+            inp顧客.日.Text = Convert.ToString(sqlcmd.ExecuteScalar)
 
             sqlcon.Close()
 

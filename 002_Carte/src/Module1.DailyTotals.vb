@@ -103,6 +103,8 @@ Partial Module Module1
                 Days = cmJ.ExecuteScalar()
             Catch ex As Exception
 
+                ' A failed amount read adds 0 instead of carrying the previous amount.
+                Days = 0
             End Try
             Dim day As Integer
             day = Val(worekj.Day.ToString)
@@ -553,9 +555,10 @@ Partial Module Module1
         Dim cnJ As New SqlClient.SqlConnection
         Dim cmJ As New SqlClient.SqlCommand
         Dim zougenS As String
-        ' Only an exact "+" maps to 収入. Every other value is stored as 支出.
-        Select Case Zougen
-            Case "+"
+        ' "+" and "収入" map to 収入, as the payment totals count them. Every other value is stored
+        ' as 支出.
+        Select Case Trim(Zougen)
+            Case "+", "収入"
                 zougenS = "収入"
             Case Else
                 zougenS = "支出"

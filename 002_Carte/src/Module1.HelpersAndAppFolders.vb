@@ -55,7 +55,7 @@ Partial Module Module1
 
         If inpKANA = True Then InpかなShow(Tform)
 
-        If Tform.ToString = "inpパーマ" Or Tform.ToString = "inpカラー" Then
+        If Tform.Name = "inpパーマ" Or Tform.Name = "inpカラー" Then
             ' The handler is called with Nothing for both arguments, so it must not read sender or
             ' e.
             Tform.DGV_MouseLeave(Nothing, Nothing)

@@ -58,6 +58,7 @@ Partial Module Module1
         Catch ex As Exception
 
         End Try
+        sqlCn.Close()
 
     End Sub
 

@@ -525,6 +525,8 @@ Partial Module Module1
                 inp金種.DGV_syuusi.DataSource = ds.Tables("TEST")
                 Exit Do
             Catch ex As Exception
+                ' Closed, so the Open at the top of the loop can run again.
+                cn.Close()
                 Call Message_Show(ex.Message)
                 Call ChkErrMess(ex.Message)
                 Call ChkSql()

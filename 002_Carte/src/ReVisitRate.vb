@@ -59,6 +59,7 @@ Public Class ReVisitRate
 
     Private Sub PrnName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles prnName.SelectedIndexChanged
         My.Settings.ReVisitRate_Prn_Name = prnName.Text
+        PrintDocument1.PrinterSettings.PrinterName = prnName.Text
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -237,7 +238,7 @@ Public Class ReVisitRate
                 con.ConnectionString = SQL_FN_Dir & "Jurnal\" & NEN & SQL_FN_Ext
                 Dim opened As Boolean = False
                 ' Three error texts stop the attempt. They are matched on the Japanese wording of
-                ' the message. Any other failure tries the open again.
+                ' the message. Any other failure is shown: OK tries the open again, Cancel ends.
                 Do
                     Try
                         con.Open()
@@ -257,6 +258,7 @@ Public Class ReVisitRate
 
                             Exit Do
                         End If
+                        Message_Show(ex.Message)
                     End Try
                 Loop
                 ' A month whose database can't be opened gives no row at all. DgvRowCount only

@@ -235,10 +235,9 @@ System.Text.StringBuilder, ByRef size As Integer) As Boolean
         Name_X = 30 + Val(PrnPosX.Text)
         Name_Y = AddNamePos.Value + Val(PrnPosY.Text)
 
-        ' Unlike Val, adding the text directly converts it as a number, so non-numeric text throws
-        ' InvalidCastException.
-        asPoint = asPoint + PrnPosX.Text
-        zPoint = zPoint + PrnPosY.Text
+        ' Val, as above, so an empty Y box counts as 0.
+        asPoint = asPoint + Val(PrnPosX.Text)
+        zPoint = zPoint + Val(PrnPosY.Text)
 
 
         Dim Hoge As Single = 0

@@ -22,7 +22,7 @@ Public Class setSQL
 
     End Sub
     '-----------------------------------------
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellContentClick, DGV.CellClick
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellClick
         ' Header clicks give a row index of -1.
         If e.RowIndex < 0 Then Exit Sub
 

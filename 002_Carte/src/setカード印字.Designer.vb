@@ -129,12 +129,12 @@ Partial Class setカード印字
         '
         'PrnPosY
         '
-        Me.PrnPosY.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Rezi_PosY", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PrnPosY.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Card_PosY", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PrnPosY.Location = New System.Drawing.Point(34, 21)
         Me.PrnPosY.Name = "PrnPosY"
         Me.PrnPosY.Size = New System.Drawing.Size(20, 19)
         Me.PrnPosY.TabIndex = 17
-        Me.PrnPosY.Text = My.MySettings.Default.Rezi_PosY
+        Me.PrnPosY.Text = My.MySettings.Default.Card_PosY
         Me.PrnPosY.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label16
@@ -159,12 +159,12 @@ Partial Class setカード印字
         '
         'PrnPosX
         '
-        Me.PrnPosX.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "DM_PosX", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PrnPosX.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "Card_PosX", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.PrnPosX.Location = New System.Drawing.Point(34, 46)
         Me.PrnPosX.Name = "PrnPosX"
         Me.PrnPosX.Size = New System.Drawing.Size(20, 19)
         Me.PrnPosX.TabIndex = 14
-        Me.PrnPosX.Text = My.MySettings.Default.DM_PosX
+        Me.PrnPosX.Text = My.MySettings.Default.Card_PosX
         Me.PrnPosX.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label13

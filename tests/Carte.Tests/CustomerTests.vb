@@ -125,6 +125,15 @@ Public Class CustomerTests
         Forms.inp顧客.保存.PerformClick()
         Assert.Equal("4-2-9", Scalar("顧客データ", "SELECT 住所2 FROM T_顧客情報 WHERE 番号 = @p0", no))
         Assert.Equal(3, CInt(Scalar("顧客データ", "SELECT 来店回数 FROM T_顧客情報 WHERE 番号 = @p0", no)))
+
+        ' A number whose row holds only the number (新規 left without 保存) loads empty fields, not
+        ' the previous customer's.
+        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = 8802")
+        Scalar("顧客データ", "INSERT INTO T_顧客情報 (番号) VALUES (8802)")
+        Forms.inp顧客.No.Text = "8802"
+        PressEnter(Forms.inp顧客.No)
+        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = 8802")
+        Assert.Equal("", Forms.inp顧客.番地.Text)
     End Sub
 
     ' 新規/修正 twice in a row offers an unused number each time, so two new customers are two rows.

@@ -194,9 +194,21 @@ Public Class DmTests
         Assert.Contains("直接 五郎 様", Printed(since, "直接 五郎 様"))
         Assert.Equal("手動発行", Scalar("DM", "SELECT 種別1 FROM T_DM WHERE 番号 = @p0", 8105))
 
+        ' With the 上下 box left empty (左右 filled) the postcard prints as at 0.
         since = Now
         Forms.カルテ.DM印刷設定.PerformClick()
+        Forms.setDM.PrnPosX.Text = "0"
+        Forms.setDM.PrnPosY.Text = ""
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                        f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
         Forms.setDM.DMPrtOut.PerformClick()
+        closer.Stop()
+        Global.Carte.My.MySettings.Default.DM_PosY = "0"
         Assert.Contains("直接 五郎 様", Printed(since, "直接 五郎 様"))
         Assert.Equal("手動発行", Scalar("DM", "SELECT 種別2 FROM T_DM WHERE 番号 = @p0", 8105))
     End Sub
@@ -210,6 +222,14 @@ Public Class DmTests
         カルテ表示(False)
         Dim since = Now
         Forms.カルテ.顧客カード印字.PerformClick()
+        ' The card's 左右 and 上下 offsets are its own: the postcard's and the receipt's stay.
+        Dim settings = Global.Carte.My.MySettings.Default
+        Dim others = {settings.DM_PosX, settings.DM_PosY, settings.Rezi_PosX, settings.Rezi_PosY}
+        Forms.setカード印字.PrnPosX.Text = "7"
+        Forms.setカード印字.PrnPosY.Text = "8"
+        Assert.Equal(others, {settings.DM_PosX, settings.DM_PosY, settings.Rezi_PosX, settings.Rezi_PosY})
+        Forms.setカード印字.PrnPosX.Text = "0"
+        Forms.setカード印字.PrnPosY.Text = "0"
         Forms.setカード印字.PureView.PerformClick()
         Dim card = Printed(since, "カード 六郎")
         Assert.Contains("8106", card)

@@ -163,7 +163,9 @@ Public Class RegisterTests
     End Sub
 
     ' レジ締め as カルテ starts it: 日計計算 for this month, then inp金種 with today's counts; 閉じる
-    ' saves the day in Denomi\<year>\<month>. Sales on two days land on their own days in Nikkei.
+    ' saves the day in Denomi\<year>\<month>. Sales on two days land on their own days in Nikkei;
+    ' a journal row without an amount adds nothing. Today's payment marked 収入 goes to the
+    ' register's lines as 収入.
     <Fact>
     Public Sub RegisterCloseSavesDayTotalsAndCount()
         TestData.Use()
@@ -173,8 +175,15 @@ Public Class RegisterTests
         Dim otherBefore As Integer = CInt(Scalar("Nikkei", "SELECT 合計 FROM Nikkei WHERE 日 = @p0", other.Day.ToString))
         JournalSale(other, 9902, 3000)
         JournalSale(Today, 9902, 4200)
+        Dim jurnal As String = "Jurnal\" & Now.Year & "\" & Now.Month
+        Dim noAmount As Integer = CInt(Scalar(jurnal, "SELECT COUNT(*) FROM Tbl1")) + 1
+        Scalar(jurnal, "INSERT INTO Tbl1 (番号, 日付, 顧客番号) VALUES (@p0, @p1, 9902)", noAmount, Today)
+        Dim payment As String = "Payment\" & Now.Year & "\" & Now.Month
+        Scalar(payment, "INSERT INTO T_Payment (番号, 日付, 摘要, 増減, 金額) VALUES (@p0, @p1, @p2, @p3, 800)", CInt(Scalar(payment, "SELECT COUNT(*) FROM T_Payment")) + 1, Today, "締め 雑収入", "収入")
 
         日計計算(Now.Year.ToString, Now.Month.ToString)
+        Scalar(jurnal, "DELETE FROM Tbl1 WHERE 番号 = @p0", noAmount)
+        Assert.Equal("収入", CStr(Scalar("ReziSyuusi", "SELECT 収支 FROM Syuusi WHERE 摘要 = @p0", "締め 雑収入")))
         Forms.inp金種.Hiduke.Text = Now.ToString("yyyy/MM/dd")
         Forms.inp金種.Show()
         Assert.Equal(todayBefore + 4200, CInt(Val(Forms.inp金種.Uriage.Text)))

@@ -14,7 +14,8 @@ Public Class SettingsTests
     End Property
 
     ' Answers each message box that comes up with OK / はい, as a user who goes ahead, and each
-    ' folder dialog with the next of folders, or Cancel once they are used up. Dispose to stop.
+    ' folder dialog with the next of folders, or Cancel once they are used up; Tag counts the
+    ' message boxes. Dispose to stop.
     Private Shared Function Answer(ParamArray folders() As String) As Timer
         Dim i As Integer = 0
         Dim t As New Timer With {.Interval = 200}
@@ -23,6 +24,7 @@ Public Class SettingsTests
                                    Dim buttons = f.Controls.OfType(Of Button)().ToList()
                                    Dim tree = f.Controls.OfType(Of TreeView)().FirstOrDefault()
                                    If tree Is Nothing Then
+                                       t.Tag = If(t.Tag, 0) + 1
                                        buttons.First(Function(b) {"OK", "はい", "Yes"}.Contains(b.Text.Replace("&", ""))).PerformClick()
                                    ElseIf i < folders.Length Then
                                        Pick(tree, folders(i))
@@ -147,8 +149,12 @@ Public Class SettingsTests
         Forms.setSQL.Show()
         Dim dgv As DataGridView = Forms.setSQL.DGV
         Dim row As Integer = Enumerable.Range(0, dgv.RowCount).First(Function(r) CStr(dgv(2, r).Value) = "SQLEXPRESS01")
-        Using Answer()
-            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(2, row)})
+        ' A click on the cell's text raises both CellClick and CellContentClick: one question only.
+        Using asked = Answer()
+            For Each raise In {"OnCellClick", "OnCellContentClick"}
+                GetType(DataGridView).GetMethod(raise, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(2, row)})
+            Next
+            Assert.Equal(1, asked.Tag)
         End Using
         Assert.StartsWith("Data Source=.\SQLEXPRESS01;", M_設定.SQL_FN_Dir)
         Settings.Reload()

@@ -128,7 +128,8 @@ Public Class VisitTests
     End Sub
 
     ' The viewer's 削除 (クリア) deletes exactly the photo shown, named as its save names it: a perm
-    ' photo in slot 2 of the latest visit (not slot 1 of the visit before) and a free photo.
+    ' photo in slot 2 of the latest visit (not slot 1 of the visit before), a free photo, and the
+    ' perm photo of row 6 that → shows after row 5.
     <Fact>
     Public Sub ViewerDeletesExactlyThePhotoShown()
         TestData.Use()
@@ -141,7 +142,7 @@ Public Class VisitTests
         For Each old In Directory.GetFiles(PrmJpgDir, "59-*").Concat(Directory.GetFiles(JpgDir, "59-*"))
             File.Delete(old)
         Next
-        For Each photo In {PrmJpgDir & "59-12.jpg", PrmJpgDir & "59-21.jpg", JpgDir & "59-2.jpg"}
+        For Each photo In {PrmJpgDir & "59-12.jpg", PrmJpgDir & "59-21.jpg", PrmJpgDir & "59-16.jpg", JpgDir & "59-2.jpg"}
             Call New Bitmap(10, 10).Save(photo)
         Next
         Dim click = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -152,6 +153,9 @@ Public Class VisitTests
         click.Invoke(Forms.Dataパーマ.PB2(1), {EventArgs.Empty})
         Forms.Inpスタイル.クリア.PerformClick()
         click.Invoke(Forms.DataJpg.PB2, {EventArgs.Empty})
+        Forms.Inpスタイル.クリア.PerformClick()
+        click.Invoke(Forms.Dataパーマ.PB5(1), {EventArgs.Empty})
+        Forms.Inpスタイル.toRight.PerformClick()
         Forms.Inpスタイル.クリア.PerformClick()
         Assert.Equal({"59-21.jpg"}, Directory.GetFiles(PrmJpgDir, "59-*").Concat(Directory.GetFiles(JpgDir, "59-*")).Select(AddressOf Path.GetFileName))
     End Sub
@@ -279,6 +283,21 @@ Public Class VisitTests
         画像データ表示()
         GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.DataJpg.PB1,
             {New DragEventArgs(New DataObject(DataFormats.FileDrop, {photo}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        ' A file that is no picture, dropped on the same slot: its message, and the slot's label
+        ' does not take that file's path.
+        Dim notPhoto = Path.Combine(Path.GetTempPath(), "visit_photo.txt")
+        File.WriteAllText(notPhoto, "text")
+        Dim ok As New Timer With {.Interval = 200}
+        AddHandler ok.Tick, Sub()
+                                For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                    f.Close()
+                                Next
+                            End Sub
+        ok.Start()
+        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.DataJpg.PB1,
+            {New DragEventArgs(New DataObject(DataFormats.FileDrop, {notPhoto}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        ok.Stop()
+        Assert.NotEqual(notPhoto, Forms.DataJpg.LB1.Text)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.DataJpg.PB2, {EventArgs.Empty})
         Forms.Inpスタイル.PB.Image = New Bitmap(40, 40)
         Forms.Inpスタイル.SAVE.PerformClick()

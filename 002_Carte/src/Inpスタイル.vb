@@ -1430,33 +1430,39 @@ Public Class Inpスタイル
             Case "inpパーマ"
                 Select Case orgPB.Text
                     Case "PB11"
-                        inpパーマ.LB16.Text = TMPFile.Text
+                        inpパーマ.LB11.Text = TMPFile.Text
                         PB.Image = inpパーマ.PB16.Image
+                        TMPFile.Text = inpパーマ.LB16.Text
                         orgPB.Text = "PB16"
 
                     Case "PB12"
-                        inpパーマ.LB11.Text = TMPFile.Text
+                        inpパーマ.LB12.Text = TMPFile.Text
                         PB.Image = inpパーマ.PB11.Image
+                        TMPFile.Text = inpパーマ.LB11.Text
                         orgPB.Text = "PB11"
 
                     Case "PB13"
-                        inpパーマ.LB12.Text = TMPFile.Text
+                        inpパーマ.LB13.Text = TMPFile.Text
                         PB.Image = inpパーマ.PB12.Image
+                        TMPFile.Text = inpパーマ.LB12.Text
                         orgPB.Text = "PB12"
 
                     Case "PB14"
-                        inpパーマ.LB13.Text = TMPFile.Text
+                        inpパーマ.LB14.Text = TMPFile.Text
                         PB.Image = inpパーマ.PB13.Image
+                        TMPFile.Text = inpパーマ.LB13.Text
                         orgPB.Text = "PB13"
 
                     Case "PB15"
-                        inpパーマ.LB14.Text = TMPFile.Text
+                        inpパーマ.LB15.Text = TMPFile.Text
                         PB.Image = inpパーマ.PB14.Image
+                        TMPFile.Text = inpパーマ.LB14.Text
                         orgPB.Text = "PB14"
 
                     Case "PB16"
-                        inpパーマ.LB15.Text = TMPFile.Text
+                        inpパーマ.LB16.Text = TMPFile.Text
                         PB.Image = inpパーマ.PB15.Image
+                        TMPFile.Text = inpパーマ.LB15.Text
                         orgPB.Text = "PB15"
                 End Select
 

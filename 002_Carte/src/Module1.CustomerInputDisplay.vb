@@ -16,6 +16,7 @@ Partial Module Module1
         If Maxrows > 1 Then
         ElseIf Maxrows = 1 Then
             inp顧客.市町村.Text = Trim(inp顧客.DGV(1, 0).Value) + " " + Trim(inp顧客.DGV(2, 0).Value) + " " + Trim(inp顧客.DGV(3, 0).Value)
+            inp顧客.Zip.Text = Trim(inp顧客.DGV(0, 0).Value)
             inp顧客_番地_Focus = True
         ElseIf Maxrows = 0 Then
             Dim intResult As Integer = MsgBox("該当がありません。条件を変えて検索してください。")

@@ -264,8 +264,9 @@ Partial Module Module1
         inp金種.Tukizime.Text = SouGoukei + ZenGetuKuri + SouSyuunyuu + SouSisyutu
 
         ' This reads Tukizime.Text, so Tukizime must be set first. The balance is written as next
-        ' month's 先月繰越. December rolls over to January of the following year.
-        Call 翌月繰越金額書込()
+        ' month's 先月繰越, when this month is the one computed (another month shown in 日計 would
+        ' write its totals over this month's). December rolls over to January of the following year.
+        If Val(F_Year) = Date.Now.Year And Val(F_Month) = Date.Now.Month Then Call 翌月繰越金額書込()
         SouSyuunyuu = 0
         SouSisyutu = 0
 

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Carte
 
 Public Class CustomerTests
-    ' Customers 8801-8809 and zip 8880881 belong to these tests.
+    ' Customers 8801-8809 and zips 8880881-8880882 belong to these tests.
 
     Private Shared Sub Customer(no As Integer, name As String, kana As String, tel As String, mail As String)
         Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = @p0", no)
@@ -100,6 +100,14 @@ Public Class CustomerTests
         Forms.inp顧客.Zip.Text = "8880881"
         PressEnter(Forms.inp顧客.Zip)
         Assert.Equal("東京都 港区 芝公園", Forms.inp顧客.市町村.Text)
+        ' A town typed in 市町村 with one match: its address and its zip.
+        Scalar("郵便番号", "DELETE FROM T_Zip WHERE 番号 = @p0", "8880882")
+        Scalar("郵便番号", "INSERT INTO T_Zip (番号, 県, 市, 町) VALUES (@p0, @p1, @p2, @p3)", "8880882", "東京都", "港区", "芝試験町")
+        Forms.inp顧客.市町村.Text = "芝試験町"
+        PressEnter(Forms.inp顧客.市町村)
+        Assert.Equal({"東京都 港区 芝試験町", "8880882"}, {Forms.inp顧客.市町村.Text, Forms.inp顧客.Zip.Text})
+        Forms.inp顧客.Zip.Text = "8880881"
+        PressEnter(Forms.inp顧客.Zip)
         Forms.inp顧客.番地.Text = "4-2-8"
         Forms.inp顧客.電話番号1.Text = "03-8880-0881"
         Forms.inp顧客.メール1.Text = "hanako@example.jp"
@@ -128,11 +136,11 @@ Public Class CustomerTests
 
         ' A number whose row holds only the number (新規 left without 保存) loads empty fields, not
         ' the previous customer's.
-        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = 8802")
-        Scalar("顧客データ", "INSERT INTO T_顧客情報 (番号) VALUES (8802)")
-        Forms.inp顧客.No.Text = "8802"
+        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = 8809")
+        Scalar("顧客データ", "INSERT INTO T_顧客情報 (番号) VALUES (8809)")
+        Forms.inp顧客.No.Text = "8809"
         PressEnter(Forms.inp顧客.No)
-        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = 8802")
+        Scalar("顧客データ", "DELETE FROM T_顧客情報 WHERE 番号 = 8809")
         Assert.Equal("", Forms.inp顧客.番地.Text)
     End Sub
 

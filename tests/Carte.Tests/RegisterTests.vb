@@ -228,10 +228,14 @@ Public Class RegisterTests
         JournalSale(Today, 9903, 700)
         Forms.Data日計.Sel_Month.PerformClick()
         Assert.Equal(todaySum + 700, CInt(Forms.Data日計.DGV(1, Now.Day - 1).Value))
-        ' ＋ on the year, then 月の変更: that month has no journal, so no sales on any day.
+        ' ＋ on the year, then 月の変更: that month has no journal, so no sales on any day, and next
+        ' month's opening carry (this month's balance) stays.
+        Dim nextMonth As String = "Jurnal\" & Today.AddMonths(1).Year & "\" & Today.AddMonths(1).Month
+        Dim carried = Scalar(nextMonth, "SELECT 先月繰越 FROM T_繰越 WHERE id = 1")
         Forms.Data日計.NenP.PerformClick()
         Forms.Data日計.Sel_Month.PerformClick()
         Assert.Equal(0, CInt(Forms.Data日計.DGV(1, Now.Day - 1).Value))
+        Assert.Equal(carried, Scalar(nextMonth, "SELECT 先月繰越 FROM T_繰越 WHERE id = 1"))
     End Sub
 
     ' 月報 splits each line between the register staff and the assistant by 按分 (30 %): the

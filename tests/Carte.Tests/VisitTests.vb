@@ -34,7 +34,8 @@ Public Class VisitTests
     End Sub
 
     ' Rule under job 4: a new colour or perm visit (記入, 保存) goes on top of the stored one, and its
-    ' photo is stored under Pic as row 1 while the older visit's photo moves to row 2.
+    ' photo is stored under Pic as row 1 while the older visit's photo moves to row 2. In the perm
+    ' form the viewer's ◀ from slot 1 shows slot 6's photo, and its 保存 leaves that photo there.
     <Fact>
     Public Sub ColourAndPermVisitsAddedWithPhotos()
         TestData.Use()
@@ -66,6 +67,12 @@ Public Class VisitTests
         Forms.Dataパーマ.Kinyuu.PerformClick()
         Forms.inpパーマ.日付.Value = New Date(2026, 6, 6)
         Forms.inpパーマ.PB11.Image = New Bitmap(20, 20)
+        Forms.inpパーマ.PB16.Image = New Bitmap(30, 30)
+        Forms.inpパーマ.LB16.Text = Path.Combine(Path.GetTempPath(), "perm_photo16.jpg")
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.inpパーマ.PB11, {EventArgs.Empty})
+        Forms.Inpスタイル.toLeft.PerformClick()
+        Forms.Inpスタイル.SAVE.PerformClick()
+        Assert.Equal(30, Forms.inpパーマ.PB16.Image.Width)
         Forms.inpパーマ.保存.PerformClick()
 
         For Each kind In {"COL", "PERM"}

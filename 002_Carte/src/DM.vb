@@ -78,7 +78,9 @@ Public Class DM
 
         DGV.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.EnableResizing
         For I As Integer = 0 To DGV.ColumnCount - 1
-
+            ' Each column keeps the width the cells gave it, and the grid takes their sum.
+            WidthMat(I) = DGV.Columns(I).Width
+            DGVWidth += WidthMat(I)
             DGV.Columns(I).Width = WidthMat(I)
         Next
 

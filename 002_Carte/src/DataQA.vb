@@ -75,7 +75,7 @@ Public Class DataQA
             End If
         Next
         inpかな.Frm.Text = Me.Name
-        inpかな.Obj.Text = "Q" & Str(x)
+        inpかな.Obj.Text = "A" & Trim(Str(x))
         inpかな.Top = Me.Top
         ' The inpかな window opens 10 pixels to the right of this form, aligned with its top.
         inpかな.Left = Me.Left + Me.Width + 10
@@ -259,6 +259,7 @@ Public Class DataQA
             frm候補.Width = obj4.Width
             frm候補.Frm.Text = Me.Name
             frm候補.Obj.Text = "A"
+            frm候補.lbl_Index.Text = x
             候補表示(obj4.Text)
             frm候補.Focus()
 

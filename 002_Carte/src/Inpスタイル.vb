@@ -706,7 +706,7 @@ Public Class Inpスタイル
 
     Private Sub ToolStripButton8_Click_1(sender As Object, e As EventArgs) Handles OpenFolder.Click
         If Len(orgPB.Text) Then
-            System.Diagnostics.Process.Start("EXPLORER.EXE", "/select,orgPB.Text")
+            System.Diagnostics.Process.Start("EXPLORER.EXE", "/select," & TMPFile.Text)
 
         End If
     End Sub
@@ -905,12 +905,19 @@ Public Class Inpスタイル
                         If PBIndex > 6 Then PBIndex = 1
                 End Select
 
-            ' The image at the current (PBNum, PBIndex) is shown first, and only then is the
-            ' position moved on. So orgPB.Text names the picture on screen, while PBNum and
-            ' PBIndex already point at the next one. Setting orgPB.Text re-runs orgPB_TextChanged,
-            ' so the increment below has to come after it.
+            ' The position is moved on first and the image there is shown, so orgPB.Text, PBNum
+            ' and PBIndex all name the picture on screen (setting orgPB.Text re-runs
+            ' orgPB_TextChanged, which reads them back from it), and ◀ steps back from it.
             Case "dataカット", "dataカットPB"
                 DataカットPB.Show()
+                ' Column runs 1 to 6 and row runs 1 to 5. Example: row 2, column 6 steps to row 3,
+                ' column 1. Row 5, column 6 wraps to row 1, column 1.
+                PBIndex += 1
+                If PBIndex > 6 Then
+                    PBIndex = 1
+                    PBNum += 1
+                End If
+                If PBNum > 5 Then PBNum = 1
                 Select Case PBNum
                     Case 1
 
@@ -950,14 +957,6 @@ Public Class Inpスタイル
 
 
                 End Select
-                ' Column runs 1 to 6 and row runs 1 to 5. Example: row 2, column 6 steps to row 3,
-                ' column 1. Row 5, column 6 wraps to row 1, column 1.
-                PBIndex += 1
-                If PBIndex > 6 Then
-                    PBIndex = 1
-                    PBNum += 1
-                End If
-                If PBNum > 5 Then PBNum = 1
 
             ' Before stepping, the current TMPFile path is written into the slot label, so a newly
             ' loaded path survives moving on. Slots cycle PB11 to PB16 and back to PB11.
@@ -1382,6 +1381,14 @@ Public Class Inpスタイル
             Case "dataカット", "dataカットPB"
 
                 DataカットPB.Show()
+                ' This mirrors the forward walk. A column below 1 wraps to 6 on the previous row,
+                ' and a row below 1 wraps to 5. Example: row 3, column 1 goes to row 2, column 6.
+                PBIndex -= 1
+                If PBIndex < 1 Then
+                    PBIndex = 6
+                    PBNum -= 1
+                End If
+                If PBNum < 1 Then PBNum = 5
                 Select Case PBNum
                     Case 1
 
@@ -1417,15 +1424,6 @@ Public Class Inpスタイル
                         DataカットPB.UL6(PBIndex).BackColor = Color.Blue
 
                 End Select
-
-                ' This mirrors the forward walk. A column below 1 wraps to 6 on the previous row,
-                ' and a row below 1 wraps to 5. Example: row 3, column 1 goes to row 2, column 6.
-                PBIndex -= 1
-                If PBIndex < 1 Then
-                    PBIndex = 6
-                    PBNum -= 1
-                End If
-                If PBNum < 1 Then PBNum = 5
 
             Case "inpパーマ"
                 Select Case orgPB.Text
@@ -1471,39 +1469,39 @@ Public Class Inpスタイル
 
                     Case "PB11"
                         inpカラー.LB11.Text = TMPFile.Text
-                        PB.Image = inpカラー.PB12.Image
-                        TMPFile.Text = inpカラー.LB12.Text
-                        orgPB.Text = "PB12"
-
-                    Case "PB12"
-                        inpカラー.LB12.Text = TMPFile.Text
-                        PB.Image = inpカラー.PB13.Image
-                        TMPFile.Text = inpカラー.LB13.Text
-                        orgPB.Text = "PB13"
-
-                    Case "PB13"
-                        inpカラー.LB13.Text = TMPFile.Text
-                        PB.Image = inpカラー.PB14.Image
-                        TMPFile.Text = inpカラー.LB14.Text
-                        orgPB.Text = "PB14"
-
-                    Case "PB14"
-                        inpカラー.LB14.Text = TMPFile.Text
-                        PB.Image = inpカラー.PB15.Image
-                        TMPFile.Text = inpカラー.LB15.Text
-                        orgPB.Text = "PB15"
-
-                    Case "PB15"
-                        inpカラー.LB15.Text = TMPFile.Text
                         PB.Image = inpカラー.PB16.Image
                         TMPFile.Text = inpカラー.LB16.Text
                         orgPB.Text = "PB16"
 
-                    Case "PB16"
-                        inpカラー.LB16.Text = TMPFile.Text
+                    Case "PB12"
+                        inpカラー.LB12.Text = TMPFile.Text
                         PB.Image = inpカラー.PB11.Image
                         TMPFile.Text = inpカラー.LB11.Text
                         orgPB.Text = "PB11"
+
+                    Case "PB13"
+                        inpカラー.LB13.Text = TMPFile.Text
+                        PB.Image = inpカラー.PB12.Image
+                        TMPFile.Text = inpカラー.LB12.Text
+                        orgPB.Text = "PB12"
+
+                    Case "PB14"
+                        inpカラー.LB14.Text = TMPFile.Text
+                        PB.Image = inpカラー.PB13.Image
+                        TMPFile.Text = inpカラー.LB13.Text
+                        orgPB.Text = "PB13"
+
+                    Case "PB15"
+                        inpカラー.LB15.Text = TMPFile.Text
+                        PB.Image = inpカラー.PB14.Image
+                        TMPFile.Text = inpカラー.LB14.Text
+                        orgPB.Text = "PB14"
+
+                    Case "PB16"
+                        inpカラー.LB16.Text = TMPFile.Text
+                        PB.Image = inpカラー.PB15.Image
+                        TMPFile.Text = inpカラー.LB15.Text
+                        orgPB.Text = "PB15"
 
                 End Select
 
@@ -1513,39 +1511,39 @@ Public Class Inpスタイル
 
                     Case "PB11"
                         Inpカット.LB11.Text = TMPFile.Text
-                        PB.Image = Inpカット.PB12.Image
-                        TMPFile.Text = Inpカット.LB12.Text
-                        orgPB.Text = "PB12"
-
-                    Case "PB12"
-                        Inpカット.LB12.Text = TMPFile.Text
-                        PB.Image = Inpカット.PB13.Image
-                        TMPFile.Text = Inpカット.LB13.Text
-                        orgPB.Text = "PB13"
-
-                    Case "PB13"
-                        Inpカット.LB13.Text = TMPFile.Text
-                        PB.Image = Inpカット.PB14.Image
-                        TMPFile.Text = Inpカット.LB14.Text
-                        orgPB.Text = "PB14"
-
-                    Case "PB14"
-                        Inpカット.LB14.Text = TMPFile.Text
-                        PB.Image = Inpカット.PB15.Image
-                        TMPFile.Text = Inpカット.LB15.Text
-                        orgPB.Text = "PB15"
-
-                    Case "PB15"
-                        Inpカット.LB15.Text = TMPFile.Text
                         PB.Image = Inpカット.PB16.Image
                         TMPFile.Text = Inpカット.LB16.Text
                         orgPB.Text = "PB16"
 
-                    Case "PB16"
-                        Inpカット.LB16.Text = TMPFile.Text
+                    Case "PB12"
+                        Inpカット.LB12.Text = TMPFile.Text
                         PB.Image = Inpカット.PB11.Image
                         TMPFile.Text = Inpカット.LB11.Text
                         orgPB.Text = "PB11"
+
+                    Case "PB13"
+                        Inpカット.LB13.Text = TMPFile.Text
+                        PB.Image = Inpカット.PB12.Image
+                        TMPFile.Text = Inpカット.LB12.Text
+                        orgPB.Text = "PB12"
+
+                    Case "PB14"
+                        Inpカット.LB14.Text = TMPFile.Text
+                        PB.Image = Inpカット.PB13.Image
+                        TMPFile.Text = Inpカット.LB13.Text
+                        orgPB.Text = "PB13"
+
+                    Case "PB15"
+                        Inpカット.LB15.Text = TMPFile.Text
+                        PB.Image = Inpカット.PB14.Image
+                        TMPFile.Text = Inpカット.LB14.Text
+                        orgPB.Text = "PB14"
+
+                    Case "PB16"
+                        Inpカット.LB16.Text = TMPFile.Text
+                        PB.Image = Inpカット.PB15.Image
+                        TMPFile.Text = Inpカット.LB15.Text
+                        orgPB.Text = "PB15"
 
                 End Select
 

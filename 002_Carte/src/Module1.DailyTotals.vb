@@ -5,6 +5,9 @@ Partial Module Module1
     Public Sub 日計計算(F_Year As String, F_Month As String)
         Dim Days As Integer
         Dim worekj As Date
+        ' Only this month's computation sets today's count sheet (inp金種) and next month's carry;
+        ' another month shown in 日計 or 月別売上表示 fills the day totals alone.
+        Dim ThisMonth As Boolean = Val(F_Year) = Date.Now.Year And Val(F_Month) = Date.Now.Month
 
         Cursor.Current = Cursors.WaitCursor
         DataMess.Show()
@@ -163,7 +166,7 @@ Partial Module Module1
         ' 日付 is stored.
         uriage3 = "SELECT 日付,摘要,増減,金額 FROM T_Payment where 日付 = '" & Date.Now.ToString("yyyy/MM/dd") & "'"
 
-        Call SrchSQLdata収支(uriage3, PCT)
+        If ThisMonth Then Call SrchSQLdata収支(uriage3, PCT)
 
         SouSyuunyuu = 0
         SouSisyutu = 0
@@ -233,7 +236,7 @@ Partial Module Module1
                 Case Else
             End Select
             ' 日が 本日ならば
-            If worekj.Day = Date.Now.Day Then
+            If worekj.Date = Date.Now.Date Then
                 cmJ.CommandText = "SELECT 摘要 FROM T_Payment where 番号=" & Trim(Str(IDXX))
                 Try
                     ' コンテクトのIDXX TEkiyo を取得
@@ -252,21 +255,22 @@ Partial Module Module1
 
         Next
 
-        ' This reads 先月繰越 from the current month's journal, not from F_Year/F_Month. If that read
-        ' fails, Tukihazime keeps its old text, and Val turns non-numeric text into 0.
-        Call 繰越金額読込()
-        Dim ZenGetuKuri As Integer
-        ZenGetuKuri = Val(inp金種.Tukihazime.Text)
+        If ThisMonth Then
+            ' This reads 先月繰越 from the current month's journal. If that read fails, Tukihazime
+            ' keeps its old text, and Val turns non-numeric text into 0.
+            Call 繰越金額読込()
+            Dim ZenGetuKuri As Integer
+            ZenGetuKuri = Val(inp金種.Tukihazime.Text)
 
-        ' Month-end balance is sales plus the opening carry plus income plus spending. Spending is
-        ' held as a negative, so it is added here. Example: 50000 + 10000 + 3000 + (-2000) =
-        ' 61000.
-        inp金種.Tukizime.Text = SouGoukei + ZenGetuKuri + SouSyuunyuu + SouSisyutu
+            ' Month-end balance is sales plus the opening carry plus income plus spending. Spending
+            ' is held as a negative, so it is added here. Example: 50000 + 10000 + 3000 + (-2000) =
+            ' 61000.
+            inp金種.Tukizime.Text = SouGoukei + ZenGetuKuri + SouSyuunyuu + SouSisyutu
 
-        ' This reads Tukizime.Text, so Tukizime must be set first. The balance is written as next
-        ' month's 先月繰越, when this month is the one computed (another month shown in 日計 would
-        ' write its totals over this month's). December rolls over to January of the following year.
-        If Val(F_Year) = Date.Now.Year And Val(F_Month) = Date.Now.Month Then Call 翌月繰越金額書込()
+            ' This reads Tukizime.Text, so Tukizime must be set first. The balance is written as
+            ' next month's 先月繰越. December rolls over to January of the following year.
+            Call 翌月繰越金額書込()
+        End If
         SouSyuunyuu = 0
         SouSisyutu = 0
 
@@ -322,33 +326,35 @@ Partial Module Module1
         cnJ.Close()
         cnJ.Dispose()
 
-        Try
-            ' Date.Now.Day is between 1 and 31, which stays inside the arrays. The Try blocks fall
-            ' back to 0.
-            DaySouGoukei = Nikkei(Date.Now.Day)
-            inp金種.Uriage.Text = Nikkei(Date.Now.Day)
-        Catch ex As Exception
-            DaySouGoukei = 0
-            inp金種.Uriage.Text = 0
-        End Try
-        Try
-            DaySouSyuunyuu = Syuunyuu(Date.Now.Day)
-            inp金種.Syuunyuu.Text = Syuunyuu(Date.Now.Day)
-        Catch ex As Exception
-            DaySouSyuunyuu = 0
-            inp金種.Syuunyuu.Text = 0
-        End Try
-        Try
-            DaySouSisyutu = Sisyutu(Date.Now.Day)
-            inp金種.Sisyutu.Text = Sisyutu(Date.Now.Day)
-        Catch ex As Exception
-            DaySouSisyutu = 0
-            inp金種.Sisyutu.Text = 0
-        End Try
+        If ThisMonth Then
+            Try
+                ' Date.Now.Day is between 1 and 31, which stays inside the arrays. The Try blocks fall
+                ' back to 0.
+                DaySouGoukei = Nikkei(Date.Now.Day)
+                inp金種.Uriage.Text = Nikkei(Date.Now.Day)
+            Catch ex As Exception
+                DaySouGoukei = 0
+                inp金種.Uriage.Text = 0
+            End Try
+            Try
+                DaySouSyuunyuu = Syuunyuu(Date.Now.Day)
+                inp金種.Syuunyuu.Text = Syuunyuu(Date.Now.Day)
+            Catch ex As Exception
+                DaySouSyuunyuu = 0
+                inp金種.Syuunyuu.Text = 0
+            End Try
+            Try
+                DaySouSisyutu = Sisyutu(Date.Now.Day)
+                inp金種.Sisyutu.Text = Sisyutu(Date.Now.Day)
+            Catch ex As Exception
+                DaySouSisyutu = 0
+                inp金種.Sisyutu.Text = 0
+            End Try
 
-        ' Sisyutu is positive here, so it is subtracted. This is unlike the month balance, which
-        ' adds the negative total.
-        inp金種.Goukei.Text = Nikkei(Date.Now.Day) + Syuunyuu(Date.Now.Day) - Sisyutu(Date.Now.Day)
+            ' Sisyutu is positive here, so it is subtracted. This is unlike the month balance, which
+            ' adds the negative total.
+            inp金種.Goukei.Text = Nikkei(Date.Now.Day) + Syuunyuu(Date.Now.Day) - Sisyutu(Date.Now.Day)
+        End If
         Cursor.Current = Cursors.Default
         Data日計.Enabled = True
         DataMess.Timer.Enabled = False

@@ -380,11 +380,11 @@ Partial Module Module1
 
             Try
                 Dim W As String
-                W = Mysql_command.ExecuteScalar().ToString
+                W = Convert.ToString(Mysql_command.ExecuteScalar())
 
 
-                ' A NULL amount converts to "" and is shown as "0"; a failed read leaves the
-                ' previous text.
+                ' A NULL amount, or no row for this number, converts to "" and is shown as "0", so
+                ' no earlier customer's amount stays; a failed read leaves the previous text.
                 If W = "" Then
                     inpレジ.金額(a).Text = "0"
                 Else
@@ -400,7 +400,7 @@ Partial Module Module1
 
 
             Try
-                inpレジ.担当者(a).Text = Mysql_command.ExecuteScalar().ToString
+                inpレジ.担当者(a).Text = Convert.ToString(Mysql_command.ExecuteScalar())
 
             Catch ex As Exception
 
@@ -409,13 +409,14 @@ Partial Module Module1
             Mysql_command.CommandText = "SELECT Assist" & Trim(Str(a)) & " FROM Tbl" & TblNum & " where 番号=@No"
 
             Try
-                inpレジ.アシスタント(a).Text = Mysql_command.ExecuteScalar().ToString
+                inpレジ.アシスタント(a).Text = Convert.ToString(Mysql_command.ExecuteScalar())
 
             Catch ex As Exception
 
             End Try
 
         Next
+        MyConnection.Close()
 
 
         Application.DoEvents()
@@ -543,6 +544,7 @@ Partial Module Module1
         Else
             Data顧客.DateZenkai.Text = ""
         End If
+        MyConnection.Close()
     End Sub
 
 

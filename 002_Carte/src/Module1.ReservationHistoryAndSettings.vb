@@ -488,7 +488,7 @@ System.Text.Encoding.GetEncoding("shift_jis")
                 Dim n As Integer = InStr(txt1, ":")
                 Dim m As String = Trim(Left(txt1, n))
                 Dim str As String = Trim(Right(txt1, n - 1))
-                Inp支出.摘要.Items.Add(m + " [strZougen]")
+                Inp支出.摘要.Items.Add(m + " [" + str + "]")
                 My.Application.DoEvents()
             Next
         Catch ex As Exception

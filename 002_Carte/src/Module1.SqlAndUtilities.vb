@@ -123,7 +123,7 @@ Partial Module Module1
 #End Region
     ''' <summary>
     ''' Returns True when the service is already in any state other than Stopped or StopPending.
-    ''' Returns False only when Start fails. No As clause is given, so the result is Object.
+    ''' Returns False only when Start fails or the service does not reach Running. No As clause is given, so the result is Object.
     ''' </summary>
     Public Function StartSQL(ByVal myServiceName As String)
 
@@ -142,9 +142,9 @@ Partial Module Module1
                 Try
                     Debug.Print("Starting the service...")
                     myService.Start()
-                    ' WaitForStatus has no timeout here, so this blocks until the service reports
-                    ' Running.
-                    myService.WaitForStatus(ServiceControllerStatus.Running)
+                    ' A service that does not report Running within 30 seconds (one that stops
+                    ' again at once) ends the wait with an error, and False is returned below.
+                    myService.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(30))
                     Debug.Print("The service is now " & myService.Status.ToString)
                     Return True
                 Catch ex As Exception
@@ -217,7 +217,7 @@ Partial Module Module1
         Try
             Debug.Print("Starting the service...")
             myService.Start()
-            myService.WaitForStatus(ServiceControllerStatus.Running)
+            myService.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(30))
             Debug.Print("The service is now " & myService.Status.ToString)
         Catch ex As Exception
             MsgBox("Error in starting the service: " & ex.Message)

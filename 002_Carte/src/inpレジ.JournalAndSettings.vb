@@ -118,12 +118,6 @@ Partial Public Class inpレジ
             .UseAntiAlias = True
         End With
         Try
-            PrintPreviewDialog1.Close()
-            PrintPreviewDialog1.Dispose()
-        Catch ex As Exception
-
-        End Try
-        Try
             PrintPreviewDialog1.ShowDialog(Me)
         Catch ex As Exception
             mExcp = ex

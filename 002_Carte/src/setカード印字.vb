@@ -342,6 +342,11 @@ Public Class setカード印字
 
     Private Sub PrnName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles prnName.SelectedIndexChanged
         My.Settings.Card_prn_Name = prnName.Text
+        ' The paper list is the chosen printer's; the saved paper stays chosen where it has it, and
+        ' none is chosen otherwise.
+        Dim Paper As String = My.Settings.Card_prn_Paper
+        SetPaperSizes()
+        prnPaper.SelectedIndex = prnPaper.FindStringExact(Paper)
         My.Settings.Save()
     End Sub
 

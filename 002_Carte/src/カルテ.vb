@@ -1253,11 +1253,10 @@ CONNECT1:   createNewSQL_Connect.ConnectionString = M_設定.SQL_FN_Dir + "郵�
         Dim BackupDirName As String = My.Settings.SQLName + " " + My.Settings.AppDir + " " + My.Settings.BackUpDir + " " + "YOUR_BACKUP_KEY"
 
         SendMEssageToAttention("バックアップ開始まで　しばらくお待ち下さい。")
-        ' Unlike SetFirstTime, this starts BackUp.exe from a fixed path rather than from
-        ' Application.StartupPath. Not installed there (as under Mono): the error goes to the error
-        ' output and the caller (終了) goes on.
+        ' Like SetFirstTime, this starts BackUp.exe from Application.StartupPath. Not there (as
+        ' under Mono): the error goes to the error output and the caller (終了) goes on.
         Try
-            System.Diagnostics.Process.Start("C:\SalonAppliB\bin\BackUp.exe", BackupDirName)
+            System.Diagnostics.Process.Start(Application.StartupPath + "/BackUp.exe", BackupDirName)
         Catch ex As System.ComponentModel.Win32Exception
             Console.Error.WriteLine(ex)
         End Try

@@ -105,8 +105,11 @@ Partial Public Class 会計
 
 
         ' If the count query fails, retucunt stays 0, and the method returns here before Tot is
-        ' refilled or the grid is rebound.
+        ' refilled or the grid is rebound, with the journal closed and the progress bar hidden (the
+        ' callers hide the window).
         If retucunt = 0 Then
+            cn2.Close()
+            DataMess.Bar1.Visible = False
             Exit Sub
         Else
             ' Pages are rounded up. For example, 45 receipts at 20 grid rows gives 2.25, which

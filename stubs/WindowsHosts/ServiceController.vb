@@ -123,6 +123,15 @@ Namespace System.ServiceProcess
                 Thread.Sleep(250)
             Loop
         End Sub
+
+        ' Gives up with an error once the timeout has passed.
+        Public Sub WaitForStatus(desiredStatus As ServiceControllerStatus, timeout As TimeSpan)
+            Dim giveUp As Date = Date.Now + timeout
+            Do Until Status = desiredStatus
+                If Date.Now > giveUp Then Throw New TimeoutException("Time out has expired and the operation has not been completed.")
+                Thread.Sleep(250)
+            Loop
+        End Sub
     End Class
 
 End Namespace

@@ -56,6 +56,13 @@ Public Class RegisterTests
             Threading.Thread.Sleep(500)
         Next
         Assert.InRange(x, 95, 115)
+
+        ' A number without a slip shows no earlier customer's amount or staff.
+        Forms.inpレジ.金額(1).Text = "5000"
+        Forms.inpレジ.担当者(1).Text = "Staff"
+        Scalar("Account", "DELETE FROM Tbl0 WHERE 番号 = 9908")
+        レジ表示("Account", "9908", 0)
+        Assert.Equal({"0", ""}, {Forms.inpレジ.金額(1).Text, Forms.inpレジ.担当者(1).Text})
     End Sub
 
     ' 印字のみ shows the receipt in a preview (closed here as a user does), again on a second
@@ -236,6 +243,15 @@ Public Class RegisterTests
         Forms.Data日計.Sel_Month.PerformClick()
         Assert.Equal(0, CInt(Forms.Data日計.DGV(1, Now.Day - 1).Value))
         Assert.Equal(carried, Scalar(nextMonth, "SELECT 先月繰越 FROM T_繰越 WHERE id = 1"))
+        ' That month leaves today's count sheet (inp金種) as this month's computation set it, and its
+        ' payment on today's day number stays out of today's register lines.
+        日計計算(Now.Year.ToString, Now.Month.ToString)
+        Dim sheet = {Forms.inp金種.Uriage.Text, Forms.inp金種.Syuunyuu.Text, Forms.inp金種.Tukizime.Text}
+        Dim later As String = "Payment\" & Today.AddYears(1).Year & "\" & Today.AddYears(1).Month
+        Scalar(later, "INSERT INTO T_Payment (番号, 日付, 摘要, 増減, 金額) VALUES (@p0, @p1, @p2, @p3, 800)", CInt(Scalar(later, "SELECT COUNT(*) FROM T_Payment")) + 1, Today.AddYears(1), "一年後 雑収入", "収入")
+        Forms.Data日計.Sel_Month.PerformClick()
+        Assert.Equal(sheet, {Forms.inp金種.Uriage.Text, Forms.inp金種.Syuunyuu.Text, Forms.inp金種.Tukizime.Text})
+        Assert.Null(Scalar("ReziSyuusi", "SELECT 収支 FROM Syuusi WHERE 摘要 = @p0", "一年後 雑収入"))
     End Sub
 
     ' 月報 splits each line between the register staff and the assistant by 按分 (30 %): the

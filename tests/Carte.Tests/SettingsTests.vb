@@ -162,6 +162,24 @@ Public Class SettingsTests
         TestData.Use()
     End Sub
 
+    ' StartSQL gives up on a service that stops again at once (here its start command exits):
+    ' False after its wait, not a wait without end.
+    <Fact>
+    Public Sub ServiceThatStopsAtOnceEndsTheStartWait()
+        TestData.Use()
+        Dim pid = Environment.GetEnvironmentVariable("SQLSTANDIN_PID"), cmd = Environment.GetEnvironmentVariable("SQLSTANDIN_CMD")
+        Environment.SetEnvironmentVariable("SQLSTANDIN_PID", IO.Path.GetTempFileName())
+        Environment.SetEnvironmentVariable("SQLSTANDIN_CMD", "true")
+        Try
+            Dim started = Task.Run(Function() StartSQL("MSSQL$SQLEXPRESS01"))
+            Assert.True(started.Wait(60000))
+            Assert.False(CBool(started.Result))
+        Finally
+            Environment.SetEnvironmentVariable("SQLSTANDIN_PID", pid)
+            Environment.SetEnvironmentVariable("SQLSTANDIN_CMD", cmd)
+        End Try
+    End Sub
+
     ' データ操作 › バックアップフォルダの設定: the folder picked is kept as BackUpDir.
     <Fact>
     Public Sub BackUpFolderIsKept()

@@ -167,6 +167,25 @@ Public Class VisitTests
         Assert.Equal({"59-21.jpg"}, Directory.GetFiles(PrmJpgDir, "59-*").Concat(Directory.GetFiles(JpgDir, "59-*")).Select(AddressOf Path.GetFileName))
     End Sub
 
+    ' The viewer's ◀ steps back to the slot before the one shown: in the cut pane after ▶ (which
+    ' steps on from the slot clicked), and in the colour and cut input forms.
+    <Fact>
+    Public Sub ViewerLeftArrowShowsThePreviousPhoto()
+        TestData.Use()
+        Dim click = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Forms.Dataカット.Show()
+        click.Invoke(Forms.Dataカット.PB12, {EventArgs.Empty})
+        Forms.Inpスタイル.toRight.PerformClick()
+        Assert.Equal("PB13", Forms.Inpスタイル.orgPB.Text)
+        Forms.Inpスタイル.toLeft.PerformClick()
+        Assert.Equal("PB12", Forms.Inpスタイル.orgPB.Text)
+        For Each f As Form In {Forms.inpカラー, Forms.Inpカット}
+            click.Invoke(f.Controls.Find("PB12", True)(0), {EventArgs.Empty})
+            Forms.Inpスタイル.toLeft.PerformClick()
+            Assert.Equal("PB11", Forms.Inpスタイル.orgPB.Text)
+        Next
+    End Sub
+
     ' Typing in a colour visit's second time box lists the time suggestions that match its own text.
     <Fact>
     Public Sub SecondColourTimeSuggestsFromItsOwnText()
@@ -280,6 +299,13 @@ Public Class VisitTests
         PressEnter(Forms.DataQA.Q1)
         Forms.DataQA.A1.Text = "くせ毛"
         PressEnter(Forms.DataQA.A1)
+        ' Typing in another answer row hands that row to the suggestion list, and a hover over an
+        ' answer names that answer to the kana pad.
+        Forms.DataQA.A2.Text = "スト"
+        Assert.Equal("2", Forms.frm候補.lbl_Index.Text)
+        Forms.DataQA.A2.Text = ""
+        GetType(Control).GetMethod("OnMouseHover", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.DataQA.A3, {EventArgs.Empty})
+        Assert.Equal("A3", Forms.inpかな.Obj.Text)
         Forms.Dataメモ.Show()
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.Dataメモ.memo(2), {EventArgs.Empty})
         Forms.Dataメモ.inpMemo.Text = "次回はカラー"

@@ -443,12 +443,14 @@ Public Class Inpスタイル
             Catch ex As Exception
             End Try
         Next
-        ' A failed save is only printed to the debug output, and the thumbnail refresh still runs.
+        ' A failed save of a picture is shown (クリア saves no picture, which fails unseen), and the
+        ' thumbnail refresh still runs.
         Try
             SaveImage(myFileName, PB.Image)
 
         Catch ex As Exception
             Debug.Print(ex.Message)
+            If PB.Image IsNot Nothing Then MsgBox(ex.Message)
         End Try
 
 
@@ -680,14 +682,16 @@ Public Class Inpスタイル
     End Sub
 
     ''' <summary>
-    ''' Only the first of several dropped files is loaded, and TMPFile.Text is left as it was. A
-    ''' file that is not an image makes FromFile throw, and the message is shown.
+    ''' Only the first of several dropped files is loaded, read into memory so the file stays free,
+    ''' and its path goes to TMPFile, as ReadJPG does. A file that is not an image makes FromStream
+    ''' throw, and the message is shown.
     ''' </summary>
     Private Sub PB_DragDrop(sender As Object, e As DragEventArgs) Handles PB.DragDrop
 
         Dim FilePathName As String = e.Data.GetData(DataFormats.FileDrop)(0)
         Try
-            PB.Image = Image.FromFile(FilePathName)
+            PB.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(FilePathName)))
+            TMPFile.Text = FilePathName
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

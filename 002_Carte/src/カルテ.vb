@@ -536,7 +536,7 @@ Public Class カルテ
     ''' Tries each server name in column 2 of setSQL.DGV in row order, as a local named instance
     ''' (".\" prefix). The first name that connects is saved to My.Settings.SQLName. If none
     ''' connect, the last name tried is saved anyway. The caution log is copied to the clipboard on
-    ''' both paths.
+    ''' both paths. With no server found, nothing is tried, saved or copied.
     ''' </summary>
     Public Sub ConnectTestSQL()
         Dim j As Integer : j = 0
@@ -553,9 +553,9 @@ Public Class カルテ
         My.Forms.setSQL.SrchSQLSvrs()
         My.Forms.setSQL.Show()
         Refresh()
+        ' No server found leaves the grid empty, and nothing to try.
+        If My.Forms.setSQL.DGV.RowCount = 0 Then Exit Sub
         Do
-            ' An empty grid or an empty cell in column 2 throws here, because Value is read before
-            ' any row check.
             sqlSvr = My.Forms.setSQL.DGV(2, j).Value.ToString
             My.Forms.frmCaution.Mess.Text = My.Forms.frmCaution.Mess.Text + vbCrLf + " --- ConnectTestSQL ---"
             My.Forms.frmCaution.Mess.Text = My.Forms.frmCaution.Mess.Text + vbCrLf + "SQLName:" + sqlSvr
@@ -580,9 +580,7 @@ Public Class カルテ
                 Exit Do
             Else
                 j += 1
-                ' The loop stops before the grid's last row. The row at RowCount - 1 is never
-                ' tried.
-                If j < My.Forms.setSQL.DGV.RowCount - 1 Then
+                If j < My.Forms.setSQL.DGV.RowCount Then
                 Else
                     My.Settings.SQLName = sqlSvr : My.Settings.Save()
                     Clipboard.SetText(My.Forms.frmCaution.Mess.Text)

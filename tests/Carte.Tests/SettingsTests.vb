@@ -141,7 +141,9 @@ Public Class SettingsTests
     End Sub
 
     ' 設定 › SQLサーバ: setSQL lists the running instance; clicking it and answering はい keeps its
-    ' name in the settings (read by M_設定.SQLName at the next start) and connects to it now.
+    ' name in the settings (read by M_設定.SQLName at the next start) and connects to it now. With
+    ' no instance answering (the stand-in paused), ConnectTestSQL's list is empty: it tries nothing
+    ' and keeps that name.
     <Fact>
     Public Sub SqlInstanceIsListedChosenAndKept()
         TestData.Use()
@@ -157,6 +159,16 @@ Public Class SettingsTests
             Assert.Equal(1, asked.Tag)
         End Using
         Assert.StartsWith("Data Source=.\SQLEXPRESS01;", M_設定.SQL_FN_Dir)
+        Settings.Reload()
+        Assert.Equal("SQLEXPRESS01", Settings.SQLName)
+
+        Dim pid = File.ReadAllText(Environment.GetEnvironmentVariable("SQLSTANDIN_PID")).Trim()
+        Process.Start("kill", "-STOP " & pid).WaitForExit()
+        Try
+            Forms.カルテ.ConnectTestSQL()
+        Finally
+            Process.Start("kill", "-CONT " & pid).WaitForExit()
+        End Try
         Settings.Reload()
         Assert.Equal("SQLEXPRESS01", Settings.SQLName)
         TestData.Use()

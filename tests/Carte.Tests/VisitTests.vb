@@ -34,8 +34,10 @@ Public Class VisitTests
     End Sub
 
     ' Rule under job 4: a new colour or perm visit (記入, 保存) goes on top of the stored one, and its
-    ' photo is stored under Pic as row 1 while the older visit's photo moves to row 2. In the perm
-    ' form the viewer's ◀ from slot 1 shows slot 6's photo, and its 保存 leaves that photo there.
+    ' photo is stored under Pic as row 1 while the older visit's photo moves to row 2. The colour
+    ' photo is dropped on the viewer opened from its empty slot, and the viewer's 保存 puts it there.
+    ' In the perm form the viewer's ◀ from slot 1 shows slot 6's photo, and its 保存 leaves that
+    ' photo there.
     <Fact>
     Public Sub ColourAndPermVisitsAddedWithPhotos()
         TestData.Use()
@@ -59,7 +61,12 @@ Public Class VisitTests
         カラーデータ表示(1)
         Forms.Dataカラー.Kinyuu.PerformClick()
         Forms.inpカラー.日付.Value = New Date(2026, 6, 6)
-        Forms.inpカラー.PB11.Image = New Bitmap(20, 20)
+        Dim photo = Path.Combine(Path.GetTempPath(), "colour_photo.png")
+        Call New Bitmap(20, 20).Save(photo)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.inpカラー.PB11, {EventArgs.Empty})
+        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.Inpスタイル.PB,
+            {New DragEventArgs(New DataObject(DataFormats.FileDrop, {photo}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+        Forms.Inpスタイル.SAVE.PerformClick()
         Forms.inpカラー.保存.PerformClick()
 
         Forms.Dataパーマ.Show()
@@ -114,7 +121,8 @@ Public Class VisitTests
         Assert.Single(Directory.GetFiles(CutJpgDir, "57-31.*"))
     End Sub
 
-    ' A cut photo saved from the pane (photo click, then SAVE in the viewer) shows in its slot at once.
+    ' A cut photo saved from the pane (photo click, then SAVE in the viewer) shows in its slot at once;
+    ' a save that fails (here a folder stands at the photo's name) shows its message.
     <Fact>
     Public Sub CutPhotoSavedFromPaneShowsAtOnce()
         TestData.Use()
@@ -132,6 +140,23 @@ Public Class VisitTests
         Forms.Inpスタイル.PB.Image = New Bitmap(30, 30)
         Forms.Inpスタイル.SAVE.PerformClick()
         Assert.EndsWith("58-12.jpg", Dataカット.PB1(2).ImageLocation)
+
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.Dataカット.PB13, {EventArgs.Empty})
+        Forms.Inpスタイル.PB.Image = New Bitmap(30, 30)
+        Directory.CreateDirectory(CutJpgDir & "58-13.jpg")
+        Dim shown As Boolean = False
+        Dim ok As New Timer With {.Interval = 200}
+        AddHandler ok.Tick, Sub()
+                                For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                    shown = True
+                                    f.Close()
+                                Next
+                            End Sub
+        ok.Start()
+        Forms.Inpスタイル.SAVE.PerformClick()
+        ok.Stop()
+        Directory.Delete(CutJpgDir & "58-13.jpg")
+        Assert.True(shown)
     End Sub
 
     ' The viewer's 削除 (クリア) deletes exactly the photo shown, named as its save names it: a perm
